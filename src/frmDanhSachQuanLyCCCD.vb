@@ -1,0 +1,6 @@
+''' <summary>
+''' No code of its own; the grid is laid out by the designer file.
+''' </summary>
+Public Class frmDanhSachQuanLyCCCD
+
+End Class
