@@ -1,0 +1,69 @@
+Imports System.Reflection
+Imports ESSConnect
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' The test database (made from db/ and stubs/SqlServer/ by the test command) opened as the
+''' start opens it, signed in as the settings' user.
+''' </summary>
+Public Module TestDb
+    Private mOpen As Boolean
+
+    ''' <summary>Opens the database once and empties the given tables.</summary>
+    Public Sub Reset(ByVal ParamArray tables As String())
+        If Not mOpen Then
+            Connect.ConnectionString = If(Environment.GetEnvironmentVariable("MELDADEX_TEST_DB"),
+                "Host=127.0.0.1;Port=5432;Database=meldadex_test;Username=meldadex;Password=meldadex")
+            Global.MeldaDex.Program.LoadUser("admin")
+            mOpen = True
+        End If
+        If tables.Length > 0 Then Connect.Execute("TRUNCATE " & String.Join(",", tables) & " RESTART IDENTITY CASCADE")
+    End Sub
+
+    Public Function Scalar(ByVal sql As String) As Object
+        Return Connect.ExecuteScalar(sql)
+    End Function
+End Module
+
+''' <summary>
+''' A user at the screen: runs an action and answers each modal window it opens, reading each
+''' message box and giving each file dialog the file name set here.
+''' </summary>
+Public Class UserAtScreen
+    Public ReadOnly Messages As New List(Of String)
+    Public Property Answer As DialogResult = DialogResult.OK
+    Public Property FileName As String = ""
+
+    Public Sub Run(ByVal action As Action)
+        Using t As New Timer With {.Interval = 100}
+            AddHandler t.Tick, AddressOf Tick
+            t.Start()
+            action()
+        End Using
+    End Sub
+
+    Private Sub Tick(ByVal sender As Object, ByVal e As EventArgs)
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            Select Case f.GetType().Name
+                Case "MessageBoxForm"
+                    Messages.Add(CStr(Field(f, "msgbox_text")))
+                    f.DialogResult = Answer
+                Case "DialogForm"
+                    Dim dialog As Object = Field(f, "owner")
+                    CType(Field(dialog, "fileNameComboBox"), ComboBox).Text = FileName
+                    CType(Field(dialog, "openSaveButton"), Button).PerformClick()
+            End Select
+        Next
+    End Sub
+
+    Private Shared Function Field(ByVal o As Object, ByVal name As String) As Object
+        Dim t As Type = o.GetType()
+        While t IsNot Nothing
+            Dim fi = t.GetField(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public)
+            If fi IsNot Nothing Then Return fi.GetValue(o)
+            t = t.BaseType
+        End While
+        Throw New MissingFieldException(o.GetType().Name, name)
+    End Function
+End Class
