@@ -1,2 +1,16 @@
--- The one user the settings name (UserName = admin), so that the start can sign in.
+-- The user the settings name (UserName = admin), so that the start can sign in, the screens
+-- whose buttons SetQuyenTruyCap enables (SYS_ChucNang numbers them for gFunctionID), and the
+-- admin's rights on each of them.
 INSERT INTO SYS_NguoiDung (UserName, FullName) VALUES ('admin', 'Quản trị hệ thống');
+
+INSERT INTO SYS_ChucNang (Ten_man_hinh) VALUES
+    ('frmEDU_DanhSach_CanBoLop'), ('lorlaVia_CCCD'), ('lorlaVia_CanBoLop'), ('lorlaVia_DanhHieuThiDuaTapThe'),
+    ('lorlaVia_DanhSachSinhVienKTX'), ('lorlaVia_DanhSachSinhVien_CCCD'), ('lorlaVia_DanhSachSinhVien_DoiTuongMienGiam'),
+    ('lorlaVia_DanhSachSinhVien_DoiTuongTroCap'), ('lorlaVia_DanhSachSinhVien_KyLuat'), ('lorlaVia_DanhSachSinhVien_NVQS'),
+    ('lorlaVia_DanhSachSinhVien_NoHocPhi'), ('lorlaVia_DanhSach_PhongHoc'), ('lorlaVia_HoTroNhapDiemTuExcel'),
+    ('lorlaVia_Import_DoiTuongHocBong'), ('lorlaVia_LoaiThuChiChiTiet'), ('lorlaVia_NgoaiTruSua'),
+    ('lorlaVia_NgoaiTruXemQuaTrinh'), ('lorlaVia_PhanLopChoSinhVien'), ('lorlaVia_QDHocBong'),
+    ('lorlaVia_QuanLyTheSinhVien'), ('lorlaVia_XoaAnKyLuat');
+
+INSERT INTO SYS_QuyenTruyCap (UserID, ID_chuc_nang, Luu, Them, Sua, Xoa)
+SELECT n.UserID, c.ID_chuc_nang, 1, 1, 1, 1 FROM SYS_NguoiDung n CROSS JOIN SYS_ChucNang c WHERE n.UserName = 'admin';
