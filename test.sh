@@ -11,7 +11,9 @@ done
 if [ -n "$need" ]; then
   apt-get update -qq && DEBIAN_FRONTEND=noninteractive apt-get install -y -qq $need >/dev/null
 fi
-./db/setup.sh meldadex_test --fresh
+db=${MELDADEX_TEST_DBNAME:-meldadex_test}
+./db/setup.sh "$db" --fresh
+export MELDADEX_TEST_DB="Host=127.0.0.1;Port=5432;Database=$db;Username=meldadex;Password=meldadex"
 dotnet build MeldaDex.sln -v q -nologo
 runner=$(ls -d ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net4*/ | tail -1)
 export MONO_IOMAP=all

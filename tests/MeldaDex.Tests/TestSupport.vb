@@ -13,8 +13,7 @@ Public Module TestDb
     ''' <summary>Opens the database once and empties the given tables.</summary>
     Public Sub Reset(ByVal ParamArray tables As String())
         If Not mOpen Then
-            Connect.ConnectionString = If(Environment.GetEnvironmentVariable("MELDADEX_TEST_DB"),
-                "Host=127.0.0.1;Port=5432;Database=meldadex_test;Username=meldadex;Password=meldadex")
+            Connect.ConnectionString = Environment.GetEnvironmentVariable("MELDADEX_TEST_DB")
             Global.MeldaDex.Program.LoadUser("admin")
             mOpen = True
         End If
