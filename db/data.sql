@@ -1,7 +1,8 @@
 -- The user the settings name (UserName = admin), so that the start can sign in, the screens
 -- whose buttons SetQuyenTruyCap enables (SYS_ChucNang numbers them for gFunctionID), and the
 -- admin's rights on each of them.
-INSERT INTO SYS_NguoiDung (UserName, FullName) VALUES ('admin', 'Quản trị hệ thống');
+-- The admin is in the administrators' group and sees every class.
+INSERT INTO SYS_NguoiDung (UserName, FullName, UserGroup, Tat_ca_lop) VALUES ('admin', 'Quản trị hệ thống', -1, 1);
 
 INSERT INTO SYS_ChucNang (Ten_man_hinh) VALUES
     ('frmEDU_DanhSach_CanBoLop'), ('lorlaVia_CCCD'), ('lorlaVia_CanBoLop'), ('lorlaVia_DanhHieuThiDuaTapThe'),

@@ -6,7 +6,24 @@
 CREATE TABLE SYS_NguoiDung (
     UserID serial PRIMARY KEY,
     UserName varchar(50) NOT NULL UNIQUE,
-    FullName varchar(200)
+    FullName varchar(200),
+    UserGroup int NOT NULL DEFAULT 0,          -- -1: the system administrators' group
+    ID_phong int NOT NULL DEFAULT 0,           -- the user's office (1: the training office)
+    ID_Bomon int NOT NULL DEFAULT 0,
+    ID_khoa int NOT NULL DEFAULT 0,
+    Tat_ca_lop smallint NOT NULL DEFAULT 0     -- 1: the user may see every class
+);
+
+-- The user's roles (ID_vai_tro 1: administrator).
+CREATE TABLE SYS_VaiTro (
+    ID_vai_tro serial PRIMARY KEY,
+    Ten_vai_tro varchar(100) NOT NULL
+);
+
+CREATE TABLE SYS_NguoiDung_VaiTro (
+    UserID int NOT NULL REFERENCES SYS_NguoiDung,
+    ID_vai_tro int NOT NULL REFERENCES SYS_VaiTro,
+    PRIMARY KEY (UserID, ID_vai_tro)
 );
 
 CREATE TABLE SYS_ChucNang (
@@ -45,26 +62,180 @@ CREATE TABLE SYS_DynamicReport (
 CREATE TABLE Plan_GiaoVien (
     ID_cb serial PRIMARY KEY,
     UserID int,
-    FullName varchar(200)
+    FullName varchar(200),
+    SDT varchar(50),
+    Email varchar(100),
+    Ten_dv varchar(200)                        -- the teacher's unit
+);
+
+-- Catalogues every area joins. The code names some of them twice (STU_He and dmHe, STU_Khoa
+-- and dmKhoa, ...): the table carries the STU_ name and a view the other, so that both
+-- spellings read and write the same rows (TRUNCATE takes the table's name).
+CREATE TABLE STU_He (
+    ID_he serial PRIMARY KEY,
+    Ma_he varchar(20),
+    Ten_he varchar(100) NOT NULL,
+    Quy_che smallint NOT NULL DEFAULT 0,       -- 0: by school year, 1: by credits
+    Loai_dao_tao varchar(100),
+    Ten_bac_hoc varchar(100)
+);
+CREATE VIEW dmHe AS SELECT * FROM STU_He;
+
+CREATE TABLE STU_Khoa (
+    ID_khoa serial PRIMARY KEY,
+    Ma_khoa varchar(20),
+    Ten_khoa varchar(200) NOT NULL
+);
+CREATE VIEW dmKhoa AS SELECT * FROM STU_Khoa;
+
+CREATE TABLE STU_Nganh (
+    ID_nganh serial PRIMARY KEY,
+    Ma_nganh varchar(20),
+    Ten_nganh varchar(200) NOT NULL
+);
+CREATE VIEW dmNganh AS SELECT * FROM STU_Nganh;
+
+CREATE TABLE STU_ChuyenNganh (
+    ID_chuyen_nganh serial PRIMARY KEY,
+    Ma_chuyen_nganh varchar(20),
+    Chuyen_nganh varchar(200) NOT NULL,
+    ID_nganh int,
+    Sau_dai_hoc smallint NOT NULL DEFAULT 0
+);
+CREATE VIEW dmChuyenNganh AS SELECT * FROM STU_ChuyenNganh;
+
+CREATE TABLE STU_GioiTinh (
+    ID_gioi_tinh int PRIMARY KEY,
+    Gioi_tinh varchar(20) NOT NULL
+);
+CREATE VIEW dmGioiTinh AS SELECT * FROM STU_GioiTinh;
+
+CREATE TABLE STU_Tinh (
+    ID_tinh serial PRIMARY KEY,
+    Ten_tinh varchar(100) NOT NULL
+);
+CREATE VIEW dmTinh AS SELECT * FROM STU_Tinh;
+
+CREATE TABLE STU_Huyen (
+    ID_huyen serial PRIMARY KEY,
+    Ten_huyen varchar(100) NOT NULL,
+    ID_tinh int
+);
+CREATE VIEW dmHuyen AS SELECT * FROM STU_Huyen;
+
+CREATE TABLE STU_Xa (
+    ID_xa serial PRIMARY KEY,
+    Xa_phuong_tt varchar(100) NOT NULL,
+    ID_huyen int
+);
+CREATE VIEW dmXaPhuong AS SELECT * FROM STU_Xa;
+
+CREATE TABLE STU_QuocTich (
+    ID_quoc_tich serial PRIMARY KEY,
+    Quoc_tich varchar(100) NOT NULL
+);
+CREATE VIEW dmQuocTich AS SELECT ID_quoc_tich AS ID, ID_quoc_tich, Quoc_tich FROM STU_QuocTich;
+
+CREATE TABLE STU_DanToc (
+    ID_dan_toc serial PRIMARY KEY,
+    Ma_dan_toc varchar(10),
+    Dan_toc varchar(50) NOT NULL
+);
+
+-- A student's state in the class list (STU_DanhSach.Trang_thai; 0: studying).
+CREATE TABLE dmTrangThaiHoc (
+    ID_tt int PRIMARY KEY,
+    Trang_thai varchar(100) NOT NULL
+);
+
+-- The exemption category of a student (STU_HoSoSinhVien.ID_doi_tuong_mien_giam; 0: none).
+CREATE TABLE STU_DoiTuongMienGiam (
+    ID_doi_tuong_mien_giam serial PRIMARY KEY,
+    Doi_tuong_mien_giam varchar(200) NOT NULL
 );
 
 -- Students, classes and the class list.
 CREATE TABLE STU_Lop (
     ID_lop serial PRIMARY KEY,
-    Ten_lop varchar(100) NOT NULL
+    Ten_lop varchar(100) NOT NULL,
+    ID_he int,
+    ID_khoa int,
+    ID_chuyen_nganh int,
+    Khoa_hoc int,
+    Nien_khoa varchar(20),                     -- e.g. 2022-2026
+    ID_dt int,                                 -- the training programme
+    ID_co_so_dt int,
+    Ra_truong smallint NOT NULL DEFAULT 0,     -- 1: the class has left school
+    ThoiGianDaoTao numeric(4,1),
+    ThongTu_QuyChe varchar(100),
+    ID_cb int                                  -- the homeroom teacher (Plan_GiaoVien)
 );
 
 CREATE TABLE STU_HoSoSinhVien (
     ID_sv serial PRIMARY KEY,
     Ma_sv varchar(20) NOT NULL,
     Ho_ten varchar(100) NOT NULL,
-    Ngay_sinh timestamp
+    Ngay_sinh timestamp,
+    ID_gioi_tinh int,
+    CMND varchar(20),
+    Ngay_cap timestamp,
+    Noi_cap varchar(200),
+    Email varchar(100),
+    DienThoai_CaNhan varchar(50),
+    Dia_chi_tt varchar(300),
+    Xa_phuong_tt varchar(100),
+    ID_tinh_tt int,
+    ID_tinh_ns int,
+    Que_quan varchar(300),
+    ID_quoc_tich int,
+    Ngay_nhap_hoc timestamp,
+    ID_doi_tuong_TC int,
+    ID_doi_tuong_TS int,
+    ID_doi_tuong_mien_giam int NOT NULL DEFAULT 0,
+    Noi_tru smallint NOT NULL DEFAULT 0,
+    Ngoai_ngan_sach smallint NOT NULL DEFAULT 0,
+    Ten_to varchar(100),
+    Tong_diem numeric(6,2),
+    SBD varchar(20),
+    Ngoai_ngu varchar(100),
+    Xep_loai_tot_nghiep varchar(50),
+    So_vao_truong_SDH varchar(50),
+    He_dao_tao_dai_hoc varchar(100),
+    Chuyen_nganh_dai_hoc varchar(200),
+    So_hop_dong varchar(50),
+    Chuc_vu varchar(100),
+    Co_quan_cong_tac varchar(300),
+    Dia_chi_co_quan varchar(300),
+    Chuc_vu_can_bo varchar(100),
+    So_tai_khoan varchar(50),
+    Chi_nhanh varchar(200),
+    So_Dk_NVQS varchar(50),
+    Ngay_Dk_NVQS timestamp,
+    Image_Url varchar(500),
+    ImageAnhThe varchar(500),                  -- file names on the image server
+    ImageAnhCMND varchar(500),
+    ImageAnhCMNDMatSau varchar(500)
 );
 
 CREATE TABLE STU_DanhSach (
     ID_sv int NOT NULL REFERENCES STU_HoSoSinhVien,
     ID_lop int NOT NULL REFERENCES STU_Lop,
+    Trang_thai int NOT NULL DEFAULT 0,         -- dmTrangThaiHoc.ID_tt; 0: studying
+    No_hoc_phi smallint NOT NULL DEFAULT 0,
+    Check_trang_thai_dang_ky_hoc smallint NOT NULL DEFAULT 0,
+    Active smallint NOT NULL DEFAULT 1,
+    Da_tot_nghiep smallint NOT NULL DEFAULT 0,
+    Mat_khau varchar(100),
+    ID_chuyen_nganh_hep int,
+    ID_dt_sv int,
     PRIMARY KEY (ID_sv, ID_lop)
+);
+
+-- The classes a user may see (besides every class, for SYS_NguoiDung.Tat_ca_lop = 1).
+CREATE TABLE SYS_NguoiDung_Lop (
+    UserID int NOT NULL REFERENCES SYS_NguoiDung,
+    ID_lop int NOT NULL REFERENCES STU_Lop ON DELETE CASCADE,
+    PRIMARY KEY (UserID, ID_lop)
 );
 
 -- Print log of certificates (STU_XacNhan_InVB).

@@ -39,7 +39,10 @@ Public Module Program
                 Order By t.Name Select t.Name).ToList()
     End Function
 
-    ''' <summary>Loads the user of that name into gobjNguoiDung; an unknown user ends the start.</summary>
+    ''' <summary>
+    ''' Loads the user of that name into gobjNguoiDung, with the classes and roles; an unknown
+    ''' user ends the start.
+    ''' </summary>
     Public Sub LoadUser(ByVal userName As String)
         Dim dt As DataTable = Connect.SelectTableSP("SYS_NguoiDung_Load", New SqlParameter("@UserName", userName))
         If dt.Rows.Count = 0 Then Throw New ApplicationException("Người dùng '" & userName & "' không có trong SYS_NguoiDung")
@@ -47,6 +50,18 @@ Public Module Program
         gobjNguoiDung.UserID = CInt(r("UserID"))
         gobjNguoiDung.UserName = CStr(r("UserName"))
         gobjNguoiDung.FullName = r("FullName").ToString()
+        gobjNguoiDung.UserGroup = CInt(r("UserGroup"))
+        gobjNguoiDung.ID_phong = CInt(r("ID_phong"))
+        gobjNguoiDung.ID_Bomon = CInt(r("ID_Bomon"))
+        gobjNguoiDung.ID_khoa = CInt(r("ID_khoa"))
+        gobjNguoiDung.LopAaccess.Clear()
+        For Each l As DataRow In Connect.SelectTableSP("SYS_NguoiDung_Lop_Load", New SqlParameter("@UserID", gobjNguoiDung.UserID)).Rows
+            gobjNguoiDung.LopAaccess.Add(CInt(l("ID_lop")))
+        Next
+        gobjNguoiDung.ESSVaiTro.Clear()
+        For Each v As DataRow In Connect.SelectTableSP("SYS_NguoiDung_VaiTro_Load", New SqlParameter("@UserID", gobjNguoiDung.UserID)).Rows
+            gobjNguoiDung.ESSVaiTro.Add(New ESS.Objects.VaiTro With {.ID_vai_tro = CInt(v("ID_vai_tro")), .Ten_vai_tro = v("Ten_vai_tro").ToString()})
+        Next
     End Sub
 
     ''' <summary>The number SYS_ChucNang gives the screen, or 0.</summary>
