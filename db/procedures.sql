@@ -114,3 +114,8 @@ RETURNS TABLE(Chon boolean, ID_sv int, ID_lop int, Ma_sv varchar, Ho_ten varchar
       AND (coalesce(trim($4), '') = '' OR ds.ID_sv = ANY (STU_ID_List($4)))
     ORDER BY l.Ten_lop, regexp_replace(hs.Ho_ten, '^.* ', ''), hs.Ho_ten;
 $$ LANGUAGE sql;
+
+CREATE OR REPLACE FUNCTION SYS_ThamSoBaoCao_Load()
+RETURNS SETOF SYS_ThamSoBaoCao AS $$
+    SELECT * FROM SYS_ThamSoBaoCao ORDER BY Ma_tham_so;
+$$ LANGUAGE sql;

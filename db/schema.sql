@@ -246,3 +246,10 @@ CREATE TABLE STU_XacNhan_InVB (
     Ma_Mau varchar(50),
     Ngay_in timestamp NOT NULL DEFAULT now()
 );
+
+-- The headings and signatures the reports print (ReportModel2), by name: Tieu_de_ten_bo,
+-- Tieu_de_ten_truong, Tieu_de_noi_ki, Tieu_de_chuc_danh1..4, Tieu_de_nguoi_ki1..4.
+CREATE TABLE SYS_ThamSoBaoCao (
+    Ma_tham_so varchar(50) PRIMARY KEY,
+    Gia_tri varchar(500) NOT NULL DEFAULT ''
+);

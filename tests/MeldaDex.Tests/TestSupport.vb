@@ -27,10 +27,13 @@ End Module
 
 ''' <summary>
 ''' A user at the screen: runs an action and answers each modal window it opens, reading each
-''' message box and giving each file dialog the file name set here.
+''' message box, giving each file dialog the file name set here and reading and closing each
+''' report preview.
 ''' </summary>
 Public Class UserAtScreen
     Public ReadOnly Messages As New List(Of String)
+    ''' <summary>The text of each report previewed.</summary>
+    Public ReadOnly Reports As New List(Of String)
     Public Property Answer As DialogResult = DialogResult.OK
     Public Property FileName As String = ""
 
@@ -52,6 +55,11 @@ Public Class UserAtScreen
                     Dim dialog As Object = Field(f, "owner")
                     CType(Field(dialog, "fileNameComboBox"), ComboBox).Text = FileName
                     CType(Field(dialog, "openSaveButton"), Button).PerformClick()
+                Case Else
+                    If f.Name = "XtraReportPreview" Then
+                        Reports.Add(f.Controls("txtPreview").Text)
+                        f.Close()
+                    End If
             End Select
         Next
     End Sub

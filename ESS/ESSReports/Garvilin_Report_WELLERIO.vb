@@ -1,0 +1,62 @@
+Imports System.Drawing.Printing
+Imports DevExpress.Utils
+Imports DevExpress.XtraPrinting
+Imports DevExpress.XtraReports.UI
+
+Namespace ESSReports
+    ''' <summary>
+    ''' A list report over the given rows, one column per entry of ReportModel.HeaderTable (a
+    ''' column without a field prints the row number): the ministry and school, the title and
+    ''' the non-empty subtitles at the top, a caption row, a row per data row and, with
+    ''' In_noi_ngay, the place and date of signing at the end.
+    ''' </summary>
+    Public Class Garvilin_Report_WELLERIO
+        Inherits XtraReport
+
+        Public Sub New(ByVal DuLieu As Object, ByVal Kho_giay As PaperKind, ByVal Giay_ngang As Boolean, ByVal Le As Margins, ByVal Chieu_cao_dong As Integer,
+                       ByVal Tieu_de As String, ByVal Tieu_de1 As String, ByVal Tieu_de2 As String, ByVal Tieu_de3 As String, ByVal Tieu_de4 As String,
+                       ByVal Tieu_de5 As String, ByVal Tieu_de6 As String, ByVal Tieu_de7 As String, ByVal Tieu_de8 As String, ByVal Tieu_de9 As String,
+                       ByVal In_noi_ngay As Boolean, ByVal Co_chu_tieu_de As Integer, ByVal Co_chu As Integer, ByVal Ghi_chu As String)
+            DataSource = DuLieu
+            PaperKind = Kho_giay
+            Landscape = Giay_ngang
+            Margins = Le
+            Dim header As New ReportHeaderBand
+            Dim y As Single = 0
+            For Each text As String In {ReportModel2.Tieu_de_ten_bo, ReportModel2.Tieu_de_ten_truong, Tieu_de, Tieu_de1, Tieu_de2, Tieu_de3,
+                                        Tieu_de4, Tieu_de5, Tieu_de6, Tieu_de7, Tieu_de8, Tieu_de9}
+                If String.IsNullOrEmpty(text) Then Continue For
+                header.Controls.Add(New XRLabel With {.Text = text, .LocationFloat = New PointFloat(0, y), .SizeF = New SizeF(700, Chieu_cao_dong),
+                                    .Font = New Font("Times New Roman", Co_chu_tieu_de, FontStyle.Bold), .TextAlignment = TextAlignment.MiddleCenter})
+                y += Chieu_cao_dong
+            Next
+            Dim captions As New XRTableRow
+            Dim cells As New XRTableRow
+            For Each cell As CellReport In ReportModel.HeaderTable.Values
+                captions.Cells.Add(New XRTableCell With {.Text = cell.Caption, .WidthF = cell.Width, .TextAlignment = TextAlignment.MiddleCenter})
+                Dim data As New XRTableCell With {.WidthF = cell.Width, .TextAlignment = cell.Alignment, .Font = New Font("Times New Roman", Co_chu)}
+                If cell.FieldName = "" Then
+                    data.Summary = New XRSummary With {.Func = SummaryFunc.RecordNumber, .Running = SummaryRunning.Report}
+                Else
+                    data.DataBindings.Add("Text", Nothing, cell.FieldName, cell.FormatString)
+                End If
+                cells.Cells.Add(data)
+            Next
+            Dim captionTable As New XRTable With {.LocationFloat = New PointFloat(0, y)}
+            captionTable.Rows.Add(captions)
+            header.Controls.Add(captionTable)
+            Dim detail As New DetailBand
+            Dim table As New XRTable
+            table.Rows.Add(cells)
+            detail.Controls.Add(table)
+            Bands.Add(header)
+            Bands.Add(detail)
+            If In_noi_ngay Then
+                Dim footer As New ReportFooterBand
+                footer.Controls.Add(New XRLabel With {.Text = ReportModel2.Tieu_de_noi_ki & ", ngày " & Today.Day & " tháng " & Today.Month & " năm " & Today.Year,
+                                    .SizeF = New SizeF(700, Chieu_cao_dong), .TextAlignment = TextAlignment.MiddleRight})
+                Bands.Add(footer)
+            End If
+        End Sub
+    End Class
+End Namespace
