@@ -17,6 +17,12 @@ Namespace DevExpress.Utils
         Far
     End Enum
 
+    Public Enum DefaultBoolean
+        [True]
+        [False]
+        [Default]
+    End Enum
+
     ''' <summary>How a value is shown: a .NET format string applied as {0:FormatString}.</summary>
     Public Class FormatInfo
         Public Property FormatType As FormatType = FormatType.None
