@@ -23,6 +23,7 @@ Public Class lorlaVia_TimKiemSinhVien
         For Each c In {({"Ma_sv", "Mã SV"}), ({"Ho_ten", "Họ và tên"}), ({"Ngay_sinh", "Ngày sinh"}), ({"Ten_lop", "Lớp"})}
             grdDanhSach.Columns.Add(New DataGridViewTextBoxColumn With {.Name = c(0), .DataPropertyName = c(0), .HeaderText = c(1), .ReadOnly = True, .Width = 120})
         Next
+        grdDanhSach.Columns("Ngay_sinh").DefaultCellStyle.Format = "dd/MM/yyyy"
         SetUpDataGridView(grdDanhSach)
         Controls.AddRange({txtTim, cmdTim, grdDanhSach, cmdChon, cmdDong})
         AcceptButton = cmdTim

@@ -1,12 +1,10 @@
 Imports DevExpress.XtraGrid
 Imports DevExpress.XtraGrid.Views.Grid
+Imports DevExpress.XtraSplashScreen
 Imports ESS.Bussines
 Imports ESSUtility
 
 Partial Module mdlCommon
-    ''' <summary>The wait window Show_WaitForm shows, until Close_WaitForm.</summary>
-    Private mWaitForm As WaitForm
-
     ''' <summary>The ministry, the school and the place of signing that the reports print (SYS_ThamSoBaoCao).</summary>
     Public ReadOnly Property gTieu_de_ten_bo As String
         Get
@@ -67,17 +65,12 @@ Partial Module mdlCommon
 
     ''' <summary>Shows the wait window over the form with the message, until Close_WaitForm.</summary>
     Public Sub Show_WaitForm(ByVal frm As Form, ByVal msg As String)
-        Close_WaitForm()
-        mWaitForm = New WaitForm With {.Owner = frm, .StartPosition = FormStartPosition.CenterParent}
-        mWaitForm.SetDescription(msg)
-        mWaitForm.Show(frm)
-        mWaitForm.Refresh()
+        SplashScreenManager.ShowForm(frm, GetType(WaitForm), True, True, False)
+        SplashScreenManager.Default.SetWaitFormDescription(msg)
     End Sub
 
     Public Sub Close_WaitForm()
-        If mWaitForm Is Nothing Then Exit Sub
-        mWaitForm.Close()
-        mWaitForm = Nothing
+        SplashScreenManager.CloseForm(False)
     End Sub
 
     ''' <summary>For KeyPress: True (drop the key) unless it is a digit, a control key or one of the extra characters.</summary>

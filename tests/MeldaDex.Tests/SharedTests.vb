@@ -5,7 +5,7 @@ Public Class SharedTests
 
     ''' <summary>Two programmes, cohorts and majors; K60B has left school.</summary>
     Private Shared Sub Classes()
-        TestDb.Reset("STU_DanhSach", "STU_Lop", "STU_He", "STU_Khoa", "STU_ChuyenNganh", "SYS_NguoiDung_Lop")
+        TestDb.Reset("STU_DanhSach", "STU_HoSoSinhVien", "STU_Lop", "STU_He", "STU_Khoa", "STU_ChuyenNganh", "SYS_NguoiDung_Lop")
         Connect.Execute("INSERT INTO STU_He (Ten_he) VALUES ('Chính quy'), ('Liên thông')")
         Connect.Execute("INSERT INTO STU_Khoa (Ten_khoa) VALUES ('Kinh tế')")
         Connect.Execute("INSERT INTO STU_ChuyenNganh (Chuyen_nganh) VALUES ('Kế toán'), ('Tài chính')")
