@@ -30,7 +30,7 @@ Namespace DevExpress.Utils
         End Function
     End Class
 
-    Public Class TextOptions
+    Partial Public Class TextOptions
         Public Property HAlignment As HorzAlignment = HorzAlignment.Default
     End Class
 

@@ -4,6 +4,7 @@
 ' in the DataView shown). Written from the program's calls only.
 Imports System.ComponentModel
 Imports DevExpress.Utils
+Imports DevExpress.XtraEditors.Repository
 Imports DevExpress.XtraGrid.Columns
 Imports DevExpress.XtraGrid.Views.Base
 Imports DevExpress.XtraGrid.Views.Grid
@@ -13,7 +14,13 @@ Namespace DevExpress.XtraGrid
         Inherits UserControl
         Implements ISupportInitialize
 
+        ''' <summary>The handle of "no row", as GetSelectedRows and FocusedRowHandle give it.</summary>
+        Friend Const InvalidRowHandle As Integer = Integer.MinValue
+
         Friend ReadOnly Grid As New DataGridView
+        ''' <summary>The auto filter row: a text box above each text column (OptionsView.ShowAutoFilterRow).</summary>
+        Friend ReadOnly FilterBar As New Panel With {.Dock = DockStyle.Top, .Height = 22, .Visible = False}
+        Private ReadOnly mCaption As New Label With {.Dock = DockStyle.Top, .Height = 22, .Visible = False, .TextAlign = ContentAlignment.MiddleCenter, .BorderStyle = BorderStyle.FixedSingle}
         Private mDataSource As Object
         Private mMainView As BaseView
         Private mInit As Boolean
@@ -23,12 +30,18 @@ Namespace DevExpress.XtraGrid
             Grid.AutoGenerateColumns = False
             Grid.AllowUserToAddRows = False
             Grid.AllowUserToDeleteRows = False
+            Grid.AllowUserToResizeRows = False
             Grid.SelectionMode = DataGridViewSelectionMode.FullRowSelect
             Grid.BackgroundColor = SystemColors.Window
+            Controls.Add(mCaption)
+            Controls.Add(FilterBar)
+            FilterBar.BringToFront()
             Controls.Add(Grid)
+            Grid.BringToFront()
         End Sub
 
         Public ReadOnly Property ViewCollection As New List(Of BaseView)
+        Public ReadOnly Property RepositoryItems As New List(Of RepositoryItem)
         Public ReadOnly Property EmbeddedNavigator As New EmbeddedNavigator
 
         Public Property MainView As BaseView
@@ -42,7 +55,7 @@ Namespace DevExpress.XtraGrid
             End Set
         End Property
 
-        ''' <summary>What the program set: a DataTable, a DataView or Nothing.</summary>
+        ''' <summary>What the program set: a DataTable, a DataView, a list or Nothing.</summary>
         Public Property DataSource As Object
             Get
                 Return mDataSource
@@ -50,21 +63,27 @@ Namespace DevExpress.XtraGrid
             Set(ByVal value As Object)
                 mDataSource = value
                 Rebind()
+                TryCast(mMainView, ColumnView)?.OnDataSourceChanged()
             End Set
         End Property
 
-        ''' <summary>The DataView the rows are shown through.</summary>
-        Friend ReadOnly Property DataView As DataView
+        ''' <summary>The rows shown: a bound DataTable's DefaultView, a DataView or a list.</summary>
+        Friend ReadOnly Property RowList As IList
             Get
-                If TypeOf mDataSource Is DataTable Then Return CType(mDataSource, DataTable).DefaultView
-                Return TryCast(mDataSource, DataView)
+                If TypeOf mDataSource Is IListSource Then Return CType(mDataSource, IListSource).GetList()
+                Return TryCast(mDataSource, IList)
             End Get
         End Property
 
         Friend Sub Rebind()
             If mInit Then Return
-            Dim view = TryCast(mMainView, GridView)
-            If view IsNot Nothing Then view.BuildColumns(Grid, DataView)
+            TryCast(mMainView, GridView)?.Bind(Grid, RowList)
+        End Sub
+
+        ''' <summary>Shows the view's caption in a bar above the rows (ShowViewCaption).</summary>
+        Friend Sub ShowCaption(ByVal text As String, ByVal visible As Boolean)
+            mCaption.Text = text
+            mCaption.Visible = visible
         End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
@@ -88,17 +107,50 @@ Namespace DevExpress.XtraGrid.Columns
 
         Private mVisible As Boolean
         Private mVisibleIndex As Integer = -1
+        Private mCaption As String = ""
+        Private mWidth As Integer = 75
+        Private mColumnEdit As RepositoryItem
         Friend View As ColumnView
 
         Public Property Name As String = ""
-        Public Property Caption As String = ""
         Public Property FieldName As String = ""
-        Public Property Width As Integer = 75
         Public Property UnboundType As DevExpress.Data.UnboundColumnType = DevExpress.Data.UnboundColumnType.Bound
         Public ReadOnly Property DisplayFormat As New FormatInfo
+        Public ReadOnly Property GroupFormat As New FormatInfo
         Public ReadOnly Property AppearanceHeader As New AppearanceObject
         Public ReadOnly Property AppearanceCell As New AppearanceObject
         Public ReadOnly Property OptionsColumn As New OptionsColumn
+
+        Public Property Caption As String
+            Get
+                Return mCaption
+            End Get
+            Set(ByVal value As String)
+                mCaption = value
+                View?.OnColumnChanged(Me)
+            End Set
+        End Property
+
+        Public Property Width As Integer
+            Get
+                Return mWidth
+            End Get
+            Set(ByVal value As Integer)
+                mWidth = value
+                View?.OnColumnChanged(Me)
+            End Set
+        End Property
+
+        ''' <summary>The in-cell editor (a lookup, combo box ...) the column edits its values with.</summary>
+        Public Property ColumnEdit As RepositoryItem
+            Get
+                Return mColumnEdit
+            End Get
+            Set(ByVal value As RepositoryItem)
+                mColumnEdit = value
+                View?.OnColumnsChanged()
+            End Set
+        End Property
 
         Public Property Visible As Boolean
             Get
@@ -108,7 +160,7 @@ Namespace DevExpress.XtraGrid.Columns
                 mVisible = value
                 If value AndAlso mVisibleIndex < 0 Then mVisibleIndex = Integer.MaxValue
                 If Not value Then mVisibleIndex = -1
-                View?.Refresh()
+                View?.OnColumnChanged(Me)
             End Set
         End Property
 
@@ -119,7 +171,7 @@ Namespace DevExpress.XtraGrid.Columns
             Set(ByVal value As Integer)
                 mVisibleIndex = value
                 mVisible = value >= 0
-                View?.Refresh()
+                View?.OnColumnChanged(Me)
             End Set
         End Property
     End Class
@@ -127,6 +179,17 @@ Namespace DevExpress.XtraGrid.Columns
     Public Class OptionsColumn
         Public Property AllowEdit As Boolean = True
         Public Property [ReadOnly] As Boolean
+    End Class
+
+    ''' <summary>A sort the view applies to its rows (the designers' SortInfo).</summary>
+    Public Class GridColumnSortInfo
+        Public Sub New(ByVal column As GridColumn, ByVal sortOrder As DevExpress.Data.ColumnSortOrder)
+            Me.Column = column
+            Me.SortOrder = sortOrder
+        End Sub
+
+        Public ReadOnly Property Column As GridColumn
+        Public ReadOnly Property SortOrder As DevExpress.Data.ColumnSortOrder
     End Class
 
     Public Class GridColumnCollection
@@ -146,7 +209,21 @@ Namespace DevExpress.XtraGrid.Columns
         Protected Overrides Sub InsertItem(ByVal index As Integer, ByVal item As GridColumn)
             item.View = mView
             MyBase.InsertItem(index, item)
-            mView.Refresh()
+            mView.OnColumnsChanged()
+        End Sub
+
+        Protected Overrides Sub RemoveItem(ByVal index As Integer)
+            Me(index).View = Nothing
+            MyBase.RemoveItem(index)
+            mView.OnColumnsChanged()
+        End Sub
+
+        Protected Overrides Sub ClearItems()
+            For Each c In Me
+                c.View = Nothing
+            Next
+            MyBase.ClearItems()
+            mView.OnColumnsChanged()
         End Sub
 
         ''' <summary>The column of that FieldName (ignoring case), or Nothing.</summary>
@@ -159,6 +236,11 @@ Namespace DevExpress.XtraGrid.Columns
 End Namespace
 
 Namespace DevExpress.XtraGrid.Views.Base
+    Public Enum ScrollVisibility
+        Auto
+        Always
+    End Enum
+
     Public MustInherit Class BaseView
         Inherits Component
         Implements ISupportInitialize
@@ -182,166 +264,65 @@ Namespace DevExpress.XtraGrid.Views.Base
 
         Public ReadOnly Property Columns As GridColumnCollection
 
+        ''' <summary>Raised when the GridControl's DataSource is set.</summary>
+        Public Event DataSourceChanged As EventHandler
+
         ''' <summary>The rows shown: the DataView in use (a bound DataTable's DefaultView).</summary>
         Public ReadOnly Property DataSource As Object
             Get
-                Return GridControl?.DataView
+                Return GridControl?.RowList
             End Get
         End Property
 
-        Friend Sub Refresh()
+        Friend Sub OnDataSourceChanged()
+            RaiseEvent DataSourceChanged(Me, EventArgs.Empty)
+        End Sub
+
+        ''' <summary>Columns were added or removed: the rows are laid out afresh.</summary>
+        Friend Overridable Sub OnColumnsChanged()
             GridControl?.Rebind()
         End Sub
-    End Class
-End Namespace
 
-Namespace DevExpress.XtraGrid.Views.Grid
-    Public Enum DetailMode
-        [Default]
-        Classic
-        [Single]
-    End Enum
-
-    Public Class GridOptionsView
-        Public Property ShowAutoFilterRow As Boolean
-        Public Property ShowGroupPanel As Boolean = True
-        Public Property ShowViewCaption As Boolean
-        Public Property ShowFooter As Boolean
-    End Class
-
-    Public Class GridOptionsSelection
-        Public Property MultiSelect As Boolean
-    End Class
-
-    Public Class GridOptionsPrint
-        Public Property EnableAppearanceEvenRow As Boolean
-    End Class
-
-    Public Class GridOptionsFind
-        Public Property AllowFindPanel As Boolean = True
-        Public Property AlwaysVisible As Boolean
-        Public Property FindDelay As Integer = 1000
-        Public Property FindNullPrompt As String = ""
-    End Class
-
-    Public Class GridOptionsDetail
-        Public Property DetailMode As DetailMode = DetailMode.Default
-    End Class
-
-    Public Class GridViewAppearances
-        Public ReadOnly Property Row As New AppearanceObject
-        Public ReadOnly Property HeaderPanel As New AppearanceObject
-        Public ReadOnly Property GroupPanel As New AppearanceObject
-    End Class
-
-    Public Class GridView
-        Inherits ColumnView
-
-        Public Property IndicatorWidth As Integer = -1
-        Public ReadOnly Property OptionsView As New GridOptionsView
-        Public ReadOnly Property OptionsSelection As New GridOptionsSelection
-        Public ReadOnly Property OptionsPrint As New GridOptionsPrint
-        Public ReadOnly Property OptionsFind As New GridOptionsFind
-        Public ReadOnly Property OptionsDetail As New GridOptionsDetail
-        Public ReadOnly Property Appearance As New GridViewAppearances
-
-        Public Event CustomDrawRowIndicator As RowIndicatorCustomDrawEventHandler
-
-        Private mGrid As DataGridView
-
-        ''' <summary>The visible columns in the order of their VisibleIndex.</summary>
-        Public ReadOnly Property VisibleColumns As List(Of GridColumn)
-            Get
-                Return Columns.Where(Function(c) c.Visible).OrderBy(Function(c) c.VisibleIndex).ToList()
-            End Get
-        End Property
-
-        ''' <summary>How many rows the view shows (after its filter).</summary>
-        Public ReadOnly Property RowCount As Integer
-            Get
-                Dim dv = GridControl?.DataView
-                Return If(dv Is Nothing, 0, dv.Count)
-            End Get
-        End Property
-
-        Public Function GetDataRow(ByVal rowHandle As Integer) As DataRow
-            Dim dv = GridControl?.DataView
-            If dv Is Nothing OrElse rowHandle < 0 OrElse rowHandle >= dv.Count Then Return Nothing
-            Return dv(rowHandle).Row
-        End Function
-
-        ''' <summary>The value of the column's field in that row; Nothing when either is missing.</summary>
-        Public Function GetRowCellValue(ByVal rowHandle As Integer, ByVal column As GridColumn) As Object
-            Dim row = GetDataRow(rowHandle)
-            If row Is Nothing OrElse Not row.Table.Columns.Contains(column.FieldName) Then Return Nothing
-            Return row(column.FieldName)
-        End Function
-
-        Public Function GetRowCellDisplayText(ByVal rowHandle As Integer, ByVal column As GridColumn) As String
-            Return column.DisplayFormat.GetDisplayText(GetRowCellValue(rowHandle, column))
-        End Function
-
-        ''' <summary>Lays the visible columns out on the inner grid and binds it to the rows.</summary>
-        Friend Sub BuildColumns(ByVal grid As DataGridView, ByVal dv As DataView)
-            If mGrid IsNot grid Then
-                mGrid = grid
-                AddHandler grid.RowPostPaint, AddressOf Grid_RowPostPaint
-                AddHandler grid.CurrentCellDirtyStateChanged, AddressOf Grid_CurrentCellDirtyStateChanged
-            End If
-            grid.DataSource = Nothing
-            grid.Columns.Clear()
-            grid.MultiSelect = OptionsSelection.MultiSelect
-            grid.RowHeadersWidth = If(IndicatorWidth > 0, IndicatorWidth, 30)
-            For Each c In VisibleColumns
-                Dim field As DataColumn = Nothing
-                If dv IsNot Nothing AndAlso dv.Table.Columns.Contains(c.FieldName) Then field = dv.Table.Columns(c.FieldName)
-                Dim isBool = c.UnboundType = DevExpress.Data.UnboundColumnType.Boolean OrElse (field IsNot Nothing AndAlso field.DataType Is GetType(Boolean))
-                Dim col As DataGridViewColumn = If(isBool, New DataGridViewCheckBoxColumn(), New DataGridViewTextBoxColumn())
-                col.Name = If(c.Name <> "", c.Name, c.FieldName)
-                col.HeaderText = c.Caption
-                col.Width = c.Width
-                col.ReadOnly = c.OptionsColumn.ReadOnly OrElse Not c.OptionsColumn.AllowEdit
-                If field IsNot Nothing Then col.DataPropertyName = field.ColumnName
-                If c.DisplayFormat.FormatString <> "" AndAlso Not c.DisplayFormat.FormatString.Contains("{") Then col.DefaultCellStyle.Format = c.DisplayFormat.FormatString
-                grid.Columns.Add(col)
-            Next
-            grid.DataSource = dv
-        End Sub
-
-        ''' <summary>A tick goes through to the bound row at once.</summary>
-        Private Sub Grid_CurrentCellDirtyStateChanged(ByVal sender As Object, ByVal e As EventArgs)
-            If Not TypeOf mGrid.CurrentCell Is DataGridViewCheckBoxCell Then Return
-            mGrid.CommitEdit(DataGridViewDataErrorContexts.Commit)
-            TryCast(mGrid.CurrentRow.DataBoundItem, DataRowView)?.EndEdit()
-        End Sub
-
-        Private Sub Grid_RowPostPaint(ByVal sender As Object, ByVal e As DataGridViewRowPostPaintEventArgs)
-            Dim args As New RowIndicatorCustomDrawEventArgs(e.RowIndex)
-            RaiseEvent CustomDrawRowIndicator(Me, args)
-            If args.Info.DisplayText = "" Then Return
-            Dim bounds As New Rectangle(e.RowBounds.Left, e.RowBounds.Top, mGrid.RowHeadersWidth, e.RowBounds.Height)
-            TextRenderer.DrawText(e.Graphics, args.Info.DisplayText, mGrid.Font, bounds, Color.Black, TextFormatFlags.VerticalCenter Or TextFormatFlags.Right)
+        ''' <summary>A column's caption, width or visibility changed.</summary>
+        Friend Overridable Sub OnColumnChanged(ByVal column As GridColumn)
         End Sub
     End Class
 
-    Public Delegate Sub RowIndicatorCustomDrawEventHandler(ByVal sender As Object, ByVal e As RowIndicatorCustomDrawEventArgs)
-
-    Public Class RowIndicatorCustomDrawEventArgs
+    Public Class FocusedRowChangedEventArgs
         Inherits EventArgs
 
-        Public Sub New(ByVal rowHandle As Integer)
+        Public Sub New(ByVal prevFocusedRowHandle As Integer, ByVal focusedRowHandle As Integer)
+            Me.PrevFocusedRowHandle = prevFocusedRowHandle
+            Me.FocusedRowHandle = focusedRowHandle
+        End Sub
+
+        Public ReadOnly Property PrevFocusedRowHandle As Integer
+        Public ReadOnly Property FocusedRowHandle As Integer
+    End Class
+
+    Public Class CellValueChangedEventArgs
+        Inherits EventArgs
+
+        Public Sub New(ByVal rowHandle As Integer, ByVal column As GridColumn, ByVal value As Object)
             Me.RowHandle = rowHandle
-            Info = New ViewInfo.IndicatorObjectInfoArgs With {.IsRowIndicator = rowHandle >= 0}
+            Me.Column = column
+            Me.Value = value
         End Sub
 
         Public ReadOnly Property RowHandle As Integer
-        Public ReadOnly Property Info As ViewInfo.IndicatorObjectInfoArgs
+        Public ReadOnly Property Column As GridColumn
+        Public ReadOnly Property Value As Object
     End Class
 End Namespace
 
-Namespace DevExpress.XtraGrid.Views.Grid.ViewInfo
-    Public Class IndicatorObjectInfoArgs
-        Public Property IsRowIndicator As Boolean
-        Public Property DisplayText As String = ""
+Namespace DevExpress.Data
+    Public Enum ColumnSortOrder
+        None
+        Ascending
+        Descending
+    End Enum
+
+    Public Class SelectionChangedEventArgs
+        Inherits EventArgs
     End Class
 End Namespace
