@@ -1,14 +1,6 @@
 ' Stand-in for DevExpress (not to be had here): the small types the grid's repository items
 ' take from the designers: editor buttons and lookup columns (DevExpress.XtraEditors.Controls),
-' ImageLocation, and DevExpress.Utils' KeyShortcut, SerializableAppearanceObject, DefaultBoolean
-' and VertAlignment. They only hold what the designers set. Written from the program's calls only.
-Namespace DevExpress.XtraEditors
-    Public Enum ImageLocation
-        [Default]
-        MiddleCenter
-    End Enum
-End Namespace
-
+' and DevExpress.Utils' KeyShortcut, SerializableAppearanceObject and VertAlignment. They only hold what the designers set. Written from the program's calls only.
 Namespace DevExpress.XtraEditors.Controls
     Public Enum ButtonPredefines
         Ellipsis
@@ -56,12 +48,6 @@ Namespace DevExpress.XtraEditors.Controls
 End Namespace
 
 Namespace DevExpress.Utils
-    Public Enum DefaultBoolean
-        [True]
-        [False]
-        [Default]
-    End Enum
-
     Public Enum VertAlignment
         [Default]
         Top
