@@ -10,7 +10,7 @@ Public Class lorlaVia_QuanLySinhVienKTX
         LoadComBo()
     End Sub
     Private obj As New DanhSachSinhVien_KTX_Bussines
-    Private cls As New MidaNo.DanhMuc_Bussines
+    Private cls As New ESS.Bussines.DanhMuc_Bussines
     Private Sub LoadComBo()
         Call mdlCommon.Add_Namhoc(cmbNam_hoc)
         Call mdlCommon.Add_Hocky(cmbHoc_ky)

@@ -1,6 +1,9 @@
 Imports MeldaDex
 
-''' <summary>The pieces the screens share: the user's class tree.</summary>
+''' <summary>
+''' The pieces the screens share: the user's class tree, the student search, the report viewer,
+''' the list report, the Excel export and numbers in words.
+''' </summary>
 Public Class SharedTests
 
     ''' <summary>Two programmes, cohorts and majors; K60B has left school.</summary>
@@ -65,6 +68,7 @@ Public Class SharedTests
             Program.LoadUser("admin")
         End Try
     End Sub
+
     <Fact>
     Public Sub TimKiemSinhVien_FindsStudentsByNameAndGivesTheTickedOnes()
         Classes()
