@@ -6,7 +6,7 @@ set -euo pipefail
 cd "$(dirname "$0")"
 exe=src/bin/Debug/net48/MeldaDex.exe
 [ -f "$exe" ] || dotnet build MeldaDex.sln -v q -nologo >/dev/null
-[ $# -eq 0 ] || ./db/setup.sh meldadex
+[ $# -eq 0 ] || { ./db/setup.sh meldadex; ./stubs/servers.sh; }
 export MONO_IOMAP=all
 if [ -z "${DISPLAY:-}" ] && [ $# -gt 0 ]; then exec xvfb-run -a mono "$exe" "$@"; fi
 exec mono "$exe" "$@"

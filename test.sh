@@ -15,6 +15,7 @@ db=${MELDADEX_TEST_DBNAME:-meldadex_test}
 ./db/setup.sh "$db" --fresh
 export MELDADEX_TEST_DB="Host=127.0.0.1;Port=5432;Database=$db;Username=meldadex;Password=meldadex"
 dotnet build MeldaDex.sln -v q -nologo
+./stubs/servers.sh
 runner=$(ls -d ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net4*/ | tail -1)
 export MONO_IOMAP=all
 xvfb-run -a -s "-screen 0 1280x900x24" mono "$runner/xunit.console.exe" tests/MeldaDex.Tests/bin/Debug/net48/MeldaDex.Tests.dll -parallel none
