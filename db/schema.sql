@@ -253,3 +253,93 @@ CREATE TABLE SYS_ThamSoBaoCao (
     Ma_tham_so varchar(50) PRIMARY KEY,
     Gia_tri varchar(500) NOT NULL DEFAULT ''
 );
+
+-- Dormitory: campuses, dormitory buildings, room types and rooms; the residents' stays by term,
+-- the rooms' meter readings; the students' stays in the dormitory or off campus, and the wards.
+CREATE TABLE PLAN_COSODAOTAO (
+    ID_co_so serial PRIMARY KEY,
+    Ten_co_so varchar(200) NOT NULL
+);
+
+-- The dormitory buildings; the resident list reads them as PLAN_TOANHA and takes those named
+-- "KTX ...".
+CREATE TABLE STU_ToaNhaKyTucXa (
+    ID_nha_ktx serial PRIMARY KEY,
+    Ten_nha varchar(200) NOT NULL
+);
+CREATE VIEW PLAN_TOANHA AS SELECT ID_nha_ktx AS ID_nha, Ten_nha FROM STU_ToaNhaKyTucXa;
+
+CREATE TABLE STU_LoaiPhongKTX (
+    ID_loai_phong serial PRIMARY KEY,
+    Loai_phong varchar(100) NOT NULL
+);
+
+CREATE TABLE STU_PhongKyTucXa (
+    ID_phong_ktx serial PRIMARY KEY,
+    ID_co_so int NOT NULL REFERENCES PLAN_COSODAOTAO,
+    ID_nha_ktx int NOT NULL REFERENCES STU_ToaNhaKyTucXa,
+    ID_tang int NOT NULL,                      -- the floor, 1 to 10
+    ID_loai_phong int REFERENCES STU_LoaiPhongKTX,
+    So_phong_ktx varchar(20) NOT NULL,
+    Suc_chua int NOT NULL DEFAULT 0,
+    So_tien_mot_nguoi numeric(12,0) NOT NULL DEFAULT 0,
+    Thiet_bi varchar(500) NOT NULL DEFAULT ''
+);
+
+-- A resident's stay in a room in a term: a student, or a staff member (ID_sv 0; Ho_ten and
+-- Ten_lop give the name and the office). Dang_o_KTX is 1 until the resident moves out or on.
+CREATE TABLE STU_DanhSachSinhVienKTX (
+    ID_DS serial PRIMARY KEY,
+    ID_sv int NOT NULL DEFAULT 0,
+    Ho_ten varchar(100) NOT NULL DEFAULT '',
+    Ten_lop varchar(200) NOT NULL DEFAULT '',
+    ID_phong_ktx int NOT NULL REFERENCES STU_PhongKyTucXa,
+    Nam_hoc varchar(20) NOT NULL,
+    Hoc_ky int NOT NULL,
+    Ngay_nhap_phong timestamp,
+    Ghi_chu_nhap_phong varchar(500) NOT NULL DEFAULT '',
+    Ngay_tra_phong timestamp,
+    Ghi_chu_tra_phong varchar(500) NOT NULL DEFAULT '',
+    Ghi_chu varchar(500) NOT NULL DEFAULT '',
+    So_thang_da_o int NOT NULL DEFAULT 0,
+    Dang_o_KTX smallint NOT NULL DEFAULT 1
+);
+
+-- A room's electricity and water meter readings in a month (1 to 5) of a term.
+CREATE TABLE STU_DienNuocKTX (
+    ID_dien_nuoc serial PRIMARY KEY,
+    ID_phong_ktx int NOT NULL REFERENCES STU_PhongKyTucXa ON DELETE CASCADE,
+    Thang int NOT NULL,
+    Ky int NOT NULL,
+    Nam_hoc varchar(20) NOT NULL,
+    Chi_so_dien float8 NOT NULL DEFAULT 0,
+    Chi_so_nuoc int NOT NULL DEFAULT 0,
+    UNIQUE (ID_phong_ktx, Thang, Ky, Nam_hoc)
+);
+
+CREATE TABLE STU_Phuong (
+    ID_phuong serial PRIMARY KEY,
+    Ten_phuong varchar(100) NOT NULL
+);
+
+-- A student's stays, in the dormitory (a room) or off campus (an address), from Tu_ngay to
+-- Den_ngay (none: still there); Lan_chuyen numbers them; Trang_thai as the screens set it.
+CREATE TABLE STU_NoiNgoaiTru (
+    ID_sv int NOT NULL REFERENCES STU_HoSoSinhVien,
+    Tu_ngay timestamp NOT NULL,
+    Den_ngay timestamp,
+    Lan_chuyen int NOT NULL DEFAULT 1,
+    Trang_thai smallint NOT NULL DEFAULT 0,
+    ID_phong_ktx int NOT NULL DEFAULT 0,       -- 0: off campus
+    Dia_chi varchar(300) NOT NULL DEFAULT '',
+    So_nha varchar(50) NOT NULL DEFAULT '',
+    ID_tinh int NOT NULL DEFAULT 0,
+    ID_huyen int NOT NULL DEFAULT 0,
+    ID_xa int NOT NULL DEFAULT 0,
+    ID_phuong int NOT NULL DEFAULT 0,
+    Ten_chu_ho varchar(100) NOT NULL DEFAULT '',
+    Dien_thoai_chu_ho varchar(50) NOT NULL DEFAULT '',
+    Dien_thoai varchar(50) NOT NULL DEFAULT '',
+    Ghi_chu varchar(500) NOT NULL DEFAULT '',
+    PRIMARY KEY (ID_sv, Tu_ngay)
+);

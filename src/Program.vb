@@ -24,12 +24,25 @@ Public Module Program
         Connect.ConnectionString = My.Settings.ConnectionString
         LoadUser(My.Settings.UserName)
         gFunctionID = FunctionID(screenType.Name)
-        Dim frm As Form = CType(Activator.CreateInstance(screenType), Form)
+        ' Further arguments go to the screen's constructor that takes them or, failing that, to
+        ' its ShowDialog that takes them (a dialog whose opener passes what it shows).
+        Dim extra As String() = args.Skip(1).ToArray()
+        Dim ctor = screenType.GetConstructors().FirstOrDefault(Function(c) c.GetParameters().Length = extra.Length)
+        Dim dialog = screenType.GetMethods().FirstOrDefault(Function(m) m.Name = "ShowDialog" AndAlso extra.Length > 0 AndAlso m.GetParameters().Length = extra.Length)
+        Dim frm As Form = CType(If(ctor, screenType.GetConstructor(Type.EmptyTypes)).Invoke(If(ctor Is Nothing, Nothing, Values(extra, ctor.GetParameters()))), Form)
         My.Forms.lorlaVia_Main.Show()
-        frm.MdiParent = My.Forms.lorlaVia_Main
-        frm.Show()
+        If ctor Is Nothing AndAlso dialog IsNot Nothing Then
+            AddHandler My.Forms.lorlaVia_Main.Shown, Sub() dialog.Invoke(frm, Values(extra, dialog.GetParameters()))
+        Else
+            frm.MdiParent = My.Forms.lorlaVia_Main
+            frm.Show()
+        End If
         Application.Run(My.Forms.lorlaVia_Main)
     End Sub
+
+    Private Function Values(ByVal args As String(), ByVal params As Reflection.ParameterInfo()) As Object()
+        Return args.Select(Function(a, i) Convert.ChangeType(a, params(i).ParameterType)).ToArray()
+    End Function
 
     ''' <summary>The forms of the program that open without arguments, by class name.</summary>
     Public Function ScreenNames() As List(Of String)

@@ -71,7 +71,7 @@ Public Class lorlaVia_ChonTinhHuyenXa
                 filter += " AND ID_tinh = " & cbxTinh.SelectedValue
             End If
             If cbxHuyen.Text <> "" Then
-                strTHX &= " HUYỆN" & cbxHuyen.Text.ToUpper
+                strTHX &= " HUYỆN " & cbxHuyen.Text.ToUpper
                 filter += " AND ID_huyen = " & cbxHuyen.SelectedValue
             End If
             If cbxXa.Text <> "" Then

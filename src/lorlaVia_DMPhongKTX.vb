@@ -10,8 +10,6 @@ Public Class lorlaVia_DMPhongKTX
 
     Public Sub New()
         InitializeComponent()
-        ' The room list is read from the database only here; LoadGrid only refilters this cached
-        ' table and never reads it again.
         dtPhong = objPhongKTX_BLL.DanhSachPhongKTX()
     End Sub
 
@@ -45,6 +43,7 @@ Public Class lorlaVia_DMPhongKTX
         FillCombo(cmbLoai_phong, dtLoaiPhong)
     End Sub
     Private Sub LoadGrid()
+        dtPhong = objPhongKTX_BLL.DanhSachPhongKTX()
         ' Filtering a copy leaves dtPhong's own DefaultView unfiltered.
         Dim dv As DataView = dtPhong.Copy.DefaultView
         ' Starting with "1=1" lets every clause begin with " AND ". For example, campus 2 and
@@ -247,7 +246,7 @@ Public Class lorlaVia_DMPhongKTX
                 edit = False
                 Return
             End If
-            If Not Thongbao("Bạn có chắc chắn muốn xóa phòng này không?", MsgBoxStyle.YesNo, "Thông báo", ContentAlignment.MiddleCenter) Then Exit Sub
+            If Not Thongbao("Bạn có chắc chắn muốn xóa phòng này không?", MsgBoxStyle.YesNo, "Thông báo", ContentAlignment.MiddleCenter) = vbYes Then Exit Sub
             ' Needs a focused row. Its ID is converted to Integer for the delete call.
             objPhongKTX_BLL.Xoa_ESSPhongKyTucXa(CInt(grvDanhSach.GetFocusedDataRow.Item("ID_phong_ktx")))
             LoadGrid()

@@ -179,7 +179,7 @@ Public Class lorlaVia_DanhSachSinhVienKTX
     End Function
     ''' <summary>
     ''' Adds a staff member rather than a student, so the insert gets 0 as the student ID. Name,
-    ''' class and note come from the dialog only when it returns Tag 1.
+    ''' class and note come from the dialog, and the insert runs, only when it returns Tag 1.
     ''' </summary>
     Private Sub cmdAddCB_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAddCB.Click
         Try
@@ -207,7 +207,7 @@ Public Class lorlaVia_DanhSachSinhVienKTX
                 objDS.Ghi_chu = frmTK.mGhi_chu
 
             End If
-            Call objGoiNH.Insert_DanhSachSinhVienKTX(objDS, 0, Ho_ten, lop)
+            If frmTK.Tag = 1 Then Call objGoiNH.Insert_DanhSachSinhVienKTX(objDS, 0, Ho_ten, lop)
             Reload()
         Catch ex As Exception
         End Try
@@ -376,7 +376,7 @@ Public Class lorlaVia_DanhSachSinhVienKTX
         Me.trvPhongHoc.Nodes.Clear()
         FillTreeview(Me.trvPhongHoc)
         Me.objPhongKTX_bll = New PhongKyTucXa_BLL
-        Call LoadPhongHoc(Me.mNode, Me.chkDa_roi_KTX.Checked)
+        Call LoadPhongHoc(Me.mNode, Not Me.chkDa_roi_KTX.Checked)
     End Sub
     ''' <summary>
     ''' Loads the residents under a node. A building node lists the whole building, a floor node the
@@ -422,10 +422,10 @@ Public Class lorlaVia_DanhSachSinhVienKTX
         Call Reload()
     End Sub
 
-    Private Sub cmbNam_nhap_hoc_SelectedValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmbNam_nhap_hoc_SelectedValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbNam_nhap_hoc.SelectedValueChanged
         Try
             If cmbNam_nhap_hoc.Text <> "" And Loader Then
-                LoadPhongHoc(mNode, Me.chkDa_roi_KTX.Checked)
+                LoadPhongHoc(mNode, Not Me.chkDa_roi_KTX.Checked)
             End If
         Catch ex As Exception
         End Try

@@ -50,7 +50,7 @@ Public Class lorlaVia_NgoaiTruXemQuaTrinh
         clsCapNhatNgoaiTru.ID_phuong = sdvGrid(index)("ID_phuong")
 
         Dim frm As New lorlaVia_NgoaiTruSua
-        frm.ShowDialog(sdvGrid(index)("ID_sv"), lblTen.Text, clsCapNhatNgoaiTru)
+        frm.ShowDialog(sdvGrid(index)("ID_sv"), mHo_ten, clsCapNhatNgoaiTru)
         Call loadDanhSachCacLanngoaiTru()
         Thongbao("Đã cập nhật thành công!", MsgBoxStyle.OkOnly, "Thông báo", ContentAlignment.MiddleCenter)
     End Sub

@@ -169,7 +169,7 @@ Public Class lorlaVia_QuanLySinhVienKTX
            
             Dim nam_hoc As String = cmbNam_hoc.Text
             Dim hoc_ky As Integer = cmbHoc_ky.SelectedIndex + 1
-            Dim ID_phong_moi As Integer
+            Dim ID_phong_moi As Integer = cmbPhong_ktx.SelectedValue
 
             Dim dv As DataView = grvDanhSach.DataSource
             For i As Integer = 0 To dv.Count - 1
