@@ -256,7 +256,7 @@ CREATE TABLE SYS_ThamSoBaoCao (
 
 -- Dormitory: campuses, dormitory buildings, room types and rooms; the residents' stays by term,
 -- the rooms' meter readings; the students' stays in the dormitory or off campus, and the wards.
-CREATE TABLE PLAN_COSODAOTAO (
+CREATE TABLE IF NOT EXISTS PLAN_COSODAOTAO (
     ID_co_so serial PRIMARY KEY,
     Ten_co_so varchar(200) NOT NULL
 );

@@ -30,10 +30,11 @@ Public Module Program
         Dim ctor = screenType.GetConstructors().FirstOrDefault(Function(c) c.GetParameters().Length = extra.Length)
         Dim dialog = screenType.GetMethods().FirstOrDefault(Function(m) m.Name = "ShowDialog" AndAlso extra.Length > 0 AndAlso m.GetParameters().Length = extra.Length)
         Dim frm As Form = CType(If(ctor, screenType.GetConstructor(Type.EmptyTypes)).Invoke(If(ctor Is Nothing, Nothing, Values(extra, ctor.GetParameters()))), Form)
-        My.Forms.lorlaVia_Main.Show()
         If ctor Is Nothing AndAlso dialog IsNot Nothing Then
             AddHandler My.Forms.lorlaVia_Main.Shown, Sub() dialog.Invoke(frm, Values(extra, dialog.GetParameters()))
+            My.Forms.lorlaVia_Main.Show()
         Else
+            My.Forms.lorlaVia_Main.Show()
             frm.MdiParent = My.Forms.lorlaVia_Main
             frm.Show()
         End If

@@ -90,11 +90,14 @@ Public Class lorlaVia_NgoaiTruSua
     End Function
     Private Sub setValua()
         dtmTu_ngay.Value = mNoiNgoaiTru.Tu_ngay
+        ' Setting Value ticks the box on Windows, not under Mono: tick it as Windows does.
+        dtmTu_ngay.Checked = True
         ' Den_ngay is a string, and empty means no end date, so the picker stays unticked.
         If mNoiNgoaiTru.Den_ngay.ToString() = "" Then
             dtmDen_ngay.Checked = False
         Else
             dtmDen_ngay.Value = CDate(mNoiNgoaiTru.Den_ngay)
+            dtmDen_ngay.Checked = True
         End If
         cmbID_phuong.SelectedValue = mNoiNgoaiTru.ID_phuong
         txtDia_chi.Text = mNoiNgoaiTru.Dia_chi

@@ -10,7 +10,7 @@ Namespace ESS.Bussines
         ''' ID_phong_ktx, Dia_chi, ID_phuong, Ten_phuong, Dien_thoai, Ten_chu_ho, Ghi_chu.
         ''' </summary>
         Public Function loadNoiNgoaiTruSinhVien(ByVal ID_sv As String) As DataTable
-            Return Connect.SelectTableSP("STU_NoiNgoaiTru_Load", New SqlParameter("@ID_sv", Val(ID_sv)))
+            Return Connect.SelectTableSP("STU_NoiNgoaiTru_Load", New SqlParameter("@ID_sv", CInt(Val(ID_sv))))
         End Function
 
         Public Function CheckExist_svNoiNgoaiTru(ByVal ID_sv As Object) As Boolean
