@@ -253,3 +253,34 @@ CREATE TABLE SYS_ThamSoBaoCao (
     Ma_tham_so varchar(50) PRIMARY KEY,
     Gia_tri varchar(500) NOT NULL DEFAULT ''
 );
+
+-- Statistics
+-- A student's conduct score (rèn luyện, 0 to 100) for a term, as the homeroom lecturer gave it
+-- (Diem_GV) and as the faculty council settled it (Diem_HD).
+CREATE TABLE STU_DiemRenLuyen (
+    ID_sv int NOT NULL REFERENCES STU_HoSoSinhVien,
+    Hoc_ky int NOT NULL,
+    Nam_hoc varchar(20) NOT NULL,              -- e.g. 2023-2024
+    Diem_GV numeric(5,2),
+    Diem_HD numeric(5,2),
+    PRIMARY KEY (ID_sv, Hoc_ky, Nam_hoc)
+);
+
+-- Rewards of students: the decision (number, date, term, level of dmCapKhenThuongKyLuat, form of
+-- the reward) and the students it rewards.
+CREATE TABLE STU_KhenThuong (
+    ID_khen_thuong serial PRIMARY KEY,
+    So_qd varchar(50) NOT NULL,
+    Ngay_qd timestamp,
+    Hoc_ky int NOT NULL,
+    Nam_hoc varchar(20) NOT NULL,
+    ID_cap int,
+    Hinh_thuc varchar(200) NOT NULL,           -- giấy khen, bằng khen ...
+    Noi_dung varchar(1000) NOT NULL DEFAULT ''
+);
+
+CREATE TABLE STU_KhenThuongSinhVien (
+    ID_khen_thuong int NOT NULL REFERENCES STU_KhenThuong,
+    ID_sv int NOT NULL REFERENCES STU_HoSoSinhVien,
+    PRIMARY KEY (ID_khen_thuong, ID_sv)
+);

@@ -3,7 +3,8 @@ Imports ESSConnect
 
 ''' <summary>
 ''' The start: reads My.Settings, opens the database, loads the signed-in user and opens the
-''' screen named by the first argument inside the main window.
+''' screen named by the first argument inside the main window (further arguments Name=Value set
+''' its public fields).
 ''' </summary>
 Public Module Program
     Public Sub Main(ByVal args As String())
@@ -25,6 +26,11 @@ Public Module Program
         LoadUser(My.Settings.UserName)
         gFunctionID = FunctionID(screenType.Name)
         Dim frm As Form = CType(Activator.CreateInstance(screenType), Form)
+        ' Further arguments Name=Value set the screen's public fields: lorlaViaChonNamKy Type=3.
+        For Each arg As String In args.Skip(1)
+            Dim field = screenType.GetField(arg.Split("="c)(0), Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance Or Reflection.BindingFlags.IgnoreCase)
+            If field IsNot Nothing Then field.SetValue(frm, Convert.ChangeType(arg.Substring(arg.IndexOf("="c) + 1), field.FieldType))
+        Next
         My.Forms.lorlaVia_Main.Show()
         frm.MdiParent = My.Forms.lorlaVia_Main
         frm.Show()

@@ -12,12 +12,12 @@ Public Class lorlaVia_Test
             Dim strTitle As String = ""
             strTitle = "THÔNG KÊ SỐ LƯỢNG HỌC VIÊN THEO LỚP/KHÓA HỌC"
             Dim strSchoolYear As String = ""
-            ' September to December count as semester 1 of the year starting now, February to
-            ' August as semester 2 of the year that started last autumn. For example, October 2023
-            ' gives "HỌC KỲ 1 NĂM HỌC 2023-2024" and March 2024 gives "HỌC KỲ 2 NĂM HỌC
-            ' 2023-2024".
+            ' September to January count as semester 1 of the year that started in September,
+            ' February to August as semester 2 of the year that started last autumn. For example,
+            ' October 2023 and January 2024 give "HỌC KỲ 1 NĂM HỌC 2023-2024" and March 2024 gives
+            ' "HỌC KỲ 2 NĂM HỌC 2023-2024".
             If (Today.Month >= 9 Or Today.Month <= 1) Then
-                strSchoolYear = " HỌC KỲ 1 NĂM HỌC " & Today.Year.ToString & "-" & (Today.Year + 1).ToString
+                strSchoolYear = " HỌC KỲ 1 NĂM HỌC " & Today.AddMonths(-1).Year.ToString & "-" & (Today.AddMonths(-1).Year + 1).ToString
             Else
                 strSchoolYear = " HỌC KỲ 2 NĂM HỌC " & (Today.Year - 1).ToString & "-" & Today.Year.ToString
             End If

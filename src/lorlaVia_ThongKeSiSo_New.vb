@@ -180,7 +180,7 @@ Public Class lorlaVia_ThongKeSiSo_New
             ' Grouping by trade has no group columns (OName and DetailTName are empty), so the
             ' report groups are hidden.
             If Validate = "cbxNghe" Then report.setGroupVisable(False)
-            Call mdlCommon.PrintXtraReport(report)
+            Call ESSReports.ReportModel.PrintXtraReport(report, False, 1)
 
         Catch ex As Exception
 
@@ -513,7 +513,7 @@ Public Class lorlaVia_ThongKeSiSo_New
             DetailTName = ""
             dv.Sort = "Ten_lop"
             Dim report As New STU_ThongKe_SiSo_New_TomTat(dv, dtResource.DefaultView, Header, OName, DetailTName, OHeaderLabel, DetailHeaderLabel)
-            Call mdlCommon.PrintXtraReport(report)
+            Call ESSReports.ReportModel.PrintXtraReport(report, False, 1)
         Catch ex As Exception
 
         End Try

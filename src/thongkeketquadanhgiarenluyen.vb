@@ -71,6 +71,11 @@ Public Class thongkeketquadanhgiarenluyen
         Catch ex As Exception
         End Try
     End Sub
+    Private Sub lbl_tongtyle_BeforePrint(sender As Object, e As System.Drawing.Printing.PrintEventArgs) Handles lbl_tongtylesuatsac.BeforePrint, lbl_tongtyletot.BeforePrint, lbl_tongtylekha.BeforePrint, lbl_tongtyletbkha.BeforePrint, lbl_tongtyletb.BeforePrint, lbl_tongtyleyeu.BeforePrint, lbl_tongtylekem.BeforePrint
+        ' A faculty's rate is the sum printed left of it over the faculty's students.
+        Dim cell As XRTableCell = CType(sender, XRTableCell)
+        If Val(lbl_tongsoxetkqrl.Text) <> 0 Then cell.Text = Math.Round(Val(cell.PreviousCell.Text) * 100 / Val(lbl_tongsoxetkqrl.Text), 2).ToString()
+    End Sub
     Private Sub gTen_khoa_BeforePrint(sender As Object, e As System.Drawing.Printing.PrintEventArgs) Handles gTen_khoa.BeforePrint
         Try
             ' Shows the faculty name in capitals. Any error is swallowed and leaves the bound text
