@@ -108,7 +108,7 @@ Public Class lorlaVia_DanhSachQuyetDinh_MienGiamHocPhi_ThemMoi
         Dim dr As DataRowView = TryCast(edit.Properties.GetDataSourceRowByKeyValue(edit.EditValue), DataRowView)
         ' Copies only the chosen category's default percentage into the focused row. So_tien is
         ' left as it was.
-        Dim Ma_qg As String = CType(dr("Phan_tram_mien_giam"), String)
+        Dim Ma_qg As String = dr("Phan_tram_mien_giam").ToString()
         grvDanhSachSV.SetFocusedRowCellValue("Phan_tram", Ma_qg)
     End Sub
     Private Sub cmdSave_Click(sender As Object, e As EventArgs) Handles cmdSave.Click
@@ -155,6 +155,7 @@ Public Class lorlaVia_DanhSachQuyetDinh_MienGiamHocPhi_ThemMoi
                     obj_ds.Xoa_DanhSachMienGiam_TrongQuyetDinh(_ID_QD)
                     For i As Integer = 0 To dv.Count - 1
                         If Not dv(i).Item("ID_dt").ToString = "" Then
+                            objMienGiamDs = New ESS.Objects.ESSDanhSachMienGiamHocPhi
                             objMienGiamDs.ID_qd = _ID_QD
                             objMienGiamDs.ID_sv = dv(i).Item("ID_sv")
                             objMienGiamDs.ID_lop = dv(i).Item("ID_lop")
@@ -186,6 +187,7 @@ Public Class lorlaVia_DanhSachQuyetDinh_MienGiamHocPhi_ThemMoi
                     If ID_qd > 0 Then
                         For i As Integer = 0 To dv.Count - 1
                             If Not dv(i).Item("ID_dt").ToString = "" Then
+                                objMienGiamDs = New ESS.Objects.ESSDanhSachMienGiamHocPhi
                                 objMienGiamDs.ID_qd = ID_qd
                                 objMienGiamDs.ID_sv = dv(i).Item("ID_sv")
                                 objMienGiamDs.ID_lop = dv(i).Item("ID_lop")
@@ -253,6 +255,10 @@ Public Class lorlaVia_DanhSachQuyetDinh_MienGiamHocPhi_ThemMoi
             Dim s = ex.Message
             Thongbao("Qúa trình đồng bộ lỗi, kiểm tra lại file excel trước khi thao tác được tiếp tục", MsgBoxStyle.Information, "Thông báo", ContentAlignment.MiddleCenter)
         End Try
+    End Sub
+
+    Private Sub btnMo_Click(sender As Object, e As EventArgs) Handles btnMo.Click
+        If OpenFileDialog1.ShowDialog() = DialogResult.OK Then txtFile.Text = OpenFileDialog1.FileName
     End Sub
 
     Private Sub cmdDelete_Click(sender As Object, e As EventArgs) Handles cmdDelete.Click

@@ -98,7 +98,7 @@ Public Class lorlaVia_ImportNoHocPhi
                 If so_dong_dung > 0 Then
                     Thongbao("Nhập thông tin thành công.", MsgBoxStyle.Information, "Thông báo", ContentAlignment.MiddleCenter)
                 Else
-                    Thongbao("Nhập thông tin thành công.", MsgBoxStyle.Information, "Thông báo", ContentAlignment.MiddleCenter)
+                    Thongbao("Không có sinh viên nào có mã:" & vbNewLine & sv_ch, MsgBoxStyle.Information, "Thông báo", ContentAlignment.MiddleCenter)
                 End If
 
             Else

@@ -131,10 +131,10 @@ Public Class lorlaVia_Import_DoiTuongHocBong
 
             Dim ma_sv As String = ""
             Dim cls_hs As New HoSo_Bussines
-            ' Check_valid has already ensured a category is selected, so SelectedValue is set
-            ' here.
-            Dim id_doi_tuong As Integer = cmbDoi_tuong_hb.SelectedValue
             For i As Integer = 0 To dt.Rows.Count - 1
+                ' Check_valid has already ensured a category is selected, so SelectedValue is set
+                ' here.
+                Dim id_doi_tuong As Integer = cmbDoi_tuong_hb.SelectedValue
                 ' The sheet was read with HDR=YES, so its first row must hold the headers f_masv
                 ' and f_madt. f_madt is read even when chkMa_dt is unchecked, so both columns are
                 ' required.
@@ -145,8 +145,7 @@ Public Class lorlaVia_Import_DoiTuongHocBong
                     ' the SQL string literal.
                     Dim sqlStr As String = "SELECT ID_dt_hb FROM dmDoiTuongHocBong WHERE Ma_dt_hb='" & f_madt.Replace("'", "''") & "'"
                     Dim dt1 As DataTable = clsDM.DanhMuc_Load(sqlStr)
-                    ' When no category has this code, id_doi_tuong keeps its previous value: the
-                    ' combo's choice, or the last code matched on an earlier row.
+                    ' When no category has this code, id_doi_tuong keeps the combo's choice.
                     If dt1.Rows.Count > 0 Then
                         id_doi_tuong = dt1.Rows(0)(0)
                     End If

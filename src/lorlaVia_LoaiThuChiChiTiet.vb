@@ -18,6 +18,7 @@ Public Class lorlaVia_LoaiThuChiChiTiet
         ' Set last, so code that checks Loader ignores grid events raised while the data is first
         ' bound.
         Loader = True
+        Fill_Data()
     End Sub
 
     Private Sub frmLapDanhSachThuKhac_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles MyBase.Paint
@@ -48,7 +49,7 @@ Public Class lorlaVia_LoaiThuChiChiTiet
         End Try
     End Sub
 
-    Private Sub cmdDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdDelete.Click
         Try
             If gobjNguoiDung.UserGroup <> -1 Then
                 ThongBao("Bạn không có quyền xóa loại thu chi này, Quản trị hệ thống mới được phép xóa !",
@@ -113,7 +114,7 @@ Public Class lorlaVia_LoaiThuChiChiTiet
         Try
             Visible_Button(True)
             Enabled_Control(False)
-            ' Reloads mID_thu_chi from row mIdx after the edit is abandoned.
+            ' Reloads mID_thu_chi from the focused row after the edit is abandoned.
             Fill_Data()
         Catch ex As Exception
             Thongbao(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "Thông báo", ContentAlignment.MiddleCenter)
@@ -162,7 +163,10 @@ Public Class lorlaVia_LoaiThuChiChiTiet
             dtv = grvLoaiThuChiChiTiet.DataSource
             ' An empty view leaves mID_thu_chi unchanged.
             If dtv.Count = 0 Then Exit Sub
+            mIdx = grvLoaiThuChiChiTiet.FocusedRowHandle
             mID_thu_chi = dtv.Item(mIdx)("ID_thu_chi")
+            FillCombo(cmbID_thu_chi, dtv.ToTable(), "ID_thu_chi", "Ten_thu_chi")
+            cmbID_thu_chi.SelectedValue = mID_thu_chi
         Catch ex As Exception
         End Try
     End Sub
@@ -187,7 +191,7 @@ Public Class lorlaVia_LoaiThuChiChiTiet
         txtSo_tien.Text = ""
     End Sub
 
-    Private Sub grdViewLoaiThuChi_CurrentCellChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub grdViewLoaiThuChi_CurrentCellChanged(ByVal sender As Object, ByVal e As EventArgs) Handles grvLoaiThuChiChiTiet.FocusedRowChanged
         Try
             If Not Loader Then Exit Sub
             Fill_Data()

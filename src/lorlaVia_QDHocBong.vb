@@ -37,7 +37,7 @@ Public Class lorlaVia_QDHocBong
             grcDanhSachSV.DataSource = dv
         End If
         ' Access rights are applied last, after the combos are filled.
-        mdlCommon.SetQuyenTruyCap(cmdSave, cmdAdd, , cmdDelete)
+        mdlCommon.SetQuyenTruyCap(cmdSave, cmdAdd, Nothing, cmdDelete)
     End Sub
 
     Private Sub cmdClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdClose.Click
@@ -103,12 +103,11 @@ Public Class lorlaVia_QDHocBong
             ' and nothing is saved.
             Dim DirFTP As String = ""
             If txtFile.Text.Trim <> "" Then
-                ' Only the file name, without its folder, goes into the server path. The database
-                ' still gets the full local path from txtFile.
-                DirFTP = "ftp://203.0.113.10:2519/EXAMPLE_VENDOR/EXAMPLE_SCHOOL/TAI_LIEU/" & OpenFileDialog1.SafeFileName
+                ' Only the file name, without its folder, goes into the server path, and the
+                ' database gets that server path.
+                DirFTP = My.Settings.FtpServerUrl & OpenFileDialog1.SafeFileName
                 Dim reqFTP As Net.FtpWebRequest
                 reqFTP = DirectCast(Net.FtpWebRequest.Create(DirFTP), Net.FtpWebRequest)
-                reqFTP.Credentials = New Net.NetworkCredential("FTP_USER_PLACEHOLDER", "FTP_PASSWORD_PLACEHOLDER")
                 reqFTP.Method = Net.WebRequestMethods.Ftp.UploadFile
                 Dim fileSource() As Byte
                 fileSource = IO.File.ReadAllBytes(txtFile.Text)
@@ -127,7 +126,7 @@ Public Class lorlaVia_QDHocBong
                 param(3) = New SqlParameter("@Nam_hoc", cmbNam_hoc.Text)
                 param(4) = New SqlParameter("@Ngay_qd", dtmNgay_QD.Value)
                 param(5) = New SqlParameter("@Ghi_chu", txtGhi_chu.Text)
-                param(6) = New SqlParameter("@File_dinh_kem", txtFile.Text)
+                param(6) = New SqlParameter("@File_dinh_kem", DirFTP)
 
                 Connect.ExecuteSP("HB_DanhSachQuyetDinh_Update", param)
                 ' Every detail row of this decision is deleted and then rebuilt from the grid, so
@@ -171,7 +170,7 @@ Public Class lorlaVia_QDHocBong
                 param(2) = New SqlParameter("@Nam_hoc", cmbNam_hoc.Text)
                 param(3) = New SqlParameter("@Ngay_qd", dtmNgay_QD.Value)
                 param(4) = New SqlParameter("@Ghi_chu", txtGhi_chu.Text)
-                param(5) = New SqlParameter("@File_dinh_kem", txtFile.Text)
+                param(5) = New SqlParameter("@File_dinh_kem", DirFTP)
                 ' The insert procedure's return value becomes the decision ID. Every detail row
                 ' below uses it as its ID_qd_hb, so this call must come before the loop.
                 ID_qd_hb = Connect.ExecuteSP("HB_DanhSachQuyetDinh_Insert", param)

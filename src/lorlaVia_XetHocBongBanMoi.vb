@@ -125,7 +125,7 @@ Partial Public Class lorlaVia_XetHocBongBanMoi
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub btnThongKeHocBong_MauTruong_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnThongKeHocBong_MauTruong_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnThongKeHocBong_MauTruong.ItemClick
         Try
 
             Dim Hoc_ky As Integer = cmbHoc_ky.SelectedValue
@@ -154,11 +154,11 @@ Partial Public Class lorlaVia_XetHocBongBanMoi
                         Sql = "Select a.ID_lop,Ten_lop,Count(e.ID_sv) As Si_so,c.So_xuat from STU_Lop a INNER Join STU_QuyHocBongPhanBoLop b On a.ID_lop=b.ID_Lop INNER Join STU_QuyHocBongPhanBo c On c.ID_phan_bo=b.ID_phan_bo INNER Join STU_DanhSach e On e.ID_lop=a.ID_lop And Trang_thai=0 INNER Join dmQuyHocBong d On d.ID_hb=c.ID_hb " &
                         " where ID_quy=" & tblQuy.Rows(idxQuy)("ID_quy") & " And Hoc_ky =" & Hoc_ky & " And Nam_hoc ='" & Replace(Nam_hoc, "'", "''") & "' "
                     Else
-                        ' The faculty branch sums So_xuat over every fund of the term, with no
-                        ' ID_quy filter. Students are counted once per class in subquery b.
+                        ' The faculty branch sums So_xuat over this fund's allocations of the term.
+                        ' Students are counted once per class in subquery b.
                         Sql = "select e.ID_khoa,e.Ten_khoa,f.ID_he,f.Ten_he,Sum(d.So_xuat) as So_xuat,Sum(b.Si_so) AS Si_so from STU_Lop a " &
                                     "INNER JOIN (Select ID_lop,Count(ID_sv) As Si_so FROM STU_DanhSach where Trang_thai=0 GROUP BY ID_lop) b On a.ID_lop=b.ID_lop " &
-                                    "LEFT JOIN (Select a.ID_lop,sum(So_xuat) As So_xuat FROM STU_QuyHocBongPhanBoLop a INNER JOIN STU_QuyHocBongPhanBo b On a.ID_phan_bo=b.ID_phan_bo INNER JOIN dmQuyHocBong c on c.ID_hb=b.ID_hb WHERE c.Hoc_ky = " & Hoc_ky & " And c.Nam_hoc='" & Replace(Nam_hoc, "'", "''") & "' GROUP BY ID_lop) d on d.ID_lop = a.ID_lop " &
+                                    "LEFT JOIN (Select a.ID_lop,sum(So_xuat) As So_xuat FROM STU_QuyHocBongPhanBoLop a INNER JOIN STU_QuyHocBongPhanBo b On a.ID_phan_bo=b.ID_phan_bo INNER JOIN dmQuyHocBong c on c.ID_hb=b.ID_hb WHERE c.ID_quy=" & tblQuy.Rows(idxQuy)("ID_quy") & " And c.Hoc_ky = " & Hoc_ky & " And c.Nam_hoc='" & Replace(Nam_hoc, "'", "''") & "' GROUP BY ID_lop) d on d.ID_lop = a.ID_lop " &
                                     "INNER JOIN dmKhoa e on e.ID_khoa=a.ID_khoa INNER JOIN dmHe f on f.ID_he=a.ID_he " &
                                     "where 1=1 "
                     End If

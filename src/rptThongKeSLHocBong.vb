@@ -22,6 +22,7 @@ Public Class rptThongKeSLHocBong
         InitializeComponent()
         ' Must be set before Binding, since every binding reads Me.DataSource.
         Me.DataSource = dt
+        grhTen_khoa.GroupFields.Add(New DevExpress.XtraReports.UI.GroupField("Ten_khoa"))
 
         Binding()
     End Sub
@@ -78,11 +79,6 @@ Public Class rptThongKeSLHocBong
 
     End Sub
 
-
-    Private Sub grhTen_khoa_BeforePrint(sender As Object, e As System.Drawing.Printing.PrintEventArgs) Handles grhTen_khoa.BeforePrint
-        grhTen_khoa.GroupFields.Add(New DevExpress.XtraReports.UI.GroupField("Ten_khoa"))
-
-    End Sub
 
     Private Sub gTen_khoa_BeforePrint(sender As System.Object, e As System.Drawing.Printing.PrintEventArgs) Handles gTen_khoa.BeforePrint
         ' The faculty name always prints in upper case, whatever case the data uses.

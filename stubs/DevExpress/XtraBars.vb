@@ -41,7 +41,7 @@ Namespace DevExpress.XtraBars
 
         Public Event ItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs)
 
-        Friend Sub PerformClick()
+        Public Sub PerformClick()
             RaiseEvent ItemClick(Me, New ItemClickEventArgs)
         End Sub
     End Class

@@ -238,7 +238,7 @@ Namespace DevExpress.XtraEditors.Repository
     End Class
 
     ''' <summary>Shows its value as the repository item's text and keeps the value of the text chosen.</summary>
-    Friend Class ListCell
+    Partial Friend Class ListCell
         Inherits DataGridViewComboBoxCell
 
         Private ReadOnly Property Item As RepositoryItem

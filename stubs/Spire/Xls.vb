@@ -11,7 +11,7 @@ Namespace Spire.Xls
         Version2013
     End Enum
 
-    Public Class Workbook
+    Partial Public Class Workbook
         Friend Book As IWorkbook = New XSSFWorkbook()
 
         Public Sub New()
