@@ -28,6 +28,17 @@ Public Class frmImportExcel
         End Get
     End Property
 
+    ''' <summary>The IDs ("12,15") of the students whose codes the sheet's Ma_sv column lists (unknown codes left out).</summary>
+    Protected Function ID_svs() As String
+        Dim clsDS As New ESS.Bussines.DanhSach_Bussines
+        Return String.Join(",", dtSheet.Rows.Cast(Of DataRow).Select(Function(r) clsDS.getID_sv(r("Ma_sv").ToString().Trim())).Where(Function(id) id <> ""))
+    End Function
+
+    ''' <summary>The sheet's row of the student with that code.</summary>
+    Protected Function DongSheet(ByVal Ma_sv As Object) As DataRow
+        Return dtSheet.Rows.Cast(Of DataRow).First(Function(s) s("Ma_sv").ToString().Trim() = Ma_sv.ToString())
+    End Function
+
     Private Sub btnMo_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnMo.Click
         If dlgOpenFile.ShowDialog() <> DialogResult.OK Then Return
         Try

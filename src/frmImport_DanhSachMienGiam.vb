@@ -19,12 +19,10 @@ Public Class frmImport_DanhSachMienGiam
             Thongbao("Hãy chọn trang tính có các cột Ma_sv, Ma_dt", MsgBoxStyle.Information, "Thông báo")
             Return
         End If
-        Dim clsDS As New DanhSach_Bussines
-        Dim ID_svs = dtSheet.Rows.Cast(Of DataRow).Select(Function(r) clsDS.getID_sv(r("Ma_sv").ToString().Trim())).Where(Function(id) id <> "")
-        Dim dt As DataTable = New DanhSachMienGiamHocPhi_Bussines().DanhSach_SinhVien(String.Join(",", ID_svs))
+        Dim dt As DataTable = New DanhSachMienGiamHocPhi_Bussines().DanhSach_SinhVien(ID_svs())
         Dim dtDoiTuong As DataTable = New DanhMuc_Bussines().DanhMuc_Load("Select ID_dt,Ma_dt,Ten_dt,Phan_tram_mien_giam FROM dmDoiTuongMienGiam")
         For Each r As DataRow In dt.Rows
-            Dim sheetRow As DataRow = dtSheet.Rows.Cast(Of DataRow).First(Function(s) s("Ma_sv").ToString().Trim() = r("Ma_sv").ToString())
+            Dim sheetRow As DataRow = DongSheet(r("Ma_sv"))
             Dim doiTuong As DataRow = dtDoiTuong.Rows.Cast(Of DataRow).FirstOrDefault(Function(d) d("Ma_dt").ToString() = sheetRow("Ma_dt").ToString().Trim())
             If doiTuong IsNot Nothing Then
                 r("ID_dt") = doiTuong("ID_dt").ToString()

@@ -28,11 +28,9 @@ Public Class frmImport_sv
             Thongbao("Hãy chọn trang tính có cột Ma_sv", MsgBoxStyle.Information, "Thông báo")
             Return
         End If
-        Dim clsDS As New DanhSach_Bussines
-        Dim ID_svs = dtSheet.Rows.Cast(Of DataRow).Select(Function(r) clsDS.getID_sv(r("Ma_sv").ToString().Trim())).Where(Function(id) id <> "")
-        Dim dt As DataTable = New DanhSachHocBong_Bussines().DanhSach_SinhVien(String.Join(",", ID_svs), CInt(cmbPhan_bo.SelectedValue), CInt(cmbXep_loai.SelectedValue))
+        Dim dt As DataTable = New DanhSachHocBong_Bussines().DanhSach_SinhVien(ID_svs(), CInt(cmbPhan_bo.SelectedValue), CInt(cmbXep_loai.SelectedValue))
         For Each r As DataRow In dt.Rows
-            Dim sheetRow As DataRow = dtSheet.Rows.Cast(Of DataRow).First(Function(s) s("Ma_sv").ToString().Trim() = r("Ma_sv").ToString())
+            Dim sheetRow As DataRow = DongSheet(r("Ma_sv"))
             For Each c As DataColumn In dtSheet.Columns
                 If dt.Columns.Contains(c.ColumnName) AndAlso Not c.ColumnName.StartsWith("ID_", StringComparison.OrdinalIgnoreCase) AndAlso Not IsDBNull(sheetRow(c)) Then r(c.ColumnName) = sheetRow(c)
             Next
