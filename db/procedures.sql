@@ -119,3 +119,25 @@ CREATE OR REPLACE FUNCTION SYS_ThamSoBaoCao_Load()
 RETURNS SETOF SYS_ThamSoBaoCao AS $$
     SELECT * FROM SYS_ThamSoBaoCao ORDER BY Ma_tham_so;
 $$ LANGUAGE sql;
+
+-- Exams, courses and rooms.
+
+-- The classes of the credit courses of a period (MonTinChi_Bussines), under the systems and
+-- faculties that may register: all (Tat_ca = 1), or those of the department's subjects
+-- (Loc_ID_bm) or open to the faculty (Loc_ID_khoa); only the courses listed in ID_mon_tcs unless empty.
+CREATE OR REPLACE FUNCTION PLAN_MonTinChi_DanhSachLop(Ky_dang_ky int, Tat_ca int, Loc_ID_bm int, Loc_ID_khoa int, ID_mon_tcs varchar)
+RETURNS TABLE(ID_he int, Ten_he varchar, ID_khoa int, Ten_khoa varchar, ID_mon_tc int, Ky_hieu_lop_tc varchar,
+    ID_mon int, Ten_mon varchar, So_tin_chi int, ID_lop_tc int, Ten_lop_tc varchar, Ten_phong varchar) AS $$
+    SELECT pv.ID_he, h.Ten_he, pv.ID_khoa, k.Ten_khoa, m.ID_mon_tc, m.Ky_hieu_lop_tc, m.ID_mon, mh.Ten_mon,
+           m.So_tin_chi, l.ID_lop_tc, l.Ten_lop_tc, l.Ten_phong
+    FROM PLAN_MonTinChi_TC m
+    JOIN dmMonHoc mh ON mh.ID_mon = m.ID_mon
+    JOIN PLAN_PhamViDangKy_TC pv ON pv.ID_mon_tc = m.ID_mon_tc
+    JOIN PLAN_LopTinChi_TC l ON l.ID_mon_tc = m.ID_mon_tc
+    LEFT JOIN STU_He h ON h.ID_he = pv.ID_he
+    LEFT JOIN STU_Khoa k ON k.ID_khoa = pv.ID_khoa
+    WHERE m.Ky_dang_ky = $1
+      AND ($2 = 1 OR mh.ID_bm = $3 OR pv.ID_khoa = $4)
+      AND (coalesce(trim($5), '') = '' OR m.ID_mon_tc = ANY (STU_ID_List($5)))
+    ORDER BY pv.ID_he, pv.ID_khoa, m.Ky_hieu_lop_tc, l.ID_lop_tc;
+$$ LANGUAGE sql;

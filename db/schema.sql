@@ -253,3 +253,91 @@ CREATE TABLE SYS_ThamSoBaoCao (
     Ma_tham_so varchar(50) PRIMARY KEY,
     Gia_tri varchar(500) NOT NULL DEFAULT ''
 );
+
+-- Exams, courses and rooms: curricula and subjects, credit courses and classes of a
+-- registration period, exam scheduling and its limits.
+CREATE TABLE dmMonHoc (
+    ID_mon serial PRIMARY KEY,
+    Ky_hieu varchar(20) NOT NULL,
+    Ten_mon varchar(200) NOT NULL,
+    ID_bm int NOT NULL DEFAULT 0               -- the department (Bộ môn) that teaches it
+);
+
+-- The subjects of a training programme (STU_Lop.ID_dt).
+CREATE TABLE PLAN_ChuongTrinhDaoTaoChiTiet (
+    ID_dt int NOT NULL,
+    ID_mon int NOT NULL REFERENCES dmMonHoc,
+    So_hoc_trinh int NOT NULL DEFAULT 0,
+    PRIMARY KEY (ID_dt, ID_mon)
+);
+
+-- A student's mark in a subject of a programme, and its exam marks.
+CREATE TABLE MARK_Diem_TC (
+    ID_diem serial PRIMARY KEY,
+    ID_sv int NOT NULL,
+    ID_dt int NOT NULL,
+    ID_mon int NOT NULL
+);
+
+CREATE TABLE MARK_DiemThi_TC (
+    ID_diem_thi serial PRIMARY KEY,
+    ID_diem int NOT NULL REFERENCES MARK_Diem_TC ON DELETE CASCADE,
+    Diem numeric(4,1)
+);
+
+-- Registration periods (Ky_dang_ky): round (Dot) of a term of a school year.
+CREATE TABLE PLAN_HocKyDangKy (
+    Ky_dang_ky serial PRIMARY KEY,
+    Dot int NOT NULL,
+    Hoc_ky int NOT NULL,
+    Nam_hoc varchar(20) NOT NULL
+);
+
+-- Credit courses of a period (the code names them PLAN_MonTinChi_TC and PLAN_MonTinChi),
+-- the systems and faculties whose students may register, their classes and students.
+CREATE TABLE PLAN_MonTinChi_TC (
+    ID_mon_tc serial PRIMARY KEY,
+    Ky_dang_ky int NOT NULL REFERENCES PLAN_HocKyDangKy,
+    ID_mon int NOT NULL REFERENCES dmMonHoc,
+    Ky_hieu_lop_tc varchar(50) NOT NULL,
+    So_tin_chi int NOT NULL DEFAULT 0
+);
+CREATE VIEW PLAN_MonTinChi AS SELECT * FROM PLAN_MonTinChi_TC;
+
+CREATE TABLE PLAN_PhamViDangKy_TC (
+    ID_mon_tc int NOT NULL REFERENCES PLAN_MonTinChi_TC ON DELETE CASCADE,
+    ID_he int NOT NULL,
+    ID_khoa int NOT NULL,
+    PRIMARY KEY (ID_mon_tc, ID_he, ID_khoa)
+);
+
+CREATE TABLE PLAN_LopTinChi_TC (
+    ID_lop_tc serial PRIMARY KEY,
+    ID_mon_tc int NOT NULL REFERENCES PLAN_MonTinChi_TC ON DELETE CASCADE,
+    Ten_lop_tc varchar(100) NOT NULL,
+    Ten_phong varchar(50)                      -- the room it is taught in
+);
+
+CREATE TABLE STU_DanhSachLopTinChi (
+    ID_lop_tc int NOT NULL REFERENCES PLAN_LopTinChi_TC ON DELETE CASCADE,
+    ID_sv int NOT NULL,
+    PRIMARY KEY (ID_lop_tc, ID_sv)
+);
+
+-- The exam of each credit course: day, session (Nhom_tiet; 0: not scheduled) and rooms.
+CREATE TABLE MARK_TochucThi_TC (
+    ID_mon_tc int PRIMARY KEY REFERENCES PLAN_MonTinChi_TC ON DELETE CASCADE,
+    ID_mon int NOT NULL,
+    Ngay_thi timestamp,
+    Nhom_tiet int NOT NULL DEFAULT 0,
+    So_phong_thi int NOT NULL DEFAULT 0
+);
+
+-- The scheduler's limits for a school year, by code (SPM rooms a session, SCTM sessions a day,
+-- SMTM courses a session, SCTT7/SCTCN sessions on Saturday/Sunday, 1TC..6TC days between exams).
+CREATE TABLE SYS_ThamSoHeThong_ToChucThi (
+    Ma_tham_so varchar(10) NOT NULL,
+    Nam_hoc varchar(20) NOT NULL,
+    Gia_tri int NOT NULL,
+    PRIMARY KEY (Ma_tham_so, Nam_hoc)
+);

@@ -45,8 +45,9 @@ Public Class TreeViewLopTinChiNew
         mNode = e.Node
         mNode.BackColor = Color.DeepSkyBlue
         e.Node.BackColor = Color.FromArgb(100, 0, 102, 204)
-        ' The number of "#" parts in the tag decides which fields are refreshed.
-        Dim strtemp() As String = Split(e.Node.Tag, "#")
+        ' On a course or class node the number of "#" parts in the tag decides which fields are
+        ' refreshed; a system or faculty node clears the course and class.
+        Dim strtemp() As String = If(e.Node.Level < 2, New String() {}, Split(e.Node.Tag, "#"))
         If strtemp.Length = 1 Then
             mID_mon_tc = CInt(strtemp(0))
             Dim i As Integer = clsMonTC.Tim_idx(mID_mon_tc)

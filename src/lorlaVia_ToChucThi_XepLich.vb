@@ -109,9 +109,8 @@ Public Class lorlaVia_ToChucThi_XepLich
     Function KiemTraSoPhongThi(ByVal Ngay_thi As Date, ByVal Nhom_tiet As Integer) As Boolean
         Try
             Dim Count_so_phong As Integer = 0
-            ' Style 103 reads dd/mm/yyyy, so the Date must format day-first under the current
-            ' culture.
-            Dim strSQL As String = " SELECT * FROM MARK_TochucThi_TC WHERE Nhom_tiet>0 AND CONVERT(Date,Ngay_thi) =CONVERT(Date,'" & Ngay_thi & "',103) AND Nhom_tiet= " & Nhom_tiet
+            ' Style 103 reads dd/mm/yyyy, so the Date is written day-first.
+            Dim strSQL As String = " SELECT * FROM MARK_TochucThi_TC WHERE Nhom_tiet>0 AND CONVERT(Date,Ngay_thi) =CONVERT(Date,'" & Ngay_thi.ToString("dd/MM/yyyy") & "',103) AND Nhom_tiet= " & Nhom_tiet
             Dim b As New ESS.Bussines.DanhMuc_Bussines
             Dim dt As DataTable = b.DanhMuc_Load(strSQL)
             For Each dr As DataRow In dt.Rows
@@ -135,7 +134,7 @@ Public Class lorlaVia_ToChucThi_XepLich
     Function KiemTraSoMonThiTrongCaThi(ByVal Ngay_thi As Date, ByVal Nhom_tiet As Integer) As Boolean
         Try
             Dim Count_so_mon_thi_1cathi As Integer = 0
-            Dim strSQL As String = " SELECT * FROM MARK_TochucThi_TC WHERE Nhom_tiet>0 AND CONVERT(Date,Ngay_thi) =CONVERT(Date,'" & Ngay_thi & "',103) AND Nhom_tiet= " & Nhom_tiet
+            Dim strSQL As String = " SELECT * FROM MARK_TochucThi_TC WHERE Nhom_tiet>0 AND CONVERT(Date,Ngay_thi) =CONVERT(Date,'" & Ngay_thi.ToString("dd/MM/yyyy") & "',103) AND Nhom_tiet= " & Nhom_tiet
             Dim b As New ESS.Bussines.DanhMuc_Bussines
             Dim dt As DataTable = b.DanhMuc_Load(strSQL)
             For Each dr As DataRow In dt.Rows
@@ -191,26 +190,26 @@ Public Class lorlaVia_ToChucThi_XepLich
         Return True
     End Function
     ''' <summary>
-    ''' The spacing is fixed in code and does not use the nTC values read by DocThamSo. Zero or
-    ''' negative credits give 0, so no spacing applies.
+    ''' The spacing is the nTC value read by DocThamSo. Zero or negative credits give 0, so no
+    ''' spacing applies.
     ''' </summary>
     Function GetSoNgayThiCachRa(ByVal So_tc As Integer) As Integer
         If So_tc >= 6 Then
-            Return 3
+            Return _mSo_ngay_thi_6tc
         End If
         Select Case So_tc
             Case 1
-                Return 1
+                Return _mSo_ngay_thi_1tc
             Case 2
-                Return 1
+                Return _mSo_ngay_thi_2tc
             Case 3
-                Return 2
+                Return _mSo_ngay_thi_3tc
             Case 4
-                Return 2
+                Return _mSo_ngay_thi_4tc
             Case 5
-                Return 3
+                Return _mSo_ngay_thi_5tc
             Case 6
-                Return 3
+                Return _mSo_ngay_thi_6tc
         End Select
         Return 0
     End Function
@@ -319,7 +318,7 @@ Public Class lorlaVia_ToChucThi_XepLich
             Dim dr() As DataRow = _mdtMonChuaThi.Select("ID_mon=" & ID_mon)
             ' Writes to the database before the in-memory rows change. If the write throws, the
             ' exception is swallowed and the course stays unscheduled for the next day.
-            Dim strSQL As String = "UPDATE MARK_TochucThi_TC SET Ngay_thi=CONVERT(Date,'" & Ngay_thi & "',103),Nhom_tiet = " & Nhom_tiet & " WHERE ID_mon = " & ID_mon
+            Dim strSQL As String = "UPDATE MARK_TochucThi_TC SET Ngay_thi=CONVERT(Date,'" & Ngay_thi.ToString("dd/MM/yyyy") & "',103),Nhom_tiet = " & Nhom_tiet & " WHERE ID_mon = " & ID_mon
             ESSConnect.Connect.Execute(strSQL)
             ' Every in-memory row with this ID_mon is marked scheduled and copied to the done
             ' table.
