@@ -5,7 +5,7 @@
 set -euo pipefail
 cd "$(dirname "$0")"
 need=""
-for p in mono-runtime mono-devel libmono-system-windows-forms4.0-cil xvfb xauth postgresql python3-pyftpdlib; do
+for p in mono-runtime mono-devel libmono-system-windows-forms4.0-cil xvfb xauth postgresql python3-pyftpdlib fonts-liberation; do
   dpkg -s "$p" >/dev/null 2>&1 || need="$need $p"
 done
 if [ -n "$need" ]; then
