@@ -119,3 +119,151 @@ CREATE OR REPLACE FUNCTION SYS_ThamSoBaoCao_Load()
 RETURNS SETOF SYS_ThamSoBaoCao AS $$
     SELECT * FROM SYS_ThamSoBaoCao ORDER BY Ma_tham_so;
 $$ LANGUAGE sql;
+
+-- Records: ID cards (CCCD), student cards, military service, alumni, admission documents.
+
+-- The given name: the last word of a full name (ordering students the Vietnamese way).
+CREATE OR REPLACE FUNCTION getName(Ho_ten varchar)
+RETURNS varchar AS $$
+    SELECT regexp_replace(trim(coalesce($1, '')), '^.* ', '');
+$$ LANGUAGE sql IMMUTABLE;
+
+CREATE OR REPLACE FUNCTION STU_QuanLyCCCD_Insert(Ho_ten varchar, So_Cccd varchar, Ngay_cap timestamp,
+    Image_MatTruoc varchar, Image_MatSau varchar)
+RETURNS int AS $$
+    INSERT INTO STU_QuanLyCCCD (Ho_ten, So_Cccd, Ngay_cap, Image_MatTruoc, Image_MatSau)
+    VALUES ($1, $2, $3, $4, $5) RETURNING ID_cccd;
+$$ LANGUAGE sql;
+
+-- The ID-card data of the students of the listed classes (or of the one student, Sinh_vien > 0).
+CREATE OR REPLACE FUNCTION STU_CccdSv_Load(ID_lops varchar, Sinh_vien int)
+RETURNS TABLE(Chon boolean, ID_sv int, Ma_sv varchar, Ho_ten varchar, Ngay_sinh timestamp, Ten_lop varchar,
+    CMND varchar, Ngay_cap timestamp, Noi_cap varchar, ImageAnhCMND varchar, ImageAnhCMNDMatSau varchar) AS $$
+    SELECT false, hs.ID_sv, hs.Ma_sv, hs.Ho_ten, hs.Ngay_sinh, l.Ten_lop, hs.CMND, hs.Ngay_cap, hs.Noi_cap,
+           hs.ImageAnhCMND, hs.ImageAnhCMNDMatSau
+    FROM STU_DanhSach ds
+    JOIN STU_HoSoSinhVien hs ON hs.ID_sv = ds.ID_sv
+    JOIN STU_Lop l ON l.ID_lop = ds.ID_lop
+    WHERE ds.ID_lop = ANY (STU_ID_List($1)) AND ($2 <= 0 OR ds.ID_sv = $2)
+    ORDER BY l.Ten_lop, getName(hs.Ho_ten), hs.Ho_ten;
+$$ LANGUAGE sql;
+
+-- Clears a student's ID-card number (Anh = 0) or its pictures (Anh = 1).
+CREATE OR REPLACE FUNCTION STU_CccdSv_Delete(ID_sv int, Anh int)
+RETURNS int AS $$
+    WITH u AS (
+        UPDATE STU_HoSoSinhVien hs
+        SET CMND = CASE WHEN $2 = 0 THEN NULL ELSE hs.CMND END,
+            Ngay_cap = CASE WHEN $2 = 0 THEN NULL ELSE hs.Ngay_cap END,
+            Noi_cap = CASE WHEN $2 = 0 THEN NULL ELSE hs.Noi_cap END,
+            ImageAnhCMND = CASE WHEN $2 = 1 THEN NULL ELSE hs.ImageAnhCMND END,
+            ImageAnhCMNDMatSau = CASE WHEN $2 = 1 THEN NULL ELSE hs.ImageAnhCMNDMatSau END
+        WHERE hs.ID_sv = $1 RETURNING 1)
+    SELECT count(*)::int FROM u;
+$$ LANGUAGE sql;
+
+-- The students studying in the listed classes with their card: ID_the_sv 0 for none.
+CREATE OR REPLACE FUNCTION STU_TheSinhVien_Load(ID_lops varchar)
+RETURNS TABLE(ID_the_sv int, Xin_cap_lai boolean, ID_sv int, Ma_sv varchar, Ho_ten varchar, Ngay_sinh timestamp,
+    Gioi_tinh varchar, Ten_lop varchar, Ngay_cap_the_sv timestamp) AS $$
+    SELECT coalesce(t.ID_the_sv, 0), coalesce(t.Xin_cap_lai, 0) <> 0, hs.ID_sv, hs.Ma_sv, hs.Ho_ten, hs.Ngay_sinh,
+           gt.Gioi_tinh, l.Ten_lop, t.Ngay_cap_the_sv
+    FROM STU_DanhSach ds
+    JOIN STU_HoSoSinhVien hs ON hs.ID_sv = ds.ID_sv
+    JOIN STU_Lop l ON l.ID_lop = ds.ID_lop
+    LEFT JOIN STU_GioiTinh gt ON gt.ID_gioi_tinh = hs.ID_gioi_tinh
+    LEFT JOIN STU_TheSinhVien t ON t.ID_sv = ds.ID_sv
+    WHERE ds.ID_lop = ANY (STU_ID_List($1)) AND ds.Trang_thai = 0
+    ORDER BY l.Ten_lop, getName(hs.Ho_ten), hs.Ho_ten;
+$$ LANGUAGE sql;
+
+-- Issues a card to the student (a new one, dated today, in place of one asked for again).
+CREATE OR REPLACE FUNCTION STU_TheSinhVien_Insert(ID_sv int)
+RETURNS int AS $$
+    DELETE FROM STU_TheSinhVien t WHERE t.ID_sv = $1;
+    INSERT INTO STU_TheSinhVien (ID_sv) VALUES ($1) RETURNING ID_the_sv;
+$$ LANGUAGE sql;
+
+CREATE OR REPLACE FUNCTION STU_TheSinhVien_XinCapLai(ID_the_sv int)
+RETURNS int AS $$
+    WITH u AS (UPDATE STU_TheSinhVien t SET Xin_cap_lai = 1 WHERE t.ID_the_sv = $1 RETURNING 1)
+    SELECT count(*)::int FROM u;
+$$ LANGUAGE sql;
+
+CREATE OR REPLACE FUNCTION STU_TheSinhVien_Delete(ID_the_svs varchar)
+RETURNS int AS $$
+    WITH d AS (DELETE FROM STU_TheSinhVien t WHERE t.ID_the_sv = ANY (STU_ID_List($1)) RETURNING 1)
+    SELECT count(*)::int FROM d;
+$$ LANGUAGE sql;
+
+-- The alumni: the students who graduated or whose class left school (Id_sv, ID_ds 0), then those
+-- added by hand or imported (ID_ds, Id_sv 0).
+CREATE OR REPLACE FUNCTION STU_DanhSachCuuSinhVien_Load()
+RETURNS TABLE(Chon boolean, Ho_ten varchar, Ngay_sinh timestamp, Dienthoai_canhan varchar, Email varchar,
+    Khoa_hoc varchar, Chuyen_nganh varchar, Co_quan_cong_tac varchar, Dia_chi_co_quan varchar,
+    Chuc_vu_can_bo varchar, Ghi_chu varchar, Id_sv int, ID_ds int) AS $$
+    SELECT * FROM (
+        SELECT DISTINCT ON (hs.ID_sv) false, hs.Ho_ten, hs.Ngay_sinh, hs.DienThoai_CaNhan, hs.Email,
+               l.Khoa_hoc::varchar, cn.Chuyen_nganh, hs.Co_quan_cong_tac, hs.Dia_chi_co_quan, hs.Chuc_vu_can_bo,
+               ''::varchar, hs.ID_sv, 0
+        FROM STU_DanhSach ds
+        JOIN STU_HoSoSinhVien hs ON hs.ID_sv = ds.ID_sv
+        JOIN STU_Lop l ON l.ID_lop = ds.ID_lop
+        LEFT JOIN STU_ChuyenNganh cn ON cn.ID_chuyen_nganh = l.ID_chuyen_nganh
+        WHERE ds.Da_tot_nghiep <> 0 OR l.Ra_truong <> 0
+        ORDER BY hs.ID_sv, l.Khoa_hoc DESC) sv
+    UNION ALL
+    SELECT false, c.Ho_ten, c.Ngay_sinh, c.SDT, c.Email, c.Khoa_hoc, c.Chuyen_nganh, c.Don_vi_cong_tac,
+           c.Dia_chi_cong_tac, c.Chuc_vu_cong_tac, c.Ghi_chu, 0, c.ID_ds
+    FROM STU_DanhSachCuuSinhVien c;
+$$ LANGUAGE sql;
+
+CREATE OR REPLACE FUNCTION STU_DanhSachCuuSinhVien_Save(ID_ds int, Ho_ten varchar, Ngay_sinh timestamp, SDT varchar,
+    Email varchar, Khoa_hoc varchar, Chuyen_nganh varchar, Don_vi_cong_tac varchar, Dia_chi_cong_tac varchar,
+    Chuc_vu_cong_tac varchar, Ghi_chu varchar)
+RETURNS int AS $$
+    -- ID_ds 0 adds an alumnus; another updates that one. Gives the number of rows written.
+    WITH i AS (
+        INSERT INTO STU_DanhSachCuuSinhVien (Ho_ten, Ngay_sinh, SDT, Email, Khoa_hoc, Chuyen_nganh, Don_vi_cong_tac,
+            Dia_chi_cong_tac, Chuc_vu_cong_tac, Ghi_chu)
+        SELECT $2, $3, $4, $5, $6, $7, $8, $9, $10, $11 WHERE $1 = 0 RETURNING 1),
+    u AS (
+        UPDATE STU_DanhSachCuuSinhVien c SET Ho_ten = $2, Ngay_sinh = $3, SDT = $4, Email = $5, Khoa_hoc = $6,
+            Chuyen_nganh = $7, Don_vi_cong_tac = $8, Dia_chi_cong_tac = $9, Chuc_vu_cong_tac = $10, Ghi_chu = $11
+        WHERE $1 <> 0 AND c.ID_ds = $1 RETURNING 1)
+    SELECT ((SELECT count(*) FROM i) + (SELECT count(*) FROM u))::int;
+$$ LANGUAGE sql;
+
+CREATE OR REPLACE FUNCTION STU_DanhSachCuuSinhVien_Delete(ID_ds int)
+RETURNS void AS $$
+    DELETE FROM STU_DanhSachCuuSinhVien c WHERE c.ID_ds = $1;
+$$ LANGUAGE sql;
+
+-- The documents (Phai_nop as true/false).
+CREATE OR REPLACE FUNCTION dmGiayTo_Load()
+RETURNS TABLE(ID_giay_to int, Ma_giay_to varchar, Ten_giay_to varchar, Phai_nop boolean) AS $$
+    SELECT g.ID_giay_to, g.Ma_giay_to, g.Ten_giay_to, g.Phai_nop <> 0 FROM dmGiayTo g ORDER BY g.Ten_giay_to;
+$$ LANGUAGE sql;
+
+-- ID_giay_to 0 adds a document; another updates that one; Xoa = 1 deletes it.
+CREATE OR REPLACE FUNCTION dmGiayTo_Save(ID_giay_to int, Ma_giay_to varchar, Ten_giay_to varchar, Phai_nop int, Xoa int)
+RETURNS void AS $$
+    INSERT INTO dmGiayTo (Ma_giay_to, Ten_giay_to, Phai_nop) SELECT $2, $3, $4 WHERE $1 = 0;
+    UPDATE dmGiayTo g SET Ma_giay_to = $2, Ten_giay_to = $3, Phai_nop = $4 WHERE $1 <> 0 AND $5 = 0 AND g.ID_giay_to = $1;
+    DELETE FROM dmGiayTo g WHERE $5 = 1 AND g.ID_giay_to = $1;
+$$ LANGUAGE sql;
+
+CREATE OR REPLACE FUNCTION dmGiayTo_NamHe_Load(Nam_nhap_hoc int, ID_he int, ID_doi_tuong_ts int)
+RETURNS TABLE(ID_giay_to int) AS $$
+    SELECT n.ID_giay_to FROM dmGiayTo_NamHe n
+    WHERE n.Nam_nhap_hoc = $1 AND n.ID_he = $2 AND n.ID_doi_tuong_ts = $3 ORDER BY n.ID_giay_to;
+$$ LANGUAGE sql;
+
+-- Asks (Xoa = 0) or no longer asks (Xoa = 1) the document of the intake year, programme and group.
+CREATE OR REPLACE FUNCTION dmGiayTo_NamHe_Save(ID_giay_to int, Nam_nhap_hoc int, ID_he int, ID_doi_tuong_ts int, Xoa int)
+RETURNS void AS $$
+    INSERT INTO dmGiayTo_NamHe (ID_giay_to, Nam_nhap_hoc, ID_he, ID_doi_tuong_ts) SELECT $1, $2, $3, $4 WHERE $5 = 0
+    ON CONFLICT DO NOTHING;
+    DELETE FROM dmGiayTo_NamHe n WHERE $5 = 1 AND n.ID_giay_to = $1 AND n.Nam_nhap_hoc = $2 AND n.ID_he = $3
+        AND n.ID_doi_tuong_ts = $4;
+$$ LANGUAGE sql;

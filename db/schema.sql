@@ -253,3 +253,81 @@ CREATE TABLE SYS_ThamSoBaoCao (
     Ma_tham_so varchar(50) PRIMARY KEY,
     Gia_tri varchar(500) NOT NULL DEFAULT ''
 );
+
+-- Records: ID cards (CCCD), student cards, military service, alumni, admission documents.
+
+-- ID cards recorded on their own (frmQuanLyCCCD).
+CREATE TABLE STU_QuanLyCCCD (
+    ID_cccd serial PRIMARY KEY,
+    Ho_ten varchar(100),
+    So_Cccd varchar(20),
+    Ngay_cap timestamp,
+    Image_MatTruoc varchar(500),
+    Image_MatSau varchar(500)
+);
+
+-- A student's card: one a student; Xin_cap_lai = 1 while a new one is asked for.
+CREATE TABLE STU_TheSinhVien (
+    ID_the_sv serial PRIMARY KEY,
+    ID_sv int NOT NULL UNIQUE REFERENCES STU_HoSoSinhVien,
+    Ngay_cap_the_sv timestamp NOT NULL DEFAULT now(),
+    Xin_cap_lai smallint NOT NULL DEFAULT 0
+);
+
+-- Alumni added by hand or imported (those of the school's own records are its students who
+-- have graduated or whose class has left school).
+CREATE TABLE STU_DanhSachCuuSinhVien (
+    ID_ds serial PRIMARY KEY,
+    Ho_ten varchar(100) NOT NULL,
+    Ngay_sinh timestamp,
+    SDT varchar(50),
+    Email varchar(100),
+    Khoa_hoc varchar(50),
+    Chuyen_nganh varchar(200),
+    Don_vi_cong_tac varchar(300),
+    Dia_chi_cong_tac varchar(300),
+    Chuc_vu_cong_tac varchar(100),
+    Ghi_chu varchar(500)
+);
+
+-- Admission documents, and those asked of each intake year, programme and candidate group.
+CREATE TABLE dmGiayTo (
+    ID_giay_to serial PRIMARY KEY,
+    Ma_giay_to varchar(20),
+    Ten_giay_to varchar(200) NOT NULL,
+    Phai_nop smallint NOT NULL DEFAULT 0       -- 1: must be handed in, 0: only shown
+);
+
+CREATE TABLE dmGiayTo_NamHe (
+    ID_giay_to int NOT NULL REFERENCES dmGiayTo ON DELETE CASCADE,
+    Nam_nhap_hoc int NOT NULL,
+    ID_he int NOT NULL,
+    ID_doi_tuong_ts int NOT NULL,
+    PRIMARY KEY (ID_giay_to, Nam_nhap_hoc, ID_he, ID_doi_tuong_ts)
+);
+
+-- Candidate groups (STU_HoSoSinhVien.ID_doi_tuong_TS), with their exemption rate.
+CREATE TABLE dmDoiTuongMienGiam (
+    ID_dt serial PRIMARY KEY,
+    Ma_dt varchar(20),
+    Ten_dt varchar(200) NOT NULL,
+    Phan_tram_mien_giam numeric(5,2) NOT NULL DEFAULT 0
+);
+
+-- Narrow majors (STU_DanhSach.ID_chuyen_nganh_hep), the graduation lists and the theses, as far
+-- as the military-service list joins them.
+CREATE TABLE dmChuyenNganhHep (
+    ID_chuyen_nganh_hep serial PRIMARY KEY,
+    Chuyen_nganh_hep varchar(200) NOT NULL
+);
+
+CREATE TABLE MARK_DanhSachTotNghiep (
+    ID_dt int NOT NULL,
+    ID_sv int NOT NULL,
+    Lock smallint NOT NULL DEFAULT 0,
+    PRIMARY KEY (ID_dt, ID_sv)
+);
+
+CREATE TABLE Mark_DanhSachLuanVan (
+    ID_SV int PRIMARY KEY
+);

@@ -31,7 +31,7 @@ Public Class lorlaVia_CCCD
         Fill_combo()
         If mEdit = True Then ' Sua
             Dim DanhMuc_Bussines As New DanhMuc_Bussines
-            dt = DanhMuc_Bussines.LoadDanhMuc("SELECT * FROM Stu_hososinhvien WHERE Id_sv = '" & Replace(mId_sv, "'", "''") & "'")
+            dt = DanhMuc_Bussines.LoadDanhMuc("SELECT * FROM Stu_hososinhvien WHERE Id_sv = '" & Replace(mId_sv, "'", "''") & "'").Rows
             txtHoTen.Text = dt(0)("Ho_ten").ToString
             txtSoCCCD.Text = dt(0)("CMND").ToString
             dtNgaySinh.Value = CDate(dt(0)("Ngay_sinh"))
@@ -44,7 +44,7 @@ Public Class lorlaVia_CCCD
             Try
                 Dim webold As New System.Net.WebClient
                 If dt(0)("ImageAnhCMND").ToString <> "" Then
-                    Dim imgoldBytes As Byte() = webold.DownloadData("http://203.0.113.10:55555/" & dt(0)("ImageAnhCMND").ToString())
+                    Dim imgoldBytes As Byte() = webold.DownloadData(My.Settings.ImageServerUrl & dt(0)("ImageAnhCMND").ToString())
                     Dim ms As New System.IO.MemoryStream(imgoldBytes)
                     With Picture_matTruoc
                         .Image = Image.FromStream(ms)
@@ -57,7 +57,7 @@ Public Class lorlaVia_CCCD
                     End With
                 End If
                 If dt(0)("ImageAnhCMNDMatSau").ToString <> "" Then
-                    Dim imgoldBytes As Byte() = webold.DownloadData("http://203.0.113.10:55551/" & dt(0)("ImageAnhCMNDMatSau").ToString())
+                    Dim imgoldBytes As Byte() = webold.DownloadData(My.Settings.ImageServerUrl & dt(0)("ImageAnhCMNDMatSau").ToString())
                     Dim ms As New System.IO.MemoryStream(imgoldBytes)
                     With Picture_MatSau
                         .Image = Image.FromStream(ms)
@@ -89,7 +89,7 @@ Public Class lorlaVia_CCCD
     Private Sub cmdClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdClose.Click
         Me.Close()
     End Sub
-    Dim dt As DataTable
+    Dim dt As DataRowCollection
     Private Sub cmdAdd_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmdAdd.Click
         Dim dv As New DataView
         Dim dt As New DataTable
@@ -136,13 +136,14 @@ Public Class lorlaVia_CCCD
                 Dim WebClient As New System.Net.WebClient()
                 WebClient.Headers.Add("Content-Type", "application/x-www-form-urlencoded")
                 If IsNothing(Picture_matTruoc.Image) = False Then
+                    If dt(0)("ImageAnhCMND").ToString.IndexOf(".") < 0 Then dt(0)("ImageAnhCMND") = mId_sv & "_CCCD.jpg"
                     Dim vitrimoi As Integer = dt(0)("ImageAnhCMND").ToString.IndexOf(".")
                     Dim namecu As Integer = dt(0)("ImageAnhCMND").ToString.Length
                     Dim filetype As String = dt(0)("ImageAnhCMND").ToString.Substring(vitrimoi, namecu - vitrimoi)
                     Dim filenamenew As String = dt(0)("ImageAnhCMND").ToString.Substring(0, vitrimoi) & Date.Now.ToString("yyy-MM-dd-HH-mm-ss") & filetype
                     Picture_matTruoc.Name = filenamenew
                     Dim image = ImageToByteArray(Picture_matTruoc.Image)
-                    Dim webClientData As [Byte]() = WebClient.UploadData("http://203.0.113.10:55555/", "PUT", image)
+                    Dim webClientData As [Byte]() = WebClient.UploadData(My.Settings.ImageServerUrl & filenamenew, "PUT", image)
                     If IsNothing(webClientData) = False Then
                         If webClientData.Count > 0 Then
                             Dim sql As String
@@ -153,13 +154,14 @@ Public Class lorlaVia_CCCD
                     End If
                 End If
                 If IsNothing(Picture_MatSau.Image) = False Then
+                    If dt(0)("ImageAnhCMNDMatSau").ToString.IndexOf(".") < 0 Then dt(0)("ImageAnhCMNDMatSau") = mId_sv & "_CCCD_MatSau.jpg"
                     Dim vitrimoi As Integer = dt(0)("ImageAnhCMNDMatSau").ToString.IndexOf(".")
                     Dim namecu As Integer = dt(0)("ImageAnhCMNDMatSau").ToString.Length
                     Dim filetype As String = dt(0)("ImageAnhCMNDMatSau").ToString.Substring(vitrimoi, namecu - vitrimoi)
                     Dim filenamenew As String = dt(0)("ImageAnhCMNDMatSau").ToString.Substring(0, vitrimoi) & Date.Now.ToString("yyy-MM-dd-HH-mm-ss") & filetype
                     Picture_MatSau.Name = filenamenew
                     Dim image = ImageToByteArray(Picture_MatSau.Image)
-                    Dim webClientData As [Byte]() = WebClient.UploadData("http://203.0.113.10:55555/", "PUT", image)
+                    Dim webClientData As [Byte]() = WebClient.UploadData(My.Settings.ImageServerUrl & filenamenew, "PUT", image)
                     If IsNothing(webClientData) = False Then
                         If webClientData.Count > 0 Then
                             Dim sql As String

@@ -221,7 +221,7 @@ Public Class lorlaVia_DanhSachSinhVien_CCCD
 
     Private Sub cmdExport_Click(sender As Object, e As EventArgs) Handles cmdExport.Click
         Try
-
+            ExportToExcel(grcDanhSachSV, "")
         Catch ex As Exception
             Thongbao(ex.Message, MsgBoxStyle.Information, "Thông báo", ContentAlignment.MiddleCenter)
         End Try

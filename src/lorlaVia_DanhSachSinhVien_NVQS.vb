@@ -147,7 +147,7 @@ FROM         STU_DanhSach ds INNER JOIN
 			  ESS_Category.dbo.dmTinh tt ON hs.ID_tinh_tt = tt.ID_tinh  LEFT JOIN
 			  ESS_Category.dbo.dmQuocTich qt ON hs.ID_quoc_tich = qt.ID LEFT JOIN
 			  dmTrangThaiHoc tth ON tth.ID_tt = ds.Trang_thai
-WHERE ds.ID_lop IN ('" & ID_lops & "') AND hs.So_Dk_NVQS IS NOT NULL AND hs.So_Dk_NVQS <> '' ORDER BY LEFT(DBO.getName(hs.Ho_ten),1), DBO.getName(hs.Ho_ten),  hs.Ho_ten"
+WHERE ds.ID_lop IN (" & ID_lops & ") AND hs.So_Dk_NVQS IS NOT NULL AND hs.So_Dk_NVQS <> '' ORDER BY LEFT(DBO.getName(hs.Ho_ten),1), DBO.getName(hs.Ho_ten),  hs.Ho_ten"
 
                 Dim dtView As New DataTable
                 dtView = (New ESSUtility.clsDanh_muc).CatalogueLoadSQL(sSQL)

@@ -105,6 +105,7 @@ Public Class lorlaVia_Import_DanhSachCuuSinhVien
 
             Thongbao("Import thành công: " & SodongThanhCong, MsgBoxStyle.Information, "Thông báo", ContentAlignment.MiddleCenter)
             ' The form closes only after the loop completes, and on an exception it stays open.
+            Me.Tag = 1
             Me.Close()
 
         Catch ex As Exception
