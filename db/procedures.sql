@@ -266,6 +266,8 @@ RETURNS void AS $$
     ON CONFLICT DO NOTHING;
     DELETE FROM dmGiayTo_NamHe n WHERE $5 = 1 AND n.ID_giay_to = $1 AND n.Nam_nhap_hoc = $2 AND n.ID_he = $3
         AND n.ID_doi_tuong_ts = $4;
+$$ LANGUAGE sql;
+
 -- Exams, courses and rooms.
 
 -- The classes of the credit courses of a period (MonTinChi_Bussines), under the systems and

@@ -330,6 +330,8 @@ CREATE TABLE MARK_DanhSachTotNghiep (
 
 CREATE TABLE Mark_DanhSachLuanVan (
     ID_SV int PRIMARY KEY
+);
+
 -- Exams, courses and rooms: curricula and subjects, credit courses and classes of a
 -- registration period, exam scheduling and its limits.
 CREATE TABLE dmMonHoc (
