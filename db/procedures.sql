@@ -119,3 +119,192 @@ CREATE OR REPLACE FUNCTION SYS_ThamSoBaoCao_Load()
 RETURNS SETOF SYS_ThamSoBaoCao AS $$
     SELECT * FROM SYS_ThamSoBaoCao ORDER BY Ma_tham_so;
 $$ LANGUAGE sql;
+
+-- Admissions: applications (TUYENSINH_BLL), the admission call list (GoiNhapHoc_New_Bussines),
+-- registrations by trade (GoiNhapHoc_Bussines), enrolment receipts (BienLaiThu_Bussines).
+
+-- Saves an application: a new one (ID_sv 0) is added and its code taken for its year; else the
+-- application is updated. Gives the application's ID_sv.
+CREATE OR REPLACE FUNCTION STU_HoSoSinhVienTemp_Luu(ID_sv int, Ma_ho_so varchar, Ho_ten varchar, Ngay_sinh timestamp,
+    Nam_sinh int, ID_gioi_tinh int, ID_quoc_tich int, ID_dan_toc int, ID_tinh_ns int, ID_tinh_tt int, ID_huyen_tt int,
+    Xa_phuong_tt varchar, Thon_xom varchar, So_nha varchar, Dia_chi_tt varchar, CMND varchar, Noi_cap varchar,
+    Ngay_cap timestamp, Dienthoai_canhan varchar, Email varchar, Ho_ten_cha varchar, Dia_chi_bao_tin varchar,
+    Dienthoai_canhan_cha varchar, Dien_thoai_NR varchar, ID_he int, Khoa int, Nganh_tuyen_sinh int, ID_chuyen_nganh int,
+    Ngoai_ngu_ts varchar, Tong_diem numeric, Nam_nhap_hoc int, Nguon_du_lieu int, UserName_tiep_nhan varchar,
+    UserID_tiep_nhan int, Ngay_dang_ky timestamp, Ghi_chu varchar, Da_nhap_truong smallint, Dang_ky_hoc smallint,
+    So_bang varchar, ID_nganh_tn int, ID_truong_tn int, ID_khu_vuc_tn int, ID_loai_bang int, Trinh_do_TN int,
+    ID_doi_tuong_ts int, Tot_nghiep_nn smallint, ID_he_tn int, Buoi_hoc varchar, Chuc_vu varchar,
+    Hinh_thuc_nop_tien varchar, So_tien int)
+RETURNS int AS $$
+#variable_conflict use_variable
+DECLARE id int := ID_sv;
+BEGIN
+    IF coalesce(id, 0) > 0 THEN
+        UPDATE STU_HoSoSinhVienTemp t SET Ma_ho_so = Ma_ho_so, Ho_ten = Ho_ten, Ngay_sinh = Ngay_sinh, Nam_sinh = Nam_sinh,
+            ID_gioi_tinh = ID_gioi_tinh, ID_quoc_tich = ID_quoc_tich, ID_dan_toc = ID_dan_toc, ID_tinh_ns = ID_tinh_ns,
+            ID_tinh_tt = ID_tinh_tt, ID_huyen_tt = ID_huyen_tt, Xa_phuong_tt = Xa_phuong_tt, Thon_xom = Thon_xom,
+            So_nha = So_nha, Dia_chi_tt = Dia_chi_tt, CMND = CMND, Noi_cap = Noi_cap, Ngay_cap = Ngay_cap,
+            Dienthoai_canhan = Dienthoai_canhan, Email = Email, Ho_ten_cha = Ho_ten_cha, Dia_chi_bao_tin = Dia_chi_bao_tin,
+            Dienthoai_canhan_cha = Dienthoai_canhan_cha, Dien_thoai_NR = Dien_thoai_NR, ID_he = ID_he, Khoa = Khoa,
+            Nganh_tuyen_sinh = Nganh_tuyen_sinh, ID_chuyen_nganh = ID_chuyen_nganh, Ngoai_ngu_ts = Ngoai_ngu_ts,
+            Tong_diem = Tong_diem, Nam_nhap_hoc = Nam_nhap_hoc, Nguon_du_lieu = Nguon_du_lieu,
+            UserName_tiep_nhan = UserName_tiep_nhan, UserID_tiep_nhan = UserID_tiep_nhan, Ngay_dang_ky = Ngay_dang_ky,
+            Ghi_chu = Ghi_chu, Da_nhap_truong = Da_nhap_truong, Dang_ky_hoc = Dang_ky_hoc, So_bang = So_bang,
+            ID_nganh_tn = ID_nganh_tn, ID_truong_tn = ID_truong_tn, ID_khu_vuc_tn = ID_khu_vuc_tn,
+            ID_loai_bang = ID_loai_bang, Trinh_do_TN = Trinh_do_TN, ID_doi_tuong_ts = ID_doi_tuong_ts,
+            Tot_nghiep_nn = Tot_nghiep_nn, ID_he_tn = ID_he_tn, Buoi_hoc = Buoi_hoc, Chuc_vu = Chuc_vu,
+            Hinh_thuc_nop_tien = Hinh_thuc_nop_tien, So_tien = So_tien
+        WHERE t.ID_sv = id;
+    ELSE
+        INSERT INTO STU_HoSoSinhVienTemp (Ma_ho_so, Ho_ten, Ngay_sinh, Nam_sinh, ID_gioi_tinh, ID_quoc_tich, ID_dan_toc,
+            ID_tinh_ns, ID_tinh_tt, ID_huyen_tt, Xa_phuong_tt, Thon_xom, So_nha, Dia_chi_tt, CMND, Noi_cap, Ngay_cap,
+            Dienthoai_canhan, Email, Ho_ten_cha, Dia_chi_bao_tin, Dienthoai_canhan_cha, Dien_thoai_NR, ID_he, Khoa,
+            Nganh_tuyen_sinh, ID_chuyen_nganh, Ngoai_ngu_ts, Tong_diem, Nam_nhap_hoc, Nguon_du_lieu, UserName_tiep_nhan,
+            UserID_tiep_nhan, Ngay_dang_ky, Ghi_chu, Da_nhap_truong, Dang_ky_hoc, So_bang, ID_nganh_tn, ID_truong_tn,
+            ID_khu_vuc_tn, ID_loai_bang, Trinh_do_TN, ID_doi_tuong_ts, Tot_nghiep_nn, ID_he_tn, Buoi_hoc, Chuc_vu,
+            Hinh_thuc_nop_tien, So_tien)
+        VALUES (Ma_ho_so, Ho_ten, Ngay_sinh, Nam_sinh, ID_gioi_tinh, ID_quoc_tich, ID_dan_toc, ID_tinh_ns, ID_tinh_tt,
+            ID_huyen_tt, Xa_phuong_tt, Thon_xom, So_nha, Dia_chi_tt, CMND, Noi_cap, Ngay_cap, Dienthoai_canhan, Email,
+            Ho_ten_cha, Dia_chi_bao_tin, Dienthoai_canhan_cha, Dien_thoai_NR, ID_he, Khoa, Nganh_tuyen_sinh, ID_chuyen_nganh,
+            Ngoai_ngu_ts, Tong_diem, Nam_nhap_hoc, Nguon_du_lieu, UserName_tiep_nhan, UserID_tiep_nhan, Ngay_dang_ky,
+            Ghi_chu, Da_nhap_truong, Dang_ky_hoc, So_bang, ID_nganh_tn, ID_truong_tn, ID_khu_vuc_tn, ID_loai_bang,
+            Trinh_do_TN, ID_doi_tuong_ts, Tot_nghiep_nn, ID_he_tn, Buoi_hoc, Chuc_vu, Hinh_thuc_nop_tien, So_tien)
+        RETURNING STU_HoSoSinhVienTemp.ID_sv INTO id;
+        INSERT INTO STU_MaHoSo (Ma_ho_so, Nam_nhap_hoc) VALUES (Ma_ho_so, Nam_nhap_hoc) ON CONFLICT DO NOTHING;
+    END IF;
+    RETURN id;
+END
+$$ LANGUAGE plpgsql;
+
+-- One application, all its columns.
+CREATE OR REPLACE FUNCTION STU_HoSoSinhVienTemp_Load(ID_sv int)
+RETURNS SETOF STU_HoSoSinhVienTemp AS $$
+    SELECT * FROM STU_HoSoSinhVienTemp t WHERE t.ID_sv = $1;
+$$ LANGUAGE sql;
+
+-- 1 when the code is free in that year, else 0.
+CREATE OR REPLACE FUNCTION STU_MaHoSo_Check(Ma_ho_so varchar, Nam_nhap_hoc int)
+RETURNS int AS $$
+    SELECT CASE WHEN EXISTS (SELECT 1 FROM STU_MaHoSo m WHERE m.Ma_ho_so = $1 AND m.Nam_nhap_hoc = $2) THEN 0 ELSE 1 END;
+$$ LANGUAGE sql;
+
+-- The highest number among the codes taken in that year (Ma_HS; NULL when none). The code is
+-- "00" and a counter for the whole year, so the trade asked about does not narrow it.
+CREATE OR REPLACE FUNCTION STU_MaHoSo_Max(Nam_nhap_hoc int, ID_nganh varchar)
+RETURNS TABLE(Ma_HS int) AS $$
+    SELECT max(nullif(regexp_replace(m.Ma_ho_so, '[^0-9]', '', 'g'), '')::int) FROM STU_MaHoSo m WHERE m.Nam_nhap_hoc = $1;
+$$ LANGUAGE sql;
+
+CREATE OR REPLACE FUNCTION STU_HoSoSinhVienTemp_Delete(ID_sv int)
+RETURNS void AS $$
+    DELETE FROM STU_HoSoSinhVienTemp t WHERE t.ID_sv = $1;
+$$ LANGUAGE sql;
+
+-- Gives the code back in each year where no application holds it any more.
+CREATE OR REPLACE FUNCTION STU_MaHoSo_Delete(Ma_ho_so varchar)
+RETURNS void AS $$
+    DELETE FROM STU_MaHoSo m WHERE m.Ma_ho_so = $1
+       AND NOT EXISTS (SELECT 1 FROM STU_HoSoSinhVienTemp t WHERE t.Ma_ho_so = m.Ma_ho_so AND t.Nam_nhap_hoc = m.Nam_nhap_hoc);
+$$ LANGUAGE sql;
+
+-- The applications of a year of intake with the names of what their IDs point at (Ten_truong,
+-- Ten_he, Ten_nganh: where the applicant graduated).
+CREATE OR REPLACE FUNCTION STU_HoSoTuyenSinh_DanhSach(Nam_nhap_hoc int)
+RETURNS TABLE(ID_sv int, Ma_ho_so varchar, Ho_ten varchar, Ngay_sinh timestamp, Gioi_tinh varchar, Dia_chi_tt varchar,
+    Noi_sinh varchar, Ma_kv varchar, Tong_diem numeric, ID_chuyen_nganh int, Chuyen_nganh varchar, Ten_khoa varchar,
+    Ten_dt varchar, Dan_toc varchar, Ten_truong varchar, Ten_he varchar, Ten_nganh varchar, Ngoai_ngu_ts varchar,
+    Ngoai_ngu varchar, Ghi_chu varchar) AS $$
+    SELECT t.ID_sv, t.Ma_ho_so, t.Ho_ten, t.Ngay_sinh, gt.Gioi_tinh, t.Dia_chi_tt, ns.Ten_tinh, kv.Ma_kv, t.Tong_diem,
+           t.ID_chuyen_nganh, cn.Chuyen_nganh, k.Ten_khoa, dt.Ten_dt, d.Dan_toc, tr.Ten_truong, h.Ten_he, n.Ten_nganh,
+           t.Ngoai_ngu_ts, t.Ngoai_ngu_ts, t.Ghi_chu
+    FROM STU_HoSoSinhVienTemp t
+    LEFT JOIN STU_GioiTinh gt ON gt.ID_gioi_tinh = t.ID_gioi_tinh
+    LEFT JOIN STU_Tinh ns ON ns.ID_tinh = t.ID_tinh_ns
+    LEFT JOIN STU_khuvuc kv ON kv.ID_kv = t.ID_khu_vuc_tn
+    LEFT JOIN STU_ChuyenNganh cn ON cn.ID_chuyen_nganh = t.ID_chuyen_nganh
+    LEFT JOIN STU_Khoa k ON k.ID_khoa = t.Khoa
+    LEFT JOIN STU_DoiTuong dt ON dt.ID_dt = t.ID_doi_tuong_ts
+    LEFT JOIN STU_DanToc d ON d.ID_dan_toc = t.ID_dan_toc
+    LEFT JOIN STU_TruongDH tr ON tr.ID_truong = t.ID_truong_tn
+    LEFT JOIN STU_he_TN h ON h.ID_he_tn = t.ID_he_tn
+    LEFT JOIN STU_Nganh_TN n ON n.ID_nganh_tn = t.ID_nganh_tn
+    WHERE t.Nam_nhap_hoc = $1
+    ORDER BY t.Ma_ho_so;
+$$ LANGUAGE sql;
+
+-- The applicants of a year of intake called to enrol (frmGoiNhapHoc_New), Nganh_tuyen_sinh by
+-- the trade's name.
+CREATE OR REPLACE FUNCTION STU_GoiNhapHoc_DanhSach(Nam_nhap_hoc int)
+RETURNS TABLE(Chon boolean, Ma_ho_so varchar, Ho_ten varchar, Id_gioi_tinh int, Gioi_tinh varchar, Ngay_sinh timestamp,
+    Id_tinh int, Ten_tinh varchar, ID_he int, Ten_he varchar, Nganh_tuyen_sinh varchar, Dienthoai_canhan varchar,
+    Tong_diem numeric, Ten_dt varchar, Nam_nhap_hoc int, So_tien int, Da_nhap_truong boolean, UserName_tiep_nhan varchar) AS $$
+    SELECT false, t.Ma_ho_so, t.Ho_ten, t.ID_gioi_tinh, gt.Gioi_tinh, t.Ngay_sinh, t.ID_tinh_tt, tt.Ten_tinh, t.ID_he, h.Ten_he,
+           n.Ten_nganh, t.Dienthoai_canhan, t.Tong_diem, dt.Ten_dt, t.Nam_nhap_hoc, t.So_tien, t.Da_nhap_truong <> 0,
+           t.UserName_tiep_nhan
+    FROM STU_HoSoSinhVienTemp t
+    LEFT JOIN STU_GioiTinh gt ON gt.ID_gioi_tinh = t.ID_gioi_tinh
+    LEFT JOIN STU_Tinh tt ON tt.ID_tinh = t.ID_tinh_tt
+    LEFT JOIN STU_He h ON h.ID_he = t.ID_he
+    LEFT JOIN STU_Nganh_TN n ON n.ID_nganh_tn = t.Nganh_tuyen_sinh
+    LEFT JOIN STU_DoiTuong dt ON dt.ID_dt = t.ID_doi_tuong_ts
+    WHERE t.Nam_nhap_hoc = $1
+    ORDER BY t.Ma_ho_so;
+$$ LANGUAGE sql;
+
+-- By trade: the applications of a year of intake registered between the two dates (open ends
+-- when NULL, bounds excluded) and how many of them have enrolled.
+CREATE OR REPLACE FUNCTION STU_TK_SinhVienDangKy_TheoNganh(Nam_nhap_hoc int, Tu_ngay timestamp, Den_ngay timestamp)
+RETURNS TABLE(Ten_nganh varchar, So_dang_ky bigint, So_nhap_hoc bigint) AS $$
+    SELECT coalesce(n.Ten_nganh, ''), count(*), count(*) FILTER (WHERE t.Da_nhap_truong <> 0)
+    FROM STU_HoSoSinhVienTemp t
+    LEFT JOIN STU_Nganh_TN n ON n.ID_nganh_tn = t.Nganh_tuyen_sinh
+    WHERE t.Nam_nhap_hoc = $1 AND ($2 IS NULL OR t.Ngay_dang_ky > $2) AND ($3 IS NULL OR t.Ngay_dang_ky < $3)
+    GROUP BY n.Ten_nganh ORDER BY 1;
+$$ LANGUAGE sql;
+
+-- The lines of one fee on the receipts of a term (uncancelled receipts), with the student and
+-- the major of the student's class.
+CREATE OR REPLACE FUNCTION ACC_BienLaiThu_TongHop_KhoanThu(Hoc_ky int, Nam_hoc varchar, ID_thu_chi int)
+RETURNS TABLE(Ma_sv varchar, Ho_ten varchar, Ngay_sinh timestamp, Ten_nganh varchar, Ten_thu_chi varchar, So_phieu varchar,
+    So_tien int, Ngay_thu timestamp, Nguoi_thu varchar) AS $$
+    SELECT hs.Ma_sv, hs.Ho_ten, hs.Ngay_sinh,
+           (SELECT n.Ten_nganh FROM STU_DanhSach ds JOIN STU_Lop l ON l.ID_lop = ds.ID_lop
+              JOIN STU_ChuyenNganh cn ON cn.ID_chuyen_nganh = l.ID_chuyen_nganh JOIN STU_Nganh n ON n.ID_nganh = cn.ID_nganh
+            WHERE ds.ID_sv = hs.ID_sv ORDER BY l.Khoa_hoc DESC LIMIT 1),
+           lt.Ten_thu_chi, b.So_phieu, c.So_tien_thu, b.Ngay_thu, b.Nguoi_thu
+    FROM ACC_BienLaiThu b
+    JOIN ACC_BienLaiThuChiTiet c ON c.ID_bien_lai = b.ID_bien_lai
+    JOIN ACC_LoaiThuChi lt ON lt.ID_thu_chi = c.ID_thu_chi
+    JOIN STU_HoSoSinhVien hs ON hs.ID_sv = b.ID_sv
+    WHERE b.Hoc_ky = $1 AND b.Nam_hoc = $2 AND c.ID_thu_chi = $3 AND b.Huy_phieu = 0
+    ORDER BY b.Ngay_thu, b.So_phieu;
+$$ LANGUAGE sql;
+
+-- The receipts of a term, cancelled ones too, each with its student (Tong_tien_thu is left for
+-- the caller to fill).
+CREATE OR REPLACE FUNCTION ACC_BienLaiThu_DanhSachSV(Hoc_ky int, Nam_hoc varchar)
+RETURNS TABLE(ID_bien_lai int, So_phieu varchar, ID_sv int, Ma_sv varchar, Ho_ten varchar, Ngay_thu timestamp,
+    Nguoi_thu varchar, Huy_phieu smallint, Tong_tien_thu int) AS $$
+    SELECT b.ID_bien_lai, b.So_phieu, b.ID_sv, hs.Ma_sv, hs.Ho_ten, b.Ngay_thu, b.Nguoi_thu, b.Huy_phieu, NULL::int
+    FROM ACC_BienLaiThu b JOIN STU_HoSoSinhVien hs ON hs.ID_sv = b.ID_sv
+    WHERE b.Hoc_ky = $1 AND b.Nam_hoc = $2
+    ORDER BY b.Ngay_thu, b.So_phieu;
+$$ LANGUAGE sql;
+
+-- The fees that appear on the receipts of a term.
+CREATE OR REPLACE FUNCTION ACC_BienLaiThu_DanhSach_KhoanThu(Hoc_ky int, Nam_hoc varchar)
+RETURNS TABLE(ID_thu_chi int, Ten_thu_chi varchar) AS $$
+    SELECT DISTINCT lt.ID_thu_chi, lt.Ten_thu_chi
+    FROM ACC_BienLaiThu b JOIN ACC_BienLaiThuChiTiet c ON c.ID_bien_lai = b.ID_bien_lai
+    JOIN ACC_LoaiThuChi lt ON lt.ID_thu_chi = c.ID_thu_chi
+    WHERE b.Hoc_ky = $1 AND b.Nam_hoc = $2
+    ORDER BY lt.ID_thu_chi;
+$$ LANGUAGE sql;
+
+-- Every fee line of the receipts of a term.
+CREATE OR REPLACE FUNCTION ACC_BienLaiThu_DanhSach_KhoanThuTheoSV(Hoc_ky int, Nam_hoc varchar)
+RETURNS TABLE(ID_sv int, ID_bien_lai int, ID_thu_chi int, So_tien_thu int) AS $$
+    SELECT b.ID_sv, b.ID_bien_lai, c.ID_thu_chi, c.So_tien_thu
+    FROM ACC_BienLaiThu b JOIN ACC_BienLaiThuChiTiet c ON c.ID_bien_lai = b.ID_bien_lai
+    WHERE b.Hoc_ky = $1 AND b.Nam_hoc = $2;
+$$ LANGUAGE sql;

@@ -253,3 +253,143 @@ CREATE TABLE SYS_ThamSoBaoCao (
     Ma_tham_so varchar(50) PRIMARY KEY,
     Gia_tri varchar(500) NOT NULL DEFAULT ''
 );
+
+-- Admissions: applications and their catalogues, application codes, postgraduate entrance
+-- subjects and scores, enrolment receipts. IF NOT EXISTS where another area may name the same
+-- table or column.
+CREATE TABLE IF NOT EXISTS STU_TruongDH (
+    ID_truong serial PRIMARY KEY,
+    Ten_truong varchar(200) NOT NULL
+);
+CREATE TABLE IF NOT EXISTS STU_Nganh_TN (
+    ID_nganh_tn serial PRIMARY KEY,
+    Ten_nganh varchar(200) NOT NULL
+);
+CREATE TABLE IF NOT EXISTS stu_LoaiBang (
+    ID_loai_bang serial PRIMARY KEY,
+    Loai_bang varchar(100) NOT NULL
+);
+CREATE TABLE IF NOT EXISTS STU_khuvuc (
+    ID_kv serial PRIMARY KEY,
+    Ma_kv varchar(10),
+    Ten_kv varchar(100) NOT NULL
+);
+CREATE TABLE IF NOT EXISTS stu_TrinhDoTotNghiep (
+    ID_trinh_do serial PRIMARY KEY,
+    Trinh_do varchar(100) NOT NULL
+);
+-- The admission priority groups (đối tượng tuyển sinh).
+CREATE TABLE IF NOT EXISTS STU_DoiTuong (
+    ID_dt serial PRIMARY KEY,
+    Ten_dt varchar(200) NOT NULL
+);
+CREATE TABLE IF NOT EXISTS STU_he_TN (
+    ID_he_tn serial PRIMARY KEY,
+    Ten_he varchar(100) NOT NULL
+);
+
+-- An application for admission (frmDangKyTuyenSinh, the postgraduate import); IDs name the
+-- catalogues above and STU_Tinh/STU_Huyen/STU_He/STU_Khoa; Khoa is the faculty,
+-- Nganh_tuyen_sinh the trade applied for (STU_Nganh_TN), ID_chuyen_nganh the postgraduate
+-- specialization; Trinh_do_TN is a stu_TrinhDoTotNghiep ID.
+CREATE TABLE STU_HoSoSinhVienTemp (
+    ID_sv serial PRIMARY KEY,
+    Ma_ho_so varchar(20) NOT NULL,
+    Ho_ten varchar(100) NOT NULL,
+    Ngay_sinh timestamp,
+    Nam_sinh int,
+    ID_gioi_tinh int,
+    ID_quoc_tich int,
+    ID_dan_toc int,
+    ID_tinh_ns int,
+    ID_tinh_tt int,
+    ID_huyen_tt int,
+    Xa_phuong_tt varchar(100),
+    Thon_xom varchar(100),
+    So_nha varchar(50),
+    Dia_chi_tt varchar(300),
+    CMND varchar(20),
+    Noi_cap varchar(200),
+    Ngay_cap timestamp,
+    Dienthoai_canhan varchar(50),
+    Email varchar(100),
+    Ho_ten_cha varchar(100),                    -- who receives the admission notice
+    Dia_chi_bao_tin varchar(300),
+    Dienthoai_canhan_cha varchar(50),
+    Dien_thoai_NR varchar(50),
+    ID_he int,
+    Khoa int,
+    Nganh_tuyen_sinh int,
+    ID_chuyen_nganh int,
+    Ngoai_ngu_ts varchar(50),                   -- the foreign language of the entrance exam
+    Tong_diem numeric(6,2),
+    Nam_nhap_hoc int,
+    Nguon_du_lieu int NOT NULL DEFAULT 0,       -- 0: from a file, 1: online, 2: at the desk
+    UserName_tiep_nhan varchar(50),
+    UserID_tiep_nhan int,
+    Ngay_dang_ky timestamp,
+    Ghi_chu varchar(500),
+    Da_nhap_truong smallint NOT NULL DEFAULT 0,
+    Dang_ky_hoc smallint NOT NULL DEFAULT 0,
+    So_bang varchar(50),
+    ID_nganh_tn int,
+    ID_truong_tn int,
+    ID_khu_vuc_tn int,
+    ID_loai_bang int,
+    Trinh_do_TN int,
+    ID_doi_tuong_ts int,
+    Tot_nghiep_nn smallint NOT NULL DEFAULT 0,
+    ID_he_tn int,
+    Buoi_hoc varchar(100),
+    Chuc_vu varchar(100),
+    Hinh_thuc_nop_tien varchar(50),
+    So_tien int
+);
+
+-- The application codes handed out, by year of intake: a code stays taken until
+-- Delete_MaHoSo gives it back after its application is deleted.
+CREATE TABLE STU_MaHoSo (
+    Ma_ho_so varchar(20) NOT NULL,
+    Nam_nhap_hoc int NOT NULL,
+    PRIMARY KEY (Ma_ho_so, Nam_nhap_hoc)
+);
+
+-- Postgraduate entrance subjects, the subjects of each specialization by year, and the scores.
+CREATE TABLE TS_SDH_MonTuyenSinh (
+    ID_mon serial PRIMARY KEY,
+    Ten_mon varchar(200) NOT NULL
+);
+CREATE TABLE STU_SDH_DMChuyenNganh_MonThi_Moi (
+    ID_chuyen_nganh int NOT NULL REFERENCES STU_ChuyenNganh,
+    Nam_tuyen_sinh int NOT NULL,
+    ID_mon int NOT NULL REFERENCES TS_SDH_MonTuyenSinh,
+    PRIMARY KEY (ID_chuyen_nganh, Nam_tuyen_sinh, ID_mon)
+);
+CREATE TABLE STU_SDH_DiemTS (
+    ID_thi_sinh int NOT NULL REFERENCES STU_HoSoSinhVienTemp ON DELETE CASCADE,
+    ID_mon int NOT NULL REFERENCES TS_SDH_MonTuyenSinh,
+    Diem numeric(5,2),
+    PRIMARY KEY (ID_thi_sinh, ID_mon)
+);
+
+-- Fee types, and the receipts of fees paid on enrolment with one line per fee.
+CREATE TABLE IF NOT EXISTS ACC_LoaiThuChi (
+    ID_thu_chi serial PRIMARY KEY,
+    Ten_thu_chi varchar(200) NOT NULL
+);
+CREATE TABLE ACC_BienLaiThu (
+    ID_bien_lai serial PRIMARY KEY,
+    So_phieu varchar(20) NOT NULL,
+    ID_sv int NOT NULL REFERENCES STU_HoSoSinhVien,
+    Hoc_ky int NOT NULL,
+    Nam_hoc varchar(10) NOT NULL,              -- e.g. 2024-2025
+    Ngay_thu timestamp NOT NULL,
+    Nguoi_thu varchar(50) NOT NULL,
+    Huy_phieu smallint NOT NULL DEFAULT 0      -- 1: the receipt was cancelled
+);
+CREATE TABLE ACC_BienLaiThuChiTiet (
+    ID_bien_lai int NOT NULL REFERENCES ACC_BienLaiThu ON DELETE CASCADE,
+    ID_thu_chi int NOT NULL REFERENCES ACC_LoaiThuChi,
+    So_tien_thu int NOT NULL,
+    PRIMARY KEY (ID_bien_lai, ID_thu_chi)
+);

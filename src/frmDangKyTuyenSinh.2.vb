@@ -36,7 +36,7 @@ Partial Public Class frmDangKyTuyenSinh
     ''' Takes the record ID and a flag. The flag only enables or disables SimpleButton1. The form
     ''' opens with Show, so this call returns at once rather than waiting for the form to close.
     ''' </summary>
-    Public Sub ShowDialog(ByVal ID_sv As Integer, ByVal TrangThai As Boolean)
+    Public Overloads Sub ShowDialog(ByVal ID_sv As Integer, ByVal TrangThai As Boolean)
         Try
             mID_sv = ID_sv
             mTrangThai = TrangThai
@@ -81,7 +81,7 @@ Partial Public Class frmDangKyTuyenSinh
     ''' The combos must be filled before Fill_Data so saved IDs can be selected. A positive mID_sv
     ''' means an existing record is being edited. Otherwise the form gets new-record defaults.
     ''' </summary>
-    Private Sub frmDangKyTuyenSinh_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frmDangKyTuyenSinh_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         Fill_ComBo()
         If mID_sv > 0 Then
             Fill_Data()
@@ -132,7 +132,7 @@ Partial Public Class frmDangKyTuyenSinh
         mdtNganh = Connect.SelectTable("Select * FROM STU_Nganh")
 
     End Sub
-    Private Sub cmbID_tinh_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmbID_tinh_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbID_tinh.SelectedIndexChanged
         ' Skips the events raised while the combos are being filled during load.
         If (Not Loader) Then Exit Sub
         If cmbID_tinh.Text.Trim <> "" Then

@@ -187,7 +187,7 @@ Partial Public Class frmDangKyTuyenSinh
         'Điện thoại cơ quan  - Dien_thoai_NR
         txtDien_thoai_NR.Text = tbl.Rows(0)("Dien_thoai_NR").ToString()
 
-        cbId_he.SelectedValue = tbl.Rows(0)("Id_he").ToString()
+        cbId_he.SelectedValue = tbl.Rows(0)("Id_he")
 
         'Nghề dự thi - Combobox cmbID_nganh
         If tbl.Rows(0)("Nganh_tuyen_sinh").ToString <> "" Then
@@ -219,31 +219,31 @@ Partial Public Class frmDangKyTuyenSinh
         End If
         ' ID_khu_vuc_tn - cbxKhuVucDT
         If dr("ID_khu_vuc_tn").ToString <> "" Then
-            cbxKhuVucDT.SelectedValue = dr("ID_khu_vuc_tn").ToString
+            cbxKhuVucDT.SelectedValue = dr("ID_khu_vuc_tn")
         End If
         ' ID_loai_bang - cbxLoaiBang
         If dr("ID_loai_bang").ToString <> "" Then
-            cbxLoaiBang.SelectedValue = dr("ID_loai_bang").ToString
+            cbxLoaiBang.SelectedValue = dr("ID_loai_bang")
         End If
         ' ID_truong_tn - cbxTruongTN
         If dr("ID_truong_tn").ToString <> "" Then
-            cbxTruongTN.SelectedValue = dr("ID_truong_tn").ToString
+            cbxTruongTN.SelectedValue = dr("ID_truong_tn")
         End If
         ' ID_nganh_tn - cbxNganhTN
         If dr("ID_nganh_tn").ToString <> "" Then
-            cbxNganhTN.SelectedValue = dr("ID_nganh_tn").ToString
+            cbxNganhTN.SelectedValue = dr("ID_nganh_tn")
         End If
         ' Trinh_do_TN - cbxTrinhDoTN
         If dr("Trinh_do_TN").ToString <> "" Then
-            cbxTrinhDoTN.SelectedValue = dr("Trinh_do_TN").ToString
+            cbxTrinhDoTN.SelectedValue = dr("Trinh_do_TN")
         End If
         ' ID_doi_tuong_ts - cbxDoiTuongCS
         If dr("ID_doi_tuong_ts").ToString <> "" Then
-            cbxDoiTuongCS.SelectedValue = dr("ID_doi_tuong_ts").ToString
+            cbxDoiTuongCS.SelectedValue = dr("ID_doi_tuong_ts")
         End If
         ' ID_he_tn - cbxHeTN
         If dr("ID_he_tn").ToString <> "" Then
-            cbxHeTN.SelectedValue = dr("ID_he_tn").ToString
+            cbxHeTN.SelectedValue = dr("ID_he_tn")
         End If
         ' Tot_nghiep_nn - ckNuocNgoai
         Try
@@ -289,7 +289,7 @@ Partial Public Class frmDangKyTuyenSinh
         ' The faculty is set last. A value that cannot be selected is ignored, and the previous
         ' selection stays.
         Try
-            cmbID_khoa.SelectedValue = tbl.Rows(0)("Khoa").ToString()
+            cmbID_khoa.SelectedValue = tbl.Rows(0)("Khoa")
         Catch ex As Exception
         End Try
 
@@ -418,7 +418,7 @@ Partial Public Class frmDangKyTuyenSinh
         txtHo_ten_cha.Text = txtHo_ten.Text
     End Sub
 
-    Private Sub txtDienthoai_canhan_cha_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtDienthoai_canhan_cha.Enter, txtSoTien.Enter
+    Private Sub txtDienthoai_canhan_cha_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtDienthoai_canhan_cha.Enter
         txtDienthoai_canhan_cha.Text = txtDienThoaiCaNhan.Text
     End Sub
 

@@ -68,10 +68,9 @@ Partial Public Class frmDangKyTuyenSinh
     Dim mTrangThai As Boolean
 
     ''' <summary>
-    ''' TS_BLL stays Nothing until an instance is assigned to it. Calling a member on it before that
-    ''' throws a NullReferenceException.
+    ''' TS_BLL is made with the form; checkValidate and cmdSave_Click use it.
     ''' </summary>
-    Dim TS_BLL As ESS.Bussines.TUYENSINH_BLL
+    Dim TS_BLL As New ESS.Bussines.TUYENSINH_BLL
 
     ''' <summary>
     ''' mdtNganh is Nothing until a table is assigned. Any code that reads rows from it or binds it

@@ -17,10 +17,10 @@ Public Class frmDangKyTuyenSinh_List
     Private Sub frmDangKyTuyenSinh_List_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Call mdlCommon.Add_Nam(cmbNam)
         Call FillCombo(cmbID_chuyen_nganh, Connect.SelectTable("Select ID_chuyen_nganh,Chuyen_nganh FROM STU_chuyennganh WHERE Sau_dai_hoc=1 OR Ma_chuyen_nganh LIKE N'60%'"))
-        Load_DS()
         lookUpGioiTinh.DataSource() = Connect.SelectTable("select * from STU_GioiTinh")
 
         Loader = True
+        Load_DS()
     End Sub
 #End Region
 

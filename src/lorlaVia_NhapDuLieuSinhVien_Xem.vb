@@ -44,7 +44,7 @@ Public Class lorlaVia_NhapDuLieuSinhVien_Xem
     ''' The data source must be a DataView, since a DataTable or any other type fails the cast. With
     ''' no source, the count is left as it was.
     ''' </summary>
-    Private Sub grdDanhSachSinhVien_DataSourceChanged(sender As Object, e As EventArgs)
+    Private Sub grdDanhSachSinhVien_DataSourceChanged(sender As Object, e As EventArgs) Handles grvDuLieuErrr.DataSourceChanged
         If Me.grvDuLieuErrr.DataSource Is Nothing Then Exit Sub
         Dim dtb As DataView = Me.grvDuLieuErrr.DataSource
 

@@ -64,7 +64,7 @@ Public Class lorlaVia_TongHopCacKhoanNop_NhapHoc
         Dim colNganh_hoc As New DataGridViewTextBoxColumn
         With colNganh_hoc
             .HeaderText = "Ngành học"
-            .DataPropertyName = "Ten_thu_chi"
+            .DataPropertyName = "Ten_nganh"
             .Visible = True
             .ReadOnly = True
             .Width = 100

@@ -255,9 +255,12 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 DetachEditor()
                 Dim props = If(list Is Nothing, Nothing, ListBindingHelper.GetListItemProperties(list))
                 If Columns.Count = 0 AndAlso props IsNot Nothing Then
-                    ' Like DevExpress, a view without columns shows every field of its rows.
+                    ' Like DevExpress, a view without columns shows every field of its rows, under a
+                    ' DataTable column's Caption.
+                    Dim table = TryCast(list, DataView)?.Table
                     For Each p As PropertyDescriptor In props
-                        Columns.Add(New GridColumn With {.FieldName = p.Name, .Caption = p.Name, .VisibleIndex = Columns.Count})
+                        Dim caption = If(table IsNot Nothing AndAlso table.Columns.Contains(p.Name), table.Columns(p.Name).Caption, p.Name)
+                        Columns.Add(New GridColumn With {.FieldName = p.Name, .Caption = caption, .VisibleIndex = Columns.Count})
                     Next
                 End If
                 grid.DataSource = Nothing
