@@ -160,6 +160,14 @@ Public Class AdmissionsTests
             Assert.Equal("Phạm Thị Dung - Xóm 3 - Hải Châu - Cầu Giấy - Hà Nội", f.txtDia_chi_bao_tin.Text)
             f.txtDia_chi_tt.Focus()
             Assert.Equal("Xóm 3 - Hải Châu - Cầu Giấy - Hà Nội", f.txtDia_chi_tt.Text)
+            f.dtmNgay_sinh.Checked = True
+            f.dtmNgay_sinh.Value = #1/2/2003#
+            Assert.True(f.txtNam_sinh.ReadOnly)
+            f.dtmNgay_sinh.Checked = False
+            f.dtmNgay_sinh.Value = #1/3/2003#
+            Assert.False(f.txtNam_sinh.ReadOnly)
+            f.cmdExit.PerformClick()
+            Assert.True(f.IsDisposed)
         End Using
     End Sub
 
