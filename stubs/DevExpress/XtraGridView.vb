@@ -255,9 +255,12 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 DetachEditor()
                 Dim props = If(list Is Nothing, Nothing, ListBindingHelper.GetListItemProperties(list))
                 If Columns.Count = 0 AndAlso props IsNot Nothing Then
-                    ' Like DevExpress, a view without columns shows every field of its rows.
+                    ' Like DevExpress, a view without columns shows every field of its rows, under a
+                    ' DataTable column's Caption.
+                    Dim table = TryCast(list, DataView)?.Table
                     For Each p As PropertyDescriptor In props
-                        Columns.Add(New GridColumn With {.FieldName = p.Name, .Caption = p.Name, .VisibleIndex = Columns.Count})
+                        Dim caption = If(table IsNot Nothing AndAlso table.Columns.Contains(p.Name), table.Columns(p.Name).Caption, p.Name)
+                        Columns.Add(New GridColumn With {.FieldName = p.Name, .Caption = caption, .VisibleIndex = Columns.Count})
                     Next
                 End If
                 grid.DataSource = Nothing
@@ -373,7 +376,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
             If mGrid Is Nothing OrElse GridControl Is Nothing Then Return
             For Each box As Control In GridControl.FilterBar.Controls
                 Dim col = CType(box.Tag, DataGridViewColumn)
-                Dim r = If(col.DataGridView Is Nothing OrElse col.Index >= mGrid.Columns.Count OrElse Not col.Visible, Rectangle.Empty, mGrid.GetColumnDisplayRectangle(col.Index, False))
+                Dim r = If(Not mGrid.Columns.Contains(col) OrElse Not col.Visible, Rectangle.Empty, mGrid.GetColumnDisplayRectangle(col.Index, False))
                 box.Visible = r.Width > 0
                 If r.Width > 0 Then box.SetBounds(r.X + mGrid.Left, 0, r.Width, GridControl.FilterBar.Height)
             Next
