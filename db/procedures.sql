@@ -120,203 +120,6 @@ RETURNS SETOF SYS_ThamSoBaoCao AS $$
     SELECT * FROM SYS_ThamSoBaoCao ORDER BY Ma_tham_so;
 $$ LANGUAGE sql;
 
--- Scholarships, fee exemptions, allowances, fee debts and fee types.
-
--- A scholarship decision: added (gives its ID) or changed.
-CREATE OR REPLACE FUNCTION HB_DanhSachQuyetDinh_Insert(So_qd varchar, Hoc_ky int, Nam_hoc varchar, Ngay_qd timestamp, Ghi_chu varchar, File_dinh_kem varchar)
-RETURNS int AS $$
-    INSERT INTO HB_DanhSachQuyetDinh (So_qd, Hoc_ky, Nam_hoc, Ngay_qd, Ghi_chu, File_dinh_kem)
-    VALUES ($1, $2, $3, $4, $5, $6) RETURNING ID_qd_hb;
-$$ LANGUAGE sql;
-
-CREATE OR REPLACE FUNCTION HB_DanhSachQuyetDinh_Update(ID_qd_hb int, So_qd varchar, Hoc_ky int, Nam_hoc varchar, Ngay_qd timestamp, Ghi_chu varchar, File_dinh_kem varchar)
-RETURNS void AS $$
-    UPDATE HB_DanhSachQuyetDinh q SET So_qd = $2, Hoc_ky = $3, Nam_hoc = $4, Ngay_qd = $5, Ghi_chu = $6, File_dinh_kem = $7
-    WHERE q.ID_qd_hb = $1;
-$$ LANGUAGE sql;
-
--- A student of a decision (ESSDanhSachHocBong); false when the student is in it already.
-CREATE OR REPLACE FUNCTION HB_DanhSachQuyetDinhChiTiet_Insert(ID_qd_hb int, ID_phan_bo int, ID_sv int, ID_xep_loai_hb int,
-    ID_xep_loai_ht int, ID_xep_loai_rl int, HB_HT numeric, HB_CS numeric, TBCRL float8, TBCHT float8, TBCHT10 float8,
-    Diem_thuong float8, TBCHT_HB float8, TBCHT10_HB float8, So_tc_hoc_tap int, So_tc_tich_luy int, So_tc_hoc_lai int,
-    So_tc_thi_lai int, Khong_dat_mon_chung_chi smallint, Dat_tien_do smallint, Dat_hb int)
-RETURNS boolean AS $$
-    WITH i AS (
-        INSERT INTO HB_DanhSachQuyetDinhChiTiet (ID_qd_hb, ID_phan_bo, ID_sv, ID_xep_loai_hb, ID_xep_loai_ht, ID_xep_loai_rl,
-            HB_HT, HB_CS, TBCRL, TBCHT, TBCHT10, Diem_thuong, TBCHT_HB, TBCHT10_HB, So_tc_hoc_tap, So_tc_tich_luy,
-            So_tc_hoc_lai, So_tc_thi_lai, Khong_dat_mon_chung_chi, Dat_tien_do, Dat_hb)
-        VALUES ($1, $2, $3, $4, $5, $6, $7, $8, $9, $10, $11, $12, $13, $14, $15, $16, $17, $18, $19, $20, $21)
-        ON CONFLICT DO NOTHING RETURNING 1)
-    SELECT EXISTS (SELECT 1 FROM i);
-$$ LANGUAGE sql;
-
--- The given students studying as new rows of a decision, with the allocation and the
--- classification (its amount as HB_HT), and the credit-weighted average and credits of the
--- scores imported for the allocation's term.
-CREATE OR REPLACE FUNCTION HB_SinhVien_HocBong_Load(ID_svs varchar, ID_phan_bo int, ID_xep_loai_hb int)
-RETURNS TABLE(Chon boolean, ID_sv int, Ma_sv varchar, Ho_ten varchar, Ngay_sinh timestamp, Ten_lop varchar,
-    TBCHT numeric, TBCHT10 numeric, TBCRL numeric, So_tc_tich_luy int, So_tc_hoc_tap int, So_tc_hoc_lai int,
-    So_tc_thi_lai int, HB_HT numeric, ID_phan_bo int, ID_xep_loai_hb int, HB_CS numeric, ID_xep_loai_ht int,
-    ID_xep_loai_rl int, Diem_thuong numeric, TBCHT_HB numeric, TBCHT10_HB numeric, Khong_dat_mon_chung_chi boolean,
-    Dat_tien_do boolean, Dat_hb int) AS $$
-    SELECT false, hs.ID_sv, hs.Ma_sv, hs.Ho_ten, hs.Ngay_sinh, l.Ten_lop,
-           NULL::numeric, round((sum(d.Diem * d.So_hoc_trinh) / nullif(sum(d.So_hoc_trinh), 0))::numeric, 2), NULL::numeric,
-           NULL::int, sum(d.So_hoc_trinh)::int, NULL::int, NULL::int, (SELECT p.So_tien FROM HB_PhanLoaiHocBong p WHERE p.ID_xep_loai_hb = $3),
-           $2, $3, NULL::numeric, NULL::int, NULL::int, NULL::numeric, NULL::numeric, NULL::numeric, NULL::boolean, NULL::boolean, NULL::int
-    FROM STU_HoSoSinhVien hs
-    JOIN STU_DanhSach ds ON ds.ID_sv = hs.ID_sv AND ds.Trang_thai = 0
-    JOIN STU_Lop l ON l.ID_lop = ds.ID_lop
-    LEFT JOIN (STU_QuyHocBongPhanBo pb JOIN dmQuyHocBong q ON q.ID_hb = pb.ID_hb) ON pb.ID_phan_bo = $2
-    LEFT JOIN STU_HocBong_Diem d ON d.ID_sv = hs.ID_sv AND d.Hoc_ky = q.Hoc_ky AND d.Nam_hoc = q.Nam_hoc
-    WHERE hs.ID_sv = ANY (STU_ID_List($1))
-    GROUP BY hs.ID_sv, hs.Ma_sv, hs.Ho_ten, hs.Ngay_sinh, l.Ten_lop
-    ORDER BY l.Ten_lop, hs.Ma_sv;
-$$ LANGUAGE sql;
-
-CREATE OR REPLACE FUNCTION HB_PhanBo_Load()
-RETURNS TABLE(ID_phan_bo int, Ten text) AS $$
-    SELECT pb.ID_phan_bo, lq.Loai_quy || ' HK' || q.Hoc_ky || ' ' || q.Nam_hoc || ': ' || coalesce(pb.Ten_phan_bo, '')
-    FROM STU_QuyHocBongPhanBo pb JOIN dmQuyHocBong q ON q.ID_hb = pb.ID_hb JOIN dmLoaiQuyHocBong lq ON lq.ID_quy = q.ID_quy
-    ORDER BY q.Nam_hoc DESC, q.Hoc_ky DESC, pb.ID_phan_bo;
-$$ LANGUAGE sql;
-
-CREATE OR REPLACE FUNCTION HB_XepLoai_Load()
-RETURNS TABLE(ID_xep_loai_hb int, Ten text) AS $$
-    SELECT p.ID_xep_loai_hb, p.Ten_xep_loai || ' (' || lq.Loai_quy || ' HK' || p.Hoc_ky || ' ' || p.Nam_hoc || ')'
-    FROM HB_PhanLoaiHocBong p JOIN dmLoaiQuyHocBong lq ON lq.ID_quy = p.ID_quy
-    ORDER BY p.Nam_hoc DESC, p.Hoc_ky DESC, p.ID_xep_loai_hb;
-$$ LANGUAGE sql;
-
--- A subject score for the scholarships (replacing the student's score of that subject and term).
-CREATE OR REPLACE FUNCTION STU_HocBong_Import_Diem(ID_sv int, Hoc_ky int, Nam_hoc varchar, Ten_mon varchar, Diem float8, So_hoc_trinh int)
-RETURNS void AS $$
-    INSERT INTO STU_HocBong_Diem (ID_sv, Hoc_ky, Nam_hoc, Ten_mon, Diem, So_hoc_trinh) VALUES ($1, $2, $3, $4, $5, $6)
-    ON CONFLICT (ID_sv, Hoc_ky, Nam_hoc, Ten_mon) DO UPDATE SET Diem = excluded.Diem, So_hoc_trinh = excluded.So_hoc_trinh;
-$$ LANGUAGE sql;
-
--- The allowance categories of the students of the listed classes who have one.
-CREATE OR REPLACE FUNCTION STU_DoiTuongTroCap_Load(ID_lops varchar)
-RETURNS TABLE(ID_sv int, ID_doi_tuong_TC int, Ten_dt_hb varchar) AS $$
-    SELECT DISTINCT hs.ID_sv, hs.ID_doi_tuong_TC, d.Ten_dt_hb
-    FROM STU_HoSoSinhVien hs
-    JOIN STU_DanhSach ds ON ds.ID_sv = hs.ID_sv
-    JOIN dmDoiTuongHocBong d ON d.ID_dt_hb = hs.ID_doi_tuong_TC
-    WHERE ds.ID_lop = ANY (STU_ID_List($1));
-$$ LANGUAGE sql;
-
--- A student's allowance category (-1 or less clears it) and exemption category (0: none).
-CREATE OR REPLACE FUNCTION STU_HoSo_DoiTuongTroCap_Update(ID_sv int, ID_doi_tuong_TC int)
-RETURNS void AS $$
-    UPDATE STU_HoSoSinhVien hs SET ID_doi_tuong_TC = CASE WHEN $2 > 0 THEN $2 END WHERE hs.ID_sv = $1;
-$$ LANGUAGE sql;
-
-CREATE OR REPLACE FUNCTION STU_HoSo_DoiTuongMienGiam_Update(ID_sv int, ID_doi_tuong_mien_giam int)
-RETURNS void AS $$
-    UPDATE STU_HoSoSinhVien hs SET ID_doi_tuong_mien_giam = $2 WHERE hs.ID_sv = $1;
-$$ LANGUAGE sql;
-
--- The ID of the student with that code.
-CREATE OR REPLACE FUNCTION STU_HoSoSinhVien_ID(Ma_sv varchar)
-RETURNS SETOF int AS $$
-    SELECT hs.ID_sv FROM STU_HoSoSinhVien hs WHERE hs.Ma_sv = $1;
-$$ LANGUAGE sql;
-
--- Tuition-exemption decisions (the ID given to the insert is not used) and their students.
-CREATE OR REPLACE FUNCTION STU_QuyetDinhMienGiam_Insert(ID_qd int, So_qd varchar, Ngay_qd timestamp, Hoc_ky int, Nam_hoc varchar, File_dinh_kem varchar)
-RETURNS int AS $$
-    INSERT INTO STU_QuyetDinhMienGiam (So_qd, Ngay_qd, Hoc_ky, Nam_hoc, File_dinh_kem) VALUES ($2, $3, $4, $5, $6) RETURNING ID_qd;
-$$ LANGUAGE sql;
-
-CREATE OR REPLACE FUNCTION STU_QuyetDinhMienGiam_Update(ID_qd int, So_qd varchar, Ngay_qd timestamp, Hoc_ky int, Nam_hoc varchar, File_dinh_kem varchar)
-RETURNS void AS $$
-    UPDATE STU_QuyetDinhMienGiam q SET So_qd = $2, Ngay_qd = $3, Hoc_ky = $4, Nam_hoc = $5, File_dinh_kem = $6 WHERE q.ID_qd = $1;
-$$ LANGUAGE sql;
-
-CREATE OR REPLACE FUNCTION STU_DanhSachMienGiamHocPhi_Delete(ID_qd int)
-RETURNS void AS $$
-    DELETE FROM STU_DanhSachMienGiamHocPhi d WHERE d.ID_qd = $1;
-$$ LANGUAGE sql;
-
-CREATE OR REPLACE FUNCTION STU_DanhSachMienGiamHocPhi_Insert(ID_qd int, ID_sv int, ID_lop int, ID_doi_tuong_TS int, Hoc_ky int, Nam_hoc varchar, So_tien numeric, Phan_tram numeric)
-RETURNS void AS $$
-    INSERT INTO STU_DanhSachMienGiamHocPhi (ID_qd, ID_sv, ID_lop, ID_doi_tuong_TS, Hoc_ky, Nam_hoc, So_tien, Phan_tram)
-    VALUES ($1, $2, $3, $4, $5, $6, $7, $8);
-$$ LANGUAGE sql;
-
-CREATE OR REPLACE FUNCTION STU_DanhSachMienGiamHocPhi_Check(ID_sv int, Hoc_ky int, Nam_hoc varchar)
-RETURNS int AS $$
-    SELECT count(*)::int FROM STU_DanhSachMienGiamHocPhi d WHERE d.ID_sv = $1 AND d.Hoc_ky = $2 AND d.Nam_hoc = $3;
-$$ LANGUAGE sql;
-
--- The decision's students, in the columns of the decision screen's list (Phan_tram, So_tien,
--- ID_dt as text, as that screen adds them), then the decision.
-CREATE OR REPLACE FUNCTION STU_DanhSachMienGiamHocPhi_Load(ID_qd int)
-RETURNS TABLE(Chon boolean, ID_sv int, Ma_sv varchar, Ho_ten varchar, Ngay_sinh timestamp, Ten_lop varchar, ID_lop int,
-    Phan_tram text, So_tien text, ID_dt text, Hoc_ky int, Nam_hoc varchar, So_qd varchar, Ngay_qd timestamp) AS $$
-    SELECT false, hs.ID_sv, hs.Ma_sv, hs.Ho_ten, hs.Ngay_sinh, l.Ten_lop, d.ID_lop, d.Phan_tram::text, d.So_tien::text,
-           d.ID_doi_tuong_TS::text, q.Hoc_ky, q.Nam_hoc, q.So_qd, q.Ngay_qd
-    FROM STU_DanhSachMienGiamHocPhi d
-    JOIN STU_QuyetDinhMienGiam q ON q.ID_qd = d.ID_qd
-    JOIN STU_HoSoSinhVien hs ON hs.ID_sv = d.ID_sv
-    LEFT JOIN STU_Lop l ON l.ID_lop = d.ID_lop
-    WHERE d.ID_qd = $1
-    ORDER BY d.ID;
-$$ LANGUAGE sql;
-
--- The given students studying, as new rows of that list.
-CREATE OR REPLACE FUNCTION STU_MienGiam_SinhVien_Load(ID_svs varchar)
-RETURNS TABLE(Chon boolean, ID_sv int, Ma_sv varchar, Ho_ten varchar, Ngay_sinh timestamp, Ten_lop varchar, ID_lop int,
-    Phan_tram text, So_tien text, ID_dt text) AS $$
-    SELECT false, hs.ID_sv, hs.Ma_sv, hs.Ho_ten, hs.Ngay_sinh, l.Ten_lop, l.ID_lop, NULL::text, NULL::text, NULL::text
-    FROM STU_HoSoSinhVien hs
-    JOIN STU_DanhSach ds ON ds.ID_sv = hs.ID_sv AND ds.Trang_thai = 0
-    JOIN STU_Lop l ON l.ID_lop = ds.ID_lop
-    WHERE hs.ID_sv = ANY (STU_ID_List($1))
-    ORDER BY l.Ten_lop, hs.Ma_sv;
-$$ LANGUAGE sql;
-
--- Hands finance the exemption categories of the students studying for the term, replacing what
--- it had for it; gives how many.
-CREATE OR REPLACE FUNCTION TC_MienGiamHocPhi_DongBo(Hoc_ky int, Nam_hoc varchar)
-RETURNS int AS $$
-    DELETE FROM TC_MienGiamHocPhi t WHERE t.Hoc_ky = $1 AND t.Nam_hoc = $2;
-    WITH i AS (
-        INSERT INTO TC_MienGiamHocPhi (ID_sv, Hoc_ky, Nam_hoc, ID_doi_tuong_mien_giam)
-        SELECT hs.ID_sv, $1, $2, hs.ID_doi_tuong_mien_giam FROM STU_HoSoSinhVien hs
-        WHERE hs.ID_doi_tuong_mien_giam <> 0 AND EXISTS (SELECT 1 FROM STU_DanhSach ds WHERE ds.ID_sv = hs.ID_sv AND ds.Trang_thai = 0)
-        RETURNING 1)
-    SELECT count(*)::int FROM i;
-$$ LANGUAGE sql;
-
--- Fee and payment items (the ID given to the insert is not used; the insert gives the new one).
-CREATE OR REPLACE FUNCTION STU_LoaiThuChi_Load()
-RETURNS TABLE(Chon boolean, ID_thu_chi int, Ten_thu_chi varchar, So_tien int, Nam_hoc varchar, Chuyen_nganh varchar,
-    Ten_he varchar, ID_he int, Hoc_phi smallint, Theo_nien_khoa smallint, Thu_bat_buoc smallint, Thu_chi smallint) AS $$
-    SELECT false, t.ID_thu_chi, t.Ten_thu_chi, t.So_tien, t.Nam_hoc, cn.Chuyen_nganh, h.Ten_he, t.ID_he,
-           t.Hoc_phi, t.Theo_nien_khoa, t.Thu_bat_buoc, t.Thu_chi
-    FROM STU_LoaiThuChi t
-    LEFT JOIN STU_ChuyenNganh cn ON cn.ID_chuyen_nganh = t.ID_chuyen_nganh
-    LEFT JOIN STU_He h ON h.ID_he = t.ID_he
-    ORDER BY t.ID_thu_chi;
-$$ LANGUAGE sql;
-
-CREATE OR REPLACE FUNCTION STU_LoaiThuChi_Insert(ID_thu_chi int, Ten_thu_chi varchar, So_tien int, Hoc_phi smallint,
-    Theo_nien_khoa smallint, Thu_bat_buoc smallint, Thu_chi smallint)
-RETURNS int AS $$
-    INSERT INTO STU_LoaiThuChi (Ten_thu_chi, So_tien, Hoc_phi, Theo_nien_khoa, Thu_bat_buoc, Thu_chi)
-    VALUES ($2, $3, $4, $5, $6, $7) RETURNING ID_thu_chi;
-$$ LANGUAGE sql;
-
-CREATE OR REPLACE FUNCTION STU_LoaiThuChi_Update(ID_thu_chi int, Ten_thu_chi varchar, So_tien int, Hoc_phi smallint,
-    Theo_nien_khoa smallint, Thu_bat_buoc smallint, Thu_chi smallint)
-RETURNS void AS $$
-    UPDATE STU_LoaiThuChi t SET Ten_thu_chi = $2, So_tien = $3, Hoc_phi = $4, Theo_nien_khoa = $5, Thu_bat_buoc = $6, Thu_chi = $7
-    WHERE t.ID_thu_chi = $1;
-$$ LANGUAGE sql;
-
-CREATE OR REPLACE FUNCTION STU_LoaiThuChi_Delete(ID_thu_chi int)
-RETURNS void AS $$
-    DELETE FROM STU_LoaiThuChi t WHERE t.ID_thu_chi = $1;
 -- Records: ID cards (CCCD), student cards, military service, alumni, admission documents.
 
 -- The given name: the last word of a full name (ordering students the Vietnamese way).
@@ -674,4 +477,203 @@ RETURNS TABLE(ID_sv int, ID_bien_lai int, ID_thu_chi int, So_tien_thu int) AS $$
     SELECT b.ID_sv, b.ID_bien_lai, c.ID_thu_chi, c.So_tien_thu
     FROM ACC_BienLaiThu b JOIN ACC_BienLaiThuChiTiet c ON c.ID_bien_lai = b.ID_bien_lai
     WHERE b.Hoc_ky = $1 AND b.Nam_hoc = $2;
+$$ LANGUAGE sql;
+
+-- Scholarships, fee exemptions, allowances, fee debts and fee types.
+
+-- A scholarship decision: added (gives its ID) or changed.
+CREATE OR REPLACE FUNCTION HB_DanhSachQuyetDinh_Insert(So_qd varchar, Hoc_ky int, Nam_hoc varchar, Ngay_qd timestamp, Ghi_chu varchar, File_dinh_kem varchar)
+RETURNS int AS $$
+    INSERT INTO HB_DanhSachQuyetDinh (So_qd, Hoc_ky, Nam_hoc, Ngay_qd, Ghi_chu, File_dinh_kem)
+    VALUES ($1, $2, $3, $4, $5, $6) RETURNING ID_qd_hb;
+$$ LANGUAGE sql;
+
+CREATE OR REPLACE FUNCTION HB_DanhSachQuyetDinh_Update(ID_qd_hb int, So_qd varchar, Hoc_ky int, Nam_hoc varchar, Ngay_qd timestamp, Ghi_chu varchar, File_dinh_kem varchar)
+RETURNS void AS $$
+    UPDATE HB_DanhSachQuyetDinh q SET So_qd = $2, Hoc_ky = $3, Nam_hoc = $4, Ngay_qd = $5, Ghi_chu = $6, File_dinh_kem = $7
+    WHERE q.ID_qd_hb = $1;
+$$ LANGUAGE sql;
+
+-- A student of a decision (ESSDanhSachHocBong); false when the student is in it already.
+CREATE OR REPLACE FUNCTION HB_DanhSachQuyetDinhChiTiet_Insert(ID_qd_hb int, ID_phan_bo int, ID_sv int, ID_xep_loai_hb int,
+    ID_xep_loai_ht int, ID_xep_loai_rl int, HB_HT numeric, HB_CS numeric, TBCRL float8, TBCHT float8, TBCHT10 float8,
+    Diem_thuong float8, TBCHT_HB float8, TBCHT10_HB float8, So_tc_hoc_tap int, So_tc_tich_luy int, So_tc_hoc_lai int,
+    So_tc_thi_lai int, Khong_dat_mon_chung_chi smallint, Dat_tien_do smallint, Dat_hb int)
+RETURNS boolean AS $$
+    WITH i AS (
+        INSERT INTO HB_DanhSachQuyetDinhChiTiet (ID_qd_hb, ID_phan_bo, ID_sv, ID_xep_loai_hb, ID_xep_loai_ht, ID_xep_loai_rl,
+            HB_HT, HB_CS, TBCRL, TBCHT, TBCHT10, Diem_thuong, TBCHT_HB, TBCHT10_HB, So_tc_hoc_tap, So_tc_tich_luy,
+            So_tc_hoc_lai, So_tc_thi_lai, Khong_dat_mon_chung_chi, Dat_tien_do, Dat_hb)
+        VALUES ($1, $2, $3, $4, $5, $6, $7, $8, $9, $10, $11, $12, $13, $14, $15, $16, $17, $18, $19, $20, $21)
+        ON CONFLICT DO NOTHING RETURNING 1)
+    SELECT EXISTS (SELECT 1 FROM i);
+$$ LANGUAGE sql;
+
+-- The given students studying as new rows of a decision, with the allocation and the
+-- classification (its amount as HB_HT), and the credit-weighted average and credits of the
+-- scores imported for the allocation's term.
+CREATE OR REPLACE FUNCTION HB_SinhVien_HocBong_Load(ID_svs varchar, ID_phan_bo int, ID_xep_loai_hb int)
+RETURNS TABLE(Chon boolean, ID_sv int, Ma_sv varchar, Ho_ten varchar, Ngay_sinh timestamp, Ten_lop varchar,
+    TBCHT numeric, TBCHT10 numeric, TBCRL numeric, So_tc_tich_luy int, So_tc_hoc_tap int, So_tc_hoc_lai int,
+    So_tc_thi_lai int, HB_HT numeric, ID_phan_bo int, ID_xep_loai_hb int, HB_CS numeric, ID_xep_loai_ht int,
+    ID_xep_loai_rl int, Diem_thuong numeric, TBCHT_HB numeric, TBCHT10_HB numeric, Khong_dat_mon_chung_chi boolean,
+    Dat_tien_do boolean, Dat_hb int) AS $$
+    SELECT false, hs.ID_sv, hs.Ma_sv, hs.Ho_ten, hs.Ngay_sinh, l.Ten_lop,
+           NULL::numeric, round((sum(d.Diem * d.So_hoc_trinh) / nullif(sum(d.So_hoc_trinh), 0))::numeric, 2), NULL::numeric,
+           NULL::int, sum(d.So_hoc_trinh)::int, NULL::int, NULL::int, (SELECT p.So_tien FROM HB_PhanLoaiHocBong p WHERE p.ID_xep_loai_hb = $3),
+           $2, $3, NULL::numeric, NULL::int, NULL::int, NULL::numeric, NULL::numeric, NULL::numeric, NULL::boolean, NULL::boolean, NULL::int
+    FROM STU_HoSoSinhVien hs
+    JOIN STU_DanhSach ds ON ds.ID_sv = hs.ID_sv AND ds.Trang_thai = 0
+    JOIN STU_Lop l ON l.ID_lop = ds.ID_lop
+    LEFT JOIN (STU_QuyHocBongPhanBo pb JOIN dmQuyHocBong q ON q.ID_hb = pb.ID_hb) ON pb.ID_phan_bo = $2
+    LEFT JOIN STU_HocBong_Diem d ON d.ID_sv = hs.ID_sv AND d.Hoc_ky = q.Hoc_ky AND d.Nam_hoc = q.Nam_hoc
+    WHERE hs.ID_sv = ANY (STU_ID_List($1))
+    GROUP BY hs.ID_sv, hs.Ma_sv, hs.Ho_ten, hs.Ngay_sinh, l.Ten_lop
+    ORDER BY l.Ten_lop, hs.Ma_sv;
+$$ LANGUAGE sql;
+
+CREATE OR REPLACE FUNCTION HB_PhanBo_Load()
+RETURNS TABLE(ID_phan_bo int, Ten text) AS $$
+    SELECT pb.ID_phan_bo, lq.Loai_quy || ' HK' || q.Hoc_ky || ' ' || q.Nam_hoc || ': ' || coalesce(pb.Ten_phan_bo, '')
+    FROM STU_QuyHocBongPhanBo pb JOIN dmQuyHocBong q ON q.ID_hb = pb.ID_hb JOIN dmLoaiQuyHocBong lq ON lq.ID_quy = q.ID_quy
+    ORDER BY q.Nam_hoc DESC, q.Hoc_ky DESC, pb.ID_phan_bo;
+$$ LANGUAGE sql;
+
+CREATE OR REPLACE FUNCTION HB_XepLoai_Load()
+RETURNS TABLE(ID_xep_loai_hb int, Ten text) AS $$
+    SELECT p.ID_xep_loai_hb, p.Ten_xep_loai || ' (' || lq.Loai_quy || ' HK' || p.Hoc_ky || ' ' || p.Nam_hoc || ')'
+    FROM HB_PhanLoaiHocBong p JOIN dmLoaiQuyHocBong lq ON lq.ID_quy = p.ID_quy
+    ORDER BY p.Nam_hoc DESC, p.Hoc_ky DESC, p.ID_xep_loai_hb;
+$$ LANGUAGE sql;
+
+-- A subject score for the scholarships (replacing the student's score of that subject and term).
+CREATE OR REPLACE FUNCTION STU_HocBong_Import_Diem(ID_sv int, Hoc_ky int, Nam_hoc varchar, Ten_mon varchar, Diem float8, So_hoc_trinh int)
+RETURNS void AS $$
+    INSERT INTO STU_HocBong_Diem (ID_sv, Hoc_ky, Nam_hoc, Ten_mon, Diem, So_hoc_trinh) VALUES ($1, $2, $3, $4, $5, $6)
+    ON CONFLICT (ID_sv, Hoc_ky, Nam_hoc, Ten_mon) DO UPDATE SET Diem = excluded.Diem, So_hoc_trinh = excluded.So_hoc_trinh;
+$$ LANGUAGE sql;
+
+-- The allowance categories of the students of the listed classes who have one.
+CREATE OR REPLACE FUNCTION STU_DoiTuongTroCap_Load(ID_lops varchar)
+RETURNS TABLE(ID_sv int, ID_doi_tuong_TC int, Ten_dt_hb varchar) AS $$
+    SELECT DISTINCT hs.ID_sv, hs.ID_doi_tuong_TC, d.Ten_dt_hb
+    FROM STU_HoSoSinhVien hs
+    JOIN STU_DanhSach ds ON ds.ID_sv = hs.ID_sv
+    JOIN dmDoiTuongHocBong d ON d.ID_dt_hb = hs.ID_doi_tuong_TC
+    WHERE ds.ID_lop = ANY (STU_ID_List($1));
+$$ LANGUAGE sql;
+
+-- A student's allowance category (-1 or less clears it) and exemption category (0: none).
+CREATE OR REPLACE FUNCTION STU_HoSo_DoiTuongTroCap_Update(ID_sv int, ID_doi_tuong_TC int)
+RETURNS void AS $$
+    UPDATE STU_HoSoSinhVien hs SET ID_doi_tuong_TC = CASE WHEN $2 > 0 THEN $2 END WHERE hs.ID_sv = $1;
+$$ LANGUAGE sql;
+
+CREATE OR REPLACE FUNCTION STU_HoSo_DoiTuongMienGiam_Update(ID_sv int, ID_doi_tuong_mien_giam int)
+RETURNS void AS $$
+    UPDATE STU_HoSoSinhVien hs SET ID_doi_tuong_mien_giam = $2 WHERE hs.ID_sv = $1;
+$$ LANGUAGE sql;
+
+-- The ID of the student with that code.
+CREATE OR REPLACE FUNCTION STU_HoSoSinhVien_ID(Ma_sv varchar)
+RETURNS SETOF int AS $$
+    SELECT hs.ID_sv FROM STU_HoSoSinhVien hs WHERE hs.Ma_sv = $1;
+$$ LANGUAGE sql;
+
+-- Tuition-exemption decisions (the ID given to the insert is not used) and their students.
+CREATE OR REPLACE FUNCTION STU_QuyetDinhMienGiam_Insert(ID_qd int, So_qd varchar, Ngay_qd timestamp, Hoc_ky int, Nam_hoc varchar, File_dinh_kem varchar)
+RETURNS int AS $$
+    INSERT INTO STU_QuyetDinhMienGiam (So_qd, Ngay_qd, Hoc_ky, Nam_hoc, File_dinh_kem) VALUES ($2, $3, $4, $5, $6) RETURNING ID_qd;
+$$ LANGUAGE sql;
+
+CREATE OR REPLACE FUNCTION STU_QuyetDinhMienGiam_Update(ID_qd int, So_qd varchar, Ngay_qd timestamp, Hoc_ky int, Nam_hoc varchar, File_dinh_kem varchar)
+RETURNS void AS $$
+    UPDATE STU_QuyetDinhMienGiam q SET So_qd = $2, Ngay_qd = $3, Hoc_ky = $4, Nam_hoc = $5, File_dinh_kem = $6 WHERE q.ID_qd = $1;
+$$ LANGUAGE sql;
+
+CREATE OR REPLACE FUNCTION STU_DanhSachMienGiamHocPhi_Delete(ID_qd int)
+RETURNS void AS $$
+    DELETE FROM STU_DanhSachMienGiamHocPhi d WHERE d.ID_qd = $1;
+$$ LANGUAGE sql;
+
+CREATE OR REPLACE FUNCTION STU_DanhSachMienGiamHocPhi_Insert(ID_qd int, ID_sv int, ID_lop int, ID_doi_tuong_TS int, Hoc_ky int, Nam_hoc varchar, So_tien numeric, Phan_tram numeric)
+RETURNS void AS $$
+    INSERT INTO STU_DanhSachMienGiamHocPhi (ID_qd, ID_sv, ID_lop, ID_doi_tuong_TS, Hoc_ky, Nam_hoc, So_tien, Phan_tram)
+    VALUES ($1, $2, $3, $4, $5, $6, $7, $8);
+$$ LANGUAGE sql;
+
+CREATE OR REPLACE FUNCTION STU_DanhSachMienGiamHocPhi_Check(ID_sv int, Hoc_ky int, Nam_hoc varchar)
+RETURNS int AS $$
+    SELECT count(*)::int FROM STU_DanhSachMienGiamHocPhi d WHERE d.ID_sv = $1 AND d.Hoc_ky = $2 AND d.Nam_hoc = $3;
+$$ LANGUAGE sql;
+
+-- The decision's students, in the columns of the decision screen's list (Phan_tram, So_tien,
+-- ID_dt as text, as that screen adds them), then the decision.
+CREATE OR REPLACE FUNCTION STU_DanhSachMienGiamHocPhi_Load(ID_qd int)
+RETURNS TABLE(Chon boolean, ID_sv int, Ma_sv varchar, Ho_ten varchar, Ngay_sinh timestamp, Ten_lop varchar, ID_lop int,
+    Phan_tram text, So_tien text, ID_dt text, Hoc_ky int, Nam_hoc varchar, So_qd varchar, Ngay_qd timestamp) AS $$
+    SELECT false, hs.ID_sv, hs.Ma_sv, hs.Ho_ten, hs.Ngay_sinh, l.Ten_lop, d.ID_lop, d.Phan_tram::text, d.So_tien::text,
+           d.ID_doi_tuong_TS::text, q.Hoc_ky, q.Nam_hoc, q.So_qd, q.Ngay_qd
+    FROM STU_DanhSachMienGiamHocPhi d
+    JOIN STU_QuyetDinhMienGiam q ON q.ID_qd = d.ID_qd
+    JOIN STU_HoSoSinhVien hs ON hs.ID_sv = d.ID_sv
+    LEFT JOIN STU_Lop l ON l.ID_lop = d.ID_lop
+    WHERE d.ID_qd = $1
+    ORDER BY d.ID;
+$$ LANGUAGE sql;
+
+-- The given students studying, as new rows of that list.
+CREATE OR REPLACE FUNCTION STU_MienGiam_SinhVien_Load(ID_svs varchar)
+RETURNS TABLE(Chon boolean, ID_sv int, Ma_sv varchar, Ho_ten varchar, Ngay_sinh timestamp, Ten_lop varchar, ID_lop int,
+    Phan_tram text, So_tien text, ID_dt text) AS $$
+    SELECT false, hs.ID_sv, hs.Ma_sv, hs.Ho_ten, hs.Ngay_sinh, l.Ten_lop, l.ID_lop, NULL::text, NULL::text, NULL::text
+    FROM STU_HoSoSinhVien hs
+    JOIN STU_DanhSach ds ON ds.ID_sv = hs.ID_sv AND ds.Trang_thai = 0
+    JOIN STU_Lop l ON l.ID_lop = ds.ID_lop
+    WHERE hs.ID_sv = ANY (STU_ID_List($1))
+    ORDER BY l.Ten_lop, hs.Ma_sv;
+$$ LANGUAGE sql;
+
+-- Hands finance the exemption categories of the students studying for the term, replacing what
+-- it had for it; gives how many.
+CREATE OR REPLACE FUNCTION TC_MienGiamHocPhi_DongBo(Hoc_ky int, Nam_hoc varchar)
+RETURNS int AS $$
+    DELETE FROM TC_MienGiamHocPhi t WHERE t.Hoc_ky = $1 AND t.Nam_hoc = $2;
+    WITH i AS (
+        INSERT INTO TC_MienGiamHocPhi (ID_sv, Hoc_ky, Nam_hoc, ID_doi_tuong_mien_giam)
+        SELECT hs.ID_sv, $1, $2, hs.ID_doi_tuong_mien_giam FROM STU_HoSoSinhVien hs
+        WHERE hs.ID_doi_tuong_mien_giam <> 0 AND EXISTS (SELECT 1 FROM STU_DanhSach ds WHERE ds.ID_sv = hs.ID_sv AND ds.Trang_thai = 0)
+        RETURNING 1)
+    SELECT count(*)::int FROM i;
+$$ LANGUAGE sql;
+
+-- Fee and payment items (the ID given to the insert is not used; the insert gives the new one).
+CREATE OR REPLACE FUNCTION ACC_LoaiThuChi_Load()
+RETURNS TABLE(Chon boolean, ID_thu_chi int, Ten_thu_chi varchar, So_tien int, Nam_hoc varchar, Chuyen_nganh varchar,
+    Ten_he varchar, ID_he int, Hoc_phi smallint, Theo_nien_khoa smallint, Thu_bat_buoc smallint, Thu_chi smallint) AS $$
+    SELECT false, t.ID_thu_chi, t.Ten_thu_chi, t.So_tien, t.Nam_hoc, cn.Chuyen_nganh, h.Ten_he, t.ID_he,
+           t.Hoc_phi, t.Theo_nien_khoa, t.Thu_bat_buoc, t.Thu_chi
+    FROM ACC_LoaiThuChi t
+    LEFT JOIN STU_ChuyenNganh cn ON cn.ID_chuyen_nganh = t.ID_chuyen_nganh
+    LEFT JOIN STU_He h ON h.ID_he = t.ID_he
+    ORDER BY t.ID_thu_chi;
+$$ LANGUAGE sql;
+
+CREATE OR REPLACE FUNCTION ACC_LoaiThuChi_Insert(ID_thu_chi int, Ten_thu_chi varchar, So_tien int, Hoc_phi smallint,
+    Theo_nien_khoa smallint, Thu_bat_buoc smallint, Thu_chi smallint)
+RETURNS int AS $$
+    INSERT INTO ACC_LoaiThuChi (Ten_thu_chi, So_tien, Hoc_phi, Theo_nien_khoa, Thu_bat_buoc, Thu_chi)
+    VALUES ($2, $3, $4, $5, $6, $7) RETURNING ID_thu_chi;
+$$ LANGUAGE sql;
+
+CREATE OR REPLACE FUNCTION ACC_LoaiThuChi_Update(ID_thu_chi int, Ten_thu_chi varchar, So_tien int, Hoc_phi smallint,
+    Theo_nien_khoa smallint, Thu_bat_buoc smallint, Thu_chi smallint)
+RETURNS void AS $$
+    UPDATE ACC_LoaiThuChi t SET Ten_thu_chi = $2, So_tien = $3, Hoc_phi = $4, Theo_nien_khoa = $5, Thu_bat_buoc = $6, Thu_chi = $7
+    WHERE t.ID_thu_chi = $1;
+$$ LANGUAGE sql;
+
+CREATE OR REPLACE FUNCTION ACC_LoaiThuChi_Delete(ID_thu_chi int)
+RETURNS void AS $$
+    DELETE FROM ACC_LoaiThuChi t WHERE t.ID_thu_chi = $1;
 $$ LANGUAGE sql;

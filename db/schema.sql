@@ -254,116 +254,6 @@ CREATE TABLE SYS_ThamSoBaoCao (
     Gia_tri varchar(500) NOT NULL DEFAULT ''
 );
 
--- Scholarships, fee exemptions, allowances, fee debts and fee types
-
--- Scholarship funds: the kinds, each term's fund of a kind, the places (So_xuat) each allocation
--- gives and the classes it is for.
-CREATE TABLE dmLoaiQuyHocBong (
-    ID_quy serial PRIMARY KEY,
-    Loai_quy varchar(100) NOT NULL,
-    isHBTN smallint NOT NULL DEFAULT 0,        -- 1: talent scholarship (levels Mức 1..3, per class)
-    isKKHT smallint NOT NULL DEFAULT 0         -- 1: study incentive (the rate of places awarded is shown)
-);
-
-CREATE TABLE dmQuyHocBong (
-    ID_hb serial PRIMARY KEY,
-    ID_quy int NOT NULL REFERENCES dmLoaiQuyHocBong,
-    Hoc_ky int NOT NULL,
-    Nam_hoc varchar(20) NOT NULL               -- e.g. 2024-2025
-);
-
-CREATE TABLE STU_QuyHocBongPhanBo (
-    ID_phan_bo serial PRIMARY KEY,
-    ID_hb int NOT NULL REFERENCES dmQuyHocBong,
-    Ten_phan_bo varchar(200),
-    So_xuat int NOT NULL DEFAULT 0
-);
-
-CREATE TABLE STU_QuyHocBongPhanBoLop (
-    ID_phan_bo int NOT NULL REFERENCES STU_QuyHocBongPhanBo ON DELETE CASCADE,
-    ID_Lop int NOT NULL REFERENCES STU_Lop ON DELETE CASCADE,
-    PRIMARY KEY (ID_phan_bo, ID_Lop)
-);
-
--- A fund kind's classifications for a programme in a term (Xuất sắc, Giỏi, Khá; Mức 1..3) and
--- the amount each gives.
-CREATE TABLE HB_PhanLoaiHocBong (
-    ID_xep_loai_hb serial PRIMARY KEY,
-    Ten_xep_loai varchar(100) NOT NULL,
-    ID_quy int NOT NULL REFERENCES dmLoaiQuyHocBong,
-    Hoc_ky int NOT NULL,
-    Nam_hoc varchar(20) NOT NULL,
-    ID_he int,
-    So_tien numeric(12,0) NOT NULL DEFAULT 0
-);
-
--- Scholarship decisions (File_dinh_kem: the attached file's address on the file server) and
--- their students.
-CREATE TABLE HB_DanhSachQuyetDinh (
-    ID_qd_hb serial PRIMARY KEY,
-    So_qd varchar(50) NOT NULL,
-    Hoc_ky int NOT NULL,
-    Nam_hoc varchar(20) NOT NULL,
-    Ngay_qd timestamp,
-    Ghi_chu varchar(500),
-    File_dinh_kem varchar(500)
-);
-
-CREATE TABLE HB_DanhSachQuyetDinhChiTiet (
-    ID_qd_hb int NOT NULL REFERENCES HB_DanhSachQuyetDinh ON DELETE CASCADE,
-    ID_sv int NOT NULL REFERENCES STU_HoSoSinhVien,
-    ID_phan_bo int,
-    ID_xep_loai_hb int,
-    ID_xep_loai_ht int,
-    ID_xep_loai_rl int,
-    HB_HT numeric(12,0),
-    HB_CS numeric(12,0),
-    TBCRL numeric(6,2),
-    TBCHT numeric(6,2),
-    TBCHT10 numeric(6,2),
-    Diem_thuong numeric(6,2),
-    TBCHT_HB numeric(6,2),
-    TBCHT10_HB numeric(6,2),
-    So_tc_hoc_tap int,
-    So_tc_tich_luy int,
-    So_tc_hoc_lai int,
-    So_tc_thi_lai int,
-    Khong_dat_mon_chung_chi smallint NOT NULL DEFAULT 0,
-    Dat_tien_do smallint NOT NULL DEFAULT 0,
-    Dat_hb smallint NOT NULL DEFAULT -1,       -- 1 awarded, 0 not, -1 not judged
-    PRIMARY KEY (ID_qd_hb, ID_sv)
-);
-
--- The parameters of the scholarship rules (lorlaVia_ThamSoHocBong).
-CREATE TABLE HB_DanhMucThamSo (
-    Ma_tham_so varchar(50) PRIMARY KEY,
-    Ten_tham_so varchar(200) NOT NULL,
-    Toan_tu varchar(10),                       -- the comparison: >=, <, = ...
-    Gia_tri varchar(50),
-    Muc_do_uu_tien int
-);
-
--- Subject scores imported for the scholarships (frmDongBoDiem); ID_sv 0 for an unknown code.
-CREATE TABLE STU_HocBong_Diem (
-    ID_sv int NOT NULL,
-    Hoc_ky int NOT NULL,
-    Nam_hoc varchar(20) NOT NULL,
-    Ten_mon varchar(200) NOT NULL,
-    Diem float8,
-    So_hoc_trinh int NOT NULL DEFAULT 0,
-    PRIMARY KEY (ID_sv, Hoc_ky, Nam_hoc, Ten_mon)
-);
-
--- Allowance categories (STU_HoSoSinhVien.ID_doi_tuong_TC).
-CREATE TABLE dmDoiTuongHocBong (
-    ID_dt_hb serial PRIMARY KEY,
-    Ma_dt_hb varchar(20) NOT NULL,
-    Ten_dt_hb varchar(200) NOT NULL
-);
-
--- The categories of exemption decisions (also STU_HoSoSinhVien.ID_doi_tuong_TS), with the share
--- of the fee they exempt; the decisions, their students (an amount, or else a percentage) and
--- the students' exemption categories handed to finance per term.
 -- Records: ID cards (CCCD), student cards, military service, alumni, admission documents.
 
 -- ID cards recorded on their own (frmQuanLyCCCD).
@@ -421,50 +311,6 @@ CREATE TABLE dmDoiTuongMienGiam (
     ID_dt serial PRIMARY KEY,
     Ma_dt varchar(20),
     Ten_dt varchar(200) NOT NULL,
-    Phan_tram_mien_giam numeric(5,2)
-);
-
-CREATE TABLE STU_QuyetDinhMienGiam (
-    ID_qd serial PRIMARY KEY,
-    So_qd varchar(50),
-    Ngay_qd timestamp,
-    Hoc_ky int NOT NULL,
-    Nam_hoc varchar(20) NOT NULL,
-    File_dinh_kem varchar(500)
-);
-
-CREATE TABLE STU_DanhSachMienGiamHocPhi (
-    ID serial PRIMARY KEY,
-    ID_qd int NOT NULL REFERENCES STU_QuyetDinhMienGiam ON DELETE CASCADE,
-    ID_sv int NOT NULL REFERENCES STU_HoSoSinhVien,
-    ID_lop int,
-    ID_doi_tuong_TS int,
-    Hoc_ky int NOT NULL,
-    Nam_hoc varchar(20) NOT NULL,
-    So_tien numeric(12,0) NOT NULL DEFAULT 0,
-    Phan_tram numeric(5,2) NOT NULL DEFAULT 0
-);
-
-CREATE TABLE TC_MienGiamHocPhi (
-    ID_sv int NOT NULL REFERENCES STU_HoSoSinhVien,
-    Hoc_ky int NOT NULL,
-    Nam_hoc varchar(20) NOT NULL,
-    ID_doi_tuong_mien_giam int NOT NULL,
-    PRIMARY KEY (ID_sv, Hoc_ky, Nam_hoc)
-);
-
--- Fee and payment items.
-CREATE TABLE STU_LoaiThuChi (
-    ID_thu_chi serial PRIMARY KEY,
-    Ten_thu_chi varchar(200) NOT NULL,
-    So_tien int NOT NULL DEFAULT 0,
-    Hoc_phi smallint NOT NULL DEFAULT 0,        -- 1: tuition
-    Theo_nien_khoa smallint NOT NULL DEFAULT 0, -- 1: charged by cohort
-    Thu_bat_buoc smallint NOT NULL DEFAULT 0,   -- 1: compulsory
-    Thu_chi smallint NOT NULL DEFAULT 1,        -- 1: income, 0: expense
-    Nam_hoc varchar(20),
-    ID_he int,
-    ID_chuyen_nganh int
     Phan_tram_mien_giam numeric(5,2) NOT NULL DEFAULT 0
 );
 
@@ -713,3 +559,153 @@ CREATE TABLE ACC_BienLaiThuChiTiet (
     So_tien_thu int NOT NULL,
     PRIMARY KEY (ID_bien_lai, ID_thu_chi)
 );
+
+-- Scholarships, fee exemptions, allowances, fee debts and fee types
+
+-- Scholarship funds: the kinds, each term's fund of a kind, the places (So_xuat) each allocation
+-- gives and the classes it is for.
+CREATE TABLE dmLoaiQuyHocBong (
+    ID_quy serial PRIMARY KEY,
+    Loai_quy varchar(100) NOT NULL,
+    isHBTN smallint NOT NULL DEFAULT 0,        -- 1: talent scholarship (levels Mức 1..3, per class)
+    isKKHT smallint NOT NULL DEFAULT 0         -- 1: study incentive (the rate of places awarded is shown)
+);
+
+CREATE TABLE dmQuyHocBong (
+    ID_hb serial PRIMARY KEY,
+    ID_quy int NOT NULL REFERENCES dmLoaiQuyHocBong,
+    Hoc_ky int NOT NULL,
+    Nam_hoc varchar(20) NOT NULL               -- e.g. 2024-2025
+);
+
+CREATE TABLE STU_QuyHocBongPhanBo (
+    ID_phan_bo serial PRIMARY KEY,
+    ID_hb int NOT NULL REFERENCES dmQuyHocBong,
+    Ten_phan_bo varchar(200),
+    So_xuat int NOT NULL DEFAULT 0
+);
+
+CREATE TABLE STU_QuyHocBongPhanBoLop (
+    ID_phan_bo int NOT NULL REFERENCES STU_QuyHocBongPhanBo ON DELETE CASCADE,
+    ID_Lop int NOT NULL REFERENCES STU_Lop ON DELETE CASCADE,
+    PRIMARY KEY (ID_phan_bo, ID_Lop)
+);
+
+-- A fund kind's classifications for a programme in a term (Xuất sắc, Giỏi, Khá; Mức 1..3) and
+-- the amount each gives.
+CREATE TABLE HB_PhanLoaiHocBong (
+    ID_xep_loai_hb serial PRIMARY KEY,
+    Ten_xep_loai varchar(100) NOT NULL,
+    ID_quy int NOT NULL REFERENCES dmLoaiQuyHocBong,
+    Hoc_ky int NOT NULL,
+    Nam_hoc varchar(20) NOT NULL,
+    ID_he int,
+    So_tien numeric(12,0) NOT NULL DEFAULT 0
+);
+
+-- Scholarship decisions (File_dinh_kem: the attached file's address on the file server) and
+-- their students.
+CREATE TABLE HB_DanhSachQuyetDinh (
+    ID_qd_hb serial PRIMARY KEY,
+    So_qd varchar(50) NOT NULL,
+    Hoc_ky int NOT NULL,
+    Nam_hoc varchar(20) NOT NULL,
+    Ngay_qd timestamp,
+    Ghi_chu varchar(500),
+    File_dinh_kem varchar(500)
+);
+
+CREATE TABLE HB_DanhSachQuyetDinhChiTiet (
+    ID_qd_hb int NOT NULL REFERENCES HB_DanhSachQuyetDinh ON DELETE CASCADE,
+    ID_sv int NOT NULL REFERENCES STU_HoSoSinhVien,
+    ID_phan_bo int,
+    ID_xep_loai_hb int,
+    ID_xep_loai_ht int,
+    ID_xep_loai_rl int,
+    HB_HT numeric(12,0),
+    HB_CS numeric(12,0),
+    TBCRL numeric(6,2),
+    TBCHT numeric(6,2),
+    TBCHT10 numeric(6,2),
+    Diem_thuong numeric(6,2),
+    TBCHT_HB numeric(6,2),
+    TBCHT10_HB numeric(6,2),
+    So_tc_hoc_tap int,
+    So_tc_tich_luy int,
+    So_tc_hoc_lai int,
+    So_tc_thi_lai int,
+    Khong_dat_mon_chung_chi smallint NOT NULL DEFAULT 0,
+    Dat_tien_do smallint NOT NULL DEFAULT 0,
+    Dat_hb smallint NOT NULL DEFAULT -1,       -- 1 awarded, 0 not, -1 not judged
+    PRIMARY KEY (ID_qd_hb, ID_sv)
+);
+
+-- The parameters of the scholarship rules (lorlaVia_ThamSoHocBong).
+CREATE TABLE HB_DanhMucThamSo (
+    Ma_tham_so varchar(50) PRIMARY KEY,
+    Ten_tham_so varchar(200) NOT NULL,
+    Toan_tu varchar(10),                       -- the comparison: >=, <, = ...
+    Gia_tri varchar(50),
+    Muc_do_uu_tien int
+);
+
+-- Subject scores imported for the scholarships (frmDongBoDiem); ID_sv 0 for an unknown code.
+CREATE TABLE STU_HocBong_Diem (
+    ID_sv int NOT NULL,
+    Hoc_ky int NOT NULL,
+    Nam_hoc varchar(20) NOT NULL,
+    Ten_mon varchar(200) NOT NULL,
+    Diem float8,
+    So_hoc_trinh int NOT NULL DEFAULT 0,
+    PRIMARY KEY (ID_sv, Hoc_ky, Nam_hoc, Ten_mon)
+);
+
+-- Allowance categories (STU_HoSoSinhVien.ID_doi_tuong_TC).
+CREATE TABLE dmDoiTuongHocBong (
+    ID_dt_hb serial PRIMARY KEY,
+    Ma_dt_hb varchar(20) NOT NULL,
+    Ten_dt_hb varchar(200) NOT NULL
+);
+
+-- Tuition-exemption decisions, their students (a category of dmDoiTuongMienGiam; an amount, or
+-- else a percentage) and the students' exemption categories handed to finance per term.
+
+CREATE TABLE STU_QuyetDinhMienGiam (
+    ID_qd serial PRIMARY KEY,
+    So_qd varchar(50),
+    Ngay_qd timestamp,
+    Hoc_ky int NOT NULL,
+    Nam_hoc varchar(20) NOT NULL,
+    File_dinh_kem varchar(500)
+);
+
+CREATE TABLE STU_DanhSachMienGiamHocPhi (
+    ID serial PRIMARY KEY,
+    ID_qd int NOT NULL REFERENCES STU_QuyetDinhMienGiam ON DELETE CASCADE,
+    ID_sv int NOT NULL REFERENCES STU_HoSoSinhVien,
+    ID_lop int,
+    ID_doi_tuong_TS int,
+    Hoc_ky int NOT NULL,
+    Nam_hoc varchar(20) NOT NULL,
+    So_tien numeric(12,0) NOT NULL DEFAULT 0,
+    Phan_tram numeric(5,2) NOT NULL DEFAULT 0
+);
+
+CREATE TABLE TC_MienGiamHocPhi (
+    ID_sv int NOT NULL REFERENCES STU_HoSoSinhVien,
+    Hoc_ky int NOT NULL,
+    Nam_hoc varchar(20) NOT NULL,
+    ID_doi_tuong_mien_giam int NOT NULL,
+    PRIMARY KEY (ID_sv, Hoc_ky, Nam_hoc)
+);
+
+-- Fee types (ACC_LoaiThuChi): their amount, kind and whom they apply to.
+ALTER TABLE ACC_LoaiThuChi
+    ADD COLUMN So_tien int NOT NULL DEFAULT 0,
+    ADD COLUMN Hoc_phi smallint NOT NULL DEFAULT 0,        -- 1: tuition
+    ADD COLUMN Theo_nien_khoa smallint NOT NULL DEFAULT 0, -- 1: charged by cohort
+    ADD COLUMN Thu_bat_buoc smallint NOT NULL DEFAULT 0,   -- 1: compulsory
+    ADD COLUMN Thu_chi smallint NOT NULL DEFAULT 1,        -- 1: income, 0: expense
+    ADD COLUMN Nam_hoc varchar(20),
+    ADD COLUMN ID_he int,
+    ADD COLUMN ID_chuyen_nganh int;

@@ -4,7 +4,7 @@ Imports ESSConnect
 
 Namespace ESS.Bussines
     ''' <summary>
-    ''' The fee and payment items (STU_LoaiThuChi), and the list of them as objects (ESSObject),
+    ''' The fee and payment items (ACC_LoaiThuChi), and the list of them as objects (ESSObject),
     ''' loaded when made, in the order HienThi_ESSLoaiThuChi gives.
     ''' </summary>
     Public Class LoaiThuChi_Bussines
@@ -19,7 +19,7 @@ Namespace ESS.Bussines
 
         ''' <summary>Chon, ID_thu_chi, Ten_thu_chi, So_tien, Nam_hoc, Chuyen_nganh, Ten_he, ID_he and the flags, by name.</summary>
         Public Function HienThi_ESSLoaiThuChi() As DataTable
-            Return Connect.SelectTableSP("STU_LoaiThuChi_Load", New SqlParameter() {})
+            Return Connect.SelectTableSP("ACC_LoaiThuChi_Load", New SqlParameter() {})
         End Function
 
         Public Function CheckExist_LoaiThuChi(ByVal Ten_thu_chi As String) As Boolean
@@ -28,15 +28,15 @@ Namespace ESS.Bussines
 
         ''' <summary>Adds the item; gives its ID.</summary>
         Public Function ThemMoi_ESSLoaiThuChi(ByVal obj As ESSLoaiThuChi) As Integer
-            Return CInt(Connect.ExecuteSP("STU_LoaiThuChi_Insert", ThamSo(obj)))
+            Return CInt(Connect.ExecuteSP("ACC_LoaiThuChi_Insert", ThamSo(obj)))
         End Function
 
         Public Sub CapNhat_ESSLoaiThuChi(ByVal obj As ESSLoaiThuChi)
-            Connect.ExecuteSP("STU_LoaiThuChi_Update", ThamSo(obj))
+            Connect.ExecuteSP("ACC_LoaiThuChi_Update", ThamSo(obj))
         End Sub
 
         Public Sub Xoa_ESSLoaiThuChi(ByVal ID_thu_chi As Integer)
-            Connect.ExecuteSP("STU_LoaiThuChi_Delete", New SqlParameter() {New SqlParameter("@ID_thu_chi", ID_thu_chi)})
+            Connect.ExecuteSP("ACC_LoaiThuChi_Delete", New SqlParameter() {New SqlParameter("@ID_thu_chi", ID_thu_chi)})
         End Sub
 
         Public Sub ThemMoi_ESSObject(ByVal obj As ESSLoaiThuChi)

@@ -1,5 +1,5 @@
 Namespace ESS.Objects
-    ''' <summary>A fee or payment item (STU_LoaiThuChi).</summary>
+    ''' <summary>A fee or payment item (ACC_LoaiThuChi).</summary>
     Public Class ESSLoaiThuChi
         Public Property ID_thu_chi As Integer
         Public Property Ten_thu_chi As String = ""

@@ -41,7 +41,7 @@ Namespace DevExpress.XtraBars
 
         Public Event ItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs)
 
-        Public Sub PerformClick()
+        Friend Sub PerformClick()
             RaiseEvent ItemClick(Me, New ItemClickEventArgs)
         End Sub
     End Class

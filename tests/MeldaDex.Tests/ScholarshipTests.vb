@@ -14,7 +14,7 @@ Public Class ScholarshipTests
         TestDb.Reset("STU_DanhSach", "STU_HoSoSinhVien", "STU_Lop", "STU_He", "STU_Khoa", "STU_ChuyenNganh", "STU_DoiTuongMienGiam", "dmDoiTuongHocBong",
                      "dmDoiTuongMienGiam", "dmLoaiQuyHocBong", "dmQuyHocBong", "STU_QuyHocBongPhanBo", "STU_QuyHocBongPhanBoLop",
                      "HB_PhanLoaiHocBong", "HB_DanhSachQuyetDinh", "HB_DanhSachQuyetDinhChiTiet", "HB_DanhMucThamSo", "STU_HocBong_Diem",
-                     "STU_QuyetDinhMienGiam", "STU_DanhSachMienGiamHocPhi", "TC_MienGiamHocPhi", "STU_LoaiThuChi", "SYS_SuKienNguoiDung")
+                     "STU_QuyetDinhMienGiam", "STU_DanhSachMienGiamHocPhi", "TC_MienGiamHocPhi", "ACC_LoaiThuChi", "SYS_SuKienNguoiDung")
         Connect.Execute("
             INSERT INTO STU_He (Ten_he) VALUES ('Chính quy');
             INSERT INTO STU_Khoa (Ten_khoa) VALUES ('Kinh tế'), ('Công nghệ');
@@ -173,6 +173,11 @@ Public Class ScholarshipTests
 
     ' ---- Scholarship statistics -----------------------------------------------------------------
 
+    ''' <summary>Clicks the menu item.</summary>
+    Private Shared Sub Pick(ByVal item As DevExpress.XtraBars.BarItem)
+        GetType(DevExpress.XtraBars.BarItem).GetMethod("PerformClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(item, Nothing)
+    End Sub
+
     Private Shared Function Export(ByVal click As Action(Of lorlaVia_XetHocBongBanMoi)) As String
         Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "hb-" & Guid.NewGuid().ToString("N") & ".xlsx")
         Using f = Open(Of lorlaVia_XetHocBongBanMoi)()
@@ -187,7 +192,7 @@ Public Class ScholarshipTests
     Public Sub XetHocBong_MauKhoa_WritesEachFundsListAndItsCountsPerClassAndClassification()
         Data()
         Decisions()
-        Dim file = Export(Sub(f) f.btnThongKeHocBong_MauKhoa.PerformClick())
+        Dim file = Export(Sub(f) Pick(f.btnThongKeHocBong_MauKhoa))
         Assert.Equal({"DANH SÁCH (KKHT)", "Tổng hợp (KKHT)", "DANH SÁCH (Tài năng)", "Tổng hợp (Tài năng)"},
                      Enumerable.Range(0, 4).Select(Function(i) WorkbookFactory.Create(New FileStream(file, FileMode.Open, FileAccess.Read)).GetSheetName(i)))
         Assert.Equal({"DANH SÁCH SINH VIÊN", "ĐỀ NGHỊ CẤP HỌC BỔNG KKHT HỌC KỲ 1 NĂM HỌC 2024-2025",
@@ -202,7 +207,7 @@ Public Class ScholarshipTests
     Public Sub XetHocBong_MauTruong_RatesEachFundsAwardsByItsOwnPlacesAndTotalsTheList()
         Data()
         Decisions()
-        Dim file = Export(Sub(f) f.btnThongKeHocBong_MauTruong.PerformClick())
+        Dim file = Export(Sub(f) Pick(f.btnThongKeHocBong_MauTruong))
         Assert.Equal({"STT | Khoa | Hệ | Sĩ số | Số suất | Xuất sắc | Giỏi | Khá | Số suất đạt | Tỷ lệ đạt",
                       "1 | Kinh tế | Chính quy | 2 | 2 | 1 | 1 | 0 | 2 | 100 %", "2 | Công nghệ | Chính quy | 2 | 3 | 0 | 1 | 0 | 1 | 33.3 %"},
                      SheetRows(file, "Tổng hợp (KKHT)").Skip(2))
@@ -216,7 +221,7 @@ Public Class ScholarshipTests
         Using f = Open(Of lorlaVia_XetHocBongBanMoi)()
             f.cmbID_he.SelectedIndex = -1
             Dim user As New UserAtScreen
-            user.Run(Sub() f.btnThongKeHocBong_MauKhoa.PerformClick())
+            user.Run(Sub() Pick(f.btnThongKeHocBong_MauKhoa))
             Assert.Equal({"Vui lòng chọn Hệ"}, user.Messages)
         End Using
     End Sub
@@ -486,25 +491,25 @@ Public Class ScholarshipTests
     <Fact>
     Public Sub LoaiThuChiChiTiet_ChangesTheAmountOfTheItemChosenAndDeletesIt()
         Data()
-        Connect.Execute("INSERT INTO STU_LoaiThuChi (Ten_thu_chi, So_tien) VALUES ('Học phí', 5000000), ('Bảo hiểm y tế', 700000)")
+        Connect.Execute("INSERT INTO ACC_LoaiThuChi (Ten_thu_chi, So_tien) VALUES ('Học phí', 5000000), ('Bảo hiểm y tế', 700000)")
         Dim user As New UserAtScreen With {.Answer = DialogResult.Yes}
         Using f = Open(Of lorlaVia_LoaiThuChiChiTiet)()
             Cells(f.grcLoaiThuChiChiTiet).CurrentCell = Cells(f.grcLoaiThuChiChiTiet).Rows(1).Cells("colTen_thu_chi")
             f.cmdEdit.PerformClick()
             f.txtSo_tien.Text = "800000"
             user.Run(Sub() f.cmdSave.PerformClick())
-            Assert.Equal("Học phí:5000000,Bảo hiểm y tế:800000", Sql("SELECT string_agg(Ten_thu_chi || ':' || So_tien, ',' ORDER BY ID_thu_chi) FROM STU_LoaiThuChi"))
+            Assert.Equal("Học phí:5000000,Bảo hiểm y tế:800000", Sql("SELECT string_agg(Ten_thu_chi || ':' || So_tien, ',' ORDER BY ID_thu_chi) FROM ACC_LoaiThuChi"))
             Cells(f.grcLoaiThuChiChiTiet).CurrentCell = Cells(f.grcLoaiThuChiChiTiet).Rows(1).Cells("colTen_thu_chi")
             user.Run(Sub() f.cmdDelete.PerformClick())
         End Using
         Assert.Equal({"Bạn đã cập nhật thành công loại thu chi !", "Bạn có muốn xóa loại thu chi này không ?", "Bạn đã xóa thành công loại thu chi."}, user.Messages)
-        Assert.Equal("Học phí", Sql("SELECT string_agg(Ten_thu_chi, ',') FROM STU_LoaiThuChi"))
+        Assert.Equal("Học phí", Sql("SELECT string_agg(Ten_thu_chi, ',') FROM ACC_LoaiThuChi"))
     End Sub
 
     <Fact>
     Public Sub LoaiThuChiChiTiet_AnAmountThatIsNotANumber_AsksForTheMarkedField()
         Data()
-        Connect.Execute("INSERT INTO STU_LoaiThuChi (Ten_thu_chi, So_tien) VALUES ('Học phí', 5000000)")
+        Connect.Execute("INSERT INTO ACC_LoaiThuChi (Ten_thu_chi, So_tien) VALUES ('Học phí', 5000000)")
         Using f = Open(Of lorlaVia_LoaiThuChiChiTiet)()
             f.cmdEdit.PerformClick()
             f.txtSo_tien.Text = "năm"
@@ -512,7 +517,7 @@ Public Class ScholarshipTests
             user.Run(Sub() f.cmdSave.PerformClick())
             Assert.Equal({"Hãy nhập lại các thông tin trong hộp có dấu đỏ bên cạnh"}, user.Messages)
         End Using
-        Assert.Equal("5000000", Sql("SELECT So_tien FROM STU_LoaiThuChi"))
+        Assert.Equal("5000000", Sql("SELECT So_tien FROM ACC_LoaiThuChi"))
     End Sub
 
     ' ---- Scores for the scholarships ------------------------------------------------------------
