@@ -284,3 +284,458 @@ CREATE TABLE STU_KhenThuongSinhVien (
     ID_sv int NOT NULL REFERENCES STU_HoSoSinhVien,
     PRIMARY KEY (ID_khen_thuong, ID_sv)
 );
+-- Records: ID cards (CCCD), student cards, military service, alumni, admission documents.
+
+-- ID cards recorded on their own (frmQuanLyCCCD).
+CREATE TABLE STU_QuanLyCCCD (
+    ID_cccd serial PRIMARY KEY,
+    Ho_ten varchar(100),
+    So_Cccd varchar(20),
+    Ngay_cap timestamp,
+    Image_MatTruoc varchar(500),
+    Image_MatSau varchar(500)
+);
+
+-- A student's card: one a student; Xin_cap_lai = 1 while a new one is asked for.
+CREATE TABLE STU_TheSinhVien (
+    ID_the_sv serial PRIMARY KEY,
+    ID_sv int NOT NULL UNIQUE REFERENCES STU_HoSoSinhVien,
+    Ngay_cap_the_sv timestamp NOT NULL DEFAULT now(),
+    Xin_cap_lai smallint NOT NULL DEFAULT 0
+);
+
+-- Alumni added by hand or imported (those of the school's own records are its students who
+-- have graduated or whose class has left school).
+CREATE TABLE STU_DanhSachCuuSinhVien (
+    ID_ds serial PRIMARY KEY,
+    Ho_ten varchar(100) NOT NULL,
+    Ngay_sinh timestamp,
+    SDT varchar(50),
+    Email varchar(100),
+    Khoa_hoc varchar(50),
+    Chuyen_nganh varchar(200),
+    Don_vi_cong_tac varchar(300),
+    Dia_chi_cong_tac varchar(300),
+    Chuc_vu_cong_tac varchar(100),
+    Ghi_chu varchar(500)
+);
+
+-- Admission documents, and those asked of each intake year, programme and candidate group.
+CREATE TABLE dmGiayTo (
+    ID_giay_to serial PRIMARY KEY,
+    Ma_giay_to varchar(20),
+    Ten_giay_to varchar(200) NOT NULL,
+    Phai_nop smallint NOT NULL DEFAULT 0       -- 1: must be handed in, 0: only shown
+);
+
+CREATE TABLE dmGiayTo_NamHe (
+    ID_giay_to int NOT NULL REFERENCES dmGiayTo ON DELETE CASCADE,
+    Nam_nhap_hoc int NOT NULL,
+    ID_he int NOT NULL,
+    ID_doi_tuong_ts int NOT NULL,
+    PRIMARY KEY (ID_giay_to, Nam_nhap_hoc, ID_he, ID_doi_tuong_ts)
+);
+
+-- Candidate groups (STU_HoSoSinhVien.ID_doi_tuong_TS), with their exemption rate.
+CREATE TABLE dmDoiTuongMienGiam (
+    ID_dt serial PRIMARY KEY,
+    Ma_dt varchar(20),
+    Ten_dt varchar(200) NOT NULL,
+    Phan_tram_mien_giam numeric(5,2) NOT NULL DEFAULT 0
+);
+
+-- Narrow majors (STU_DanhSach.ID_chuyen_nganh_hep), the graduation lists and the theses, as far
+-- as the military-service list joins them.
+CREATE TABLE dmChuyenNganhHep (
+    ID_chuyen_nganh_hep serial PRIMARY KEY,
+    Chuyen_nganh_hep varchar(200) NOT NULL
+);
+
+CREATE TABLE MARK_DanhSachTotNghiep (
+    ID_dt int NOT NULL,
+    ID_sv int NOT NULL,
+    Lock smallint NOT NULL DEFAULT 0,
+    PRIMARY KEY (ID_dt, ID_sv)
+);
+
+CREATE TABLE Mark_DanhSachLuanVan (
+    ID_SV int PRIMARY KEY
+);
+
+-- Exams, courses and rooms: curricula and subjects, credit courses and classes of a
+-- registration period, exam scheduling and its limits.
+CREATE TABLE dmMonHoc (
+    ID_mon serial PRIMARY KEY,
+    Ky_hieu varchar(20) NOT NULL,
+    Ten_mon varchar(200) NOT NULL,
+    ID_bm int NOT NULL DEFAULT 0               -- the department (Bộ môn) that teaches it
+);
+
+-- The subjects of a training programme (STU_Lop.ID_dt).
+CREATE TABLE PLAN_ChuongTrinhDaoTaoChiTiet (
+    ID_dt int NOT NULL,
+    ID_mon int NOT NULL REFERENCES dmMonHoc,
+    So_hoc_trinh int NOT NULL DEFAULT 0,
+    PRIMARY KEY (ID_dt, ID_mon)
+);
+
+-- A student's mark in a subject of a programme, and its exam marks.
+CREATE TABLE MARK_Diem_TC (
+    ID_diem serial PRIMARY KEY,
+    ID_sv int NOT NULL,
+    ID_dt int NOT NULL,
+    ID_mon int NOT NULL
+);
+
+CREATE TABLE MARK_DiemThi_TC (
+    ID_diem_thi serial PRIMARY KEY,
+    ID_diem int NOT NULL REFERENCES MARK_Diem_TC ON DELETE CASCADE,
+    Diem numeric(4,1)
+);
+
+-- Registration periods (Ky_dang_ky): round (Dot) of a term of a school year.
+CREATE TABLE PLAN_HocKyDangKy (
+    Ky_dang_ky serial PRIMARY KEY,
+    Dot int NOT NULL,
+    Hoc_ky int NOT NULL,
+    Nam_hoc varchar(20) NOT NULL
+);
+
+-- Credit courses of a period (the code names them PLAN_MonTinChi_TC and PLAN_MonTinChi),
+-- the systems and faculties whose students may register, their classes and students.
+CREATE TABLE PLAN_MonTinChi_TC (
+    ID_mon_tc serial PRIMARY KEY,
+    Ky_dang_ky int NOT NULL REFERENCES PLAN_HocKyDangKy,
+    ID_mon int NOT NULL REFERENCES dmMonHoc,
+    Ky_hieu_lop_tc varchar(50) NOT NULL,
+    So_tin_chi int NOT NULL DEFAULT 0
+);
+CREATE VIEW PLAN_MonTinChi AS SELECT * FROM PLAN_MonTinChi_TC;
+
+CREATE TABLE PLAN_PhamViDangKy_TC (
+    ID_mon_tc int NOT NULL REFERENCES PLAN_MonTinChi_TC ON DELETE CASCADE,
+    ID_he int NOT NULL,
+    ID_khoa int NOT NULL,
+    PRIMARY KEY (ID_mon_tc, ID_he, ID_khoa)
+);
+
+CREATE TABLE PLAN_LopTinChi_TC (
+    ID_lop_tc serial PRIMARY KEY,
+    ID_mon_tc int NOT NULL REFERENCES PLAN_MonTinChi_TC ON DELETE CASCADE,
+    Ten_lop_tc varchar(100) NOT NULL,
+    Ten_phong varchar(50)                      -- the room it is taught in
+);
+
+CREATE TABLE STU_DanhSachLopTinChi (
+    ID_lop_tc int NOT NULL REFERENCES PLAN_LopTinChi_TC ON DELETE CASCADE,
+    ID_sv int NOT NULL,
+    PRIMARY KEY (ID_lop_tc, ID_sv)
+);
+
+-- The exam of each credit course: day, session (Nhom_tiet; 0: not scheduled) and rooms.
+CREATE TABLE MARK_TochucThi_TC (
+    ID_mon_tc int PRIMARY KEY REFERENCES PLAN_MonTinChi_TC ON DELETE CASCADE,
+    ID_mon int NOT NULL,
+    Ngay_thi timestamp,
+    Nhom_tiet int NOT NULL DEFAULT 0,
+    So_phong_thi int NOT NULL DEFAULT 0
+);
+
+-- The scheduler's limits for a school year, by code (SPM rooms a session, SCTM sessions a day,
+-- SMTM courses a session, SCTT7/SCTCN sessions on Saturday/Sunday, 1TC..6TC days between exams).
+CREATE TABLE SYS_ThamSoHeThong_ToChucThi (
+    Ma_tham_so varchar(10) NOT NULL,
+    Nam_hoc varchar(20) NOT NULL,
+    Gia_tri int NOT NULL,
+    PRIMARY KEY (Ma_tham_so, Nam_hoc)
+);
+
+-- Admissions: applications and their catalogues, application codes, postgraduate entrance
+-- subjects and scores, enrolment receipts. IF NOT EXISTS where another area may name the same
+-- table or column.
+CREATE TABLE IF NOT EXISTS STU_TruongDH (
+    ID_truong serial PRIMARY KEY,
+    Ten_truong varchar(200) NOT NULL
+);
+CREATE TABLE IF NOT EXISTS STU_Nganh_TN (
+    ID_nganh_tn serial PRIMARY KEY,
+    Ten_nganh varchar(200) NOT NULL
+);
+CREATE TABLE IF NOT EXISTS stu_LoaiBang (
+    ID_loai_bang serial PRIMARY KEY,
+    Loai_bang varchar(100) NOT NULL
+);
+CREATE TABLE IF NOT EXISTS STU_khuvuc (
+    ID_kv serial PRIMARY KEY,
+    Ma_kv varchar(10),
+    Ten_kv varchar(100) NOT NULL
+);
+CREATE TABLE IF NOT EXISTS stu_TrinhDoTotNghiep (
+    ID_trinh_do serial PRIMARY KEY,
+    Trinh_do varchar(100) NOT NULL
+);
+-- The admission priority groups (đối tượng tuyển sinh).
+CREATE TABLE IF NOT EXISTS STU_DoiTuong (
+    ID_dt serial PRIMARY KEY,
+    Ten_dt varchar(200) NOT NULL
+);
+CREATE TABLE IF NOT EXISTS STU_he_TN (
+    ID_he_tn serial PRIMARY KEY,
+    Ten_he varchar(100) NOT NULL
+);
+
+-- An application for admission (frmDangKyTuyenSinh, the postgraduate import); IDs name the
+-- catalogues above and STU_Tinh/STU_Huyen/STU_He/STU_Khoa; Khoa is the faculty,
+-- Nganh_tuyen_sinh the trade applied for (STU_Nganh_TN), ID_chuyen_nganh the postgraduate
+-- specialization; Trinh_do_TN is a stu_TrinhDoTotNghiep ID.
+CREATE TABLE STU_HoSoSinhVienTemp (
+    ID_sv serial PRIMARY KEY,
+    Ma_ho_so varchar(20) NOT NULL,
+    Ho_ten varchar(100) NOT NULL,
+    Ngay_sinh timestamp,
+    Nam_sinh int,
+    ID_gioi_tinh int,
+    ID_quoc_tich int,
+    ID_dan_toc int,
+    ID_tinh_ns int,
+    ID_tinh_tt int,
+    ID_huyen_tt int,
+    Xa_phuong_tt varchar(100),
+    Thon_xom varchar(100),
+    So_nha varchar(50),
+    Dia_chi_tt varchar(300),
+    CMND varchar(20),
+    Noi_cap varchar(200),
+    Ngay_cap timestamp,
+    Dienthoai_canhan varchar(50),
+    Email varchar(100),
+    Ho_ten_cha varchar(100),                    -- who receives the admission notice
+    Dia_chi_bao_tin varchar(300),
+    Dienthoai_canhan_cha varchar(50),
+    Dien_thoai_NR varchar(50),
+    ID_he int,
+    Khoa int,
+    Nganh_tuyen_sinh int,
+    ID_chuyen_nganh int,
+    Ngoai_ngu_ts varchar(50),                   -- the foreign language of the entrance exam
+    Tong_diem numeric(6,2),
+    Nam_nhap_hoc int,
+    Nguon_du_lieu int NOT NULL DEFAULT 0,       -- 0: from a file, 1: online, 2: at the desk
+    UserName_tiep_nhan varchar(50),
+    UserID_tiep_nhan int,
+    Ngay_dang_ky timestamp,
+    Ghi_chu varchar(500),
+    Da_nhap_truong smallint NOT NULL DEFAULT 0,
+    Dang_ky_hoc smallint NOT NULL DEFAULT 0,
+    So_bang varchar(50),
+    ID_nganh_tn int,
+    ID_truong_tn int,
+    ID_khu_vuc_tn int,
+    ID_loai_bang int,
+    Trinh_do_TN int,
+    ID_doi_tuong_ts int,
+    Tot_nghiep_nn smallint NOT NULL DEFAULT 0,
+    ID_he_tn int,
+    Buoi_hoc varchar(100),
+    Chuc_vu varchar(100),
+    Hinh_thuc_nop_tien varchar(50),
+    So_tien int
+);
+
+-- The application codes handed out, by year of intake: a code stays taken until
+-- Delete_MaHoSo gives it back after its application is deleted.
+CREATE TABLE STU_MaHoSo (
+    Ma_ho_so varchar(20) NOT NULL,
+    Nam_nhap_hoc int NOT NULL,
+    PRIMARY KEY (Ma_ho_so, Nam_nhap_hoc)
+);
+
+-- Postgraduate entrance subjects, the subjects of each specialization by year, and the scores.
+CREATE TABLE TS_SDH_MonTuyenSinh (
+    ID_mon serial PRIMARY KEY,
+    Ten_mon varchar(200) NOT NULL
+);
+CREATE TABLE STU_SDH_DMChuyenNganh_MonThi_Moi (
+    ID_chuyen_nganh int NOT NULL REFERENCES STU_ChuyenNganh,
+    Nam_tuyen_sinh int NOT NULL,
+    ID_mon int NOT NULL REFERENCES TS_SDH_MonTuyenSinh,
+    PRIMARY KEY (ID_chuyen_nganh, Nam_tuyen_sinh, ID_mon)
+);
+CREATE TABLE STU_SDH_DiemTS (
+    ID_thi_sinh int NOT NULL REFERENCES STU_HoSoSinhVienTemp ON DELETE CASCADE,
+    ID_mon int NOT NULL REFERENCES TS_SDH_MonTuyenSinh,
+    Diem numeric(5,2),
+    PRIMARY KEY (ID_thi_sinh, ID_mon)
+);
+
+-- Fee types, and the receipts of fees paid on enrolment with one line per fee.
+CREATE TABLE IF NOT EXISTS ACC_LoaiThuChi (
+    ID_thu_chi serial PRIMARY KEY,
+    Ten_thu_chi varchar(200) NOT NULL
+);
+CREATE TABLE ACC_BienLaiThu (
+    ID_bien_lai serial PRIMARY KEY,
+    So_phieu varchar(20) NOT NULL,
+    ID_sv int NOT NULL REFERENCES STU_HoSoSinhVien,
+    Hoc_ky int NOT NULL,
+    Nam_hoc varchar(10) NOT NULL,              -- e.g. 2024-2025
+    Ngay_thu timestamp NOT NULL,
+    Nguoi_thu varchar(50) NOT NULL,
+    Huy_phieu smallint NOT NULL DEFAULT 0      -- 1: the receipt was cancelled
+);
+CREATE TABLE ACC_BienLaiThuChiTiet (
+    ID_bien_lai int NOT NULL REFERENCES ACC_BienLaiThu ON DELETE CASCADE,
+    ID_thu_chi int NOT NULL REFERENCES ACC_LoaiThuChi,
+    So_tien_thu int NOT NULL,
+    PRIMARY KEY (ID_bien_lai, ID_thu_chi)
+);
+
+-- Scholarships, fee exemptions, allowances, fee debts and fee types
+
+-- Scholarship funds: the kinds, each term's fund of a kind, the places (So_xuat) each allocation
+-- gives and the classes it is for.
+CREATE TABLE dmLoaiQuyHocBong (
+    ID_quy serial PRIMARY KEY,
+    Loai_quy varchar(100) NOT NULL,
+    isHBTN smallint NOT NULL DEFAULT 0,        -- 1: talent scholarship (levels Mức 1..3, per class)
+    isKKHT smallint NOT NULL DEFAULT 0         -- 1: study incentive (the rate of places awarded is shown)
+);
+
+CREATE TABLE dmQuyHocBong (
+    ID_hb serial PRIMARY KEY,
+    ID_quy int NOT NULL REFERENCES dmLoaiQuyHocBong,
+    Hoc_ky int NOT NULL,
+    Nam_hoc varchar(20) NOT NULL               -- e.g. 2024-2025
+);
+
+CREATE TABLE STU_QuyHocBongPhanBo (
+    ID_phan_bo serial PRIMARY KEY,
+    ID_hb int NOT NULL REFERENCES dmQuyHocBong,
+    Ten_phan_bo varchar(200),
+    So_xuat int NOT NULL DEFAULT 0
+);
+
+CREATE TABLE STU_QuyHocBongPhanBoLop (
+    ID_phan_bo int NOT NULL REFERENCES STU_QuyHocBongPhanBo ON DELETE CASCADE,
+    ID_Lop int NOT NULL REFERENCES STU_Lop ON DELETE CASCADE,
+    PRIMARY KEY (ID_phan_bo, ID_Lop)
+);
+
+-- A fund kind's classifications for a programme in a term (Xuất sắc, Giỏi, Khá; Mức 1..3) and
+-- the amount each gives.
+CREATE TABLE HB_PhanLoaiHocBong (
+    ID_xep_loai_hb serial PRIMARY KEY,
+    Ten_xep_loai varchar(100) NOT NULL,
+    ID_quy int NOT NULL REFERENCES dmLoaiQuyHocBong,
+    Hoc_ky int NOT NULL,
+    Nam_hoc varchar(20) NOT NULL,
+    ID_he int,
+    So_tien numeric(12,0) NOT NULL DEFAULT 0
+);
+
+-- Scholarship decisions (File_dinh_kem: the attached file's address on the file server) and
+-- their students.
+CREATE TABLE HB_DanhSachQuyetDinh (
+    ID_qd_hb serial PRIMARY KEY,
+    So_qd varchar(50) NOT NULL,
+    Hoc_ky int NOT NULL,
+    Nam_hoc varchar(20) NOT NULL,
+    Ngay_qd timestamp,
+    Ghi_chu varchar(500),
+    File_dinh_kem varchar(500)
+);
+
+CREATE TABLE HB_DanhSachQuyetDinhChiTiet (
+    ID_qd_hb int NOT NULL REFERENCES HB_DanhSachQuyetDinh ON DELETE CASCADE,
+    ID_sv int NOT NULL REFERENCES STU_HoSoSinhVien,
+    ID_phan_bo int,
+    ID_xep_loai_hb int,
+    ID_xep_loai_ht int,
+    ID_xep_loai_rl int,
+    HB_HT numeric(12,0),
+    HB_CS numeric(12,0),
+    TBCRL numeric(6,2),
+    TBCHT numeric(6,2),
+    TBCHT10 numeric(6,2),
+    Diem_thuong numeric(6,2),
+    TBCHT_HB numeric(6,2),
+    TBCHT10_HB numeric(6,2),
+    So_tc_hoc_tap int,
+    So_tc_tich_luy int,
+    So_tc_hoc_lai int,
+    So_tc_thi_lai int,
+    Khong_dat_mon_chung_chi smallint NOT NULL DEFAULT 0,
+    Dat_tien_do smallint NOT NULL DEFAULT 0,
+    Dat_hb smallint NOT NULL DEFAULT -1,       -- 1 awarded, 0 not, -1 not judged
+    PRIMARY KEY (ID_qd_hb, ID_sv)
+);
+
+-- The parameters of the scholarship rules (lorlaVia_ThamSoHocBong).
+CREATE TABLE HB_DanhMucThamSo (
+    Ma_tham_so varchar(50) PRIMARY KEY,
+    Ten_tham_so varchar(200) NOT NULL,
+    Toan_tu varchar(10),                       -- the comparison: >=, <, = ...
+    Gia_tri varchar(50),
+    Muc_do_uu_tien int
+);
+
+-- Subject scores imported for the scholarships (frmDongBoDiem); ID_sv 0 for an unknown code.
+CREATE TABLE STU_HocBong_Diem (
+    ID_sv int NOT NULL,
+    Hoc_ky int NOT NULL,
+    Nam_hoc varchar(20) NOT NULL,
+    Ten_mon varchar(200) NOT NULL,
+    Diem float8,
+    So_hoc_trinh int NOT NULL DEFAULT 0,
+    PRIMARY KEY (ID_sv, Hoc_ky, Nam_hoc, Ten_mon)
+);
+
+-- Allowance categories (STU_HoSoSinhVien.ID_doi_tuong_TC).
+CREATE TABLE dmDoiTuongHocBong (
+    ID_dt_hb serial PRIMARY KEY,
+    Ma_dt_hb varchar(20) NOT NULL,
+    Ten_dt_hb varchar(200) NOT NULL
+);
+
+-- Tuition-exemption decisions, their students (a category of dmDoiTuongMienGiam; an amount, or
+-- else a percentage) and the students' exemption categories handed to finance per term.
+
+CREATE TABLE STU_QuyetDinhMienGiam (
+    ID_qd serial PRIMARY KEY,
+    So_qd varchar(50),
+    Ngay_qd timestamp,
+    Hoc_ky int NOT NULL,
+    Nam_hoc varchar(20) NOT NULL,
+    File_dinh_kem varchar(500)
+);
+
+CREATE TABLE STU_DanhSachMienGiamHocPhi (
+    ID serial PRIMARY KEY,
+    ID_qd int NOT NULL REFERENCES STU_QuyetDinhMienGiam ON DELETE CASCADE,
+    ID_sv int NOT NULL REFERENCES STU_HoSoSinhVien,
+    ID_lop int,
+    ID_doi_tuong_TS int,
+    Hoc_ky int NOT NULL,
+    Nam_hoc varchar(20) NOT NULL,
+    So_tien numeric(12,0) NOT NULL DEFAULT 0,
+    Phan_tram numeric(5,2) NOT NULL DEFAULT 0
+);
+
+CREATE TABLE TC_MienGiamHocPhi (
+    ID_sv int NOT NULL REFERENCES STU_HoSoSinhVien,
+    Hoc_ky int NOT NULL,
+    Nam_hoc varchar(20) NOT NULL,
+    ID_doi_tuong_mien_giam int NOT NULL,
+    PRIMARY KEY (ID_sv, Hoc_ky, Nam_hoc)
+);
+
+-- Fee types (ACC_LoaiThuChi): their amount, kind and whom they apply to.
+ALTER TABLE ACC_LoaiThuChi
+    ADD COLUMN So_tien int NOT NULL DEFAULT 0,
+    ADD COLUMN Hoc_phi smallint NOT NULL DEFAULT 0,        -- 1: tuition
+    ADD COLUMN Theo_nien_khoa smallint NOT NULL DEFAULT 0, -- 1: charged by cohort
+    ADD COLUMN Thu_bat_buoc smallint NOT NULL DEFAULT 0,   -- 1: compulsory
+    ADD COLUMN Thu_chi smallint NOT NULL DEFAULT 1,        -- 1: income, 0: expense
+    ADD COLUMN Nam_hoc varchar(20),
+    ADD COLUMN ID_he int,
+    ADD COLUMN ID_chuyen_nganh int;
