@@ -119,3 +119,65 @@ CREATE OR REPLACE FUNCTION SYS_ThamSoBaoCao_Load()
 RETURNS SETOF SYS_ThamSoBaoCao AS $$
     SELECT * FROM SYS_ThamSoBaoCao ORDER BY Ma_tham_so;
 $$ LANGUAGE sql;
+
+-- Admissions: class placement (PhanLop_Bussines, DanhSach_Bussines, HoSo_Bussines, lorlaVia_Lop).
+
+-- One search condition of STU_PhanLop_DanhSach on the field, with the operator, against the
+-- value $n; '' when field or operator is empty. Only the fields and operators the screen offers.
+CREATE OR REPLACE FUNCTION STU_PhanLop_DieuKien(Field varchar, Opera varchar, n int)
+RETURNS text AS $$
+BEGIN
+    IF coalesce(Field, '') = '' OR coalesce(Opera, '') = '' THEN RETURN ''; END IF;
+    IF lower(Field) NOT IN ('ho_ten', 'ma_sv', 'sbd', 'nganh_tuyen_sinh', 'ten_nganh', 'id_gioi_tinh', 'dang_ky_hoc', 'tong_diem')
+       OR lower(Opera) NOT IN ('=', '<>', '>', '>=', '<', '<=', 'like') THEN
+        RAISE EXCEPTION 'Không tìm được theo điều kiện: % %', Field, Opera;
+    END IF;
+    IF lower(Opera) = 'like' THEN
+        RETURN format(' AND s.%I::text ILIKE ''%%'' || $%s || ''%%''', lower(Field), n);
+    ELSIF lower(Field) IN ('id_gioi_tinh', 'dang_ky_hoc', 'tong_diem') THEN
+        RETURN format(' AND s.%I %s $%s::numeric', lower(Field), Opera, n);
+    END IF;
+    RETURN format(' AND s.%I %s $%s', lower(Field), Opera, n);
+END $$ LANGUAGE plpgsql IMMUTABLE;
+
+-- The admitted students of the year (all years: null) who are in no class yet, under the two
+-- conditions, by given name; ID_lop and Ten_lop empty for the class each is dealt to.
+CREATE OR REPLACE FUNCTION STU_PhanLop_DanhSach(Nam_nhap_hoc int, Field1 varchar, Opera1 varchar, Value1 varchar,
+    Field2 varchar, Opera2 varchar, Value2 varchar)
+RETURNS TABLE(Chon int, ID_sv int, Ma_sv varchar, Ho_ten varchar, Ngay_sinh timestamp, ID_gioi_tinh int, SBD varchar,
+    Tong_diem numeric, Ten_he varchar, Nganh_tuyen_sinh varchar, Ten_nganh varchar, Dang_ky_hoc smallint,
+    ID_lop int, Ten_lop varchar) AS $$
+BEGIN
+    RETURN QUERY EXECUTE
+        'SELECT * FROM (SELECT 0 AS Chon, hs.ID_sv, hs.Ma_sv, hs.Ho_ten, hs.Ngay_sinh, hs.ID_gioi_tinh, hs.SBD, hs.Tong_diem,
+                h.Ten_he, hs.Nganh_tuyen_sinh, n.Ten_nganh, hs.Dang_ky_hoc, NULL::int AS ID_lop, NULL::varchar AS Ten_lop
+            FROM STU_HoSoSinhVien hs
+            LEFT JOIN STU_He h ON h.ID_he = hs.ID_he
+            LEFT JOIN STU_Nganh n ON n.Ma_nganh = hs.Nganh_tuyen_sinh
+            WHERE ($1 IS NULL OR hs.Nam_nhap_hoc = $1)
+              AND NOT EXISTS (SELECT 1 FROM STU_DanhSach ds WHERE ds.ID_sv = hs.ID_sv)) s WHERE true'
+        || STU_PhanLop_DieuKien(Field1, Opera1, 2) || STU_PhanLop_DieuKien(Field2, Opera2, 3)
+        || ' ORDER BY regexp_replace(s.Ho_ten, ''^.* '', ''''), s.Ho_ten'
+        USING Nam_nhap_hoc, Value1, Value2;
+END $$ LANGUAGE plpgsql;
+
+-- Puts the student into the class.
+CREATE OR REPLACE FUNCTION STU_DanhSach_Insert(ID_sv int, ID_lop int, Active smallint, Mat_khau varchar)
+RETURNS void AS $$
+    INSERT INTO STU_DanhSach (ID_sv, ID_lop, Active, Mat_khau) VALUES ($1, $2, $3, $4);
+$$ LANGUAGE sql;
+
+-- Deletes the student's record and places in class lists.
+CREATE OR REPLACE FUNCTION STU_HoSoSinhVien_Delete(ID_sv int)
+RETURNS void AS $$
+    DELETE FROM STU_DanhSach WHERE STU_DanhSach.ID_sv = $1;
+    DELETE FROM STU_HoSoSinhVien WHERE STU_HoSoSinhVien.ID_sv = $1;
+$$ LANGUAGE sql;
+
+-- A new class, studying (lorlaVia_Lop).
+CREATE OR REPLACE FUNCTION STU_Lop_Insert(Ten_lop varchar, ID_he int, ID_khoa int, ID_chuyen_nganh int, Khoa_hoc int,
+    Nien_khoa varchar)
+RETURNS int AS $$
+    INSERT INTO STU_Lop (Ten_lop, ID_he, ID_khoa, ID_chuyen_nganh, Khoa_hoc, Nien_khoa, Ra_truong)
+    VALUES ($1, $2, $3, $4, $5, $6, 0) RETURNING ID_lop;
+$$ LANGUAGE sql;

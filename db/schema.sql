@@ -253,3 +253,17 @@ CREATE TABLE SYS_ThamSoBaoCao (
     Ma_tham_so varchar(50) PRIMARY KEY,
     Gia_tri varchar(500) NOT NULL DEFAULT ''
 );
+
+-- Admissions: class placement (lorlaVia_PhanLopChoSinhVien, lorlaVia_LuaChonLopHanhChinh, lorlaVia_Lop).
+-- An admitted student's year of admission, programme, admission major (STU_Nganh.Ma_nganh) and
+-- whether the student has registered to study (1).
+ALTER TABLE STU_HoSoSinhVien ADD COLUMN IF NOT EXISTS Nam_nhap_hoc int;
+ALTER TABLE STU_HoSoSinhVien ADD COLUMN IF NOT EXISTS ID_he int;
+ALTER TABLE STU_HoSoSinhVien ADD COLUMN IF NOT EXISTS Nganh_tuyen_sinh varchar(20);
+ALTER TABLE STU_HoSoSinhVien ADD COLUMN IF NOT EXISTS Dang_ky_hoc smallint NOT NULL DEFAULT 0;
+
+-- The training sites (STU_Lop.ID_co_so_dt).
+CREATE TABLE IF NOT EXISTS PLAN_COSODAOTAO (
+    ID_co_so serial PRIMARY KEY,
+    Ten_co_so varchar(200) NOT NULL
+);

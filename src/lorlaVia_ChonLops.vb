@@ -74,7 +74,9 @@ Public Class lorlaVia_ChonLops
 
         ' The chosen grid ignores the filter combos and shows every chosen class that has not
         ' graduated.
-        grcDanhSachLopChon.DataSource = ESSConnect.Connect.SelectTable("Select * FROM STU_Lop WHERE Ra_truong=0 AND ID_lop IN (" & mID_lops & ")")
+        Dim dtChon As DataTable = ESSConnect.Connect.SelectTable("Select * FROM STU_Lop WHERE Ra_truong=0 AND ID_lop IN (" & mID_lops & ")")
+        dtChon.Columns.Add(New DataColumn("Chon", GetType(Boolean)) With {.DefaultValue = False})
+        grcDanhSachLopChon.DataSource = dtChon
 
     End Sub
 

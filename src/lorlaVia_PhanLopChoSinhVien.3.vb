@@ -162,7 +162,7 @@ Partial Public Class lorlaVia_PhanLopChoSinhVien
 
             Dim dtHS As DataTable = New DataTable
             dtHS = CType(grdViewDanhSachChon.DataSource.Table.copy, DataTable)
-            If dtHS.Rows.Count < 0 Then
+            If dtHS.Rows.Count <= 0 Then
                 Exit Sub
             End If
             Dim nPhanLop_Bussines As New PhanLop_Bussines

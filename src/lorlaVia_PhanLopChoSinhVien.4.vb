@@ -285,7 +285,6 @@ Partial Public Class lorlaVia_PhanLopChoSinhVien
             If cmbHe.SelectedValue > 0 Then RowFilter += " and ID_he=" & cmbHe.SelectedValue
             If cmbKhoa.SelectedValue > 0 Then RowFilter += " and ID_khoa=" & cmbKhoa.SelectedValue
             If cmbKhoaHoc.SelectedValue > 0 Then RowFilter += " and Khoa_hoc=" & cmbKhoaHoc.SelectedValue
-            If cmbCN.SelectedValue > 0 Then RowFilter += " and ID_chuyen_nganh=" & cmbCN.SelectedValue
             tb.RowFilter = RowFilter
             FillCombo(cmbCN, tb)
             dvDSLop.RowFilter = RowFilter
@@ -372,7 +371,7 @@ Partial Public Class lorlaVia_PhanLopChoSinhVien
         obj.given_name = Ho_ten.Split(" "c).LastOrDefault
         obj.family_name = Ho_ten
         Dim jsonMessage As String = JsonConvert.SerializeObject(obj)
-        Dim url_API As String = "https://sso.university.example/api/AspNetUsers/UserSync"
+        Dim url_API As String = My.Settings.SsoApiUrl & "api/AspNetUsers/UserSync"
         Dim jsonResult As String = Send_API(url_API, jsonMessage, "application/json;charset=UTF-8", "POST")
         Dim objResponseAPI As ResponseAPI = JsonConvert.DeserializeObject(Of ResponseAPI)(jsonResult)
         Return objResponseAPI
@@ -384,8 +383,7 @@ Partial Public Class lorlaVia_PhanLopChoSinhVien
             Dim dllPath As String = Path.GetDirectoryName(Assembly.GetEntryAssembly.Location.ToString()) + "\Newtonsoft.Json.dll"
             If Not File.Exists(dllPath) Then
                 Dim Client As New WebClient
-                Client.Credentials = New System.Net.NetworkCredential("<FTP_USER>", "<FTP_PASSWORD>")
-                Dim UrlDownload As String = "ftp://203.0.113.5/updates/Newtonsoft.Json.dll"
+                Dim UrlDownload As String = My.Settings.FtpServerUrl & "updates/Newtonsoft.Json.dll"
                 Dim bytes As Byte() = Client.DownloadData(UrlDownload)
                 Try
                     Dim stream As FileStream = File.Create(dllPath)

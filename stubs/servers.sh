@@ -1,6 +1,7 @@
 #!/usr/bin/env bash
 # Starts the stand-in servers the screens talk to, on this machine, where they aren't running
-# yet (the addresses are in src/app.config): FTP for attached files (Debian's python3-pyftpdlib).
+# yet (the addresses are in src/app.config): FTP for attached files (Debian's python3-pyftpdlib),
+# the single-sign-on API (stubs/SsoServer).
 set -euo pipefail
 here=$(cd "$(dirname "$0")" && pwd)
 data=${MELDADEX_SERVER_DATA:-/tmp/meldadex-servers}
@@ -10,4 +11,10 @@ mkdir -p "$data/ftp"
 if ! port_open 2121; then
   nohup /usr/bin/python3 -m pyftpdlib -i 127.0.0.1 -p 2121 -w -d "$data/ftp" >"$data/ftp.log" 2>&1 &
   wait_port 2121
+fi
+sso=$here/SsoServer/bin/Debug/net48/SsoServer.exe
+if ! port_open 8086; then
+  [ -f "$sso" ] || dotnet build "$here/SsoServer/SsoServer.vbproj" -v q -nologo >/dev/null
+  nohup mono "$sso" http://127.0.0.1:8086/ >"$data/sso.log" 2>&1 &
+  wait_port 8086
 fi
