@@ -24,9 +24,8 @@ Public Module Program
         Connect.ConnectionString = My.Settings.ConnectionString
         LoadUser(My.Settings.UserName)
         gFunctionID = FunctionID(screenType.Name)
-        ' The further arguments go to the screen's constructor (a dialog's values: lorlaVia_ChonLops 0,3).
-        Dim frm As Form = CType(Activator.CreateInstance(screenType, Reflection.BindingFlags.OptionalParamBinding Or Reflection.BindingFlags.Public Or
-                                                         Reflection.BindingFlags.Instance, Nothing, args.Skip(1).ToArray(), Nothing), Form)
+        ' The further arguments are the values of the screen's constructor (a dialog's: lorlaVia_ChonLops 0,3).
+        Dim frm As Form = CType(Activator.CreateInstance(screenType, args.Skip(1).ToArray()), Form)
         My.Forms.lorlaVia_Main.Show()
         frm.MdiParent = My.Forms.lorlaVia_Main
         frm.Show()

@@ -19,9 +19,9 @@ Public Class lorlaVia_Lop
     Public Sub New()
         Text = "Thêm lớp mới"
         StartPosition = FormStartPosition.CenterParent
-        AutoSize = True
-        AutoSizeMode = AutoSizeMode.GrowAndShrink
-        Dim grid As New TableLayoutPanel With {.ColumnCount = 2, .AutoSize = True, .Padding = New Padding(8)}
+        ClientSize = New Size(400, 230)
+        FormBorderStyle = FormBorderStyle.FixedDialog
+        Dim grid As New TableLayoutPanel With {.ColumnCount = 2, .Dock = DockStyle.Fill, .Padding = New Padding(8)}
         Dim rows As Object(,) = {{"Tên lớp", txtTen_lop}, {"Hệ", cmbID_he}, {"Khoa", cmbID_khoa}, {"Chuyên ngành", cmbID_chuyen_nganh},
                                  {"Khóa", numKhoa_hoc}, {"Niên khóa", txtNien_khoa}}
         For i As Integer = 0 To rows.GetUpperBound(0)
