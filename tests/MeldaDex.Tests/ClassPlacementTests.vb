@@ -15,16 +15,16 @@ Public Class ClassPlacementTests
     ''' SV06 in K63A.
     ''' </summary>
     Private Shared Sub Admitted()
-        TestDb.Reset("STU_DanhSach", "STU_HoSoSinhVien", "STU_Lop", "STU_He", "STU_Khoa", "STU_ChuyenNganh", "STU_Nganh", "PLAN_COSODAOTAO", "SYS_NguoiDung_Lop")
+        TestDb.Reset("STU_DanhSach", "STU_HoSoSinhVien", "STU_Lop", "STU_He", "STU_Khoa", "STU_ChuyenNganh", "STU_Nganh_TN", "PLAN_COSODAOTAO", "SYS_NguoiDung_Lop")
         Connect.Execute("INSERT INTO STU_He (Ten_he) VALUES ('Chính quy'), ('Liên thông'); INSERT INTO STU_Khoa (Ten_khoa) VALUES ('Kinh tế');" &
                         "INSERT INTO STU_ChuyenNganh (Chuyen_nganh) VALUES ('Kế toán'), ('Tài chính'); INSERT INTO PLAN_COSODAOTAO (Ten_co_so) VALUES ('Cơ sở chính');" &
-                        "INSERT INTO STU_Nganh (Ma_nganh, Ten_nganh) VALUES ('7340301', 'Kế toán')")
+                        "INSERT INTO STU_Nganh_TN (Ten_nganh) VALUES ('Kế toán')")
         Connect.Execute("INSERT INTO STU_Lop (Ten_lop, ID_he, ID_khoa, ID_chuyen_nganh, Khoa_hoc, ID_co_so_dt) VALUES ('K64A', 1, 1, 1, 64, 1), " &
                         "('K64B', 1, 1, 1, 64, 1), ('K64C', 1, 1, 2, 64, 1), ('K63A', 1, 1, 1, 63, 1), ('LT64', 2, 1, 1, 64, 1)")
         Dim y As Integer = Today.Year
         Connect.Execute("INSERT INTO STU_HoSoSinhVien (Ma_sv, Ho_ten, Tong_diem, Nam_nhap_hoc, ID_he, Nganh_tuyen_sinh) VALUES " &
-                        $"('SV01', 'Nguyễn Văn An', 21.5, {y}, 1, '7340301'), ('SV02', 'Trần Thị Bình', 25, {y}, 1, '7340301'), ('SV03', 'Lê Văn Cường', 18, {y}, 1, '7340301'), " &
-                        $"('SV04', 'Phạm Văn Dũng', 23, {y}, 1, '7340301'), ('SV05', 'Hồ Thị Em', 20, {y - 1}, 1, ''), ('SV06', 'Đỗ Văn Giang', 20, {y}, 1, '')")
+                        $"('SV01', 'Nguyễn Văn An', 21.5, {y}, 1, 1), ('SV02', 'Trần Thị Bình', 25, {y}, 1, 1), ('SV03', 'Lê Văn Cường', 18, {y}, 1, 1), " &
+                        $"('SV04', 'Phạm Văn Dũng', 23, {y}, 1, 1), ('SV05', 'Hồ Thị Em', 20, {y - 1}, 1, NULL), ('SV06', 'Đỗ Văn Giang', 20, {y}, 1, NULL)")
         Connect.Execute("INSERT INTO STU_DanhSach (ID_sv, ID_lop) VALUES (6, 4)")
         Program.LoadUser("admin")
     End Sub
