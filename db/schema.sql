@@ -254,36 +254,20 @@ CREATE TABLE SYS_ThamSoBaoCao (
     Gia_tri varchar(500) NOT NULL DEFAULT ''
 );
 
--- Statistics
--- A student's conduct score (rèn luyện, 0 to 100) for a term, as the homeroom lecturer gave it
--- (Diem_GV) and as the faculty council settled it (Diem_HD).
-CREATE TABLE STU_DiemRenLuyen (
-    ID_sv int NOT NULL REFERENCES STU_HoSoSinhVien,
-    Hoc_ky int NOT NULL,
-    Nam_hoc varchar(20) NOT NULL,              -- e.g. 2023-2024
-    Diem_GV numeric(5,2),
-    Diem_HD numeric(5,2),
-    PRIMARY KEY (ID_sv, Hoc_ky, Nam_hoc)
+-- Admissions: class placement (lorlaVia_PhanLopChoSinhVien, lorlaVia_LuaChonLopHanhChinh, lorlaVia_Lop).
+-- An admitted student's year of admission, programme, the trade applied for (STU_Nganh_TN, as
+-- in STU_HoSoSinhVienTemp) and whether the student has registered to study (1).
+ALTER TABLE STU_HoSoSinhVien ADD COLUMN IF NOT EXISTS Nam_nhap_hoc int;
+ALTER TABLE STU_HoSoSinhVien ADD COLUMN IF NOT EXISTS ID_he int;
+ALTER TABLE STU_HoSoSinhVien ADD COLUMN IF NOT EXISTS Nganh_tuyen_sinh int;
+ALTER TABLE STU_HoSoSinhVien ADD COLUMN IF NOT EXISTS Dang_ky_hoc smallint NOT NULL DEFAULT 0;
+
+-- The training sites (STU_Lop.ID_co_so_dt).
+CREATE TABLE IF NOT EXISTS PLAN_COSODAOTAO (
+    ID_co_so serial PRIMARY KEY,
+    Ten_co_so varchar(200) NOT NULL
 );
 
--- Rewards of students: the decision (number, date, term, level of dmCapKhenThuongKyLuat, form of
--- the reward) and the students it rewards.
-CREATE TABLE STU_KhenThuong (
-    ID_khen_thuong serial PRIMARY KEY,
-    So_qd varchar(50) NOT NULL,
-    Ngay_qd timestamp,
-    Hoc_ky int NOT NULL,
-    Nam_hoc varchar(20) NOT NULL,
-    ID_cap int,
-    Hinh_thuc varchar(200) NOT NULL,           -- giấy khen, bằng khen ...
-    Noi_dung varchar(1000) NOT NULL DEFAULT ''
-);
-
-CREATE TABLE STU_KhenThuongSinhVien (
-    ID_khen_thuong int NOT NULL REFERENCES STU_KhenThuong,
-    ID_sv int NOT NULL REFERENCES STU_HoSoSinhVien,
-    PRIMARY KEY (ID_khen_thuong, ID_sv)
-);
 -- Records: ID cards (CCCD), student cards, military service, alumni, admission documents.
 
 -- ID cards recorded on their own (frmQuanLyCCCD).
@@ -739,3 +723,34 @@ ALTER TABLE ACC_LoaiThuChi
     ADD COLUMN Nam_hoc varchar(20),
     ADD COLUMN ID_he int,
     ADD COLUMN ID_chuyen_nganh int;
+
+-- Statistics
+-- A student's conduct score (rèn luyện, 0 to 100) for a term, as the homeroom lecturer gave it
+-- (Diem_GV) and as the faculty council settled it (Diem_HD).
+CREATE TABLE STU_DiemRenLuyen (
+    ID_sv int NOT NULL REFERENCES STU_HoSoSinhVien,
+    Hoc_ky int NOT NULL,
+    Nam_hoc varchar(20) NOT NULL,              -- e.g. 2023-2024
+    Diem_GV numeric(5,2),
+    Diem_HD numeric(5,2),
+    PRIMARY KEY (ID_sv, Hoc_ky, Nam_hoc)
+);
+
+-- Rewards of students: the decision (number, date, term, level of dmCapKhenThuongKyLuat, form of
+-- the reward) and the students it rewards.
+CREATE TABLE STU_KhenThuong (
+    ID_khen_thuong serial PRIMARY KEY,
+    So_qd varchar(50) NOT NULL,
+    Ngay_qd timestamp,
+    Hoc_ky int NOT NULL,
+    Nam_hoc varchar(20) NOT NULL,
+    ID_cap int,
+    Hinh_thuc varchar(200) NOT NULL,           -- giấy khen, bằng khen ...
+    Noi_dung varchar(1000) NOT NULL DEFAULT ''
+);
+
+CREATE TABLE STU_KhenThuongSinhVien (
+    ID_khen_thuong int NOT NULL REFERENCES STU_KhenThuong,
+    ID_sv int NOT NULL REFERENCES STU_HoSoSinhVien,
+    PRIMARY KEY (ID_khen_thuong, ID_sv)
+);

@@ -3,8 +3,8 @@ Imports ESSConnect
 
 ''' <summary>
 ''' The start: reads My.Settings, opens the database, loads the signed-in user and opens the
-''' screen named by the first argument inside the main window (further arguments Name=Value set
-''' its public fields).
+''' screen named by the first argument inside the main window (further arguments: the values of
+''' its constructor, or Name=Value for its public fields).
 ''' </summary>
 Public Module Program
     Public Sub Main(ByVal args As String())
@@ -25,11 +25,12 @@ Public Module Program
         Connect.ConnectionString = My.Settings.ConnectionString
         LoadUser(My.Settings.UserName)
         gFunctionID = FunctionID(screenType.Name)
-        Dim frm As Form = CType(Activator.CreateInstance(screenType), Form)
-        ' Further arguments Name=Value set the screen's public fields: lorlaViaChonNamKy Type=3.
-        For Each arg As String In args.Skip(1)
-            Dim field = screenType.GetField(arg.Split("="c)(0), Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance Or Reflection.BindingFlags.IgnoreCase)
-            If field IsNot Nothing Then field.SetValue(frm, Convert.ChangeType(arg.Substring(arg.IndexOf("="c) + 1), field.FieldType))
+        ' The further arguments are the values of the screen's constructor (a dialog's: lorlaVia_ChonLops 0,3),
+        ' but those Name=Value that name a public field set it once the screen is made (lorlaViaChonNamKy Type=3).
+        Dim field = Function(arg As String) If(arg.Contains("="), screenType.GetField(arg.Split("="c)(0), Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance Or Reflection.BindingFlags.IgnoreCase), Nothing)
+        Dim frm As Form = CType(Activator.CreateInstance(screenType, args.Skip(1).Where(Function(arg) field(arg) Is Nothing).ToArray()), Form)
+        For Each arg As String In args.Skip(1).Where(Function(a) field(a) IsNot Nothing)
+            field(arg).SetValue(frm, Convert.ChangeType(arg.Substring(arg.IndexOf("="c) + 1), field(arg).FieldType))
         Next
         My.Forms.lorlaVia_Main.Show()
         frm.MdiParent = My.Forms.lorlaVia_Main

@@ -1,7 +1,8 @@
 #!/usr/bin/env bash
 # Starts the stand-in servers the screens talk to, on this machine, where they aren't running
 # yet (the addresses are My.Settings' defaults, src/My Project/Settings.Designer.vb): FTP for
-# attached files (Debian's python3-pyftpdlib) and the ID-card image server (ImageServer/).
+# attached files (Debian's python3-pyftpdlib), the ID-card image server (ImageServer/) and the
+# single-sign-on API (SsoServer/).
 set -euo pipefail
 here=$(cd "$(dirname "$0")" && pwd)
 data=${MELDADEX_SERVER_DATA:-/tmp/meldadex-servers}
@@ -17,4 +18,10 @@ if ! port_open 8085; then
   [ -f "$exe" ] || dotnet build "$here/ImageServer/ImageServer.vbproj" -v q -nologo >/dev/null
   nohup mono "$exe" http://127.0.0.1:8085/ "$data/images" >"$data/images.log" 2>&1 &
   wait_port 8085
+fi
+if ! port_open 8086; then
+  exe="$here/SsoServer/bin/Debug/net48/SsoServer.exe"
+  [ -f "$exe" ] || dotnet build "$here/SsoServer/SsoServer.vbproj" -v q -nologo >/dev/null
+  nohup mono "$exe" http://127.0.0.1:8086/ >"$data/sso.log" 2>&1 &
+  wait_port 8086
 fi
