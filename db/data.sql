@@ -15,3 +15,9 @@ INSERT INTO SYS_ChucNang (Ten_man_hinh) VALUES
 
 INSERT INTO SYS_QuyenTruyCap (UserID, ID_chuc_nang, Luu, Them, Sua, Xoa)
 SELECT n.UserID, c.ID_chuc_nang, 1, 1, 1, 1 FROM SYS_NguoiDung n CROSS JOIN SYS_ChucNang c WHERE n.UserName = 'admin';
+
+-- Discipline, emulation titles, class officers, form teachers, status decisions: the values the
+-- code names by number (the classes' titles 1 and 3; the decision types 4 and 5).
+INSERT INTO STU_DanhHieu (ID_danh_hieu, Danh_hieu) VALUES (1, 'Tiên tiến'), (3, 'Xuất sắc');
+INSERT INTO dmLoaiQuyetDinh (ID_qd, Ten_qd) VALUES
+    (1, 'Ngừng học-Bảo lưu'), (2, 'Thôi học-Xóa tên'), (3, 'Chuyển trường'), (4, 'Xét học tiếp'), (5, 'Chuyển lớp');

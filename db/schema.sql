@@ -253,3 +253,136 @@ CREATE TABLE SYS_ThamSoBaoCao (
     Ma_tham_so varchar(50) PRIMARY KEY,
     Gia_tri varchar(500) NOT NULL DEFAULT ''
 );
+
+-- Discipline, emulation titles, class officers, form teachers, status decisions
+
+-- The form teachers: the staff code beside the name. The form-teacher screens read the staff as
+-- PLAN_GiaoVien (ID_cb, Ho_ten, Ma_cb), the print log as Plan_GiaoVien joined with the
+-- students (whose Ho_ten it reads unqualified): two spellings that the SQL Server stand-in
+-- keeps apart (a relation created with a quoted mixed-case name is found only by that exact
+-- spelling), so that the teacher's name needn't be a Ho_ten column of Plan_GiaoVien. ID_cb
+-- comes as text: the teacher-picking dialog is given the teacher to preselect as text, and Mono's
+-- ComboBox, unlike .NET's, does not convert a SelectedValue to the list's type.
+ALTER TABLE Plan_GiaoVien ADD COLUMN Ma_cb varchar(20);
+CREATE VIEW "PLAN_GiaoVien" AS SELECT ID_cb::varchar AS ID_cb, FullName AS Ho_ten, Ma_cb FROM Plan_GiaoVien;
+
+-- Discipline decisions (STU_KyLuat) and the students they punish; a student's punishment may be
+-- lifted (Xoa_ky_luat = 1, with the date and the reason).
+CREATE TABLE dmHanhVi (
+    ID_hanh_vi serial PRIMARY KEY,
+    Hanh_vi varchar(300) NOT NULL              -- the wrongdoing
+);
+
+CREATE TABLE dmXuLy (
+    ID_xu_ly serial PRIMARY KEY,
+    Xu_ly varchar(200) NOT NULL                -- the punishment (khiển trách, cảnh cáo ...)
+);
+
+CREATE TABLE STU_KyLuat (
+    ID_ky_luat serial PRIMARY KEY,
+    So_QD varchar(50) NOT NULL,
+    Ngay_QD timestamp,
+    Hoc_ky int NOT NULL,
+    Nam_hoc varchar(20) NOT NULL,
+    ID_hanh_vi int REFERENCES dmHanhVi,
+    ID_xu_ly int REFERENCES dmXuLy,
+    Noi_dung varchar(1000) NOT NULL DEFAULT ''
+);
+
+CREATE TABLE STU_KyLuatSinhVien (
+    ID_ky_luat int NOT NULL REFERENCES STU_KyLuat,
+    ID_sv int NOT NULL REFERENCES STU_HoSoSinhVien,
+    Xoa_ky_luat smallint NOT NULL DEFAULT 0,
+    Ngay_xoa timestamp,
+    Lydo_xoa varchar(500) NOT NULL DEFAULT '',
+    PRIMARY KEY (ID_ky_luat, ID_sv)
+);
+
+-- Conduct violations of a student in a term, each costing points, and the warning levels: a
+-- student whose points in a term reach Tu_diem gets the highest such level.
+CREATE TABLE STU_ViPham (
+    ID_vi_pham serial PRIMARY KEY,
+    ID_sv int NOT NULL REFERENCES STU_HoSoSinhVien,
+    Hoc_ky int NOT NULL,
+    Nam_hoc varchar(20) NOT NULL,
+    Ngay_vi_pham timestamp,
+    Noi_dung varchar(500) NOT NULL,
+    Diem numeric(5,2) NOT NULL DEFAULT 0
+);
+
+CREATE TABLE STU_MucCanhBaoViPham (
+    ID_muc serial PRIMARY KEY,
+    Muc_canh_bao varchar(100) NOT NULL,
+    Tu_diem numeric(5,2) NOT NULL
+);
+
+-- Emulation titles of classes: one title a class a term (STU_DanhHieu 1 and 3 are the classes'
+-- titles), at a level (dmCapKhenThuongKyLuat), with the reason.
+CREATE TABLE dmCapKhenThuongKyLuat (
+    ID_cap serial PRIMARY KEY,
+    Ten_cap varchar(100) NOT NULL
+);
+
+CREATE TABLE STU_DanhHieu (
+    ID_danh_hieu int PRIMARY KEY,
+    Danh_hieu varchar(100) NOT NULL
+);
+
+CREATE TABLE STU_DanhHieuTapThe (
+    Hoc_ky int NOT NULL,
+    Nam_hoc varchar(20) NOT NULL,
+    ID_lop int NOT NULL REFERENCES STU_Lop,
+    ID_danh_hieu int NOT NULL REFERENCES STU_DanhHieu,
+    ID_cap int REFERENCES dmCapKhenThuongKyLuat,
+    Ly_do varchar(500) NOT NULL DEFAULT '',
+    PRIMARY KEY (Hoc_ky, Nam_hoc, ID_lop)
+);
+
+-- Class officers: a student's position from one year to another, with a second position held
+-- alongside (its number and its name).
+CREATE TABLE dmChucDanhSinhVien (
+    ID_chuc_danh serial PRIMARY KEY,
+    Chuc_danh varchar(100) NOT NULL
+);
+
+CREATE TABLE STU_CanBoLop (
+    ID_sv int NOT NULL REFERENCES STU_HoSoSinhVien,
+    Nam_bat_dau int NOT NULL,
+    ID_chuc_danh int NOT NULL REFERENCES dmChucDanhSinhVien,
+    Nam_ket_thuc int,
+    ID_chuc_danh_kiem int,
+    Chuc_danh_kiem varchar(100) NOT NULL DEFAULT '',
+    PRIMARY KEY (ID_sv, Nam_bat_dau, ID_chuc_danh)
+);
+
+-- Status decisions (stop, leave, move school, resume, change class: dmLoaiQuyetDinh 1 to 5),
+-- with their students, the class each was in and, on resuming or changing class, the new one.
+CREATE TABLE dmLoaiQuyetDinh (
+    ID_qd int PRIMARY KEY,
+    Ten_qd varchar(100) NOT NULL
+);
+
+CREATE TABLE dmLyDoRa (
+    ID_ly_do_ra serial PRIMARY KEY,
+    Ten_ly_do_ra varchar(200) NOT NULL
+);
+
+CREATE TABLE STU_QuyetDinhThoiHoc (
+    ID_qd serial PRIMARY KEY,
+    So_qd varchar(50) NOT NULL,
+    Ngay_qd timestamp,
+    Hoc_ky int NOT NULL,
+    Nam_hoc varchar(20) NOT NULL,
+    Ly_do varchar(200) NOT NULL DEFAULT '',
+    Loai_qd int REFERENCES dmLoaiQuyetDinh,
+    ID_ly_do_ra int REFERENCES dmLyDoRa
+);
+
+CREATE TABLE STU_QuyetDinhThoiHocChiTiet (
+    ID_qd int NOT NULL REFERENCES STU_QuyetDinhThoiHoc,
+    ID_sv int NOT NULL REFERENCES STU_HoSoSinhVien,
+    ID_lop_cu int,
+    ID_lop_moi int,
+    Loai_qd int,
+    PRIMARY KEY (ID_qd, ID_sv)
+);

@@ -24,7 +24,7 @@ Public Module Program
         Connect.ConnectionString = My.Settings.ConnectionString
         LoadUser(My.Settings.UserName)
         gFunctionID = FunctionID(screenType.Name)
-        Dim frm As Form = CType(Activator.CreateInstance(screenType), Form)
+        Dim frm As Form = CType(Activator.CreateInstance(screenType, ConstructorArguments(screenType, args.Skip(1).ToArray())), Form)
         My.Forms.lorlaVia_Main.Show()
         frm.MdiParent = My.Forms.lorlaVia_Main
         frm.Show()

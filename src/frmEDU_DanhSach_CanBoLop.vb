@@ -156,7 +156,7 @@ Public Class frmEDU_DanhSach_CanBoLop
     End Function
     Private Sub cmdExport_Click(sender As System.Object, e As System.EventArgs) Handles cmdExport.Click
         Try
-            If grvDanhSachChon.DataSource Is Nothing AndAlso grvDanhSachChon.RowCount < 0 Then
+            If grvDanhSachChon.DataSource Is Nothing OrElse grvDanhSachChon.RowCount <= 0 Then
                 Thongbao("Không có dữ liệu !", MsgBoxStyle.Information, "Thông báo", ContentAlignment.MiddleCenter)
                 Exit Sub
             End If

@@ -2,8 +2,9 @@ Imports ESS.Bussines
 Imports ESS.Objects
 
 ''' <summary>
-''' Appoints students of one class as class officers. In edit mode the grid shows saved appointments
-''' for the class. Otherwise it lists the students whose IDs were passed in.
+''' Appoints students of one class as class officers. In edit mode the grid shows the saved
+''' appointments of the students passed in (ID_svs). Otherwise it lists the students whose IDs were
+''' passed in.
 ''' </summary>
 Public Class lorlaVia_CanBoLop
 
@@ -245,6 +246,7 @@ Public Class lorlaVia_CanBoLop
             Dim objHR As New CanBoLop_Bussines(mID_lops)
 
             Dim dtvESS As DataView = objHR.HienThi_ESSCanBoLop_DanhSach().DefaultView
+            dtvESS.RowFilter = "ID_sv IN (" & mID_svs & ")"
 
             Return dtvESS
 

@@ -40,8 +40,7 @@ Public Class lorlaVia_DanhHieuThiDuaTapThe
             Dim objSauci As New ESS.Objects.ESSDanhHieuThiDuaTapThe
             Dim i As Integer
             For i = 0 To mdv.Count - 1
-                ' Semester and year come from the combos at save time, not from the rows. Changing
-                ' them after a search saves the list under the new period.
+                ' Semester and year come from the combos at save time, not from the rows.
                 objSauci.Hoc_ky = cmbHoc_ky.SelectedValue
                 objSauci.ID_danh_hieu = mdv(i).Item("ID_danh_hieu")
                 objSauci.Ly_do = mdv(i).Item("Ly_do")
@@ -282,10 +281,10 @@ Public Class lorlaVia_DanhHieuThiDuaTapThe
     End Sub
 
     ''' <summary>
-    ''' Fires when the title combo changes, including when the code sets SelectedValue. Any change
-    ''' reloads both grids from the data source, dropping unsaved moves.
+    ''' Fires when the title, term or year combo changes, including when the code sets SelectedValue.
+    ''' Any change reloads both grids from the data source, dropping unsaved moves.
     ''' </summary>
-    Private Sub cmbHoc_ky_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbID_danh_hieu.SelectedIndexChanged
+    Private Sub cmbHoc_ky_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbID_danh_hieu.SelectedIndexChanged, cmbHoc_ky.SelectedIndexChanged, cmbNam_hoc.SelectedIndexChanged
         ' Loader turns True only at the end of Load. Filling the combos fires this event earlier,
         ' while mdvLop is still Nothing and LoadData cannot run.
         If Not Loader Then Exit Sub

@@ -121,9 +121,8 @@ Public Class lorlaVia_HoTroNhapDiemTuExcel
         End If
     End Sub
     ''' <summary>
-    ''' Each sheet row is handled by its f_soqdinh group, and the whole group is rewritten for every
-    ''' row in it. A decision with three rows is inserted on the first row and updated on the next
-    ''' two, and with chkThongBao ticked its prompts can repeat.
+    ''' Each sheet row is handled by its f_soqdinh group: the whole group at its first row, the
+    ''' numbers done being kept in strSo_quyet_dinh_qc.
     ''' </summary>
     Private Sub cmdSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSave.Click
         Dim frm As New lorlaVia_ProgressBar
@@ -158,7 +157,7 @@ Public Class lorlaVia_HoTroNhapDiemTuExcel
                 Else
                     ngay_quyet_dinh = CDate(Nothing)
                 End If
-                If so_qd <> "" Then
+                If so_qd <> "" AndAlso Not (strSo_quyet_dinh_qc & ",").Contains("," & so_qd & ",") Then
                     Try
                         ' A number containing an apostrophe makes the filter expression invalid,
                         ' and that row is skipped with nothing written.

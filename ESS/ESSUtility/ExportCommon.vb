@@ -6,7 +6,7 @@ Imports NPOI.XSSF.UserModel
 
 Namespace ESSUtility
     ''' <summary>Writes what a grid or a table holds to an Excel workbook.</summary>
-    Public Class ExportCommon
+    Partial Public Class ExportCommon
         ''' <summary>
         ''' Writes the view's visible columns (captions first) and rows, from row iRow and column
         ''' iCol (1-based), in the given font. With no file name, a save dialog asks for one.

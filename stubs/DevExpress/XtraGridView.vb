@@ -373,7 +373,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
             If mGrid Is Nothing OrElse GridControl Is Nothing Then Return
             For Each box As Control In GridControl.FilterBar.Controls
                 Dim col = CType(box.Tag, DataGridViewColumn)
-                Dim r = If(col.DataGridView Is Nothing OrElse Not col.Visible, Rectangle.Empty, mGrid.GetColumnDisplayRectangle(col.Index, False))
+                Dim r = If(Not mGrid.Columns.Contains(col) OrElse Not col.Visible, Rectangle.Empty, mGrid.GetColumnDisplayRectangle(col.Index, False))
                 box.Visible = r.Width > 0
                 If r.Width > 0 Then box.SetBounds(r.X + mGrid.Left, 0, r.Width, GridControl.FilterBar.Height)
             Next

@@ -1,0 +1,12 @@
+Imports System.Data.SqlClient
+Imports ESSConnect
+
+Namespace ESS.Bussines
+    Partial Public Class DanhSach_Bussines
+        ''' <summary>The ID of the student of that code, "" when there is none.</summary>
+        Public Function getID_sv(ByVal Ma_sv As String) As String
+            Dim dt As DataTable = Connect.SelectTableSP("STU_HoSoSinhVien_TimMa", New SqlParameter("@Ma_sv", Ma_sv))
+            Return If(dt.Rows.Count = 0, "", dt.Rows(0)("ID_sv").ToString())
+        End Function
+    End Class
+End Namespace
