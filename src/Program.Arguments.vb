@@ -5,7 +5,7 @@ Partial Module Program
     ''' the type of the constructor's parameter; Nothing (the constructor without arguments) when
     ''' the screen has no constructor taking that many.
     ''' </summary>
-    Public Function ConstructorArguments(ByVal screenType As Type, ByVal values As String()) As Object()
+    Private Function ConstructorArguments(ByVal screenType As Type, ByVal values As String()) As Object()
         Dim c = screenType.GetConstructors().FirstOrDefault(Function(x) values.Length > 0 AndAlso x.GetParameters().Length = values.Length)
         If c Is Nothing Then Return Nothing
         Return c.GetParameters().Select(Function(p, i) Convert.ChangeType(values(i), p.ParameterType)).ToArray()

@@ -7,7 +7,8 @@ Namespace ESS.Bussines
     Public Class ThongTinSinhVien_Bussines
         Public ReadOnly Property ESSThongTinSinhVien As New ESSThongTinSinhVien
 
-        Public Sub New(ByVal ID_sv As String, ByVal Sau_dai_hoc As Boolean)
+        ''' <summary>Reads the student's class (the status-decision import passes False for Tuy_chon, which nothing here reads).</summary>
+        Public Sub New(ByVal ID_sv As String, ByVal Tuy_chon As Boolean)
             ESSThongTinSinhVien.ID_sv = CInt(ID_sv)
             Dim dt As DataTable = Connect.SelectTableSP("STU_DanhSach_LopHienTai", New SqlParameter("@ID_sv", ESSThongTinSinhVien.ID_sv))
             If dt.Rows.Count > 0 Then ESSThongTinSinhVien.ID_lop = CInt(dt.Rows(0)("ID_lop"))
