@@ -31,16 +31,17 @@ Public Class DisciplineTests
 
     ''' <summary>
     ''' Clicks; once the dialog of type T shows, does act to it (run inside UserAtScreen.Run, which
-    ''' answers message boxes). A failure in act closes the dialog and is thrown after the click.
+    ''' answers message boxes). A failure in act closes the dialog and is thrown after the click. The
+    ''' dialog is disposed then (the screens leave that to the finalizer, where Mono fails to lay it out).
     ''' </summary>
     Private Shared Sub OnDialog(Of T As Form)(ByVal click As Action, ByVal act As Action(Of T))
-        Dim done As Boolean = False
+        Dim shown As T = Nothing
         Dim failure As Exception = Nothing
         Using tm As New Timer With {.Interval = 50}
             AddHandler tm.Tick, Sub()
                                     Dim d As T = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(x) x.Visible)
-                                    If d Is Nothing OrElse done Then Return
-                                    done = True
+                                    If d Is Nothing OrElse shown IsNot Nothing Then Return
+                                    shown = d
                                     tm.Stop()
                                     Try
                                         act(d)
@@ -52,6 +53,7 @@ Public Class DisciplineTests
             tm.Start()
             click()
         End Using
+        shown?.Dispose()
         If failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
     End Sub
 
