@@ -301,12 +301,6 @@ RETURNS void AS $$
     DELETE FROM STU_CanBoLop c WHERE c.ID_sv = $1 AND c.Nam_bat_dau = $2 AND c.ID_chuc_danh = $3;
 $$ LANGUAGE sql;
 
--- The student of that code (none: no row).
-CREATE OR REPLACE FUNCTION STU_HoSoSinhVien_TimMa(Ma_sv varchar)
-RETURNS TABLE(ID_sv int) AS $$
-    SELECT hs.ID_sv FROM STU_HoSoSinhVien hs WHERE lower(hs.Ma_sv) = lower(trim($1)) ORDER BY hs.ID_sv LIMIT 1;
-$$ LANGUAGE sql;
-
 -- The student's class: the one they study in, else the last one.
 CREATE OR REPLACE FUNCTION STU_DanhSach_LopHienTai(ID_sv int)
 RETURNS TABLE(ID_lop int) AS $$
@@ -347,4 +341,624 @@ RETURNS void AS $$
     INSERT INTO STU_QuyetDinhThoiHocChiTiet (ID_qd, ID_sv, ID_lop_cu, ID_lop_moi, Loai_qd)
     VALUES ($1, $2, nullif($3, 0), nullif($4, 0), $5)
     ON CONFLICT (ID_qd, ID_sv) DO UPDATE SET ID_lop_cu = nullif($3, 0), ID_lop_moi = nullif($4, 0), Loai_qd = $5;
+$$ LANGUAGE sql;
+
+-- Admissions: class placement (PhanLop_Bussines, DanhSach_Bussines, HoSo_Bussines, lorlaVia_Lop).
+
+-- One search condition of STU_PhanLop_DanhSach on the field, with the operator, against the
+-- value $n; '' when field or operator is empty. Only the fields and operators the screen offers.
+CREATE OR REPLACE FUNCTION STU_PhanLop_DieuKien(Field varchar, Opera varchar, n int)
+RETURNS text AS $$
+BEGIN
+    IF coalesce(Field, '') = '' OR coalesce(Opera, '') = '' THEN RETURN ''; END IF;
+    IF lower(Field) NOT IN ('ho_ten', 'ma_sv', 'sbd', 'nganh_tuyen_sinh', 'ten_nganh', 'id_gioi_tinh', 'dang_ky_hoc', 'tong_diem')
+       OR lower(Opera) NOT IN ('=', '<>', '>', '>=', '<', '<=', 'like') THEN
+        RAISE EXCEPTION 'Không tìm được theo điều kiện: % %', Field, Opera;
+    END IF;
+    IF lower(Opera) = 'like' THEN
+        RETURN format(' AND s.%I::text ILIKE ''%%'' || $%s || ''%%''', lower(Field), n);
+    ELSIF lower(Field) IN ('nganh_tuyen_sinh', 'id_gioi_tinh', 'dang_ky_hoc', 'tong_diem') THEN
+        RETURN format(' AND s.%I %s $%s::numeric', lower(Field), Opera, n);
+    END IF;
+    RETURN format(' AND s.%I %s $%s', lower(Field), Opera, n);
+END $$ LANGUAGE plpgsql IMMUTABLE;
+
+-- The admitted students of the year (all years: null) who are in no class yet, under the two
+-- conditions, by given name; ID_lop and Ten_lop empty for the class each is dealt to.
+CREATE OR REPLACE FUNCTION STU_PhanLop_DanhSach(Nam_nhap_hoc int, Field1 varchar, Opera1 varchar, Value1 varchar,
+    Field2 varchar, Opera2 varchar, Value2 varchar)
+RETURNS TABLE(Chon int, ID_sv int, Ma_sv varchar, Ho_ten varchar, Ngay_sinh timestamp, ID_gioi_tinh int, SBD varchar,
+    Tong_diem numeric, Ten_he varchar, Nganh_tuyen_sinh int, Ten_nganh varchar, Dang_ky_hoc smallint,
+    ID_lop int, Ten_lop varchar) AS $$
+BEGIN
+    RETURN QUERY EXECUTE
+        'SELECT * FROM (SELECT 0 AS Chon, hs.ID_sv, hs.Ma_sv, hs.Ho_ten, hs.Ngay_sinh, hs.ID_gioi_tinh, hs.SBD, hs.Tong_diem,
+                h.Ten_he, hs.Nganh_tuyen_sinh, n.Ten_nganh, hs.Dang_ky_hoc, NULL::int AS ID_lop, NULL::varchar AS Ten_lop
+            FROM STU_HoSoSinhVien hs
+            LEFT JOIN STU_He h ON h.ID_he = hs.ID_he
+            LEFT JOIN STU_Nganh_TN n ON n.ID_nganh_tn = hs.Nganh_tuyen_sinh
+            WHERE ($1 IS NULL OR hs.Nam_nhap_hoc = $1)
+              AND NOT EXISTS (SELECT 1 FROM STU_DanhSach ds WHERE ds.ID_sv = hs.ID_sv)) s WHERE true'
+        || STU_PhanLop_DieuKien(Field1, Opera1, 2) || STU_PhanLop_DieuKien(Field2, Opera2, 3)
+        || ' ORDER BY regexp_replace(s.Ho_ten, ''^.* '', ''''), s.Ho_ten'
+        USING Nam_nhap_hoc, Value1, Value2;
+END $$ LANGUAGE plpgsql;
+
+-- Puts the student into the class.
+CREATE OR REPLACE FUNCTION STU_DanhSach_Insert(ID_sv int, ID_lop int, Active smallint, Mat_khau varchar)
+RETURNS void AS $$
+    INSERT INTO STU_DanhSach (ID_sv, ID_lop, Active, Mat_khau) VALUES ($1, $2, $3, $4);
+$$ LANGUAGE sql;
+
+-- Deletes the student's record and places in class lists.
+CREATE OR REPLACE FUNCTION STU_HoSoSinhVien_Delete(ID_sv int)
+RETURNS void AS $$
+    DELETE FROM STU_DanhSach WHERE STU_DanhSach.ID_sv = $1;
+    DELETE FROM STU_HoSoSinhVien WHERE STU_HoSoSinhVien.ID_sv = $1;
+$$ LANGUAGE sql;
+
+-- A new class, studying (lorlaVia_Lop).
+CREATE OR REPLACE FUNCTION STU_Lop_Insert(Ten_lop varchar, ID_he int, ID_khoa int, ID_chuyen_nganh int, Khoa_hoc int,
+    Nien_khoa varchar)
+RETURNS int AS $$
+    INSERT INTO STU_Lop (Ten_lop, ID_he, ID_khoa, ID_chuyen_nganh, Khoa_hoc, Nien_khoa, Ra_truong)
+    VALUES ($1, $2, $3, $4, $5, $6, 0) RETURNING ID_lop;
+$$ LANGUAGE sql;
+
+-- Records: ID cards (CCCD), student cards, military service, alumni, admission documents.
+
+-- The given name: the last word of a full name (ordering students the Vietnamese way).
+CREATE OR REPLACE FUNCTION getName(Ho_ten varchar)
+RETURNS varchar AS $$
+    SELECT regexp_replace(trim(coalesce($1, '')), '^.* ', '');
+$$ LANGUAGE sql IMMUTABLE;
+
+CREATE OR REPLACE FUNCTION STU_QuanLyCCCD_Insert(Ho_ten varchar, So_Cccd varchar, Ngay_cap timestamp,
+    Image_MatTruoc varchar, Image_MatSau varchar)
+RETURNS int AS $$
+    INSERT INTO STU_QuanLyCCCD (Ho_ten, So_Cccd, Ngay_cap, Image_MatTruoc, Image_MatSau)
+    VALUES ($1, $2, $3, $4, $5) RETURNING ID_cccd;
+$$ LANGUAGE sql;
+
+-- The ID-card data of the students of the listed classes (or of the one student, Sinh_vien > 0).
+CREATE OR REPLACE FUNCTION STU_CccdSv_Load(ID_lops varchar, Sinh_vien int)
+RETURNS TABLE(Chon boolean, ID_sv int, Ma_sv varchar, Ho_ten varchar, Ngay_sinh timestamp, Ten_lop varchar,
+    CMND varchar, Ngay_cap timestamp, Noi_cap varchar, ImageAnhCMND varchar, ImageAnhCMNDMatSau varchar) AS $$
+    SELECT false, hs.ID_sv, hs.Ma_sv, hs.Ho_ten, hs.Ngay_sinh, l.Ten_lop, hs.CMND, hs.Ngay_cap, hs.Noi_cap,
+           hs.ImageAnhCMND, hs.ImageAnhCMNDMatSau
+    FROM STU_DanhSach ds
+    JOIN STU_HoSoSinhVien hs ON hs.ID_sv = ds.ID_sv
+    JOIN STU_Lop l ON l.ID_lop = ds.ID_lop
+    WHERE ds.ID_lop = ANY (STU_ID_List($1)) AND ($2 <= 0 OR ds.ID_sv = $2)
+    ORDER BY l.Ten_lop, getName(hs.Ho_ten), hs.Ho_ten;
+$$ LANGUAGE sql;
+
+-- Clears a student's ID-card number (Anh = 0) or its pictures (Anh = 1).
+CREATE OR REPLACE FUNCTION STU_CccdSv_Delete(ID_sv int, Anh int)
+RETURNS int AS $$
+    WITH u AS (
+        UPDATE STU_HoSoSinhVien hs
+        SET CMND = CASE WHEN $2 = 0 THEN NULL ELSE hs.CMND END,
+            Ngay_cap = CASE WHEN $2 = 0 THEN NULL ELSE hs.Ngay_cap END,
+            Noi_cap = CASE WHEN $2 = 0 THEN NULL ELSE hs.Noi_cap END,
+            ImageAnhCMND = CASE WHEN $2 = 1 THEN NULL ELSE hs.ImageAnhCMND END,
+            ImageAnhCMNDMatSau = CASE WHEN $2 = 1 THEN NULL ELSE hs.ImageAnhCMNDMatSau END
+        WHERE hs.ID_sv = $1 RETURNING 1)
+    SELECT count(*)::int FROM u;
+$$ LANGUAGE sql;
+
+-- The students studying in the listed classes with their card: ID_the_sv 0 for none.
+CREATE OR REPLACE FUNCTION STU_TheSinhVien_Load(ID_lops varchar)
+RETURNS TABLE(ID_the_sv int, Xin_cap_lai boolean, ID_sv int, Ma_sv varchar, Ho_ten varchar, Ngay_sinh timestamp,
+    Gioi_tinh varchar, Ten_lop varchar, Ngay_cap_the_sv timestamp) AS $$
+    SELECT coalesce(t.ID_the_sv, 0), coalesce(t.Xin_cap_lai, 0) <> 0, hs.ID_sv, hs.Ma_sv, hs.Ho_ten, hs.Ngay_sinh,
+           gt.Gioi_tinh, l.Ten_lop, t.Ngay_cap_the_sv
+    FROM STU_DanhSach ds
+    JOIN STU_HoSoSinhVien hs ON hs.ID_sv = ds.ID_sv
+    JOIN STU_Lop l ON l.ID_lop = ds.ID_lop
+    LEFT JOIN STU_GioiTinh gt ON gt.ID_gioi_tinh = hs.ID_gioi_tinh
+    LEFT JOIN STU_TheSinhVien t ON t.ID_sv = ds.ID_sv
+    WHERE ds.ID_lop = ANY (STU_ID_List($1)) AND ds.Trang_thai = 0
+    ORDER BY l.Ten_lop, getName(hs.Ho_ten), hs.Ho_ten;
+$$ LANGUAGE sql;
+
+-- Issues a card to the student (a new one, dated today, in place of one asked for again).
+CREATE OR REPLACE FUNCTION STU_TheSinhVien_Insert(ID_sv int)
+RETURNS int AS $$
+    DELETE FROM STU_TheSinhVien t WHERE t.ID_sv = $1;
+    INSERT INTO STU_TheSinhVien (ID_sv) VALUES ($1) RETURNING ID_the_sv;
+$$ LANGUAGE sql;
+
+CREATE OR REPLACE FUNCTION STU_TheSinhVien_XinCapLai(ID_the_sv int)
+RETURNS int AS $$
+    WITH u AS (UPDATE STU_TheSinhVien t SET Xin_cap_lai = 1 WHERE t.ID_the_sv = $1 RETURNING 1)
+    SELECT count(*)::int FROM u;
+$$ LANGUAGE sql;
+
+CREATE OR REPLACE FUNCTION STU_TheSinhVien_Delete(ID_the_svs varchar)
+RETURNS int AS $$
+    WITH d AS (DELETE FROM STU_TheSinhVien t WHERE t.ID_the_sv = ANY (STU_ID_List($1)) RETURNING 1)
+    SELECT count(*)::int FROM d;
+$$ LANGUAGE sql;
+
+-- The alumni: the students who graduated or whose class left school (Id_sv, ID_ds 0), then those
+-- added by hand or imported (ID_ds, Id_sv 0).
+CREATE OR REPLACE FUNCTION STU_DanhSachCuuSinhVien_Load()
+RETURNS TABLE(Chon boolean, Ho_ten varchar, Ngay_sinh timestamp, Dienthoai_canhan varchar, Email varchar,
+    Khoa_hoc varchar, Chuyen_nganh varchar, Co_quan_cong_tac varchar, Dia_chi_co_quan varchar,
+    Chuc_vu_can_bo varchar, Ghi_chu varchar, Id_sv int, ID_ds int) AS $$
+    SELECT * FROM (
+        SELECT DISTINCT ON (hs.ID_sv) false, hs.Ho_ten, hs.Ngay_sinh, hs.DienThoai_CaNhan, hs.Email,
+               l.Khoa_hoc::varchar, cn.Chuyen_nganh, hs.Co_quan_cong_tac, hs.Dia_chi_co_quan, hs.Chuc_vu_can_bo,
+               ''::varchar, hs.ID_sv, 0
+        FROM STU_DanhSach ds
+        JOIN STU_HoSoSinhVien hs ON hs.ID_sv = ds.ID_sv
+        JOIN STU_Lop l ON l.ID_lop = ds.ID_lop
+        LEFT JOIN STU_ChuyenNganh cn ON cn.ID_chuyen_nganh = l.ID_chuyen_nganh
+        WHERE ds.Da_tot_nghiep <> 0 OR l.Ra_truong <> 0
+        ORDER BY hs.ID_sv, l.Khoa_hoc DESC) sv
+    UNION ALL
+    SELECT false, c.Ho_ten, c.Ngay_sinh, c.SDT, c.Email, c.Khoa_hoc, c.Chuyen_nganh, c.Don_vi_cong_tac,
+           c.Dia_chi_cong_tac, c.Chuc_vu_cong_tac, c.Ghi_chu, 0, c.ID_ds
+    FROM STU_DanhSachCuuSinhVien c;
+$$ LANGUAGE sql;
+
+CREATE OR REPLACE FUNCTION STU_DanhSachCuuSinhVien_Save(ID_ds int, Ho_ten varchar, Ngay_sinh timestamp, SDT varchar,
+    Email varchar, Khoa_hoc varchar, Chuyen_nganh varchar, Don_vi_cong_tac varchar, Dia_chi_cong_tac varchar,
+    Chuc_vu_cong_tac varchar, Ghi_chu varchar)
+RETURNS int AS $$
+    -- ID_ds 0 adds an alumnus; another updates that one. Gives the number of rows written.
+    WITH i AS (
+        INSERT INTO STU_DanhSachCuuSinhVien (Ho_ten, Ngay_sinh, SDT, Email, Khoa_hoc, Chuyen_nganh, Don_vi_cong_tac,
+            Dia_chi_cong_tac, Chuc_vu_cong_tac, Ghi_chu)
+        SELECT $2, $3, $4, $5, $6, $7, $8, $9, $10, $11 WHERE $1 = 0 RETURNING 1),
+    u AS (
+        UPDATE STU_DanhSachCuuSinhVien c SET Ho_ten = $2, Ngay_sinh = $3, SDT = $4, Email = $5, Khoa_hoc = $6,
+            Chuyen_nganh = $7, Don_vi_cong_tac = $8, Dia_chi_cong_tac = $9, Chuc_vu_cong_tac = $10, Ghi_chu = $11
+        WHERE $1 <> 0 AND c.ID_ds = $1 RETURNING 1)
+    SELECT ((SELECT count(*) FROM i) + (SELECT count(*) FROM u))::int;
+$$ LANGUAGE sql;
+
+CREATE OR REPLACE FUNCTION STU_DanhSachCuuSinhVien_Delete(ID_ds int)
+RETURNS void AS $$
+    DELETE FROM STU_DanhSachCuuSinhVien c WHERE c.ID_ds = $1;
+$$ LANGUAGE sql;
+
+-- The documents (Phai_nop as true/false).
+CREATE OR REPLACE FUNCTION dmGiayTo_Load()
+RETURNS TABLE(ID_giay_to int, Ma_giay_to varchar, Ten_giay_to varchar, Phai_nop boolean) AS $$
+    SELECT g.ID_giay_to, g.Ma_giay_to, g.Ten_giay_to, g.Phai_nop <> 0 FROM dmGiayTo g ORDER BY g.Ten_giay_to;
+$$ LANGUAGE sql;
+
+-- ID_giay_to 0 adds a document; another updates that one; Xoa = 1 deletes it.
+CREATE OR REPLACE FUNCTION dmGiayTo_Save(ID_giay_to int, Ma_giay_to varchar, Ten_giay_to varchar, Phai_nop int, Xoa int)
+RETURNS void AS $$
+    INSERT INTO dmGiayTo (Ma_giay_to, Ten_giay_to, Phai_nop) SELECT $2, $3, $4 WHERE $1 = 0;
+    UPDATE dmGiayTo g SET Ma_giay_to = $2, Ten_giay_to = $3, Phai_nop = $4 WHERE $1 <> 0 AND $5 = 0 AND g.ID_giay_to = $1;
+    DELETE FROM dmGiayTo g WHERE $5 = 1 AND g.ID_giay_to = $1;
+$$ LANGUAGE sql;
+
+CREATE OR REPLACE FUNCTION dmGiayTo_NamHe_Load(Nam_nhap_hoc int, ID_he int, ID_doi_tuong_ts int)
+RETURNS TABLE(ID_giay_to int) AS $$
+    SELECT n.ID_giay_to FROM dmGiayTo_NamHe n
+    WHERE n.Nam_nhap_hoc = $1 AND n.ID_he = $2 AND n.ID_doi_tuong_ts = $3 ORDER BY n.ID_giay_to;
+$$ LANGUAGE sql;
+
+-- Asks (Xoa = 0) or no longer asks (Xoa = 1) the document of the intake year, programme and group.
+CREATE OR REPLACE FUNCTION dmGiayTo_NamHe_Save(ID_giay_to int, Nam_nhap_hoc int, ID_he int, ID_doi_tuong_ts int, Xoa int)
+RETURNS void AS $$
+    INSERT INTO dmGiayTo_NamHe (ID_giay_to, Nam_nhap_hoc, ID_he, ID_doi_tuong_ts) SELECT $1, $2, $3, $4 WHERE $5 = 0
+    ON CONFLICT DO NOTHING;
+    DELETE FROM dmGiayTo_NamHe n WHERE $5 = 1 AND n.ID_giay_to = $1 AND n.Nam_nhap_hoc = $2 AND n.ID_he = $3
+        AND n.ID_doi_tuong_ts = $4;
+$$ LANGUAGE sql;
+
+-- Exams, courses and rooms.
+
+-- The classes of the credit courses of a period (MonTinChi_Bussines), under the systems and
+-- faculties that may register: all (Tat_ca = 1), or those of the department's subjects
+-- (Loc_ID_bm) or open to the faculty (Loc_ID_khoa); only the courses listed in ID_mon_tcs unless empty.
+CREATE OR REPLACE FUNCTION PLAN_MonTinChi_DanhSachLop(Ky_dang_ky int, Tat_ca int, Loc_ID_bm int, Loc_ID_khoa int, ID_mon_tcs varchar)
+RETURNS TABLE(ID_he int, Ten_he varchar, ID_khoa int, Ten_khoa varchar, ID_mon_tc int, Ky_hieu_lop_tc varchar,
+    ID_mon int, Ten_mon varchar, So_tin_chi int, ID_lop_tc int, Ten_lop_tc varchar, Ten_phong varchar) AS $$
+    SELECT pv.ID_he, h.Ten_he, pv.ID_khoa, k.Ten_khoa, m.ID_mon_tc, m.Ky_hieu_lop_tc, m.ID_mon, mh.Ten_mon,
+           m.So_tin_chi, l.ID_lop_tc, l.Ten_lop_tc, l.Ten_phong
+    FROM PLAN_MonTinChi_TC m
+    JOIN dmMonHoc mh ON mh.ID_mon = m.ID_mon
+    JOIN PLAN_PhamViDangKy_TC pv ON pv.ID_mon_tc = m.ID_mon_tc
+    JOIN PLAN_LopTinChi_TC l ON l.ID_mon_tc = m.ID_mon_tc
+    LEFT JOIN STU_He h ON h.ID_he = pv.ID_he
+    LEFT JOIN STU_Khoa k ON k.ID_khoa = pv.ID_khoa
+    WHERE m.Ky_dang_ky = $1
+      AND ($2 = 1 OR mh.ID_bm = $3 OR pv.ID_khoa = $4)
+      AND (coalesce(trim($5), '') = '' OR m.ID_mon_tc = ANY (STU_ID_List($5)))
+    ORDER BY pv.ID_he, pv.ID_khoa, m.Ky_hieu_lop_tc, l.ID_lop_tc;
+$$ LANGUAGE sql;
+
+-- Admissions: applications (TUYENSINH_BLL), the admission call list (GoiNhapHoc_New_Bussines),
+-- registrations by trade (GoiNhapHoc_Bussines), enrolment receipts (BienLaiThu_Bussines).
+
+-- Saves an application: a new one (ID_sv 0) is added and its code taken for its year; else the
+-- application is updated. Gives the application's ID_sv.
+CREATE OR REPLACE FUNCTION STU_HoSoSinhVienTemp_Luu(ID_sv int, Ma_ho_so varchar, Ho_ten varchar, Ngay_sinh timestamp,
+    Nam_sinh int, ID_gioi_tinh int, ID_quoc_tich int, ID_dan_toc int, ID_tinh_ns int, ID_tinh_tt int, ID_huyen_tt int,
+    Xa_phuong_tt varchar, Thon_xom varchar, So_nha varchar, Dia_chi_tt varchar, CMND varchar, Noi_cap varchar,
+    Ngay_cap timestamp, Dienthoai_canhan varchar, Email varchar, Ho_ten_cha varchar, Dia_chi_bao_tin varchar,
+    Dienthoai_canhan_cha varchar, Dien_thoai_NR varchar, ID_he int, Khoa int, Nganh_tuyen_sinh int, ID_chuyen_nganh int,
+    Ngoai_ngu_ts varchar, Tong_diem numeric, Nam_nhap_hoc int, Nguon_du_lieu int, UserName_tiep_nhan varchar,
+    UserID_tiep_nhan int, Ngay_dang_ky timestamp, Ghi_chu varchar, Da_nhap_truong smallint, Dang_ky_hoc smallint,
+    So_bang varchar, ID_nganh_tn int, ID_truong_tn int, ID_khu_vuc_tn int, ID_loai_bang int, Trinh_do_TN int,
+    ID_doi_tuong_ts int, Tot_nghiep_nn smallint, ID_he_tn int, Buoi_hoc varchar, Chuc_vu varchar,
+    Hinh_thuc_nop_tien varchar, So_tien int)
+RETURNS int AS $$
+#variable_conflict use_variable
+DECLARE id int := ID_sv;
+BEGIN
+    IF coalesce(id, 0) > 0 THEN
+        UPDATE STU_HoSoSinhVienTemp t SET Ma_ho_so = Ma_ho_so, Ho_ten = Ho_ten, Ngay_sinh = Ngay_sinh, Nam_sinh = Nam_sinh,
+            ID_gioi_tinh = ID_gioi_tinh, ID_quoc_tich = ID_quoc_tich, ID_dan_toc = ID_dan_toc, ID_tinh_ns = ID_tinh_ns,
+            ID_tinh_tt = ID_tinh_tt, ID_huyen_tt = ID_huyen_tt, Xa_phuong_tt = Xa_phuong_tt, Thon_xom = Thon_xom,
+            So_nha = So_nha, Dia_chi_tt = Dia_chi_tt, CMND = CMND, Noi_cap = Noi_cap, Ngay_cap = Ngay_cap,
+            Dienthoai_canhan = Dienthoai_canhan, Email = Email, Ho_ten_cha = Ho_ten_cha, Dia_chi_bao_tin = Dia_chi_bao_tin,
+            Dienthoai_canhan_cha = Dienthoai_canhan_cha, Dien_thoai_NR = Dien_thoai_NR, ID_he = ID_he, Khoa = Khoa,
+            Nganh_tuyen_sinh = Nganh_tuyen_sinh, ID_chuyen_nganh = ID_chuyen_nganh, Ngoai_ngu_ts = Ngoai_ngu_ts,
+            Tong_diem = Tong_diem, Nam_nhap_hoc = Nam_nhap_hoc, Nguon_du_lieu = Nguon_du_lieu,
+            UserName_tiep_nhan = UserName_tiep_nhan, UserID_tiep_nhan = UserID_tiep_nhan, Ngay_dang_ky = Ngay_dang_ky,
+            Ghi_chu = Ghi_chu, Da_nhap_truong = Da_nhap_truong, Dang_ky_hoc = Dang_ky_hoc, So_bang = So_bang,
+            ID_nganh_tn = ID_nganh_tn, ID_truong_tn = ID_truong_tn, ID_khu_vuc_tn = ID_khu_vuc_tn,
+            ID_loai_bang = ID_loai_bang, Trinh_do_TN = Trinh_do_TN, ID_doi_tuong_ts = ID_doi_tuong_ts,
+            Tot_nghiep_nn = Tot_nghiep_nn, ID_he_tn = ID_he_tn, Buoi_hoc = Buoi_hoc, Chuc_vu = Chuc_vu,
+            Hinh_thuc_nop_tien = Hinh_thuc_nop_tien, So_tien = So_tien
+        WHERE t.ID_sv = id;
+    ELSE
+        INSERT INTO STU_HoSoSinhVienTemp (Ma_ho_so, Ho_ten, Ngay_sinh, Nam_sinh, ID_gioi_tinh, ID_quoc_tich, ID_dan_toc,
+            ID_tinh_ns, ID_tinh_tt, ID_huyen_tt, Xa_phuong_tt, Thon_xom, So_nha, Dia_chi_tt, CMND, Noi_cap, Ngay_cap,
+            Dienthoai_canhan, Email, Ho_ten_cha, Dia_chi_bao_tin, Dienthoai_canhan_cha, Dien_thoai_NR, ID_he, Khoa,
+            Nganh_tuyen_sinh, ID_chuyen_nganh, Ngoai_ngu_ts, Tong_diem, Nam_nhap_hoc, Nguon_du_lieu, UserName_tiep_nhan,
+            UserID_tiep_nhan, Ngay_dang_ky, Ghi_chu, Da_nhap_truong, Dang_ky_hoc, So_bang, ID_nganh_tn, ID_truong_tn,
+            ID_khu_vuc_tn, ID_loai_bang, Trinh_do_TN, ID_doi_tuong_ts, Tot_nghiep_nn, ID_he_tn, Buoi_hoc, Chuc_vu,
+            Hinh_thuc_nop_tien, So_tien)
+        VALUES (Ma_ho_so, Ho_ten, Ngay_sinh, Nam_sinh, ID_gioi_tinh, ID_quoc_tich, ID_dan_toc, ID_tinh_ns, ID_tinh_tt,
+            ID_huyen_tt, Xa_phuong_tt, Thon_xom, So_nha, Dia_chi_tt, CMND, Noi_cap, Ngay_cap, Dienthoai_canhan, Email,
+            Ho_ten_cha, Dia_chi_bao_tin, Dienthoai_canhan_cha, Dien_thoai_NR, ID_he, Khoa, Nganh_tuyen_sinh, ID_chuyen_nganh,
+            Ngoai_ngu_ts, Tong_diem, Nam_nhap_hoc, Nguon_du_lieu, UserName_tiep_nhan, UserID_tiep_nhan, Ngay_dang_ky,
+            Ghi_chu, Da_nhap_truong, Dang_ky_hoc, So_bang, ID_nganh_tn, ID_truong_tn, ID_khu_vuc_tn, ID_loai_bang,
+            Trinh_do_TN, ID_doi_tuong_ts, Tot_nghiep_nn, ID_he_tn, Buoi_hoc, Chuc_vu, Hinh_thuc_nop_tien, So_tien)
+        RETURNING STU_HoSoSinhVienTemp.ID_sv INTO id;
+        INSERT INTO STU_MaHoSo (Ma_ho_so, Nam_nhap_hoc) VALUES (Ma_ho_so, Nam_nhap_hoc) ON CONFLICT DO NOTHING;
+    END IF;
+    RETURN id;
+END
+$$ LANGUAGE plpgsql;
+
+-- One application, all its columns.
+CREATE OR REPLACE FUNCTION STU_HoSoSinhVienTemp_Load(ID_sv int)
+RETURNS SETOF STU_HoSoSinhVienTemp AS $$
+    SELECT * FROM STU_HoSoSinhVienTemp t WHERE t.ID_sv = $1;
+$$ LANGUAGE sql;
+
+-- 1 when the code is free in that year, else 0.
+CREATE OR REPLACE FUNCTION STU_MaHoSo_Check(Ma_ho_so varchar, Nam_nhap_hoc int)
+RETURNS int AS $$
+    SELECT CASE WHEN EXISTS (SELECT 1 FROM STU_MaHoSo m WHERE m.Ma_ho_so = $1 AND m.Nam_nhap_hoc = $2) THEN 0 ELSE 1 END;
+$$ LANGUAGE sql;
+
+-- The highest number among the codes taken in that year (Ma_HS; NULL when none). The code is
+-- "00" and a counter for the whole year, so the trade asked about does not narrow it.
+CREATE OR REPLACE FUNCTION STU_MaHoSo_Max(Nam_nhap_hoc int, ID_nganh varchar)
+RETURNS TABLE(Ma_HS int) AS $$
+    SELECT max(nullif(regexp_replace(m.Ma_ho_so, '[^0-9]', '', 'g'), '')::int) FROM STU_MaHoSo m WHERE m.Nam_nhap_hoc = $1;
+$$ LANGUAGE sql;
+
+CREATE OR REPLACE FUNCTION STU_HoSoSinhVienTemp_Delete(ID_sv int)
+RETURNS void AS $$
+    DELETE FROM STU_HoSoSinhVienTemp t WHERE t.ID_sv = $1;
+$$ LANGUAGE sql;
+
+-- Gives the code back in each year where no application holds it any more.
+CREATE OR REPLACE FUNCTION STU_MaHoSo_Delete(Ma_ho_so varchar)
+RETURNS void AS $$
+    DELETE FROM STU_MaHoSo m WHERE m.Ma_ho_so = $1
+       AND NOT EXISTS (SELECT 1 FROM STU_HoSoSinhVienTemp t WHERE t.Ma_ho_so = m.Ma_ho_so AND t.Nam_nhap_hoc = m.Nam_nhap_hoc);
+$$ LANGUAGE sql;
+
+-- The applications of a year of intake with the names of what their IDs point at (Ten_truong,
+-- Ten_he, Ten_nganh: where the applicant graduated).
+CREATE OR REPLACE FUNCTION STU_HoSoTuyenSinh_DanhSach(Nam_nhap_hoc int)
+RETURNS TABLE(ID_sv int, Ma_ho_so varchar, Ho_ten varchar, Ngay_sinh timestamp, Gioi_tinh varchar, Dia_chi_tt varchar,
+    Noi_sinh varchar, Ma_kv varchar, Tong_diem numeric, ID_chuyen_nganh int, Chuyen_nganh varchar, Ten_khoa varchar,
+    Ten_dt varchar, Dan_toc varchar, Ten_truong varchar, Ten_he varchar, Ten_nganh varchar, Ngoai_ngu_ts varchar,
+    Ngoai_ngu varchar, Ghi_chu varchar) AS $$
+    SELECT t.ID_sv, t.Ma_ho_so, t.Ho_ten, t.Ngay_sinh, gt.Gioi_tinh, t.Dia_chi_tt, ns.Ten_tinh, kv.Ma_kv, t.Tong_diem,
+           t.ID_chuyen_nganh, cn.Chuyen_nganh, k.Ten_khoa, dt.Ten_dt, d.Dan_toc, tr.Ten_truong, h.Ten_he, n.Ten_nganh,
+           t.Ngoai_ngu_ts, t.Ngoai_ngu_ts, t.Ghi_chu
+    FROM STU_HoSoSinhVienTemp t
+    LEFT JOIN STU_GioiTinh gt ON gt.ID_gioi_tinh = t.ID_gioi_tinh
+    LEFT JOIN STU_Tinh ns ON ns.ID_tinh = t.ID_tinh_ns
+    LEFT JOIN STU_khuvuc kv ON kv.ID_kv = t.ID_khu_vuc_tn
+    LEFT JOIN STU_ChuyenNganh cn ON cn.ID_chuyen_nganh = t.ID_chuyen_nganh
+    LEFT JOIN STU_Khoa k ON k.ID_khoa = t.Khoa
+    LEFT JOIN STU_DoiTuong dt ON dt.ID_dt = t.ID_doi_tuong_ts
+    LEFT JOIN STU_DanToc d ON d.ID_dan_toc = t.ID_dan_toc
+    LEFT JOIN STU_TruongDH tr ON tr.ID_truong = t.ID_truong_tn
+    LEFT JOIN STU_he_TN h ON h.ID_he_tn = t.ID_he_tn
+    LEFT JOIN STU_Nganh_TN n ON n.ID_nganh_tn = t.ID_nganh_tn
+    WHERE t.Nam_nhap_hoc = $1
+    ORDER BY t.Ma_ho_so;
+$$ LANGUAGE sql;
+
+-- The applicants of a year of intake called to enrol (frmGoiNhapHoc_New), Nganh_tuyen_sinh by
+-- the trade's name.
+CREATE OR REPLACE FUNCTION STU_GoiNhapHoc_DanhSach(Nam_nhap_hoc int)
+RETURNS TABLE(Chon boolean, Ma_ho_so varchar, Ho_ten varchar, Id_gioi_tinh int, Gioi_tinh varchar, Ngay_sinh timestamp,
+    Id_tinh int, Ten_tinh varchar, ID_he int, Ten_he varchar, Nganh_tuyen_sinh varchar, Dienthoai_canhan varchar,
+    Tong_diem numeric, Ten_dt varchar, Nam_nhap_hoc int, So_tien int, Da_nhap_truong boolean, UserName_tiep_nhan varchar) AS $$
+    SELECT false, t.Ma_ho_so, t.Ho_ten, t.ID_gioi_tinh, gt.Gioi_tinh, t.Ngay_sinh, t.ID_tinh_tt, tt.Ten_tinh, t.ID_he, h.Ten_he,
+           n.Ten_nganh, t.Dienthoai_canhan, t.Tong_diem, dt.Ten_dt, t.Nam_nhap_hoc, t.So_tien, t.Da_nhap_truong <> 0,
+           t.UserName_tiep_nhan
+    FROM STU_HoSoSinhVienTemp t
+    LEFT JOIN STU_GioiTinh gt ON gt.ID_gioi_tinh = t.ID_gioi_tinh
+    LEFT JOIN STU_Tinh tt ON tt.ID_tinh = t.ID_tinh_tt
+    LEFT JOIN STU_He h ON h.ID_he = t.ID_he
+    LEFT JOIN STU_Nganh_TN n ON n.ID_nganh_tn = t.Nganh_tuyen_sinh
+    LEFT JOIN STU_DoiTuong dt ON dt.ID_dt = t.ID_doi_tuong_ts
+    WHERE t.Nam_nhap_hoc = $1
+    ORDER BY t.Ma_ho_so;
+$$ LANGUAGE sql;
+
+-- By trade: the applications of a year of intake registered between the two dates (open ends
+-- when NULL, bounds excluded) and how many of them have enrolled.
+CREATE OR REPLACE FUNCTION STU_TK_SinhVienDangKy_TheoNganh(Nam_nhap_hoc int, Tu_ngay timestamp, Den_ngay timestamp)
+RETURNS TABLE(Ten_nganh varchar, So_dang_ky bigint, So_nhap_hoc bigint) AS $$
+    SELECT coalesce(n.Ten_nganh, ''), count(*), count(*) FILTER (WHERE t.Da_nhap_truong <> 0)
+    FROM STU_HoSoSinhVienTemp t
+    LEFT JOIN STU_Nganh_TN n ON n.ID_nganh_tn = t.Nganh_tuyen_sinh
+    WHERE t.Nam_nhap_hoc = $1 AND ($2 IS NULL OR t.Ngay_dang_ky > $2) AND ($3 IS NULL OR t.Ngay_dang_ky < $3)
+    GROUP BY n.Ten_nganh ORDER BY 1;
+$$ LANGUAGE sql;
+
+-- The lines of one fee on the receipts of a term (uncancelled receipts), with the student and
+-- the major of the student's class.
+CREATE OR REPLACE FUNCTION ACC_BienLaiThu_TongHop_KhoanThu(Hoc_ky int, Nam_hoc varchar, ID_thu_chi int)
+RETURNS TABLE(Ma_sv varchar, Ho_ten varchar, Ngay_sinh timestamp, Ten_nganh varchar, Ten_thu_chi varchar, So_phieu varchar,
+    So_tien int, Ngay_thu timestamp, Nguoi_thu varchar) AS $$
+    SELECT hs.Ma_sv, hs.Ho_ten, hs.Ngay_sinh,
+           (SELECT n.Ten_nganh FROM STU_DanhSach ds JOIN STU_Lop l ON l.ID_lop = ds.ID_lop
+              JOIN STU_ChuyenNganh cn ON cn.ID_chuyen_nganh = l.ID_chuyen_nganh JOIN STU_Nganh n ON n.ID_nganh = cn.ID_nganh
+            WHERE ds.ID_sv = hs.ID_sv ORDER BY l.Khoa_hoc DESC LIMIT 1),
+           lt.Ten_thu_chi, b.So_phieu, c.So_tien_thu, b.Ngay_thu, b.Nguoi_thu
+    FROM ACC_BienLaiThu b
+    JOIN ACC_BienLaiThuChiTiet c ON c.ID_bien_lai = b.ID_bien_lai
+    JOIN ACC_LoaiThuChi lt ON lt.ID_thu_chi = c.ID_thu_chi
+    JOIN STU_HoSoSinhVien hs ON hs.ID_sv = b.ID_sv
+    WHERE b.Hoc_ky = $1 AND b.Nam_hoc = $2 AND c.ID_thu_chi = $3 AND b.Huy_phieu = 0
+    ORDER BY b.Ngay_thu, b.So_phieu;
+$$ LANGUAGE sql;
+
+-- The receipts of a term, cancelled ones too, each with its student (Tong_tien_thu is left for
+-- the caller to fill).
+CREATE OR REPLACE FUNCTION ACC_BienLaiThu_DanhSachSV(Hoc_ky int, Nam_hoc varchar)
+RETURNS TABLE(ID_bien_lai int, So_phieu varchar, ID_sv int, Ma_sv varchar, Ho_ten varchar, Ngay_thu timestamp,
+    Nguoi_thu varchar, Huy_phieu smallint, Tong_tien_thu int) AS $$
+    SELECT b.ID_bien_lai, b.So_phieu, b.ID_sv, hs.Ma_sv, hs.Ho_ten, b.Ngay_thu, b.Nguoi_thu, b.Huy_phieu, NULL::int
+    FROM ACC_BienLaiThu b JOIN STU_HoSoSinhVien hs ON hs.ID_sv = b.ID_sv
+    WHERE b.Hoc_ky = $1 AND b.Nam_hoc = $2
+    ORDER BY b.Ngay_thu, b.So_phieu;
+$$ LANGUAGE sql;
+
+-- The fees that appear on the receipts of a term.
+CREATE OR REPLACE FUNCTION ACC_BienLaiThu_DanhSach_KhoanThu(Hoc_ky int, Nam_hoc varchar)
+RETURNS TABLE(ID_thu_chi int, Ten_thu_chi varchar) AS $$
+    SELECT DISTINCT lt.ID_thu_chi, lt.Ten_thu_chi
+    FROM ACC_BienLaiThu b JOIN ACC_BienLaiThuChiTiet c ON c.ID_bien_lai = b.ID_bien_lai
+    JOIN ACC_LoaiThuChi lt ON lt.ID_thu_chi = c.ID_thu_chi
+    WHERE b.Hoc_ky = $1 AND b.Nam_hoc = $2
+    ORDER BY lt.ID_thu_chi;
+$$ LANGUAGE sql;
+
+-- Every fee line of the receipts of a term.
+CREATE OR REPLACE FUNCTION ACC_BienLaiThu_DanhSach_KhoanThuTheoSV(Hoc_ky int, Nam_hoc varchar)
+RETURNS TABLE(ID_sv int, ID_bien_lai int, ID_thu_chi int, So_tien_thu int) AS $$
+    SELECT b.ID_sv, b.ID_bien_lai, c.ID_thu_chi, c.So_tien_thu
+    FROM ACC_BienLaiThu b JOIN ACC_BienLaiThuChiTiet c ON c.ID_bien_lai = b.ID_bien_lai
+    WHERE b.Hoc_ky = $1 AND b.Nam_hoc = $2;
+$$ LANGUAGE sql;
+
+-- Scholarships, fee exemptions, allowances, fee debts and fee types.
+
+-- A scholarship decision: added (gives its ID) or changed.
+CREATE OR REPLACE FUNCTION HB_DanhSachQuyetDinh_Insert(So_qd varchar, Hoc_ky int, Nam_hoc varchar, Ngay_qd timestamp, Ghi_chu varchar, File_dinh_kem varchar)
+RETURNS int AS $$
+    INSERT INTO HB_DanhSachQuyetDinh (So_qd, Hoc_ky, Nam_hoc, Ngay_qd, Ghi_chu, File_dinh_kem)
+    VALUES ($1, $2, $3, $4, $5, $6) RETURNING ID_qd_hb;
+$$ LANGUAGE sql;
+
+CREATE OR REPLACE FUNCTION HB_DanhSachQuyetDinh_Update(ID_qd_hb int, So_qd varchar, Hoc_ky int, Nam_hoc varchar, Ngay_qd timestamp, Ghi_chu varchar, File_dinh_kem varchar)
+RETURNS void AS $$
+    UPDATE HB_DanhSachQuyetDinh q SET So_qd = $2, Hoc_ky = $3, Nam_hoc = $4, Ngay_qd = $5, Ghi_chu = $6, File_dinh_kem = $7
+    WHERE q.ID_qd_hb = $1;
+$$ LANGUAGE sql;
+
+-- A student of a decision (ESSDanhSachHocBong); false when the student is in it already.
+CREATE OR REPLACE FUNCTION HB_DanhSachQuyetDinhChiTiet_Insert(ID_qd_hb int, ID_phan_bo int, ID_sv int, ID_xep_loai_hb int,
+    ID_xep_loai_ht int, ID_xep_loai_rl int, HB_HT numeric, HB_CS numeric, TBCRL float8, TBCHT float8, TBCHT10 float8,
+    Diem_thuong float8, TBCHT_HB float8, TBCHT10_HB float8, So_tc_hoc_tap int, So_tc_tich_luy int, So_tc_hoc_lai int,
+    So_tc_thi_lai int, Khong_dat_mon_chung_chi smallint, Dat_tien_do smallint, Dat_hb int)
+RETURNS boolean AS $$
+    WITH i AS (
+        INSERT INTO HB_DanhSachQuyetDinhChiTiet (ID_qd_hb, ID_phan_bo, ID_sv, ID_xep_loai_hb, ID_xep_loai_ht, ID_xep_loai_rl,
+            HB_HT, HB_CS, TBCRL, TBCHT, TBCHT10, Diem_thuong, TBCHT_HB, TBCHT10_HB, So_tc_hoc_tap, So_tc_tich_luy,
+            So_tc_hoc_lai, So_tc_thi_lai, Khong_dat_mon_chung_chi, Dat_tien_do, Dat_hb)
+        VALUES ($1, $2, $3, $4, $5, $6, $7, $8, $9, $10, $11, $12, $13, $14, $15, $16, $17, $18, $19, $20, $21)
+        ON CONFLICT DO NOTHING RETURNING 1)
+    SELECT EXISTS (SELECT 1 FROM i);
+$$ LANGUAGE sql;
+
+-- The given students studying as new rows of a decision, with the allocation and the
+-- classification (its amount as HB_HT), and the credit-weighted average and credits of the
+-- scores imported for the allocation's term.
+CREATE OR REPLACE FUNCTION HB_SinhVien_HocBong_Load(ID_svs varchar, ID_phan_bo int, ID_xep_loai_hb int)
+RETURNS TABLE(Chon boolean, ID_sv int, Ma_sv varchar, Ho_ten varchar, Ngay_sinh timestamp, Ten_lop varchar,
+    TBCHT numeric, TBCHT10 numeric, TBCRL numeric, So_tc_tich_luy int, So_tc_hoc_tap int, So_tc_hoc_lai int,
+    So_tc_thi_lai int, HB_HT numeric, ID_phan_bo int, ID_xep_loai_hb int, HB_CS numeric, ID_xep_loai_ht int,
+    ID_xep_loai_rl int, Diem_thuong numeric, TBCHT_HB numeric, TBCHT10_HB numeric, Khong_dat_mon_chung_chi boolean,
+    Dat_tien_do boolean, Dat_hb int) AS $$
+    SELECT false, hs.ID_sv, hs.Ma_sv, hs.Ho_ten, hs.Ngay_sinh, l.Ten_lop,
+           NULL::numeric, round((sum(d.Diem * d.So_hoc_trinh) / nullif(sum(d.So_hoc_trinh), 0))::numeric, 2), NULL::numeric,
+           NULL::int, sum(d.So_hoc_trinh)::int, NULL::int, NULL::int, (SELECT p.So_tien FROM HB_PhanLoaiHocBong p WHERE p.ID_xep_loai_hb = $3),
+           $2, $3, NULL::numeric, NULL::int, NULL::int, NULL::numeric, NULL::numeric, NULL::numeric, NULL::boolean, NULL::boolean, NULL::int
+    FROM STU_HoSoSinhVien hs
+    JOIN STU_DanhSach ds ON ds.ID_sv = hs.ID_sv AND ds.Trang_thai = 0
+    JOIN STU_Lop l ON l.ID_lop = ds.ID_lop
+    LEFT JOIN (STU_QuyHocBongPhanBo pb JOIN dmQuyHocBong q ON q.ID_hb = pb.ID_hb) ON pb.ID_phan_bo = $2
+    LEFT JOIN STU_HocBong_Diem d ON d.ID_sv = hs.ID_sv AND d.Hoc_ky = q.Hoc_ky AND d.Nam_hoc = q.Nam_hoc
+    WHERE hs.ID_sv = ANY (STU_ID_List($1))
+    GROUP BY hs.ID_sv, hs.Ma_sv, hs.Ho_ten, hs.Ngay_sinh, l.Ten_lop
+    ORDER BY l.Ten_lop, hs.Ma_sv;
+$$ LANGUAGE sql;
+
+CREATE OR REPLACE FUNCTION HB_PhanBo_Load()
+RETURNS TABLE(ID_phan_bo int, Ten text) AS $$
+    SELECT pb.ID_phan_bo, lq.Loai_quy || ' HK' || q.Hoc_ky || ' ' || q.Nam_hoc || ': ' || coalesce(pb.Ten_phan_bo, '')
+    FROM STU_QuyHocBongPhanBo pb JOIN dmQuyHocBong q ON q.ID_hb = pb.ID_hb JOIN dmLoaiQuyHocBong lq ON lq.ID_quy = q.ID_quy
+    ORDER BY q.Nam_hoc DESC, q.Hoc_ky DESC, pb.ID_phan_bo;
+$$ LANGUAGE sql;
+
+CREATE OR REPLACE FUNCTION HB_XepLoai_Load()
+RETURNS TABLE(ID_xep_loai_hb int, Ten text) AS $$
+    SELECT p.ID_xep_loai_hb, p.Ten_xep_loai || ' (' || lq.Loai_quy || ' HK' || p.Hoc_ky || ' ' || p.Nam_hoc || ')'
+    FROM HB_PhanLoaiHocBong p JOIN dmLoaiQuyHocBong lq ON lq.ID_quy = p.ID_quy
+    ORDER BY p.Nam_hoc DESC, p.Hoc_ky DESC, p.ID_xep_loai_hb;
+$$ LANGUAGE sql;
+
+-- A subject score for the scholarships (replacing the student's score of that subject and term).
+CREATE OR REPLACE FUNCTION STU_HocBong_Import_Diem(ID_sv int, Hoc_ky int, Nam_hoc varchar, Ten_mon varchar, Diem float8, So_hoc_trinh int)
+RETURNS void AS $$
+    INSERT INTO STU_HocBong_Diem (ID_sv, Hoc_ky, Nam_hoc, Ten_mon, Diem, So_hoc_trinh) VALUES ($1, $2, $3, $4, $5, $6)
+    ON CONFLICT (ID_sv, Hoc_ky, Nam_hoc, Ten_mon) DO UPDATE SET Diem = excluded.Diem, So_hoc_trinh = excluded.So_hoc_trinh;
+$$ LANGUAGE sql;
+
+-- The allowance categories of the students of the listed classes who have one.
+CREATE OR REPLACE FUNCTION STU_DoiTuongTroCap_Load(ID_lops varchar)
+RETURNS TABLE(ID_sv int, ID_doi_tuong_TC int, Ten_dt_hb varchar) AS $$
+    SELECT DISTINCT hs.ID_sv, hs.ID_doi_tuong_TC, d.Ten_dt_hb
+    FROM STU_HoSoSinhVien hs
+    JOIN STU_DanhSach ds ON ds.ID_sv = hs.ID_sv
+    JOIN dmDoiTuongHocBong d ON d.ID_dt_hb = hs.ID_doi_tuong_TC
+    WHERE ds.ID_lop = ANY (STU_ID_List($1));
+$$ LANGUAGE sql;
+
+-- A student's allowance category (-1 or less clears it) and exemption category (0: none).
+CREATE OR REPLACE FUNCTION STU_HoSo_DoiTuongTroCap_Update(ID_sv int, ID_doi_tuong_TC int)
+RETURNS void AS $$
+    UPDATE STU_HoSoSinhVien hs SET ID_doi_tuong_TC = CASE WHEN $2 > 0 THEN $2 END WHERE hs.ID_sv = $1;
+$$ LANGUAGE sql;
+
+CREATE OR REPLACE FUNCTION STU_HoSo_DoiTuongMienGiam_Update(ID_sv int, ID_doi_tuong_mien_giam int)
+RETURNS void AS $$
+    UPDATE STU_HoSoSinhVien hs SET ID_doi_tuong_mien_giam = $2 WHERE hs.ID_sv = $1;
+$$ LANGUAGE sql;
+
+-- The ID of the student with that code.
+CREATE OR REPLACE FUNCTION STU_HoSoSinhVien_ID(Ma_sv varchar)
+RETURNS SETOF int AS $$
+    SELECT hs.ID_sv FROM STU_HoSoSinhVien hs WHERE hs.Ma_sv = $1;
+$$ LANGUAGE sql;
+
+-- Tuition-exemption decisions (the ID given to the insert is not used) and their students.
+CREATE OR REPLACE FUNCTION STU_QuyetDinhMienGiam_Insert(ID_qd int, So_qd varchar, Ngay_qd timestamp, Hoc_ky int, Nam_hoc varchar, File_dinh_kem varchar)
+RETURNS int AS $$
+    INSERT INTO STU_QuyetDinhMienGiam (So_qd, Ngay_qd, Hoc_ky, Nam_hoc, File_dinh_kem) VALUES ($2, $3, $4, $5, $6) RETURNING ID_qd;
+$$ LANGUAGE sql;
+
+CREATE OR REPLACE FUNCTION STU_QuyetDinhMienGiam_Update(ID_qd int, So_qd varchar, Ngay_qd timestamp, Hoc_ky int, Nam_hoc varchar, File_dinh_kem varchar)
+RETURNS void AS $$
+    UPDATE STU_QuyetDinhMienGiam q SET So_qd = $2, Ngay_qd = $3, Hoc_ky = $4, Nam_hoc = $5, File_dinh_kem = $6 WHERE q.ID_qd = $1;
+$$ LANGUAGE sql;
+
+CREATE OR REPLACE FUNCTION STU_DanhSachMienGiamHocPhi_Delete(ID_qd int)
+RETURNS void AS $$
+    DELETE FROM STU_DanhSachMienGiamHocPhi d WHERE d.ID_qd = $1;
+$$ LANGUAGE sql;
+
+CREATE OR REPLACE FUNCTION STU_DanhSachMienGiamHocPhi_Insert(ID_qd int, ID_sv int, ID_lop int, ID_doi_tuong_TS int, Hoc_ky int, Nam_hoc varchar, So_tien numeric, Phan_tram numeric)
+RETURNS void AS $$
+    INSERT INTO STU_DanhSachMienGiamHocPhi (ID_qd, ID_sv, ID_lop, ID_doi_tuong_TS, Hoc_ky, Nam_hoc, So_tien, Phan_tram)
+    VALUES ($1, $2, $3, $4, $5, $6, $7, $8);
+$$ LANGUAGE sql;
+
+CREATE OR REPLACE FUNCTION STU_DanhSachMienGiamHocPhi_Check(ID_sv int, Hoc_ky int, Nam_hoc varchar)
+RETURNS int AS $$
+    SELECT count(*)::int FROM STU_DanhSachMienGiamHocPhi d WHERE d.ID_sv = $1 AND d.Hoc_ky = $2 AND d.Nam_hoc = $3;
+$$ LANGUAGE sql;
+
+-- The decision's students, in the columns of the decision screen's list (Phan_tram, So_tien,
+-- ID_dt as text, as that screen adds them), then the decision.
+CREATE OR REPLACE FUNCTION STU_DanhSachMienGiamHocPhi_Load(ID_qd int)
+RETURNS TABLE(Chon boolean, ID_sv int, Ma_sv varchar, Ho_ten varchar, Ngay_sinh timestamp, Ten_lop varchar, ID_lop int,
+    Phan_tram text, So_tien text, ID_dt text, Hoc_ky int, Nam_hoc varchar, So_qd varchar, Ngay_qd timestamp) AS $$
+    SELECT false, hs.ID_sv, hs.Ma_sv, hs.Ho_ten, hs.Ngay_sinh, l.Ten_lop, d.ID_lop, d.Phan_tram::text, d.So_tien::text,
+           d.ID_doi_tuong_TS::text, q.Hoc_ky, q.Nam_hoc, q.So_qd, q.Ngay_qd
+    FROM STU_DanhSachMienGiamHocPhi d
+    JOIN STU_QuyetDinhMienGiam q ON q.ID_qd = d.ID_qd
+    JOIN STU_HoSoSinhVien hs ON hs.ID_sv = d.ID_sv
+    LEFT JOIN STU_Lop l ON l.ID_lop = d.ID_lop
+    WHERE d.ID_qd = $1
+    ORDER BY d.ID;
+$$ LANGUAGE sql;
+
+-- The given students studying, as new rows of that list.
+CREATE OR REPLACE FUNCTION STU_MienGiam_SinhVien_Load(ID_svs varchar)
+RETURNS TABLE(Chon boolean, ID_sv int, Ma_sv varchar, Ho_ten varchar, Ngay_sinh timestamp, Ten_lop varchar, ID_lop int,
+    Phan_tram text, So_tien text, ID_dt text) AS $$
+    SELECT false, hs.ID_sv, hs.Ma_sv, hs.Ho_ten, hs.Ngay_sinh, l.Ten_lop, l.ID_lop, NULL::text, NULL::text, NULL::text
+    FROM STU_HoSoSinhVien hs
+    JOIN STU_DanhSach ds ON ds.ID_sv = hs.ID_sv AND ds.Trang_thai = 0
+    JOIN STU_Lop l ON l.ID_lop = ds.ID_lop
+    WHERE hs.ID_sv = ANY (STU_ID_List($1))
+    ORDER BY l.Ten_lop, hs.Ma_sv;
+$$ LANGUAGE sql;
+
+-- Hands finance the exemption categories of the students studying for the term, replacing what
+-- it had for it; gives how many.
+CREATE OR REPLACE FUNCTION TC_MienGiamHocPhi_DongBo(Hoc_ky int, Nam_hoc varchar)
+RETURNS int AS $$
+    DELETE FROM TC_MienGiamHocPhi t WHERE t.Hoc_ky = $1 AND t.Nam_hoc = $2;
+    WITH i AS (
+        INSERT INTO TC_MienGiamHocPhi (ID_sv, Hoc_ky, Nam_hoc, ID_doi_tuong_mien_giam)
+        SELECT hs.ID_sv, $1, $2, hs.ID_doi_tuong_mien_giam FROM STU_HoSoSinhVien hs
+        WHERE hs.ID_doi_tuong_mien_giam <> 0 AND EXISTS (SELECT 1 FROM STU_DanhSach ds WHERE ds.ID_sv = hs.ID_sv AND ds.Trang_thai = 0)
+        RETURNING 1)
+    SELECT count(*)::int FROM i;
+$$ LANGUAGE sql;
+
+-- Fee and payment items (the ID given to the insert is not used; the insert gives the new one).
+CREATE OR REPLACE FUNCTION ACC_LoaiThuChi_Load()
+RETURNS TABLE(Chon boolean, ID_thu_chi int, Ten_thu_chi varchar, So_tien int, Nam_hoc varchar, Chuyen_nganh varchar,
+    Ten_he varchar, ID_he int, Hoc_phi smallint, Theo_nien_khoa smallint, Thu_bat_buoc smallint, Thu_chi smallint) AS $$
+    SELECT false, t.ID_thu_chi, t.Ten_thu_chi, t.So_tien, t.Nam_hoc, cn.Chuyen_nganh, h.Ten_he, t.ID_he,
+           t.Hoc_phi, t.Theo_nien_khoa, t.Thu_bat_buoc, t.Thu_chi
+    FROM ACC_LoaiThuChi t
+    LEFT JOIN STU_ChuyenNganh cn ON cn.ID_chuyen_nganh = t.ID_chuyen_nganh
+    LEFT JOIN STU_He h ON h.ID_he = t.ID_he
+    ORDER BY t.ID_thu_chi;
+$$ LANGUAGE sql;
+
+CREATE OR REPLACE FUNCTION ACC_LoaiThuChi_Insert(ID_thu_chi int, Ten_thu_chi varchar, So_tien int, Hoc_phi smallint,
+    Theo_nien_khoa smallint, Thu_bat_buoc smallint, Thu_chi smallint)
+RETURNS int AS $$
+    INSERT INTO ACC_LoaiThuChi (Ten_thu_chi, So_tien, Hoc_phi, Theo_nien_khoa, Thu_bat_buoc, Thu_chi)
+    VALUES ($2, $3, $4, $5, $6, $7) RETURNING ID_thu_chi;
+$$ LANGUAGE sql;
+
+CREATE OR REPLACE FUNCTION ACC_LoaiThuChi_Update(ID_thu_chi int, Ten_thu_chi varchar, So_tien int, Hoc_phi smallint,
+    Theo_nien_khoa smallint, Thu_bat_buoc smallint, Thu_chi smallint)
+RETURNS void AS $$
+    UPDATE ACC_LoaiThuChi t SET Ten_thu_chi = $2, So_tien = $3, Hoc_phi = $4, Theo_nien_khoa = $5, Thu_bat_buoc = $6, Thu_chi = $7
+    WHERE t.ID_thu_chi = $1;
+$$ LANGUAGE sql;
+
+CREATE OR REPLACE FUNCTION ACC_LoaiThuChi_Delete(ID_thu_chi int)
+RETURNS void AS $$
+    DELETE FROM ACC_LoaiThuChi t WHERE t.ID_thu_chi = $1;
 $$ LANGUAGE sql;
