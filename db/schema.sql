@@ -256,15 +256,8 @@ CREATE TABLE SYS_ThamSoBaoCao (
 
 -- Discipline, emulation titles, class officers, form teachers, status decisions
 
--- The form teachers: the staff code beside the name. The form-teacher screens read the staff as
--- PLAN_GiaoVien (ID_cb, Ho_ten, Ma_cb), the print log as Plan_GiaoVien joined with the
--- students (whose Ho_ten it reads unqualified): two spellings that the SQL Server stand-in
--- keeps apart (a relation created with a quoted mixed-case name is found only by that exact
--- spelling), so that the teacher's name needn't be a Ho_ten column of Plan_GiaoVien. ID_cb
--- comes as text: the teacher-picking dialog is given the teacher to preselect as text, and Mono's
--- ComboBox, unlike .NET's, does not convert a SelectedValue to the list's type.
-ALTER TABLE Plan_GiaoVien ADD COLUMN Ma_cb varchar(20);
-CREATE VIEW "PLAN_GiaoVien" AS SELECT ID_cb::varchar AS ID_cb, FullName AS Ho_ten, Ma_cb FROM Plan_GiaoVien;
+-- The form teachers: their name and staff code (the form-teacher screens read PLAN_GiaoVien).
+ALTER TABLE Plan_GiaoVien ADD COLUMN Ho_ten varchar(200), ADD COLUMN Ma_cb varchar(20);
 
 -- Discipline decisions (STU_KyLuat) and the students they punish; a student's punishment may be
 -- lifted (Xoa_ky_luat = 1, with the date and the reason).

@@ -11,7 +11,7 @@ Public Class frmEDU_NhatKyIn_DanhSach
         ' and Ma_Mau, so renaming any of these breaks its column. The inner joins drop print
         ' records lacking a matching user, student or class, and repeat a record once per class
         ' row in STU_DanhSach.
-        strSQL = "SELECT Ma_sv,Ho_ten,Ngay_sinh,Ten_lop,b.FullName,Ngay_in,Ma_Mau FROM STU_XacNhan_InVB a INNER JOIN Plan_GiaoVien b ON a.UserID=b.UserID INNER JOIN STU_HoSoSinhVien c ON a.ID_sv=c.ID_sv INNER JOIN STU_DanhSach  d ON c.ID_sv=d.ID_sv INNER JOIN STU_Lop e ON d.ID_lop=e.ID_lop"
+        strSQL = "SELECT Ma_sv,c.Ho_ten,Ngay_sinh,Ten_lop,b.FullName,Ngay_in,Ma_Mau FROM STU_XacNhan_InVB a INNER JOIN Plan_GiaoVien b ON a.UserID=b.UserID INNER JOIN STU_HoSoSinhVien c ON a.ID_sv=c.ID_sv INNER JOIN STU_DanhSach  d ON c.ID_sv=d.ID_sv INNER JOIN STU_Lop e ON d.ID_lop=e.ID_lop"
         tableDanhSach = objDacn.LoadDanhMuc(strSQL)
         Me.grcDanhSachChon.DataSource = tableDanhSach.DefaultView
     End Sub

@@ -78,9 +78,17 @@ Partial Module mdlCommon
         Return Not (Char.IsDigit(key) OrElse Char.IsControl(key) OrElse extra.IndexOf(key) >= 0)
     End Function
 
-    ''' <summary>Fills a combo from a table, as FillCombo, so that HandleCombo_TextUpdate can narrow it as the user types.</summary>
+    ''' <summary>
+    ''' Fills a combo from a table, as FillCombo, so that HandleCombo_TextUpdate can narrow it as the
+    ''' user types; the values are text, as its caller selects them by an id given as text.
+    ''' </summary>
     Public Sub FillCombo_V2(ByVal cbo As ComboBox, ByVal dt As DataTable)
-        FillCombo(cbo, New DataView(dt))
+        Dim text As DataTable = dt.Clone()
+        text.Columns(0).DataType = GetType(String)
+        For Each r As DataRow In dt.Rows
+            text.ImportRow(r)
+        Next
+        FillCombo(cbo, New DataView(text))
     End Sub
 
     ''' <summary>Narrows a combo filled by FillCombo_V2 to the items whose text contains what is typed, and drops the list down.</summary>

@@ -50,11 +50,8 @@ Namespace SqlServerStandIn
             End Function
         End Class
 
-        ''' <summary>
-        ''' Rewrites T-SQL as sent by src into SQL that PostgreSQL 15 accepts. A word written exactly
-        ''' as one of the names in quoted is quoted (see MixedCaseNames).
-        ''' </summary>
-        Public Shared Function Rewrite(ByVal sql As String, Optional ByVal quoted As ICollection(Of String) = Nothing) As String
+        ''' <summary>Rewrites T-SQL as sent by src into SQL that PostgreSQL 15 accepts.</summary>
+        Public Shared Function Rewrite(ByVal sql As String) As String
             If sql Is Nothing Then Return Nothing
             ' A trailing vbTab, blank or ";" (lorlaVia_TraLog*) would get in the way of LIMIT.
             Dim text As String = sql.TrimEnd()
@@ -64,34 +61,13 @@ Namespace SqlServerStandIn
             Dim pos As Integer = 0
             Dim tree As List(Of Node) = BuildTree(Tokenize(text), pos, False, False)
             Dim sb As New StringBuilder()
-            Emit(RewriteList(tree, If(quoted, New String() {})), sb)
+            Emit(RewriteList(tree), sb)
             Return sb.ToString()
         End Function
 
         ''' <summary>A command for the rewritten text of one T-SQL statement.</summary>
         Public Shared Function CreateCommand(ByVal conn As NpgsqlConnection, ByVal sql As String) As NpgsqlCommand
-            Return New NpgsqlCommand(Rewrite(sql, MixedCaseNames(conn)), conn)
-        End Function
-
-        Private Shared ReadOnly mMixedCase As New Concurrent.ConcurrentDictionary(Of String, HashSet(Of String))
-
-        ''' <summary>
-        ''' The relations of the database created with a quoted mixed-case name ("PLAN_GiaoVien"): as
-        ''' in a SQL Server database whose object names are case-sensitive, such a name written in
-        ''' exactly that case names that relation, written otherwise the lower-case one
-        ''' (plan_giaovien). Read once a database.
-        ''' </summary>
-        Private Shared Function MixedCaseNames(ByVal conn As NpgsqlConnection) As HashSet(Of String)
-            Return mMixedCase.GetOrAdd(conn.Host & ":" & conn.Port & "/" & conn.Database,
-                Function(key)
-                    Dim names As New HashSet(Of String)(StringComparer.Ordinal)
-                    Using cmd As New NpgsqlCommand("SELECT relname FROM pg_class WHERE relname <> lower(relname)", conn), r = cmd.ExecuteReader()
-                        While r.Read()
-                            names.Add(r.GetString(0))
-                        End While
-                    End Using
-                    Return names
-                End Function)
+            Return New NpgsqlCommand(Rewrite(sql), conn)
         End Function
 
         ''' <summary>
@@ -275,9 +251,9 @@ Namespace SqlServerStandIn
             Return -1
         End Function
 
-        Private Shared Function RewriteList(ByVal list As List(Of Node), ByVal quoted As ICollection(Of String)) As List(Of Node)
+        Private Shared Function RewriteList(ByVal list As List(Of Node)) As List(Of Node)
             For Each n As Node In list
-                If n.Kind = Kind.Group Then n.Children = RewriteList(n.Children, quoted)
+                If n.Kind = Kind.Group Then n.Children = RewriteList(n.Children)
             Next
             Dim result As New List(Of Node)()
             Dim limit As String = Nothing
@@ -318,12 +294,6 @@ Namespace SqlServerStandIn
                     result.Add(n)
                     result.Add(New Node(Kind.Space, " "))
                     result.Add(New Node(Kind.Word, If(n.IsWord("INSERT"), "INTO", "FROM")))
-                    i += 1
-                    Continue While
-                End If
-
-                If n.Kind = Kind.Word AndAlso quoted.Contains(n.Text) Then
-                    result.Add(New Node(Kind.Word, """" & n.Text & """"))
                     i += 1
                     Continue While
                 End If

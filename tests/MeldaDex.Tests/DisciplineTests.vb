@@ -387,7 +387,7 @@ Public Class DisciplineTests
     <Fact>
     Public Sub GiaoVienChuNhiem_SetsAClasssFormTeacherPickedByNameAndCode()
         Seed()
-        Connect.Execute("INSERT INTO Plan_GiaoVien (FullName, Ma_cb, SDT) VALUES ('Phạm Thu Hà', 'CB01', '0911'), ('Đỗ Minh Tuấn', 'CB02', '0912')")
+        Connect.Execute("INSERT INTO Plan_GiaoVien (Ho_ten, Ma_cb, SDT) VALUES ('Phạm Thu Hà', 'CB01', '0911'), ('Đỗ Minh Tuấn', 'CB02', '0912')")
         Using f As New lorlaVia_DanhSachGiaoVienChuNhiem
             f.Show()
             Assert.Contains("Đỗ Minh Tuấn (CB02)", CType(f.RepositoryItemLookUpEdit1.DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Ho_ten"))))
