@@ -3,7 +3,8 @@ Imports ESSConnect
 
 ''' <summary>
 ''' The start: reads My.Settings, opens the database, loads the signed-in user and opens the
-''' screen named by the first argument inside the main window.
+''' screen named by the first argument inside the main window (further arguments: the values of
+''' its constructor or else of its ShowDialog, or Name=Value for its public fields).
 ''' </summary>
 Public Module Program
     Public Sub Main(ByVal args As String())
@@ -24,25 +25,30 @@ Public Module Program
         Connect.ConnectionString = My.Settings.ConnectionString
         LoadUser(My.Settings.UserName)
         gFunctionID = FunctionID(screenType.Name)
-        ' Further arguments go to the screen's constructor that takes them or, failing that, to
-        ' its ShowDialog that takes them (a dialog whose opener passes what it shows).
-        Dim extra As String() = args.Skip(1).ToArray()
-        Dim ctor = screenType.GetConstructors().FirstOrDefault(Function(c) c.GetParameters().Length = extra.Length)
-        Dim dialog = screenType.GetMethods().FirstOrDefault(Function(m) m.Name = "ShowDialog" AndAlso extra.Length > 0 AndAlso m.GetParameters().Length = extra.Length)
-        Dim frm As Form = CType(If(ctor, screenType.GetConstructor(Type.EmptyTypes)).Invoke(If(ctor Is Nothing, Nothing, Values(extra, ctor.GetParameters()))), Form)
-        If ctor Is Nothing AndAlso dialog IsNot Nothing Then
-            AddHandler My.Forms.lorlaVia_Main.Shown, Sub() dialog.Invoke(frm, Values(extra, dialog.GetParameters()))
-            My.Forms.lorlaVia_Main.Show()
-        Else
-            My.Forms.lorlaVia_Main.Show()
+        ' The further arguments are the values of the screen's constructor (a dialog's: lorlaVia_ChonLops 0,3),
+        ' but those Name=Value that name a public field set it once the screen is made (lorlaViaChonNamKy Type=3).
+        ' Values no constructor takes go to a ShowDialog that takes them, the entry of a dialog whose
+        ' opener passes what it shows (lorlaVia_NgoaiTruXemQuaTrinh 2 "Trần Thị Bình").
+        Dim field = Function(arg As String) If(arg.Contains("="), screenType.GetField(arg.Split("="c)(0), Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance Or Reflection.BindingFlags.IgnoreCase), Nothing)
+        Dim values As String() = args.Skip(1).Where(Function(arg) field(arg) Is Nothing).ToArray()
+        Dim ctor = screenType.GetConstructors().FirstOrDefault(Function(c) c.GetParameters().Length = values.Length)
+        Dim dialog = If(ctor Is Nothing, screenType.GetMethods().FirstOrDefault(Function(m) m.Name = "ShowDialog" AndAlso m.GetParameters().Length = values.Length), Nothing)
+        Dim frm As Form = CType(If(ctor IsNot Nothing, ctor.Invoke(Typed(values, ctor)), Activator.CreateInstance(screenType, If(dialog Is Nothing, values, {}))), Form)
+        For Each arg As String In args.Skip(1).Where(Function(a) field(a) IsNot Nothing)
+            field(arg).SetValue(frm, Convert.ChangeType(arg.Substring(arg.IndexOf("="c) + 1), field(arg).FieldType))
+        Next
+        If dialog IsNot Nothing Then AddHandler My.Forms.lorlaVia_Main.Shown, Sub() dialog.Invoke(frm, Typed(values, dialog))
+        My.Forms.lorlaVia_Main.Show()
+        If dialog Is Nothing Then
             frm.MdiParent = My.Forms.lorlaVia_Main
             frm.Show()
         End If
         Application.Run(My.Forms.lorlaVia_Main)
     End Sub
 
-    Private Function Values(ByVal args As String(), ByVal params As Reflection.ParameterInfo()) As Object()
-        Return args.Select(Function(a, i) Convert.ChangeType(a, params(i).ParameterType)).ToArray()
+    ''' <summary>The values as the types of the method's parameters.</summary>
+    Private Function Typed(ByVal values As String(), ByVal method As Reflection.MethodBase) As Object()
+        Return values.Select(Function(v, i) Convert.ChangeType(v, method.GetParameters()(i).ParameterType)).ToArray()
     End Function
 
     ''' <summary>The forms of the program that open without arguments, by class name.</summary>

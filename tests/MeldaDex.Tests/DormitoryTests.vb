@@ -24,6 +24,7 @@ Public Class DormitoryTests
         Connect.Execute("INSERT INTO STU_HoSoSinhVien (Ma_sv, Ho_ten, ID_gioi_tinh, Ngay_sinh) VALUES ('SV01', 'Nguyễn Văn An', 0, '2004-03-02'), " &
                         "('SV02', 'Trần Thị Bình', 1, '2004-05-06'), ('SV03', 'Lê Văn Cường', 0, '2004-07-08')")
         Connect.Execute("INSERT INTO STU_DanhSach (ID_sv, ID_lop) VALUES (1, 1), (2, 1), (3, 1)")
+        Program.LoadUser("admin")
     End Sub
 
     ''' <summary>An lives in room 101 in term 1 of 2024-2025 since 1 September 2024.</summary>
@@ -37,12 +38,18 @@ Public Class DormitoryTests
     Private Shared Sub AtDialog(Of T As Form)(ByVal fill As Action(Of T), ByVal action As Action)
         Dim seen As New HashSet(Of T)
         Dim filled As New HashSet(Of T)
+        Dim failure As Exception = Nothing
         Using tm As New Timer With {.Interval = 150}
             AddHandler tm.Tick, Sub()
                                     For Each f In Application.OpenForms.OfType(Of T)().Where(Function(x) x.Visible AndAlso Not filled.Contains(x)).ToList()
                                         If seen.Add(f) Then AddHandler f.FormClosed, Sub() filled.Remove(f)
                                         filled.Add(f)
-                                        fill(f)
+                                        Try
+                                            fill(f)
+                                        Catch ex As Exception
+                                            If failure Is Nothing Then failure = ex
+                                            f.Close()
+                                        End Try
                                     Next
                                 End Sub
             tm.Start()
@@ -51,6 +58,7 @@ Public Class DormitoryTests
         For Each f In seen
             f.Dispose()
         Next
+        If failure IsNot Nothing Then Throw failure
     End Sub
 
     ''' <summary>Clicks the row of the grid, as a user does.</summary>
