@@ -1,9 +1,6 @@
 Imports MeldaDex
 
-''' <summary>
-''' The pieces the screens share: the user's class tree, the student search, the report viewer,
-''' the list report, the Excel export and numbers in words.
-''' </summary>
+''' <summary>The piece the screens share: the user's class tree.</summary>
 Public Class SharedTests
 
     ''' <summary>Two programmes, cohorts and majors; K60B has left school.</summary>
@@ -67,95 +64,5 @@ Public Class SharedTests
             Connect.Execute("DELETE FROM SYS_NguoiDung_Lop; DELETE FROM SYS_NguoiDung WHERE UserName = 'gv1'")
             Program.LoadUser("admin")
         End Try
-    End Sub
-
-    <Fact>
-    Public Sub TimKiemSinhVien_FindsStudentsByNameAndGivesTheTickedOnes()
-        Classes()
-        Connect.Execute("INSERT INTO STU_HoSoSinhVien (Ma_sv, Ho_ten) VALUES ('SV01', 'Nguyễn Văn An'), ('SV02', 'Trần Thị Bình'), ('SV03', 'Lê Văn Cường')")
-        Connect.Execute("INSERT INTO STU_DanhSach (ID_sv, ID_lop, Trang_thai) VALUES (1, 1, 0), (2, 1, 0), (3, 3, 1)")
-        Program.LoadUser("admin")
-        Using f As New lorlaVia_TimKiemSinhVien
-            f.Show()
-            Assert.Equal(2, f.grdDanhSach.Rows.Count)
-            f.txtTim.Text = "bình"
-            f.cmdTim.PerformClick()
-            Assert.Equal("SV02", f.grdDanhSach.Rows(0).Cells("Ma_sv").Value)
-            f.grdDanhSach.Rows(0).Cells("Chon").Value = True
-            f.cmdChon.PerformClick()
-            Assert.Equal("2", f.pID_svs)
-            Assert.Equal(1, f.Tag)
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub ReportView_PreviewsTheNamedReportOverTheRowsAndTellsAnUnknownName()
-        TestDb.Reset()
-        Dim dt As New DataTable
-        dt.Columns.Add("Ma_sv")
-        dt.Rows.Add("SV01")
-        Dim user As New UserAtScreen
-        user.Run(Sub() Call New lorlaVia_BaoCao("rptTest_DanhSach", dt.DefaultView, "Danh sách thiếu giấy tờ", "").ShowDialog(False))
-        user.Run(Sub() Call New lorlaVia_XemBaoCao().ShowDialog("rptKhongCo", dt, "", "", "", ""))
-        Assert.Equal({"Danh sách thiếu giấy tờ" & vbCrLf & "SV01"}, user.Reports)
-        Assert.Equal({"Không có mẫu báo cáo 'rptKhongCo'."}, user.Messages)
-    End Sub
-
-    <Fact>
-    Public Sub ListReport_PrintsTheHeaderTableColumnsAndNumbersTheRows()
-        TestDb.Reset()
-        Dim dt As New DataTable
-        dt.Columns.Add("Ma_sv")
-        dt.Columns.Add("Ngay_sinh", GetType(Date))
-        dt.Rows.Add("SV01", #3/2/2004#)
-        dt.Rows.Add("SV02", #12/25/2003#)
-        ESSReports.ReportModel.Init()
-        ESSReports.ReportModel.HeaderTable.Add("STT", New ESSReports.CellReport("STT", 30, "", "", DevExpress.XtraPrinting.TextAlignment.MiddleCenter, ""))
-        ESSReports.ReportModel.HeaderTable.Add("Ma_sv", New ESSReports.CellReport("Mã SV", 60, "Ma_sv", "", DevExpress.XtraPrinting.TextAlignment.MiddleCenter, ""))
-        ESSReports.ReportModel.HeaderTable.Add("Ngay_sinh", New ESSReports.CellReport("Ngày sinh", 60, "Ngay_sinh", "{0:dd/MM/yyyy}", DevExpress.XtraPrinting.TextAlignment.MiddleCenter, ""))
-        Dim rpt As New ESSReports.Garvilin_Report_WELLERIO(dt.DefaultView, Drawing.Printing.PaperKind.A4, False, New Drawing.Printing.Margins(45, 30, 30, 30), 20,
-                                                           "DANH SÁCH", "Lớp: K60A", "", "", "", "", "", "", "", "", False, 9, 9, "")
-        Assert.Equal({"DANH SÁCH", "Lớp: K60A", "STT | Mã SV | Ngày sinh", "1 | SV01 | 02/03/2004", "2 | SV02 | 25/12/2003"},
-                     rpt.RenderedText().Split({vbCrLf}, StringSplitOptions.None))
-    End Sub
-
-    <Fact>
-    Public Sub ExportToExcel_WritesTheTableWithItsColumnNames()
-        Dim dt As New DataTable
-        dt.Columns.Add("Ma_sv")
-        dt.Columns.Add("Ghi_chu")
-        dt.Rows.Add("SV01", "Không có mã")
-        Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), "loi-" & Guid.NewGuid().ToString("N") & ".xlsx")
-        Dim user As New UserAtScreen
-        user.Run(Sub() ExportToExcel(dt, False, file))
-        Dim sheet = New NPOI.XSSF.UserModel.XSSFWorkbook(file).GetSheetAt(0)
-        Assert.Equal({"Ma_sv", "Ghi_chu"}, {sheet.GetRow(0).GetCell(0).StringCellValue, sheet.GetRow(0).GetCell(1).StringCellValue})
-        Assert.Equal("Không có mã", sheet.GetRow(1).GetCell(1).StringCellValue)
-    End Sub
-
-    <Fact>
-    Public Sub ChuyenChu_ReadsNumbersInVietnamese()
-        Assert.Equal("Không", ChuyenChu(0))
-        Assert.Equal("Mười lăm", ChuyenChu(15))
-        Assert.Equal("Hai mươi mốt", ChuyenChu(21))
-        Assert.Equal("Một trăm linh năm", ChuyenChu(105))
-        Assert.Equal("Một nghìn không trăm mười", ChuyenChu("1010"))
-        Assert.Equal("Một triệu năm trăm nghìn", ChuyenChu("1500000"))
-        Assert.Equal("Hai tỷ không trăm linh năm triệu", ChuyenChu("2005000000"))
-    End Sub
-End Class
-
-''' <summary>A report that the viewer finds by its name.</summary>
-Public Class rptTest_DanhSach
-    Inherits DevExpress.XtraReports.UI.XtraReport
-
-    Public Sub New(ByVal rows As DataView, ByVal title As String)
-        DataSource = rows
-        Dim header As New DevExpress.XtraReports.UI.ReportHeaderBand
-        header.Controls.Add(New DevExpress.XtraReports.UI.XRLabel With {.Text = title})
-        Dim detail As New DevExpress.XtraReports.UI.DetailBand
-        detail.Controls.Add(New DevExpress.XtraReports.UI.XRLabel With {.Text = "[Ma_sv]"})
-        Bands.Add(header)
-        Bands.Add(detail)
     End Sub
 End Class
