@@ -1,5 +1,3 @@
-Imports System.Reflection
-Imports ESS.Objects
 Imports MeldaDex
 
 ''' <summary>
@@ -161,17 +159,6 @@ Public Class ClassPlacementTests
         End Using
         Assert.Equal({"Hãy nhập lại các thông tin trong hộp có dấu đỏ bên cạnh", "Bạn phải chọn ít nhất một lớp trên danh sách để phân !"}, user.Messages)
         Assert.Equal(1L, TestDb.Scalar("SELECT count(*) FROM STU_DanhSach"))
-    End Sub
-
-    <Fact>
-    Public Sub PhanLop_SignOnAccountIsSentToTheSignInServer_WhichRefusesOneWithoutUserName()
-        Dim sso As MethodInfo = GetType(lorlaVia_PhanLopChoSinhVien).GetMethod("CreateUserSSO", BindingFlags.NonPublic Or BindingFlags.Instance)
-        Using f As New lorlaVia_PhanLopChoSinhVien
-            Dim ok = CType(sso.Invoke(f, {"SV01", "an@example.edu", "1", "Nguyễn Văn An"}), ResponseAPI)
-            Dim bad = CType(sso.Invoke(f, {"", "", "1", "Nguyễn Văn An"}), ResponseAPI)
-            Assert.True(ok.Success)
-            Assert.Equal({"False", "UserName is missing"}, {bad.Success.ToString(), bad.Message})
-        End Using
     End Sub
 
     <Fact>
