@@ -11,18 +11,12 @@ Namespace ESSReports
         Inherits Garvilin_Report_WELLERIO
 
         Public Sub New(ByVal DuLieu As DataView, ByVal Tieu_de As String, ByVal Tieu_de_phu As String)
-            MyBase.New(Cot(DuLieu), PaperKind.A4, False, New Margins(45, 30, 30, 30), 20, "DANH SÁCH SINH VIÊN THIẾU GIẤY TỜ",
+            MyBase.New(Cot(DuLieu, New CellReport("STT", 30, "", "", TextAlignment.MiddleCenter, ""),
+                           New CellReport("Mã SV", 80, "Ma_sv", "", TextAlignment.MiddleCenter, ""),
+                           New CellReport("Họ và tên", 180, "Ho_ten", "", TextAlignment.MiddleLeft, ""),
+                           New CellReport("Ngày sinh", 80, "Ngay_sinh", "{0:dd/MM/yyyy}", TextAlignment.MiddleCenter, "")),
+                       PaperKind.A4, False, New Margins(45, 30, 30, 30), 20, "DANH SÁCH SINH VIÊN THIẾU GIẤY TỜ",
                        "Giấy tờ: " & Tieu_de_phu, "", "", "", "", "", "", "", "", True, 11, 9, "")
         End Sub
-
-        ''' <summary>The rows, after setting the list report's columns.</summary>
-        Private Shared Function Cot(ByVal DuLieu As DataView) As DataView
-            ReportModel.Init()
-            ReportModel.HeaderTable.Add("STT", New CellReport("STT", 30, "", "", TextAlignment.MiddleCenter, ""))
-            ReportModel.HeaderTable.Add("Ma_sv", New CellReport("Mã SV", 80, "Ma_sv", "", TextAlignment.MiddleCenter, ""))
-            ReportModel.HeaderTable.Add("Ho_ten", New CellReport("Họ và tên", 180, "Ho_ten", "", TextAlignment.MiddleLeft, ""))
-            ReportModel.HeaderTable.Add("Ngay_sinh", New CellReport("Ngày sinh", 80, "Ngay_sinh", "{0:dd/MM/yyyy}", TextAlignment.MiddleCenter, ""))
-            Return DuLieu
-        End Function
     End Class
 End Namespace

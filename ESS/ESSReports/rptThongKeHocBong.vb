@@ -12,17 +12,10 @@ Namespace ESSReports
         Inherits Garvilin_Report_WELLERIO
 
         Protected Sub New(ByVal rows As Object, ByVal columns As IEnumerable(Of String), ByVal Title1 As String, ByVal Title2 As String)
-            MyBase.New(Cot(rows, columns), PaperKind.A4, True, New Margins(30, 30, 30, 30), 20, Title1, Title2, "", "", "", "", "", "", "", "", False, 12, 10, "")
+            MyBase.New(Cot(rows, columns.Select(Function(c) (c & "||").Split("|"c)).
+                               Select(Function(p) New CellReport(p(0), If(p(1) = "", 30, 70), p(1), p(2), TextAlignment.MiddleCenter, "")).ToArray()),
+                       PaperKind.A4, True, New Margins(30, 30, 30, 30), 20, Title1, Title2, "", "", "", "", "", "", "", "", False, 12, 10, "")
         End Sub
-
-        Private Shared Function Cot(ByVal rows As Object, ByVal columns As IEnumerable(Of String)) As Object
-            ReportModel.Init()
-            For Each c In columns
-                Dim p() As String = (c & "||").Split("|"c)
-                ReportModel.HeaderTable.Add(If(p(1) = "", p(0), p(1)), New CellReport(p(0), If(p(1) = "", 30, 70), p(1), p(2), TextAlignment.MiddleCenter, ""))
-            Next
-            Return rows
-        End Function
     End Class
 
     ''' <summary>The students proposed for a fund, faculty layout.</summary>
