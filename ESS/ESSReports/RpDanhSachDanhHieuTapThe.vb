@@ -1,31 +1,20 @@
-Imports DevExpress.XtraReports.UI
+Imports System.Drawing.Printing
+Imports DevExpress.XtraPrinting
 
 Namespace ESSReports
-    ''' <summary>The classes given an emulation title: class, cohort, programme, faculty, title, reason.</summary>
+    ''' <summary>The classes given an emulation title, as a list report: class, cohort, programme, faculty, title, reason.</summary>
     Public Class RpDanhSachDanhHieuTapThe
-        Inherits XtraReport
+        Inherits Garvilin_Report_WELLERIO
 
         Public Sub New(ByVal DuLieu As DataTable, ByVal Tieu_de1 As String, ByVal Tieu_de2 As String, ByVal Tieu_de3 As String, ByVal Tieu_de4 As String)
-            DataSource = DuLieu
-            Dim header As New ReportHeaderBand
-            For Each text As String In {ReportModel2.Tieu_de_ten_truong, "DANH SÁCH DANH HIỆU THI ĐUA TẬP THỂ", Tieu_de1, Tieu_de2, Tieu_de3, Tieu_de4}
-                If text <> "" Then header.Controls.Add(New XRLabel With {.Text = text})
-            Next
-            Dim captions As New XRTableRow
-            Dim cells As New XRTableRow
-            For Each c As String() In {({"Lớp", "Ten_lop"}), ({"Khóa", "Khoa_hoc"}), ({"Hệ đào tạo", "Ten_he"}), ({"Khoa", "Ten_khoa"}), ({"Danh hiệu", "Danh_hieu"}), ({"Lý do", "Ly_do"})}
-                captions.Cells.Add(New XRTableCell With {.Text = c(0)})
-                cells.Cells.Add(New XRTableCell With {.Text = "[" & c(1) & "]"})
-            Next
-            Dim captionTable As New XRTable
-            captionTable.Rows.Add(captions)
-            header.Controls.Add(captionTable)
-            Dim detail As New DetailBand
-            Dim table As New XRTable
-            table.Rows.Add(cells)
-            detail.Controls.Add(table)
-            Bands.Add(header)
-            Bands.Add(detail)
+            MyBase.New(Cot(DuLieu, New CellReport("Lớp", 80, "Ten_lop", "", TextAlignment.MiddleLeft, ""),
+                           New CellReport("Khóa", 50, "Khoa_hoc", "", TextAlignment.MiddleCenter, ""),
+                           New CellReport("Hệ đào tạo", 90, "Ten_he", "", TextAlignment.MiddleLeft, ""),
+                           New CellReport("Khoa", 120, "Ten_khoa", "", TextAlignment.MiddleLeft, ""),
+                           New CellReport("Danh hiệu", 110, "Danh_hieu", "", TextAlignment.MiddleLeft, ""),
+                           New CellReport("Lý do", 200, "Ly_do", "", TextAlignment.MiddleLeft, "")),
+                       PaperKind.A4, False, New Margins(45, 30, 30, 30), 20, "DANH SÁCH DANH HIỆU THI ĐUA TẬP THỂ",
+                       Tieu_de1, Tieu_de2, Tieu_de3, Tieu_de4, "", "", "", "", "", False, 11, 9, "")
         End Sub
     End Class
 End Namespace
