@@ -219,7 +219,7 @@ WHERE ds.ID_lop IN (" & ID_lops & ") AND hs.So_Dk_NVQS IS NOT NULL AND hs.So_Dk_
 
             ReportModel.HeaderTable.Add("Ten_lop", New CellReport("Lớp", 70, "Ten_lop", "", DevExpress.XtraPrinting.TextAlignment.MiddleCenter, ""))
 
-            Dim MyRpt As New ESSReports.Thienan_Report_PVU(dtView, Printing.PaperKind.A4, False, New Margins(45, 30, 30, 30), 20, str, rptName, ID_he, ID_lop, Nien_khoa, Ten_loai_tot_nghiep, Gioi_tinh, "", "", "", True, 9, 9, "")
+            Dim MyRpt As New ESSReports.Garvilin_Report_WELLERIO(dtView, Printing.PaperKind.A4, False, New Margins(45, 30, 30, 30), 20, str, rptName, ID_he, ID_lop, Nien_khoa, Ten_loai_tot_nghiep, Gioi_tinh, "", "", "", True, 9, 9, "")
             ReportModel.PrintXtraReport(MyRpt, False, 1)
             Me.Cursor = Cursors.Default
 
