@@ -61,7 +61,7 @@ Namespace ESSReports
         End Sub
 
         ''' <summary>The place of signing and today's date.</summary>
-        Protected Shared Function Noi_ngay() As String
+        Protected Friend Shared Function Noi_ngay() As String
             Return ReportModel2.Tieu_de_noi_ki & ", ngày " & Today.Day & " tháng " & Today.Month & " năm " & Today.Year
         End Function
     End Class

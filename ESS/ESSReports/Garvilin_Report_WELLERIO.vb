@@ -53,7 +53,7 @@ Namespace ESSReports
             Bands.Add(detail)
             If In_noi_ngay Then
                 Dim footer As New ReportFooterBand
-                footer.Controls.Add(New XRLabel With {.Text = ReportModel2.Tieu_de_noi_ki & ", ngày " & Today.Day & " tháng " & Today.Month & " năm " & Today.Year,
+                footer.Controls.Add(New XRLabel With {.Text = BaoCaoDonGian.Noi_ngay(),
                                     .SizeF = New SizeF(700, Chieu_cao_dong), .TextAlignment = TextAlignment.MiddleRight})
                 Bands.Add(footer)
             End If

@@ -19,7 +19,7 @@ Namespace ESSReports
                 "Số CMND/CCCD: [CMND]", "Địa chỉ thường trú: [dia_chi_tt]",
                 "Là sinh viên lớp [Ten_lop], khoa [Ten_khoa], khóa [Khoa_hoc], hệ [Ten_he]",
                 "Tình trạng học tập: [Trang_thai_hoc]",
-                ReportModel2.Tieu_de_noi_ki & ", ngày " & Today.Day & " tháng " & Today.Month & " năm " & Today.Year}
+                BaoCaoDonGian.Noi_ngay()}
             Dim detail As New DetailBand
             For i As Integer = 0 To lines.Length - 1
                 Dim label As New XRLabel With {.Text = lines(i), .LocationFloat = New PointFloat(0, i * 25), .SizeF = New SizeF(650, 25),
