@@ -64,21 +64,6 @@ Public Class AdmissionsTests
         GetType(DevExpress.XtraBars.BarItem).GetMethod("PerformClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(item, Nothing)
     End Sub
 
-    Private Shared Function Sheet(ByVal book As IWorkbook, ByVal name As String, ByVal rows As Object()()) As String
-        Dim s = book.CreateSheet(name)
-        For r As Integer = 0 To rows.Length - 1
-            Dim row = s.CreateRow(r)
-            For c As Integer = 0 To rows(r).Length - 1
-                If TypeOf rows(r)(c) Is Double Then row.CreateCell(c).SetCellValue(CDbl(rows(r)(c))) Else row.CreateCell(c).SetCellValue(CStr(rows(r)(c)))
-            Next
-        Next
-        Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), "ts-" & Guid.NewGuid().ToString("N") & If(TypeOf book Is NPOI.HSSF.UserModel.HSSFWorkbook, ".xls", ".xlsx"))
-        Using fs As New IO.FileStream(file, IO.FileMode.Create)
-            book.Write(fs)
-        End Using
-        Return file
-    End Function
-
     ' ---- The registration form -------------------------------------------------------------
 
     <Fact>
@@ -238,7 +223,7 @@ Public Class AdmissionsTests
     <Fact>
     Public Sub CapNhatDiem_ListsTheScoresAndImportsTheMappedColumnsOfASheet()
         HoSo()
-        Dim file = Sheet(New NPOI.HSSF.UserModel.HSSFWorkbook(), "Diem", {New Object() {"STT", "Ma_HS", "Toan", "TaiChinh"},
+        Dim file = ExcelFile(".xls", "Diem", {New Object() {"STT", "Ma_HS", "Toan", "TaiChinh"},
                                                                           New Object() {1.0, "00001", 8.0, 6.5}, New Object() {2.0, "00002", 9.0, 7.0},
                                                                           New Object() {3.0, "09999", 5.0, 5.0}})
         Using f As New frmDangKyTuyenSinh_CapNhatDiem
@@ -268,7 +253,7 @@ Public Class AdmissionsTests
     <Fact>
     Public Sub ImportSDH_ShowsTheSheetAddsTheGoodRowsAndShowsTheOthersWithTheReason()
         HoSo()
-        Dim file = Sheet(New NPOI.XSSF.UserModel.XSSFWorkbook(), "DS", {
+        Dim file = ExcelFile(".xlsx", "DS", {
             New Object() {"Ma_ho_so", "Ho_ten", "Ngay_sinh", "Gioi_tinh", "Chuyen_nganh", "Ngoai_ngu_ts"},
             New Object() {"00010", "Đỗ Văn Hải", "5/1/1998", "Nam", "kế toán (ths)", "Tiếng Anh"},
             New Object() {"00011", "Vũ Thị Lan", "31/12/1999", "Nữ", "Luật (ThS)", "Tiếng Anh"},

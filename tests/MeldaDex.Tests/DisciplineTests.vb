@@ -63,33 +63,6 @@ Public Class DisciplineTests
         s.cmdChon.PerformClick()
     End Sub
 
-    ''' <summary>An .xlsx file with one sheet: the first row the column names.</summary>
-    Private Shared Function Workbook(ByVal ParamArray rows As String()()) As String
-        Dim file As String = Path.Combine(Path.GetTempPath(), "kyluat-" & Guid.NewGuid().ToString("N") & ".xlsx")
-        Dim book As New NPOI.XSSF.UserModel.XSSFWorkbook
-        Dim sheet = book.CreateSheet("QD")
-        For i As Integer = 0 To rows.Length - 1
-            Dim r = sheet.CreateRow(i)
-            For j As Integer = 0 To rows(i).Length - 1
-                r.CreateCell(j).SetCellValue(rows(i)(j))
-            Next
-        Next
-        Using fs As New FileStream(file, FileMode.Create)
-            book.Write(fs)
-        End Using
-        Return file
-    End Function
-
-    Private Shared Function Cell(ByVal file As String, ByVal row As Integer, ByVal col As Integer) As String
-        Using fs As New FileStream(file, FileMode.Open, FileAccess.Read)
-            Return New NPOI.HSSF.UserModel.HSSFWorkbook(fs).GetSheetAt(0).GetRow(row).GetCell(col).StringCellValue
-        End Using
-    End Function
-
-    Private Shared Function TempXls() As String
-        Return Path.Combine(Path.GetTempPath(), "kyluat-" & Guid.NewGuid().ToString("N") & ".xls")
-    End Function
-
     ''' <summary>The discipline screen, cohort 60 chosen, with decision 12/QĐ of term 1 punishing SV01 and SV02.</summary>
     Private Shared Function ManHinhKyLuat() As lorlaVia_DanhSachSinhVien_KyLuat
         Seed()
@@ -177,7 +150,7 @@ Public Class DisciplineTests
     <Fact>
     Public Sub KyLuat_PrintsTheDecisionsStudentsAndTheListAndExportsIt()
         Using f = ManHinhKyLuat()
-            Dim file As String = TempXls()
+            Dim file As String = TempFile(".xls")
             Dim user As New UserAtScreen With {.FileName = file}
             user.Run(Sub() f.cmdPrint1.PerformClick())
             user.Run(Sub() f.cmdPrint.PerformClick())
@@ -193,7 +166,7 @@ Public Class DisciplineTests
     <Fact>
     Public Sub KyLuat_ImportsDecisionsFromExcelAndNamesUnknownStudents()
         Using f = ManHinhKyLuat()
-            Dim file As String = Workbook({"f_soqdinh", "f_ngayqd", "f_masv"}, {"20/QĐ", "2025-12-01", "SV01"}, {"20/QĐ", "2025-12-01", "SV99"},
+            Dim file As String = ExcelFile(".xlsx", "QD", {"f_soqdinh", "f_ngayqd", "f_masv"}, {"20/QĐ", "2025-12-01", "SV01"}, {"20/QĐ", "2025-12-01", "SV99"},
                                           {"12/QĐ", "2025-10-01", "SV03"})
             Dim user As New UserAtScreen With {.FileName = file}
             user.Run(Sub() OnDialog(Of lorlaVia_Import_KyLuat)(AddressOf f.cmdImport.PerformClick,
@@ -224,7 +197,7 @@ Public Class DisciplineTests
             Assert.Equal(1, f.grvDanhSach.RowCount)
             Assert.Equal({"SV01", "15.00", "Cảnh báo"}, {"Ma_sv", "Tong_diem", "Muc_canh_bao"}.Select(Function(c) f.grvDanhSach.GetDataRow(0)(c).ToString()))
             Assert.Equal("BẢNG TỔNG HỢP CẢNH BÁO VI PHẠM RÈN LUYỆN - TỔNG: 1 SINH VIÊN", f.grvDanhSach.ViewCaption)
-            Dim file As String = TempXls()
+            Dim file As String = TempFile(".xls")
             Dim user As New UserAtScreen With {.FileName = file}
             user.Run(Sub() OnDialog(Of lorlaVia_XuLyViPham_Xem)(AddressOf f.cmdView.PerformClick,
                 Sub(d)
@@ -242,7 +215,7 @@ Public Class DisciplineTests
     Public Sub NhapQuyetDinh_ConvertsATcvn3SheetAndImportsEachDecisionOnce()
         Seed()
         Connect.Execute("INSERT INTO dmLyDoRa (Ten_ly_do_ra) VALUES ('Hoàn cảnh gia đình')")
-        Dim file As String = Workbook({"f_soqdinh", "f_ngayqd", "f_masv", "f_tenlop", "f_holotvn", "f_tenvn"},
+        Dim file As String = ExcelFile(".xlsx", "QD", {"f_soqdinh", "f_ngayqd", "f_masv", "f_tenlop", "f_holotvn", "f_tenvn"},
                                       {"01/QĐ", "2025-10-01", "SV01", "K60B", "NguyÔn V¨n", "An"}, {"01/QĐ", "2025-10-01", "SV99", "K60B", "Lª", "C" & ChrW(&HAD) & "êng"},
                                       {"01/QĐ", "2025-10-01", "SV02", "K60B", "TrÇn ThÞ", "B×nh"})
         gFunctionID = Program.FunctionID("lorlaVia_HoTroNhapDiemTuExcel")
@@ -268,7 +241,7 @@ Public Class DisciplineTests
     <Fact>
     Public Sub NhapQuyetDinh_ConvertsAVniSheet()
         TestDb.Reset()
-        Dim file As String = Workbook({"f_holotvn", "f_tenvn"}, {"Nguyeãn Vaên", "Tröôøng"}, {"ÑOÃ THÒ", "Hueä"})
+        Dim file As String = ExcelFile(".xlsx", "QD", {"f_holotvn", "f_tenvn"}, {"Nguyeãn Vaên", "Tröôøng"}, {"ÑOÃ THÒ", "Hueä"})
         gFunctionID = Program.FunctionID("lorlaVia_HoTroNhapDiemTuExcel")
         Using f As New lorlaVia_HoTroNhapDiemTuExcel
             f.Show()
@@ -293,7 +266,7 @@ Public Class DisciplineTests
             Assert.Equal(2, chua.Count)
             chua(0)("Chon") = True
             f.txtLy_do.Text = "Học tập tốt"
-            Dim file As String = TempXls()
+            Dim file As String = TempFile(".xls")
             Dim user As New UserAtScreen With {.FileName = file}
             f.cmbID_cap.SelectedIndex = -1
             user.Run(Sub() f.cmdAdd.PerformClick())
@@ -332,7 +305,7 @@ Public Class DisciplineTests
     Public Sub CanBoLop_AppointsAStudentAndPrintsAndExportsTheOfficers()
         Using f = ManHinhCanBoLop()
             f.trvLop.trvLop.SelectedNode = f.trvLop.trvLop.Nodes(0).Nodes(0).Nodes(0).Nodes(0)
-            Dim file As String = TempXls()
+            Dim file As String = TempFile(".xls")
             Dim user As New UserAtScreen With {.FileName = file}
             user.Run(Sub() OnDialog(Of lorlaVia_CanBoLop)(AddressOf f.cmdAdd.PerformClick,
                 Sub(d)
@@ -359,7 +332,7 @@ Public Class DisciplineTests
     Public Sub CanBoLop_EditsTheTickedOfficerAndRemovesAndDeletesOfficers()
         Using f = ManHinhCanBoLop()
             Connect.Execute("INSERT INTO STU_CanBoLop (ID_sv, Nam_bat_dau, ID_chuc_danh, Nam_ket_thuc) VALUES (1, 2024, 1, 2025), (2, 2024, 2, 2025)")
-            Dim user As New UserAtScreen With {.Answer = DialogResult.Yes, .FileName = TempXls()}
+            Dim user As New UserAtScreen With {.Answer = DialogResult.Yes, .FileName = TempFile(".xls")}
             user.Run(Sub() f.cmdExport.PerformClick())
             f.trvLop.trvLop.SelectedNode = f.trvLop.trvLop.Nodes(0).Nodes(0).Nodes(0).Nodes(0)
             f.grvDanhSachChon.GetDataRow(0)("Chon") = True
@@ -392,7 +365,7 @@ Public Class DisciplineTests
             f.Show()
             Assert.Contains("Đỗ Minh Tuấn (CB02)", CType(f.RepositoryItemLookUpEdit1.DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Ho_ten"))))
             CType(f.grvDanhSach.DataSource, DataView)(0)("ID_cb") = 2
-            Dim file As String = TempXls()
+            Dim file As String = TempFile(".xls")
             Dim user As New UserAtScreen With {.FileName = file}
             user.Run(Sub() f.SimpleButton1.PerformClick())
             user.Run(Sub() f.btnExport.PerformClick())

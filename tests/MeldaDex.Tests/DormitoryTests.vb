@@ -416,16 +416,12 @@ Public Class DormitoryTests
         End Using
     End Sub
 
-    Private Shared Function TempXlsx() As String
-        Return IO.Path.Combine(IO.Path.GetTempPath(), "ktx-" & Guid.NewGuid().ToString("N") & ".xlsx")
-    End Function
-
     <Fact>
     Public Sub ImportNoiNgoaiTru_GivesTheTemplateAndImportsTheDormitoryStaysFilledIn()
         Students()
         Using f As New frmImportNoiNgoaiTru
             f.Show()
-            Dim user As New UserAtScreen With {.FileName = TempXlsx()}
+            Dim user As New UserAtScreen With {.FileName = TempFile(".xlsx")}
             user.Run(Sub() f.btnTaiFileNoiTru.PerformClick())
             AddRows(user.FileName, {"SV01", "201", "09/01/2024", "Đầu năm"}, {"SV09", "101", "", ""})
             user.Run(Sub() f.btnImport.PerformClick())
@@ -445,21 +441,20 @@ Public Class DormitoryTests
         Connect.Execute("INSERT INTO STU_NoiNgoaiTru (ID_sv, Tu_ngay, ID_phong_ktx, Trang_thai) VALUES (1, '2024-09-01', 1, 1)")
         Using f As New frmImportNoiNgoaiTru
             f.Show()
-            Dim user As New UserAtScreen With {.FileName = TempXlsx(), .Answer = DialogResult.Yes}
+            Dim user As New UserAtScreen With {.FileName = TempFile(".xlsx"), .Answer = DialogResult.Yes}
             user.Run(Sub() f.btnTaiFileNgoaiTru.PerformClick())
             AddRows(user.FileName, {"SV02", "0912345678", "09/15/2024", "12 Láng Hạ", "Ngô Văn Hộ", "Hà Nội", "Đống Đa", "Láng Hạ", "0243456789", ""},
                     {"SV01", "", "08/01/2024", "5 Kim Mã", "", "", "", "", "", ""})
             user.Run(Sub() f.btnMoFileNgoaiTru.PerformClick())
             f.cmbChonFileNgoaiTru.SelectedIndex = 0
-            Dim loi As String = TempXlsx()
+            Dim loi As String = TempFile(".xlsx")
             user.FileName = loi
             user.Run(Sub() f.btnDong_bo_ngoai_tru.PerformClick())
             Assert.Equal({"2 2024-09-15 1 0 0 12 Láng Hạ Ngô Văn Hộ 0243456789 1 1 1"},
                          Rows("SELECT ID_sv, Tu_ngay::date::text, Lan_chuyen, Trang_thai, ID_phong_ktx, Dia_chi, Ten_chu_ho, Dien_thoai_chu_ho, ID_tinh, ID_huyen, ID_xa FROM STU_NoiNgoaiTru WHERE ID_sv = 2"))
             Assert.Equal("0912345678", TestDb.Scalar("SELECT Dienthoai_canhan FROM STU_HoSoSinhVien WHERE ID_sv = 2"))
-            Dim sheet = New NPOI.XSSF.UserModel.XSSFWorkbook(loi).GetSheetAt(0)
-            Assert.Equal("SV01", sheet.GetRow(1).GetCell(0).StringCellValue)
-            Assert.Equal("Sinh viên đã tồn tại nội ngoại trú trong ngày này", sheet.GetRow(1).GetCell(10).StringCellValue)
+            Assert.Equal("SV01", Cell(loi, 1, 0))
+            Assert.Equal("Sinh viên đã tồn tại nội ngoại trú trong ngày này", Cell(loi, 1, 10))
         End Using
     End Sub
 

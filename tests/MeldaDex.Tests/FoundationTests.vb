@@ -83,16 +83,15 @@ Public Class FoundationTests
         Connect.Execute("INSERT INTO STU_DanhSach (ID_sv, ID_lop) VALUES (1, 1)")
         Connect.Execute("INSERT INTO Plan_GiaoVien (UserID, FullName) VALUES (1, 'Trần Thị Bình')")
         Connect.Execute("INSERT INTO STU_XacNhan_InVB (ID_SV, UserID, Ma_Mau) VALUES (1, 1, 'BM17-CTSV')")
-        Dim file As String = Path.Combine(Path.GetTempPath(), "nhatkyin-" & Guid.NewGuid().ToString("N") & ".xls")
+        Dim file As String = TempFile(".xls")
         Using f As New frmEDU_NhatKyIn_DanhSach
             f.Show()
             Assert.Equal(1, f.grvDanhSachChon.RowCount)
             Assert.Equal("Trần Thị Bình", f.grvDanhSachChon.GetDataRow(0)("FullName"))
             Dim user As New UserAtScreen With {.FileName = file}
             user.Run(Sub() f.cmdExport.PerformClick())
-            Dim sheet = New NPOI.HSSF.UserModel.HSSFWorkbook(New FileStream(file, FileMode.Open, FileAccess.Read)).GetSheetAt(0)
-            Assert.Equal("SV01", sheet.GetRow(1).GetCell(0).StringCellValue)
-            Assert.Equal("Nguyễn Văn An", sheet.GetRow(1).GetCell(1).StringCellValue)
+            Assert.Equal("SV01", Cell(file, 1, 0))
+            Assert.Equal("Nguyễn Văn An", Cell(file, 1, 1))
         End Using
     End Sub
 

@@ -74,10 +74,6 @@ Public Class RecordsTests
         dialog.Dispose()
     End Sub
 
-    Private Shared Function TempFile(ByVal extension As String) As String
-        Return IO.Path.Combine(IO.Path.GetTempPath(), "records-" & Guid.NewGuid().ToString("N") & extension)
-    End Function
-
     ''' <summary>The row of the first sheet of the Excel file that the click exports (the save dialog answered), its cells joined by "|".</summary>
     Private Shared Function Exported(ByVal click As Action, ByVal row As Integer) As String
         Dim user As New UserAtScreen With {.FileName = TempFile(".xls")}
@@ -455,21 +451,8 @@ Public Class RecordsTests
     Private Shared Function Workbook(ByVal withEmail As Boolean) As String
         Dim columns As New List(Of String) From {"Ho_ten", "Ngay_sinh", "SDT", "Email", "Khoa_hoc", "Chuyen_nganh", "Don_vi_cong_tac", "Dia_chi_cong_tac", "Chuc_vu_cong_tac", "Ghi_chu"}
         If Not withEmail Then columns.Remove("Email")
-        Dim book As New NPOI.XSSF.UserModel.XSSFWorkbook
-        Dim sheet = book.CreateSheet("DS")
-        Dim rows = {columns.ToArray(), columns.Select(Function(c) If(c = "Ho_ten", "Đỗ Minh", If(c = "Ngay_sinh", "15/03/1990", c & "1"))).ToArray(),
-                    columns.Select(Function(c) If(c = "Ho_ten", "Ngô Hải", If(c = "Ngay_sinh", "", c & "2"))).ToArray()}
-        For r As Integer = 0 To 2
-            Dim row = sheet.CreateRow(r)
-            For c As Integer = 0 To columns.Count - 1
-                row.CreateCell(c).SetCellValue(rows(r)(c))
-            Next
-        Next
-        Dim file As String = TempFile(".xlsx")
-        Using stream = IO.File.Create(file)
-            book.Write(stream)
-        End Using
-        Return file
+        Return ExcelFile(".xlsx", "DS", columns.ToArray(), columns.Select(Function(c) If(c = "Ho_ten", "Đỗ Minh", If(c = "Ngay_sinh", "15/03/1990", c & "1"))).ToArray(),
+                         columns.Select(Function(c) If(c = "Ho_ten", "Ngô Hải", If(c = "Ngay_sinh", "", c & "2"))).ToArray())
     End Function
 
     <Fact>

@@ -64,23 +64,6 @@ Public Class ScholarshipTests
         tm.Start()
     End Sub
 
-    ''' <summary>A workbook (.xls or .xlsx) with the sheet DS of the rows, the first naming the columns.</summary>
-    Private Shared Function Excel(ByVal ext As String, ByVal ParamArray rows As Object()()) As String
-        Dim path = IO.Path.Combine(IO.Path.GetTempPath(), "a7-" & Guid.NewGuid().ToString("N") & ext)
-        Dim book As IWorkbook = If(ext = ".xls", CType(New NPOI.HSSF.UserModel.HSSFWorkbook, IWorkbook), New NPOI.XSSF.UserModel.XSSFWorkbook)
-        Dim sheet = book.CreateSheet("DS")
-        For r = 0 To rows.Length - 1
-            Dim row = sheet.CreateRow(r)
-            For c = 0 To rows(r).Length - 1
-                If TypeOf rows(r)(c) Is String Then row.CreateCell(c).SetCellValue(CStr(rows(r)(c))) Else row.CreateCell(c).SetCellValue(CDbl(rows(r)(c)))
-            Next
-        Next
-        Using fs As New FileStream(path, FileMode.Create)
-            book.Write(fs)
-        End Using
-        Return path
-    End Function
-
     ''' <summary>The rows of a sheet of the workbook, each its cells' texts joined by " | ".</summary>
     Private Shared Function SheetRows(ByVal file As String, ByVal sheet As String) As String()
         Dim s = WorkbookFactory.Create(New FileStream(file, FileMode.Open, FileAccess.Read)).GetSheet(sheet)
@@ -117,7 +100,7 @@ Public Class ScholarshipTests
     <Fact>
     Public Sub QDHocBong_SavesTheStudentsFoundWithTheirScoresAndTheFileOnTheFileServer()
         Data()
-        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "qd-" & Guid.NewGuid().ToString("N") & ".txt")
+        Dim file = TempFile(".txt")
         IO.File.WriteAllText(file, "Quyết định học bổng")
         Dim user As New UserAtScreen With {.FileName = file}
         Using f = Open(Of lorlaVia_QDHocBong)()
@@ -143,7 +126,7 @@ Public Class ScholarshipTests
     <Fact>
     Public Sub QDHocBong_ImportsTheSheetsStudentsWithItsValuesTicksAllAndDeletesOne()
         Data()
-        Dim user As New UserAtScreen With {.FileName = Excel(".xlsx", {"Ma_sv", "TBCRL"}, {"SV02", 85}, {"SV04", 90}, {"SV99", 70})}
+        Dim user As New UserAtScreen With {.FileName = ExcelFile(".xlsx", "DS", {"Ma_sv", "TBCRL"}, {"SV02", 85}, {"SV04", 90}, {"SV99", 70})}
         Using f = Open(Of lorlaVia_QDHocBong)()
             OnDialog(Of frmImport_sv)(Sub(d)
                                           d.btnMo.PerformClick()
@@ -179,7 +162,7 @@ Public Class ScholarshipTests
     End Sub
 
     Private Shared Function Export(ByVal click As Action(Of lorlaVia_XetHocBongBanMoi)) As String
-        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "hb-" & Guid.NewGuid().ToString("N") & ".xlsx")
+        Dim file = TempFile(".xlsx")
         Using f = Open(Of lorlaVia_XetHocBongBanMoi)()
             f.cmbNam_hoc.Text = "2024-2025"
             f.cmbHoc_ky.SelectedValue = 1
@@ -275,7 +258,7 @@ Public Class ScholarshipTests
     <Fact>
     Public Sub DoiTuongTroCap_GivesTheTickedStudentsTheCategoryListsThoseWithoutAndTakesItAway()
         Data()
-        Dim user As New UserAtScreen With {.Answer = DialogResult.Yes, .FileName = IO.Path.Combine(IO.Path.GetTempPath(), "tc-" & Guid.NewGuid().ToString("N") & ".xlsx")}
+        Dim user As New UserAtScreen With {.Answer = DialogResult.Yes, .FileName = TempFile(".xlsx")}
         Using f = Open(Of lorlaVia_DanhSachSinhVien_DoiTuongTroCap)()
             f.trvLop.trvLop.SelectedNode = f.trvLop.trvLop.Nodes(0).Nodes(0)
             Tick(f.grvDanhSach, "Chon", "SV01", "SV03")
@@ -300,7 +283,7 @@ Public Class ScholarshipTests
     Public Sub ImportDoiTuongHocBong_GivesTheSheetsStudentsTheCategoryOfTheirCodeOrTheOneChosen()
         Data()
         ' "NguyÔn" is "Nguyễn" typed in TCVN3.
-        Dim user As New UserAtScreen With {.FileName = Excel(".xlsx", {"f_masv", "f_madt", "f_holotvn", "f_tenvn"}, {"SV01", "TC2", "Nguy" & ChrW(&HD4) & "n V" & ChrW(&HA8) & "n", "An"},
+        Dim user As New UserAtScreen With {.FileName = ExcelFile(".xlsx", "DS", {"f_masv", "f_madt", "f_holotvn", "f_tenvn"}, {"SV01", "TC2", "Nguy" & ChrW(&HD4) & "n V" & ChrW(&HA8) & "n", "An"},
                                                              {"SV02", "TCX", "Tr" & ChrW(&HA7) & "n", "Bình"}, {"SV99", "TC1", "Nguy" & ChrW(&HD4) & "n V" & ChrW(&HA8) & "n", "X"})}
         Using f = Open(Of lorlaVia_DanhSachSinhVien_DoiTuongTroCap)()
             OnDialog(Of lorlaVia_Import_DoiTuongHocBong)(Sub(d)
@@ -323,7 +306,7 @@ Public Class ScholarshipTests
     <Fact>
     Public Sub DoiTuongMienGiam_GivesTheTickedStudentsTheCategoryListsThoseWithoutAndTakesItAway()
         Data()
-        Dim user As New UserAtScreen With {.Answer = DialogResult.Yes, .FileName = IO.Path.Combine(IO.Path.GetTempPath(), "mg-" & Guid.NewGuid().ToString("N") & ".xlsx")}
+        Dim user As New UserAtScreen With {.Answer = DialogResult.Yes, .FileName = TempFile(".xlsx")}
         Using f = Open(Of lorlaVia_DanhSachSinhVien_DoiTuongMienGiam)()
             f.trvLop.trvLop.SelectedNode = f.trvLop.trvLop.Nodes(0).Nodes(0)
             Tick(f.grvDanhSach, "Chon", "SV02", "SV04")
@@ -346,7 +329,7 @@ Public Class ScholarshipTests
     <Fact>
     Public Sub DoiTuongMienGiam_ImportsTheCategoryOfTheSheetsStudentsAndHandsThemToFinance()
         Data()
-        Dim user As New UserAtScreen With {.FileName = Excel(".xlsx", {"Ma_sv"}, {"SV01"}, {"SV03"}, {"SV99"})}
+        Dim user As New UserAtScreen With {.FileName = ExcelFile(".xlsx", "DS", {"Ma_sv"}, {"SV01"}, {"SV03"}, {"SV99"})}
         Using f = Open(Of lorlaVia_DanhSachSinhVien_DoiTuongMienGiam)()
             OnDialog(Of lorlaVia_ImportDoiTuongMienGiam)(Sub(d)
                                                               d.btnMo.PerformClick()
@@ -384,7 +367,7 @@ Public Class ScholarshipTests
     <Fact>
     Public Sub QuyetDinhMienGiam_SavesEachStudentsAmountOrElseTheCategorysPercentageAndTheFile()
         Data()
-        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "mg-" & Guid.NewGuid().ToString("N") & ".txt")
+        Dim file = TempFile(".txt")
         IO.File.WriteAllText(file, "QĐ miễn giảm")
         Dim user As New UserAtScreen With {.FileName = file}
         Using f = Open(Of lorlaVia_DanhSachQuyetDinh_MienGiamHocPhi_ThemMoi)()
@@ -409,7 +392,7 @@ Public Class ScholarshipTests
     <Fact>
     Public Sub QuyetDinhMienGiam_ImportsTheSheetSkipsAStudentExemptedThisTermAndDeletesARow()
         Data()
-        Dim user As New UserAtScreen With {.FileName = Excel(".xlsx", {"Ma_sv", "Ma_dt", "Phan_tram"}, {"SV01", "MG2", ""}, {"SV03", "MG1", 50}, {"SV04", "MG1", ""})}
+        Dim user As New UserAtScreen With {.FileName = ExcelFile(".xlsx", "DS", {"Ma_sv", "Ma_dt", "Phan_tram"}, {"SV01", "MG2", ""}, {"SV03", "MG1", 50}, {"SV04", "MG1", ""})}
         Using f = Open(Of lorlaVia_DanhSachQuyetDinh_MienGiamHocPhi_ThemMoi)()
             Connect.Execute("INSERT INTO STU_QuyetDinhMienGiam (Hoc_ky, Nam_hoc) VALUES (" & f.cmbHoc_ky.SelectedValue & ", '" & f.cmbNam_hoc.Text & "');" &
                             "INSERT INTO STU_DanhSachMienGiamHocPhi (ID_qd, ID_sv, Hoc_ky, Nam_hoc) SELECT 1, 3, Hoc_ky, Nam_hoc FROM STU_QuyetDinhMienGiam")
@@ -449,7 +432,7 @@ Public Class ScholarshipTests
     <Fact>
     Public Sub NoHocPhi_SavesTheDebtFlagsAndClearsThoseOfTheTickedStudents()
         Data()
-        Dim user As New UserAtScreen With {.Answer = DialogResult.Yes, .FileName = IO.Path.Combine(IO.Path.GetTempPath(), "nhp-" & Guid.NewGuid().ToString("N") & ".xlsx")}
+        Dim user As New UserAtScreen With {.Answer = DialogResult.Yes, .FileName = TempFile(".xlsx")}
         Using f = Open(Of lorlaVia_DanhSachSinhVien_NoHocPhi)()
             f.trvLop.trvLop.SelectedNode = f.trvLop.trvLop.Nodes(0).Nodes(0)
             Tick(f.grvDanhSach, "No_hoc_phi", "SV01", "SV02")
@@ -468,10 +451,10 @@ Public Class ScholarshipTests
     <Fact>
     Public Sub ImportNoHocPhi_FlagsTheSheetsStudentsAndNamesTheCodesNotFound()
         Data()
-        Dim user As New UserAtScreen With {.FileName = Excel(".xls", {"Ma_sv"}, {"SV02"}, {"SV04"})}
+        Dim user As New UserAtScreen With {.FileName = ExcelFile(".xls", "DS", {"Ma_sv"}, {"SV02"}, {"SV04"})}
         Using f = Open(Of lorlaVia_DanhSachSinhVien_NoHocPhi)()
             f.trvLop.trvLop.SelectedNode = f.trvLop.trvLop.Nodes(0).Nodes(0)
-            For Each sheet In {user.FileName, Excel(".xls", {"Ma_sv"}, {"SV99"})}
+            For Each sheet In {user.FileName, ExcelFile(".xls", "DS", {"Ma_sv"}, {"SV99"})}
                 OnDialog(Of lorlaVia_ImportNoHocPhi)(Sub(d)
                                                           user.FileName = sheet
                                                           d.btnImport.PerformClick()
@@ -525,7 +508,7 @@ Public Class ScholarshipTests
     <Fact>
     Public Sub DongBoDiem_ImportsTheScoreColumnWithItsCreditsForEachStudent()
         Data()
-        Dim user As New UserAtScreen With {.FileName = Excel(".xls", {"Ma_sv", "Hoc_ky", "Nam_hoc", "Kinh tế học", "So_TC"}, {"SV02", 2, "2024-2025", 7.5, 3}, {"SV04", 2, "2024-2025", 9, 2})}
+        Dim user As New UserAtScreen With {.FileName = ExcelFile(".xls", "DS", {"Ma_sv", "Hoc_ky", "Nam_hoc", "Kinh tế học", "So_TC"}, {"SV02", 2, "2024-2025", 7.5, 3}, {"SV04", 2, "2024-2025", 9, 2})}
         Using f = Open(Of frmDongBoDiem)()
             user.Run(Sub() f.cmdBrowse.PerformClick())
             f.cmbMa_sv.SelectedIndex = 0

@@ -125,12 +125,11 @@ Public Class SharedTests
         dt.Columns.Add("Ma_sv")
         dt.Columns.Add("Ghi_chu")
         dt.Rows.Add("SV01", "Không có mã")
-        Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), "loi-" & Guid.NewGuid().ToString("N") & ".xlsx")
+        Dim file As String = TempFile(".xlsx")
         Dim user As New UserAtScreen
         user.Run(Sub() ExportToExcel(dt, False, file))
-        Dim sheet = New NPOI.XSSF.UserModel.XSSFWorkbook(file).GetSheetAt(0)
-        Assert.Equal({"Ma_sv", "Ghi_chu"}, {sheet.GetRow(0).GetCell(0).StringCellValue, sheet.GetRow(0).GetCell(1).StringCellValue})
-        Assert.Equal("Không có mã", sheet.GetRow(1).GetCell(1).StringCellValue)
+        Assert.Equal({"Ma_sv", "Ghi_chu"}, {Cell(file, 0, 0), Cell(file, 0, 1)})
+        Assert.Equal("Không có mã", Cell(file, 1, 1))
     End Sub
 
     <Fact>

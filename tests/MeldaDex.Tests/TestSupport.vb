@@ -74,3 +74,38 @@ Public Class UserAtScreen
         Throw New MissingFieldException(o.GetType().Name, name)
     End Function
 End Class
+
+''' <summary>Files for the tests: in the temp folder, Excel workbooks written from rows and read back.</summary>
+Public Module TestFiles
+    ''' <summary>A new file name in the temp folder, with that extension (".xls").</summary>
+    Public Function TempFile(ByVal extension As String) As String
+        Return IO.Path.Combine(IO.Path.GetTempPath(), "meldadex-" & Guid.NewGuid().ToString("N") & extension)
+    End Function
+
+    ''' <summary>
+    ''' A workbook (.xls or .xlsx, by the extension) in the temp folder with one sheet of that name
+    ''' holding the rows (texts as texts, any other value as a number), the first naming the columns.
+    ''' </summary>
+    Public Function ExcelFile(ByVal extension As String, ByVal sheetName As String, ByVal ParamArray rows As Object()()) As String
+        Dim book As NPOI.SS.UserModel.IWorkbook = If(extension = ".xls", CType(New NPOI.HSSF.UserModel.HSSFWorkbook, NPOI.SS.UserModel.IWorkbook), New NPOI.XSSF.UserModel.XSSFWorkbook)
+        Dim sheet = book.CreateSheet(sheetName)
+        For r = 0 To rows.Length - 1
+            Dim row = sheet.CreateRow(r)
+            For c = 0 To rows(r).Length - 1
+                If TypeOf rows(r)(c) Is String Then row.CreateCell(c).SetCellValue(CStr(rows(r)(c))) Else row.CreateCell(c).SetCellValue(CDbl(rows(r)(c)))
+            Next
+        Next
+        Dim file As String = TempFile(extension)
+        Using fs As New IO.FileStream(file, IO.FileMode.Create)
+            book.Write(fs)
+        End Using
+        Return file
+    End Function
+
+    ''' <summary>The text of a cell of the first sheet of the workbook (.xls or .xlsx).</summary>
+    Public Function Cell(ByVal file As String, ByVal row As Integer, ByVal col As Integer) As String
+        Using fs As New IO.FileStream(file, IO.FileMode.Open, IO.FileAccess.Read)
+            Return NPOI.SS.UserModel.WorkbookFactory.Create(fs).GetSheetAt(0).GetRow(row).GetCell(col).StringCellValue
+        End Using
+    End Function
+End Module
