@@ -59,11 +59,6 @@ Public Class AdmissionsTests
         End Using
     End Sub
 
-    ''' <summary>As the menu does when one picks the item.</summary>
-    Private Shared Sub Pick(ByVal item As DevExpress.XtraBars.BarItem)
-        GetType(DevExpress.XtraBars.BarItem).GetMethod("PerformClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(item, Nothing)
-    End Sub
-
     ' ---- The registration form -------------------------------------------------------------
 
     <Fact>

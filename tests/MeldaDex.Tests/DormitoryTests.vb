@@ -61,12 +61,6 @@ Public Class DormitoryTests
         If failure IsNot Nothing Then Throw failure
     End Sub
 
-    ''' <summary>Clicks the row of the grid, as a user does.</summary>
-    Private Shared Sub ClickRow(ByVal grid As DevExpress.XtraGrid.GridControl, ByVal row As Integer)
-        Dim g As DataGridView = grid.Controls.OfType(Of DataGridView)().First()
-        g.CurrentCell = g.Rows(row).Cells.Cast(Of DataGridViewCell).First(Function(c) c.Visible)
-    End Sub
-
     Private Shared Function Rows(ByVal sql As String) As String()
         Return Connect.SelectTable(sql).Rows.Cast(Of DataRow).Select(Function(r) String.Join(" ", r.ItemArray)).ToArray()
     End Function
@@ -115,7 +109,7 @@ Public Class DormitoryTests
         Using f As New lorlaVia_DMPhongKTX
             f.Show()
             f.cmbToa_nha.SelectedValue = 1
-            ClickRow(f.grcDanhSach, 1)
+            FocusRow(f.grcDanhSach, 1)
             f.cmdEdit.PerformClick()
             Assert.Equal("102", f.txtSo_phong_ktx.Text)
             f.txtSuc_chua.Text = "3"
@@ -131,7 +125,7 @@ Public Class DormitoryTests
         Using f As New lorlaVia_DMPhongKTX
             f.Show()
             f.cmbToa_nha.SelectedValue = 1
-            ClickRow(f.grcDanhSach, 1)
+            FocusRow(f.grcDanhSach, 1)
             Dim user As New UserAtScreen With {.Answer = DialogResult.No}
             user.Run(Sub() f.cmdDelete.PerformClick())
             Assert.Equal(3L, TestDb.Scalar("SELECT count(*) FROM STU_PhongKyTucXa"))
@@ -185,7 +179,7 @@ Public Class DormitoryTests
         gFunctionID = Program.FunctionID(NameOf(lorlaVia_DanhSach_PhongHoc))
         Using f As New lorlaVia_DanhSach_PhongHoc
             f.Show()
-            ClickRow(f.grcDanhSach, 2)
+            FocusRow(f.grcDanhSach, 2)
             Dim user As New UserAtScreen
             AtDialog(Of lorlaVia_PhongHoc)(Sub(d)
                                                Assert.Equal("201", d.txtSo_phong_ktx.Text)
@@ -202,7 +196,7 @@ Public Class DormitoryTests
         gFunctionID = Program.FunctionID(NameOf(lorlaVia_DanhSach_PhongHoc))
         Using f As New lorlaVia_DanhSach_PhongHoc
             f.Show()
-            ClickRow(f.grcDanhSach, 1)
+            FocusRow(f.grcDanhSach, 1)
             Dim user As New UserAtScreen With {.Answer = DialogResult.Yes}
             user.Run(Sub() f.cmdDelete.PerformClick())
             Assert.Equal({"101", "201"}, Rows("SELECT So_phong_ktx FROM STU_PhongKyTucXa ORDER BY 1"))

@@ -194,8 +194,7 @@ Public Class ExamsTests
     Private Shared Sub Focus(ByVal grc As DevExpress.XtraGrid.GridControl, ByVal Ky_hieu As String)
         Dim v = CType(grc.MainView, DevExpress.XtraGrid.Views.Grid.GridView)
         Dim row = Enumerable.Range(0, v.RowCount).First(Function(i) Ky_hieu.Equals(v.GetRowCellValue(i, "Ky_hieu")))
-        Dim dgv = grc.Controls.OfType(Of DataGridView)().First()
-        dgv.CurrentCell = dgv.Rows(row).Cells.Cast(Of DataGridViewCell).First(Function(c) c.Visible)
+        FocusRow(grc, row)
     End Sub
 
     <Fact>

@@ -42,12 +42,6 @@ Public Class RecordsTests
         tree.trvLop.SelectedNode = all.First(Function(n) n.Text = text)
     End Sub
 
-    ''' <summary>Makes that row of the grid the current one, as a click on it does.</summary>
-    Private Shared Sub FocusRow(ByVal grid As DevExpress.XtraGrid.GridControl, ByVal row As Integer)
-        Dim g As DataGridView = grid.Controls.OfType(Of DataGridView)().First()
-        g.CurrentCell = g.Rows(row).Cells.Cast(Of DataGridViewCell)().First(Function(c) c.Visible)
-    End Sub
-
     ''' <summary>Clicks a control that has no PerformClick (a picture).</summary>
     Private Shared Sub ClickOn(ByVal c As Control)
         GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {EventArgs.Empty})

@@ -156,11 +156,6 @@ Public Class ScholarshipTests
 
     ' ---- Scholarship statistics -----------------------------------------------------------------
 
-    ''' <summary>Clicks the menu item.</summary>
-    Private Shared Sub Pick(ByVal item As DevExpress.XtraBars.BarItem)
-        GetType(DevExpress.XtraBars.BarItem).GetMethod("PerformClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(item, Nothing)
-    End Sub
-
     Private Shared Function Export(ByVal click As Action(Of lorlaVia_XetHocBongBanMoi)) As String
         Dim file = TempFile(".xlsx")
         Using f = Open(Of lorlaVia_XetHocBongBanMoi)()

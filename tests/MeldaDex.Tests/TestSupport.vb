@@ -109,3 +109,17 @@ Public Module TestFiles
         End Using
     End Function
 End Module
+
+''' <summary>What a user does on a screen that the controls give no method for.</summary>
+Public Module ScreenActions
+    ''' <summary>As the menu does when one picks the item.</summary>
+    Public Sub Pick(ByVal item As DevExpress.XtraBars.BarItem)
+        GetType(DevExpress.XtraBars.BarItem).GetMethod("PerformClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(item, Nothing)
+    End Sub
+
+    ''' <summary>Makes that row of the grid the current one, as a click on it does.</summary>
+    Public Sub FocusRow(ByVal grid As DevExpress.XtraGrid.GridControl, ByVal row As Integer)
+        Dim g As DataGridView = grid.Controls.OfType(Of DataGridView)().First()
+        g.CurrentCell = g.Rows(row).Cells.Cast(Of DataGridViewCell)().First(Function(c) c.Visible)
+    End Sub
+End Module
