@@ -15,12 +15,7 @@ Namespace ESSReports
         Protected Sub New(ByVal DuLieu As Object, ByVal Tieu_de As String(), ByVal Cot As String(,), ByVal Doc As Boolean, ByVal ParamArray Cuoi As String())
             DataSource = DuLieu
             Dim header As New ReportHeaderBand
-            Dim y As Single = 0
-            For Each text As String In {ReportModel2.Tieu_de_ten_bo, ReportModel2.Tieu_de_ten_truong}.Concat(Tieu_de)
-                If String.IsNullOrEmpty(text) Then Continue For
-                header.Controls.Add(New XRLabel With {.Text = text, .LocationFloat = New PointFloat(0, y), .SizeF = New SizeF(700, 25), .TextAlignment = TextAlignment.MiddleCenter})
-                y += 25
-            Next
+            Dim y As Single = TieuDe(header, Tieu_de, 700, 25)
             Dim captions As New XRTableRow
             Dim cells As New XRTableRow
             Dim table As New XRTable

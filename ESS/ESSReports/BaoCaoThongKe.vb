@@ -20,13 +20,7 @@ Namespace ESSReports
             Cot = {New CellReport("STT", 40, "", "", TextAlignment.MiddleCenter, "")}.Concat(Cot).ToArray()
             Dim chieu_rong As Single = Cot.Sum(Function(c) c.Width)
             Dim header As New ReportHeaderBand
-            Dim y As Single = 0
-            For Each text As String In {ReportModel2.Tieu_de_ten_bo, ReportModel2.Tieu_de_ten_truong}.Concat(Tieu_de)
-                If String.IsNullOrEmpty(text) Then Continue For
-                header.Controls.Add(New XRLabel With {.Text = text, .LocationFloat = New PointFloat(0, y), .SizeF = New SizeF(chieu_rong, 20),
-                                    .Font = New Font("Times New Roman", 11, FontStyle.Bold), .TextAlignment = TextAlignment.MiddleCenter})
-                y += 20
-            Next
+            Dim y As Single = TieuDe(header, Tieu_de, chieu_rong, 20, New Font("Times New Roman", 11, FontStyle.Bold))
             header.Controls.Add(Bang(New PointFloat(0, y), Cot.Select(Function(c) New XRTableCell With {.Text = c.Caption, .WidthF = c.Width, .TextAlignment = TextAlignment.MiddleCenter})))
             Bands.Add(header)
             Dim groups = If(Nhom, {}).Select(Function(f, g) New With {.Field = f, .Label = Nhan_nhom(g)}).Where(Function(x) x.Field <> "").ToList()

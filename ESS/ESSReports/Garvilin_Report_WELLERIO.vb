@@ -22,14 +22,8 @@ Namespace ESSReports
             Landscape = Giay_ngang
             Margins = Le
             Dim header As New ReportHeaderBand
-            Dim y As Single = 0
-            For Each text As String In {ReportModel2.Tieu_de_ten_bo, ReportModel2.Tieu_de_ten_truong, Tieu_de, Tieu_de1, Tieu_de2, Tieu_de3,
-                                        Tieu_de4, Tieu_de5, Tieu_de6, Tieu_de7, Tieu_de8, Tieu_de9}
-                If String.IsNullOrEmpty(text) Then Continue For
-                header.Controls.Add(New XRLabel With {.Text = text, .LocationFloat = New PointFloat(0, y), .SizeF = New SizeF(700, Chieu_cao_dong),
-                                    .Font = New Font("Times New Roman", Co_chu_tieu_de, FontStyle.Bold), .TextAlignment = TextAlignment.MiddleCenter})
-                y += Chieu_cao_dong
-            Next
+            Dim y As Single = TieuDe(header, {Tieu_de, Tieu_de1, Tieu_de2, Tieu_de3, Tieu_de4, Tieu_de5, Tieu_de6, Tieu_de7, Tieu_de8, Tieu_de9},
+                                     700, Chieu_cao_dong, New Font("Times New Roman", Co_chu_tieu_de, FontStyle.Bold))
             Dim captions As New XRTableRow
             Dim cells As New XRTableRow
             For Each cell As CellReport In ReportModel.HeaderTable.Values
