@@ -61,12 +61,6 @@ Public Class DormitoryTests
         If failure IsNot Nothing Then Throw failure
     End Sub
 
-    ''' <summary>Clicks the row of the grid, as a user does.</summary>
-    Private Shared Sub ClickRow(ByVal grid As DevExpress.XtraGrid.GridControl, ByVal row As Integer)
-        Dim g As DataGridView = grid.Controls.OfType(Of DataGridView)().First()
-        g.CurrentCell = g.Rows(row).Cells.Cast(Of DataGridViewCell).First(Function(c) c.Visible)
-    End Sub
-
     Private Shared Function Rows(ByVal sql As String) As String()
         Return Connect.SelectTable(sql).Rows.Cast(Of DataRow).Select(Function(r) String.Join(" ", r.ItemArray)).ToArray()
     End Function
@@ -115,7 +109,7 @@ Public Class DormitoryTests
         Using f As New lorlaVia_DMPhongKTX
             f.Show()
             f.cmbToa_nha.SelectedValue = 1
-            ClickRow(f.grcDanhSach, 1)
+            FocusRow(f.grcDanhSach, 1)
             f.cmdEdit.PerformClick()
             Assert.Equal("102", f.txtSo_phong_ktx.Text)
             f.txtSuc_chua.Text = "3"
@@ -131,7 +125,7 @@ Public Class DormitoryTests
         Using f As New lorlaVia_DMPhongKTX
             f.Show()
             f.cmbToa_nha.SelectedValue = 1
-            ClickRow(f.grcDanhSach, 1)
+            FocusRow(f.grcDanhSach, 1)
             Dim user As New UserAtScreen With {.Answer = DialogResult.No}
             user.Run(Sub() f.cmdDelete.PerformClick())
             Assert.Equal(3L, TestDb.Scalar("SELECT count(*) FROM STU_PhongKyTucXa"))
@@ -185,7 +179,7 @@ Public Class DormitoryTests
         gFunctionID = Program.FunctionID(NameOf(lorlaVia_DanhSach_PhongHoc))
         Using f As New lorlaVia_DanhSach_PhongHoc
             f.Show()
-            ClickRow(f.grcDanhSach, 2)
+            FocusRow(f.grcDanhSach, 2)
             Dim user As New UserAtScreen
             AtDialog(Of lorlaVia_PhongHoc)(Sub(d)
                                                Assert.Equal("201", d.txtSo_phong_ktx.Text)
@@ -202,7 +196,7 @@ Public Class DormitoryTests
         gFunctionID = Program.FunctionID(NameOf(lorlaVia_DanhSach_PhongHoc))
         Using f As New lorlaVia_DanhSach_PhongHoc
             f.Show()
-            ClickRow(f.grcDanhSach, 1)
+            FocusRow(f.grcDanhSach, 1)
             Dim user As New UserAtScreen With {.Answer = DialogResult.Yes}
             user.Run(Sub() f.cmdDelete.PerformClick())
             Assert.Equal({"101", "201"}, Rows("SELECT So_phong_ktx FROM STU_PhongKyTucXa ORDER BY 1"))
@@ -416,16 +410,12 @@ Public Class DormitoryTests
         End Using
     End Sub
 
-    Private Shared Function TempXlsx() As String
-        Return IO.Path.Combine(IO.Path.GetTempPath(), "ktx-" & Guid.NewGuid().ToString("N") & ".xlsx")
-    End Function
-
     <Fact>
     Public Sub ImportNoiNgoaiTru_GivesTheTemplateAndImportsTheDormitoryStaysFilledIn()
         Students()
         Using f As New frmImportNoiNgoaiTru
             f.Show()
-            Dim user As New UserAtScreen With {.FileName = TempXlsx()}
+            Dim user As New UserAtScreen With {.FileName = TempFile(".xlsx")}
             user.Run(Sub() f.btnTaiFileNoiTru.PerformClick())
             AddRows(user.FileName, {"SV01", "201", "09/01/2024", "Đầu năm"}, {"SV09", "101", "", ""})
             user.Run(Sub() f.btnImport.PerformClick())
@@ -445,21 +435,20 @@ Public Class DormitoryTests
         Connect.Execute("INSERT INTO STU_NoiNgoaiTru (ID_sv, Tu_ngay, ID_phong_ktx, Trang_thai) VALUES (1, '2024-09-01', 1, 1)")
         Using f As New frmImportNoiNgoaiTru
             f.Show()
-            Dim user As New UserAtScreen With {.FileName = TempXlsx(), .Answer = DialogResult.Yes}
+            Dim user As New UserAtScreen With {.FileName = TempFile(".xlsx"), .Answer = DialogResult.Yes}
             user.Run(Sub() f.btnTaiFileNgoaiTru.PerformClick())
             AddRows(user.FileName, {"SV02", "0912345678", "09/15/2024", "12 Láng Hạ", "Ngô Văn Hộ", "Hà Nội", "Đống Đa", "Láng Hạ", "0243456789", ""},
                     {"SV01", "", "08/01/2024", "5 Kim Mã", "", "", "", "", "", ""})
             user.Run(Sub() f.btnMoFileNgoaiTru.PerformClick())
             f.cmbChonFileNgoaiTru.SelectedIndex = 0
-            Dim loi As String = TempXlsx()
+            Dim loi As String = TempFile(".xlsx")
             user.FileName = loi
             user.Run(Sub() f.btnDong_bo_ngoai_tru.PerformClick())
             Assert.Equal({"2 2024-09-15 1 0 0 12 Láng Hạ Ngô Văn Hộ 0243456789 1 1 1"},
                          Rows("SELECT ID_sv, Tu_ngay::date::text, Lan_chuyen, Trang_thai, ID_phong_ktx, Dia_chi, Ten_chu_ho, Dien_thoai_chu_ho, ID_tinh, ID_huyen, ID_xa FROM STU_NoiNgoaiTru WHERE ID_sv = 2"))
             Assert.Equal("0912345678", TestDb.Scalar("SELECT Dienthoai_canhan FROM STU_HoSoSinhVien WHERE ID_sv = 2"))
-            Dim sheet = New NPOI.XSSF.UserModel.XSSFWorkbook(loi).GetSheetAt(0)
-            Assert.Equal("SV01", sheet.GetRow(1).GetCell(0).StringCellValue)
-            Assert.Equal("Sinh viên đã tồn tại nội ngoại trú trong ngày này", sheet.GetRow(1).GetCell(10).StringCellValue)
+            Assert.Equal("SV01", Cell(loi, 1, 0))
+            Assert.Equal("Sinh viên đã tồn tại nội ngoại trú trong ngày này", Cell(loi, 1, 10))
         End Using
     End Sub
 

@@ -42,12 +42,6 @@ Public Class RecordsTests
         tree.trvLop.SelectedNode = all.First(Function(n) n.Text = text)
     End Sub
 
-    ''' <summary>Makes that row of the grid the current one, as a click on it does.</summary>
-    Private Shared Sub FocusRow(ByVal grid As DevExpress.XtraGrid.GridControl, ByVal row As Integer)
-        Dim g As DataGridView = grid.Controls.OfType(Of DataGridView)().First()
-        g.CurrentCell = g.Rows(row).Cells.Cast(Of DataGridViewCell)().First(Function(c) c.Visible)
-    End Sub
-
     ''' <summary>Clicks a control that has no PerformClick (a picture).</summary>
     Private Shared Sub ClickOn(ByVal c As Control)
         GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {EventArgs.Empty})
@@ -73,10 +67,6 @@ Public Class RecordsTests
         Assert.True(dialog IsNot Nothing, GetType(T).Name & " did not open")
         dialog.Dispose()
     End Sub
-
-    Private Shared Function TempFile(ByVal extension As String) As String
-        Return IO.Path.Combine(IO.Path.GetTempPath(), "records-" & Guid.NewGuid().ToString("N") & extension)
-    End Function
 
     ''' <summary>The row of the first sheet of the Excel file that the click exports (the save dialog answered), its cells joined by "|".</summary>
     Private Shared Function Exported(ByVal click As Action, ByVal row As Integer) As String
@@ -455,21 +445,8 @@ Public Class RecordsTests
     Private Shared Function Workbook(ByVal withEmail As Boolean) As String
         Dim columns As New List(Of String) From {"Ho_ten", "Ngay_sinh", "SDT", "Email", "Khoa_hoc", "Chuyen_nganh", "Don_vi_cong_tac", "Dia_chi_cong_tac", "Chuc_vu_cong_tac", "Ghi_chu"}
         If Not withEmail Then columns.Remove("Email")
-        Dim book As New NPOI.XSSF.UserModel.XSSFWorkbook
-        Dim sheet = book.CreateSheet("DS")
-        Dim rows = {columns.ToArray(), columns.Select(Function(c) If(c = "Ho_ten", "Đỗ Minh", If(c = "Ngay_sinh", "15/03/1990", c & "1"))).ToArray(),
-                    columns.Select(Function(c) If(c = "Ho_ten", "Ngô Hải", If(c = "Ngay_sinh", "", c & "2"))).ToArray()}
-        For r As Integer = 0 To 2
-            Dim row = sheet.CreateRow(r)
-            For c As Integer = 0 To columns.Count - 1
-                row.CreateCell(c).SetCellValue(rows(r)(c))
-            Next
-        Next
-        Dim file As String = TempFile(".xlsx")
-        Using stream = IO.File.Create(file)
-            book.Write(stream)
-        End Using
-        Return file
+        Return ExcelFile(".xlsx", "DS", columns.ToArray(), columns.Select(Function(c) If(c = "Ho_ten", "Đỗ Minh", If(c = "Ngay_sinh", "15/03/1990", c & "1"))).ToArray(),
+                         columns.Select(Function(c) If(c = "Ho_ten", "Ngô Hải", If(c = "Ngay_sinh", "", c & "2"))).ToArray())
     End Function
 
     <Fact>
