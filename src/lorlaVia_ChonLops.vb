@@ -95,7 +95,7 @@ Public Class lorlaVia_ChonLops
     Private Sub cmbKhoa_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbKhoa.SelectedIndexChanged
         If mLoader Then
             Dim strSQL As String = _
-                "SELECT l.Khoa_hoc, l.Khoa_hoc AS Khoa_hoc_text FROM  STU_LOP l WHERE l.ID_he = " & cmbHe.SelectedValue & " AND l.ID_khoa = " & _
+                "SELECT DISTINCT l.Khoa_hoc, l.Khoa_hoc AS Khoa_hoc_text FROM  STU_LOP l WHERE l.ID_he = " & cmbHe.SelectedValue & " AND l.ID_khoa = " & _
                 cmbKhoa.SelectedValue & " AND l.Ra_truong = 0"
             mLoader = False
             mdlCommon.FillCombo(cmbKhoa_hoc, strSQL)

@@ -53,9 +53,19 @@ Public Class ClassPlacementTests
             f.cmbF1.SelectedValue = "Tong_diem"
             f.cmbOpera.SelectedIndex = f.cmbOpera.FindStringExact(">=")
             f.cmbValue.Text = "21"
+            f.chkOld.Checked = True
             f.cmdSearch.PerformClick()
             Assert.Equal({"SV01", "SV02", "SV04"}, Values(f.grdViewDanhSach, "Ma_sv"))
             Assert.Equal("3", f.lblSo_sv.Text)
+            f.cmbOpera.SelectedIndex = f.cmbOpera.FindStringExact("<=")
+            f.cmbValue.Text = "23"
+            f.cmdSearch.PerformClick()
+            Assert.Equal({"SV01", "SV04"}, Values(f.grdViewDanhSach, "Ma_sv"))
+            f.chkOld.Checked = False
+            f.chkOld.Checked = True
+            f.cmbValue.Text = "20"
+            f.cmdSearch.PerformClick()
+            Assert.Equal({"SV03"}, Values(f.grdViewDanhSach, "Ma_sv"))
         End Using
     End Sub
 
@@ -180,6 +190,24 @@ Public Class ClassPlacementTests
             f.btnLuu.PerformClick()
             Assert.Equal({"0", "1", "2", "3", "4"}, f.ID_lops.Split(","c).OrderBy(Function(s) s))
             Assert.Equal(True, f.Tag)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ChonLops_TheFacultyChosenGivesItsIntakesAndClasses_CancelSaysSo()
+        Admitted()
+        Connect.Execute("INSERT INTO STU_Khoa (Ten_khoa) VALUES ('Công nghệ'); INSERT INTO STU_Lop (Ten_lop, ID_he, ID_khoa, Khoa_hoc) VALUES ('K62T', 1, 2, 62)")
+        Using f As New lorlaVia_ChonLops("0")
+            f.Show()
+            f.cmbHe.SelectedValue = 2
+            f.cmbHe.SelectedValue = 1
+            f.cmbKhoa.SelectedValue = 2
+            f.cmbKhoa.SelectedValue = 1
+            Assert.Equal({"63", "64"}, f.cmbKhoa_hoc.Items.Cast(Of DataRowView).Select(Function(r) r("Khoa_hoc").ToString()).OrderBy(Function(s) s))
+            f.cmbKhoa_hoc.SelectedIndex = f.cmbKhoa_hoc.FindStringExact("63")
+            Assert.Equal({"K63A"}, CType(f.grcDanhSachLop.DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) r("Ten_lop")))
+            f.btnThoat.PerformClick()
+            Assert.Equal(False, f.Tag)
         End Using
     End Sub
 
