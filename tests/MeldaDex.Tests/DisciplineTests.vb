@@ -291,6 +291,9 @@ Public Class DisciplineTests
             f.cmdSeach.PerformClick()
             Dim chua As DataView = f.grdDanhSachLop.DataSource
             Assert.Equal(2, chua.Count)
+            f.optAll.Checked = True
+            Assert.Equal({True, True}, {CBool(chua(0)("Chon")), CBool(chua(1)("Chon"))})
+            f.optAll.Checked = False
             chua(0)("Chon") = True
             f.txtLy_do.Text = "Học tập tốt"
             Dim file As String = TempXls()
@@ -310,8 +313,13 @@ Public Class DisciplineTests
                           "Xuất Excel thành công: " & file}, user.Messages)
             Assert.Contains("K60A | 60 | Chính quy | Kinh tế | Tiên tiến | Học tập tốt", user.Reports(0))
             Assert.Equal("K60A", Cell(file, 1, 1))
+            f.txtLy_do.Text = ""
+            f.cmbID_cap.SelectedIndex = -1
+            f.grdViewDSDanhHieu.CurrentCell = f.grdViewDSDanhHieu.Rows(0).Cells("Ten_lop1")
+            Assert.Equal({"Học tập tốt", "Cấp trường"}, {f.txtLy_do.Text, f.cmbID_cap.Text})
             Dim da As DataView = f.grdViewDSDanhHieu.DataSource
-            da(0)("Chon") = True
+            f.optAll1.Checked = True
+            Assert.True(CBool(da(0)("Chon")))
             f.cmdDelete.PerformClick()
             Assert.Equal(0L, TestDb.Scalar("SELECT count(*) FROM STU_DanhHieuTapThe"))
             Assert.Equal(2, CType(f.grdDanhSachLop.DataSource, DataView).Count)

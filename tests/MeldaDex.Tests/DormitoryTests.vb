@@ -67,6 +67,20 @@ Public Class DormitoryTests
         g.CurrentCell = g.Rows(row).Cells.Cast(Of DataGridViewCell).First(Function(c) c.Visible)
     End Sub
 
+    ''' <summary>Presses the key on the control, as a user does: down, then up.</summary>
+    Private Shared Sub Press(ByVal c As Control, ByVal key As Keys)
+        For Each handler In {"OnKeyDown", "OnKeyUp"}
+            GetType(Control).GetMethod(handler, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(c, {New KeyEventArgs(key)})
+        Next
+    End Sub
+
+    ''' <summary>Types the character into the control; gives whether the control turned it away.</summary>
+    Private Shared Function Refuses(ByVal c As Control, ByVal ch As Char) As Boolean
+        Dim e As New KeyPressEventArgs(ch)
+        GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(c, {e})
+        Return e.Handled
+    End Function
+
     Private Shared Function Rows(ByVal sql As String) As String()
         Return Connect.SelectTable(sql).Rows.Cast(Of DataRow).Select(Function(r) String.Join(" ", r.ItemArray)).ToArray()
     End Function
@@ -240,6 +254,8 @@ Public Class DormitoryTests
             Assert.Equal({"3 Lê Văn Cường K60A 1 2024-2025 1 2024-11-01 1 5"},
                          Rows("SELECT ID_sv, Ho_ten, Ten_lop, ID_phong_ktx, Nam_hoc, Hoc_ky, Ngay_nhap_phong::date::text, Dang_o_KTX, So_thang_da_o FROM STU_DanhSachSinhVienKTX WHERE ID_DS = 2"))
             Assert.Equal(2, f.grvDanhSach.RowCount)
+            f.chkCheckAll.Checked = True
+            Assert.True(Enumerable.Range(0, 2).All(Function(i) CBool(f.grvDanhSach.GetDataRow(i)("Chon"))))
         End Using
     End Sub
 
@@ -301,18 +317,23 @@ Public Class DormitoryTests
     End Sub
 
     <Fact>
-    Public Sub DanhSachSinhVienKTX_PrintsTheListTheHandoverAndTheCertificateWithItsLogEntry()
+    Public Sub DanhSachSinhVienKTX_PrintsEachItemOfTheListAndLogsThePapersOfTheStudent()
         AnInRoom101()
         Using f = ResidentList()
             Dim user As New UserAtScreen With {.Answer = DialogResult.Yes}
-            user.Run(Sub() f.cmbPrintList.SelectedIndex = 1)
-            user.Run(Sub() f.cmbPrintList.SelectedIndex = 2)
-            user.Run(Sub() f.cmbPrintList.SelectedIndex = 5)
+            For Each item In {1, 2, 3, 4, 5, 6, 7, 8}
+                user.Run(Sub() f.cmbPrintList.SelectedIndex = item)
+            Next
             Assert.Equal({"DANH SÁCH SINH VIÊN KÝ TÚC XÁ NĂM HỌC 2024-2025", "STT | Mã SV | Họ tên | Lớp | Nhà | Phòng | Ngày nhập phòng",
                           "1 | SV01 | Nguyễn Văn An | K60A | KTX A | 101 | 01/09/2024"}, user.Reports(0).Split({vbCrLf}, StringSplitOptions.None))
             Assert.Contains("Họ và tên: | Nguyễn Văn An", user.Reports(1))
-            Assert.StartsWith("BIÊN BẢN BÀN GIAO PHÒNG 101", user.Reports(2))
-            Assert.Equal({"1 1 BM17-CTSV"}, Rows("SELECT ID_SV, UserID, Ma_Mau FROM STU_XacNhan_InVB"))
+            Assert.Contains("Hiện là học viên cao học đang học tại trường.", user.Reports(2))
+            Assert.Contains("Hiện là học viên hệ vừa làm vừa học đang học tại trường.", user.Reports(3))
+            Assert.StartsWith("BIÊN BẢN BÀN GIAO PHÒNG 101", user.Reports(4))
+            Assert.Equal({"BIÊN BẢN MẤT MÁT TÀI SẢN", "BIÊN BẢN VI PHẠM NỘI QUY KÝ TÚC XÁ", "ĐƠN XIN VÀO Ở KHU NỘI TRÚ"},
+                         user.Reports.Skip(5).Select(Function(r) r.Split({vbCrLf}, StringSplitOptions.None)(0)))
+            Assert.Contains("Họ và tên: | Nguyễn Văn An", user.Reports(7))
+            Assert.Equal({"1 1 BM17-CTSV", "1 1 BM17-CTSV", "1 1 BM17-CTSV", "1 1 BM32-CTSV"}, Rows("SELECT ID_SV, UserID, Ma_Mau FROM STU_XacNhan_InVB ORDER BY Ma_Mau"))
         End Using
     End Sub
 
@@ -388,12 +409,19 @@ Public Class DormitoryTests
                 f.grvPhong.GetDataRow(0)("Chi_so_nuoc") = CInt(m(2))
                 user.Run(Sub() f.cmdThem.PerformClick())
             Next
+            Dim cells = f.grcDanhSach.Controls.OfType(Of DataGridView)().First()
+            cells.CurrentCell = cells.Rows(0).Cells("colChi_so_dien")
+            cells.BeginEdit(True)
+            cells.EditingControl.Text = "155.5"
+            cells.EndEdit()
+            Assert.True(CBool(f.grvPhong.GetDataRow(0)("Chon")))
+            user.Run(Sub() f.cmdThem.PerformClick())
             f.cbChon_tat_ca.Checked = True
             Assert.True(Enumerable.Range(0, 3).All(Function(i) CBool(f.grvPhong.GetDataRow(i)("Chon"))))
             user.Run(Sub() f.cmbInTienDienNuoc.PerformClick())
-            Assert.Equal({"Cập nhật giá phòng thành công", "Cập nhật giá phòng thành công"}, user.Messages)
+            Assert.Equal(Enumerable.Repeat("Cập nhật giá phòng thành công", 3), user.Messages)
             Assert.Equal(6L, TestDb.Scalar("SELECT count(*) FROM STU_DienNuocKTX"))
-            Assert.Contains("KTX A | 101 | 2 | 150.5 | 30.5 | 14 | 4", user.Reports(0))
+            Assert.Contains("KTX A | 101 | 2 | 155.5 | 35.5 | 14 | 4", user.Reports(0))
         End Using
     End Sub
 
@@ -483,6 +511,7 @@ Public Class DormitoryTests
             Sub(d)
                 Assert.Equal("Họ và Tên : Trần Thị Bình", d.lblTen.Text)
                 Assert.Equal({"12 Láng Hạ", "Láng Hạ"}, {d.txtDia_chi.Text, d.cmbID_phuong.Text})
+                Assert.Equal({False, True}, {Refuses(d.txtDien_thoai, "5"c), Refuses(d.txtDien_thoai, "a"c)})
                 d.txtDia_chi.Text = ""
                 user.Run(Sub() d.cmdSave.PerformClick())
                 d.txtDia_chi.Text = "14 Láng Hạ"
@@ -537,6 +566,13 @@ Public Class DormitoryTests
             Assert.Equal({"DANH SÁCH SINH VIÊN NGOẠI TRÚ HỆ CHÍNH QUY", " TRONG TỈNH HÀ NỘI HUYỆN ĐỐNG ĐA LÁNG HẠ",
                           "STT | Mã SV | Họ tên | Ngày sinh | Lớp | Địa chỉ | Chủ hộ | Điện thoại", "1 | SV02 | Trần Thị Bình | 06/05/2004 | K60A | 12 Láng Hạ | Ngô Văn Hộ | 0912345678"},
                          user.Reports(0).Split({vbCrLf}, StringSplitOptions.None))
+            Press(f.cbxXa, Keys.Delete)
+            Assert.Equal({"Đống Đa", ""}, {f.cbxHuyen.Text, f.cbxXa.Text})
+            Press(f.cbxHuyen, Keys.Delete)
+            user.Run(Sub() f.Button1.PerformClick())
+            Assert.Equal({" TRONG TỈNH HÀ NỘI", "STT | Mã SV | Họ tên | Ngày sinh | Lớp | Địa chỉ | Chủ hộ | Điện thoại",
+                          "1 | SV02 | Trần Thị Bình | 06/05/2004 | K60A | 12 Láng Hạ | Ngô Văn Hộ | 0912345678", "2 | SV03 | Lê Văn Cường | 08/07/2004 | K60A | 3 Kim Mã | Đỗ Văn Hòa | "},
+                         user.Reports(1).Split({vbCrLf}, StringSplitOptions.None).Skip(1))
         End Using
     End Sub
 End Class

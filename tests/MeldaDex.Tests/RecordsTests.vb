@@ -548,14 +548,19 @@ Public Class RecordsTests
     End Sub
 
     <Fact>
-    Public Sub DanhMuc_GiayTo_AddWithoutName_MarksTheBoxAndSavesNothing()
+    Public Sub DanhMuc_GiayTo_AddWithoutName_MarksTheBoxAndCancelledAddOrEditSavesNothing()
         Using f = GiayTo()
             f.bt_Them_giay_to.PerformClick()
             f.cb_Loai_giay_to.SelectedIndex = 0
             f.bt_Luu.PerformClick()
             Assert.Equal("Bạn phải nhập tên giấy tờ!", f.ErrorProvider1.GetError(f.txt_Ten_giay_to))
+            f.bt_Thoat.PerformClick()
+            f.bt_Sua_giay_to.PerformClick()
+            f.txt_Ten_giay_to.Text = "Bản sao giấy khai sinh"
+            f.bt_Thoat.PerformClick()
+            Assert.Equal({"Thoát", "Giấy khai sinh", "True"}, {f.bt_Thoat.Text, f.txt_Ten_giay_to.Text, f.bt_Them_giay_to.Enabled.ToString()})
         End Using
-        Assert.Equal(2L, TestDb.Scalar("SELECT count(*) FROM dmGiayTo"))
+        Assert.Equal("Giấy khai sinh,Học bạ", TestDb.Scalar("SELECT string_agg(Ten_giay_to, ',' ORDER BY ID_giay_to) FROM dmGiayTo"))
     End Sub
 
     <Fact>

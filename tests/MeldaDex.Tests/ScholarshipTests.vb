@@ -285,6 +285,9 @@ Public Class ScholarshipTests
             f.optChua_xac_dinhDT.Checked = True
             Assert.Equal("SV02,SV04", Codes(f.grvDanhSach))
             f.optXac_dinhDT.Checked = True
+            f.optAll.Checked = True
+            Assert.True(Enumerable.Range(0, 2).All(Function(i) CBool(f.grvDanhSach.GetDataRow(i)("Chon"))))
+            f.optAll.Checked = False
             Tick(f.grvDanhSach, "Chon", "SV01")
             user.Run(Sub() f.cmdDelete.PerformClick())
             Assert.Equal("1:,2:,3:2,4:", Sql("SELECT string_agg(ID_sv || ':' || coalesce(ID_doi_tuong_TC::text, ''), ',' ORDER BY ID_sv) FROM STU_HoSoSinhVien"))
@@ -337,6 +340,9 @@ Public Class ScholarshipTests
             Assert.Contains("2 | SV02 | Trần Thị Bình |  | K60A | Hộ nghèo", user.Reports.Single())
             user.Run(Sub() f.cmdExport.PerformClick())
             Assert.Contains("False | SV04 | Phạm Thu Dung |  | K60B | Hộ nghèo", SheetRows(user.FileName, "Sheet1"))
+            f.optAll.Checked = True
+            Assert.True(Enumerable.Range(0, 2).All(Function(i) CBool(f.grvDanhSach.GetDataRow(i)("Chon"))))
+            f.optAll.Checked = False
             Tick(f.grvDanhSach, "Chon", "SV02")
             user.Run(Sub() f.cmdDelete.PerformClick())
             Assert.Equal("0,0,0,2", Sql("SELECT string_agg(ID_doi_tuong_mien_giam::text, ',' ORDER BY ID_sv) FROM STU_HoSoSinhVien"))
@@ -457,6 +463,9 @@ Public Class ScholarshipTests
             Assert.Equal("1:1,1:1,0:0,0:0", Sql("SELECT string_agg(No_hoc_phi || ':' || Check_trang_thai_dang_ky_hoc, ',' ORDER BY ID_sv) FROM STU_DanhSach"))
             user.Run(Sub() f.cmdExport.PerformClick())
             Assert.Contains("False | SV02 | Trần Thị Bình |  | K60A | True", SheetRows(user.FileName, "Sheet1"))
+            f.optAll.Checked = True
+            Assert.True(Enumerable.Range(0, 2).All(Function(i) CBool(f.grvDanhSach.GetDataRow(i)("Chon"))))
+            f.optAll.Checked = False
             Tick(f.grvDanhSach, "Chon", "SV01")
             user.Run(Sub() f.cmdDelete.PerformClick())
             Assert.Equal("0:0,1:1,0:0,0:0", Sql("SELECT string_agg(No_hoc_phi || ':' || Check_trang_thai_dang_ky_hoc, ',' ORDER BY ID_sv) FROM STU_DanhSach"))
@@ -504,6 +513,24 @@ Public Class ScholarshipTests
         End Using
         Assert.Equal({"Bạn đã cập nhật thành công loại thu chi !", "Bạn có muốn xóa loại thu chi này không ?", "Bạn đã xóa thành công loại thu chi."}, user.Messages)
         Assert.Equal("Học phí", Sql("SELECT string_agg(Ten_thu_chi, ',') FROM ACC_LoaiThuChi"))
+    End Sub
+
+    <Fact>
+    Public Sub LoaiThuChiChiTiet_AddsAnItemToTheEmptyListAndCancelSavesNothing()
+        Data()
+        Dim user As New UserAtScreen
+        Using f = Open(Of lorlaVia_LoaiThuChiChiTiet)()
+            f.cmdAdd.PerformClick()
+            f.txtSo_tien.Text = "300000"
+            user.Run(Sub() f.cmdSave.PerformClick())
+            Assert.Equal(1, f.grvLoaiThuChiChiTiet.RowCount)
+            f.cmdAdd.PerformClick()
+            f.txtSo_tien.Text = "400000"
+            f.cmdCancel.PerformClick()
+            Assert.Equal({True, False, False}, {f.cmdAdd.Visible, f.cmdSave.Visible, f.txtSo_tien.Enabled})
+        End Using
+        Assert.Equal({"Bạn đã cập nhật thành công loại thu chi !"}, user.Messages)
+        Assert.Equal("300000", Sql("SELECT string_agg(So_tien::text, ',') FROM ACC_LoaiThuChi"))
     End Sub
 
     <Fact>
