@@ -98,6 +98,9 @@ Partial Module mdlCommon
     End Sub
 
     Private Sub Combo_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs)
-        If e.KeyCode = Keys.Delete Then CType(sender, ComboBox).SelectedIndex = -1
+        If e.KeyCode <> Keys.Delete Then Return
+        ' Twice: under Mono the first -1 on a bound combo falls back to the first item.
+        CType(sender, ComboBox).SelectedIndex = -1
+        CType(sender, ComboBox).SelectedIndex = -1
     End Sub
 End Module
