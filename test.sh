@@ -18,4 +18,9 @@ dotnet build MeldaDex.sln -v q -nologo
 ./stubs/servers.sh
 runner=$(ls -d ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net4*/ | tail -1)
 export MONO_IOMAP=all
-xvfb-run -a -s "-screen 0 1280x900x24" mono "$runner/xunit.console.exe" tests/MeldaDex.Tests/bin/Debug/net48/MeldaDex.Tests.dll -parallel none
+results=$(mktemp)
+rc=0
+xvfb-run -a -s "-screen 0 1280x900x24" mono "$runner/xunit.console.exe" tests/MeldaDex.Tests/bin/Debug/net48/MeldaDex.Tests.dll -parallel none -xml "$results" || rc=$?
+python3 -c 'import sys, xml.etree.ElementTree as E; a = E.parse(sys.argv[1]).find("assembly"); print(int(a.get("passed")), "passed,", int(a.get("failed")) + int(a.get("errors")), "failed")' "$results" || true
+rm -f "$results"
+exit $rc
