@@ -22,8 +22,9 @@ INSERT INTO STU_DanhHieu (ID_danh_hieu, Danh_hieu) VALUES (1, 'Tiên tiến'), (
 INSERT INTO dmLoaiQuyetDinh (ID_qd, Ten_qd) VALUES
     (1, 'Ngừng học-Bảo lưu'), (2, 'Thôi học-Xóa tên'), (3, 'Chuyển trường'), (4, 'Xét học tiếp'), (5, 'Chuyển lớp');
 
--- A programme and a province, the catalogue rows without which the document catalogue
--- (SelectedIndex = 0 on the programmes) and the registration form (the districts of the
--- province shown) can't open.
+-- A programme, a province and a campus, the catalogue rows without which the document
+-- catalogue (SelectedIndex = 0 on the programmes), the registration form (the districts of the
+-- province shown) and the dormitory moves (SelectedIndex = 0 on the campuses) can't open.
 INSERT INTO STU_He (Ten_he) VALUES ('Chính quy');
 INSERT INTO STU_Tinh (Ten_tinh) VALUES ('Hà Nội');
+INSERT INTO PLAN_COSODAOTAO (Ten_co_so) VALUES ('Cơ sở chính');
