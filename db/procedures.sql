@@ -828,7 +828,8 @@ $$ LANGUAGE sql;
 -- registrations by trade (GoiNhapHoc_Bussines), enrolment receipts (BienLaiThu_Bussines).
 
 -- Saves an application: a new one (ID_sv 0) is added and its code taken for its year; else the
--- application is updated. Gives the application's ID_sv.
+-- application is updated, all but its specialization, exam language and total (which the
+-- registration form doesn't hold). Gives the application's ID_sv.
 CREATE OR REPLACE FUNCTION STU_HoSoSinhVienTemp_Luu(ID_sv int, Ma_ho_so varchar, Ho_ten varchar, Ngay_sinh timestamp,
     Nam_sinh int, ID_gioi_tinh int, ID_quoc_tich int, ID_dan_toc int, ID_tinh_ns int, ID_tinh_tt int, ID_huyen_tt int,
     Xa_phuong_tt varchar, Thon_xom varchar, So_nha varchar, Dia_chi_tt varchar, CMND varchar, Noi_cap varchar,
@@ -850,8 +851,7 @@ BEGIN
             So_nha = So_nha, Dia_chi_tt = Dia_chi_tt, CMND = CMND, Noi_cap = Noi_cap, Ngay_cap = Ngay_cap,
             Dienthoai_canhan = Dienthoai_canhan, Email = Email, Ho_ten_cha = Ho_ten_cha, Dia_chi_bao_tin = Dia_chi_bao_tin,
             Dienthoai_canhan_cha = Dienthoai_canhan_cha, Dien_thoai_NR = Dien_thoai_NR, ID_he = ID_he, Khoa = Khoa,
-            Nganh_tuyen_sinh = Nganh_tuyen_sinh, ID_chuyen_nganh = ID_chuyen_nganh, Ngoai_ngu_ts = Ngoai_ngu_ts,
-            Tong_diem = Tong_diem, Nam_nhap_hoc = Nam_nhap_hoc, Nguon_du_lieu = Nguon_du_lieu,
+            Nganh_tuyen_sinh = Nganh_tuyen_sinh, Nam_nhap_hoc = Nam_nhap_hoc, Nguon_du_lieu = Nguon_du_lieu,
             UserName_tiep_nhan = UserName_tiep_nhan, UserID_tiep_nhan = UserID_tiep_nhan, Ngay_dang_ky = Ngay_dang_ky,
             Ghi_chu = Ghi_chu, Da_nhap_truong = Da_nhap_truong, Dang_ky_hoc = Dang_ky_hoc, So_bang = So_bang,
             ID_nganh_tn = ID_nganh_tn, ID_truong_tn = ID_truong_tn, ID_khu_vuc_tn = ID_khu_vuc_tn,
@@ -1114,7 +1114,8 @@ RETURNS SETOF int AS $$
     SELECT hs.ID_sv FROM STU_HoSoSinhVien hs WHERE hs.Ma_sv = $1;
 $$ LANGUAGE sql;
 
--- Tuition-exemption decisions (the ID given to the insert is not used) and their students.
+-- Tuition-exemption decisions (the ID given to the insert is not used; an update without a file
+-- keeps the one stored) and their students.
 CREATE OR REPLACE FUNCTION STU_QuyetDinhMienGiam_Insert(ID_qd int, So_qd varchar, Ngay_qd timestamp, Hoc_ky int, Nam_hoc varchar, File_dinh_kem varchar)
 RETURNS int AS $$
     INSERT INTO STU_QuyetDinhMienGiam (So_qd, Ngay_qd, Hoc_ky, Nam_hoc, File_dinh_kem) VALUES ($2, $3, $4, $5, $6) RETURNING ID_qd;
@@ -1122,7 +1123,7 @@ $$ LANGUAGE sql;
 
 CREATE OR REPLACE FUNCTION STU_QuyetDinhMienGiam_Update(ID_qd int, So_qd varchar, Ngay_qd timestamp, Hoc_ky int, Nam_hoc varchar, File_dinh_kem varchar)
 RETURNS void AS $$
-    UPDATE STU_QuyetDinhMienGiam q SET So_qd = $2, Ngay_qd = $3, Hoc_ky = $4, Nam_hoc = $5, File_dinh_kem = $6 WHERE q.ID_qd = $1;
+    UPDATE STU_QuyetDinhMienGiam q SET So_qd = $2, Ngay_qd = $3, Hoc_ky = $4, Nam_hoc = $5, File_dinh_kem = coalesce(nullif($6, ''), q.File_dinh_kem) WHERE q.ID_qd = $1;
 $$ LANGUAGE sql;
 
 CREATE OR REPLACE FUNCTION STU_DanhSachMienGiamHocPhi_Delete(ID_qd int)

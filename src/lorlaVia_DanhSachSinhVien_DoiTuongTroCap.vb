@@ -178,7 +178,7 @@ Public Class lorlaVia_DanhSachSinhVien_DoiTuongTroCap
             End If
 
             ESSReports.ReportModel.Init()
-            ' STT and Ghi_chu have no field name, so the report fills them instead of the data.
+            ' STT and Ghi_chu have no field name: the report numbers the rows in STT and leaves Ghi_chu empty.
             ESSReports.ReportModel.HeaderTable.Add("STT", New ESSReports.CellReport("STT", 30, "", "", DevExpress.XtraPrinting.TextAlignment.MiddleCenter, ""))
             ESSReports.ReportModel.HeaderTable.Add("Ma_sv", New ESSReports.CellReport("Mã SV", 70, "Ma_sv", "", DevExpress.XtraPrinting.TextAlignment.MiddleCenter, ""))
             ESSReports.ReportModel.HeaderTable.Add("Ho_ten", New ESSReports.CellReport("Họ và tên", 140, "Ho_ten", "", DevExpress.XtraPrinting.TextAlignment.MiddleLeft, ""))

@@ -1,7 +1,7 @@
 Imports DevExpress.XtraPrinting
 
 Namespace ESSReports
-    ''' <summary>A column of a list report: its caption, width, the field it prints (none: the row number) and format.</summary>
+    ''' <summary>A column of a list report: its caption, width, the field it prints (none: the row number in the STT column, else empty) and format.</summary>
     Public Class CellReport
         Public Sub New(ByVal Caption As String, ByVal Width As Integer, ByVal FieldName As String, ByVal FormatString As String, ByVal Alignment As TextAlignment, ByVal Tag As String)
             Me.Caption = Caption

@@ -5,10 +5,10 @@ Imports DevExpress.XtraReports.UI
 
 Namespace ESSReports
     ''' <summary>
-    ''' A list report over the given rows, one column per entry of ReportModel.HeaderTable (a
-    ''' column without a field prints the row number): the ministry and school, the title and
-    ''' the non-empty subtitles at the top, a caption row, a row per data row and, with
-    ''' In_noi_ngay, the place and date of signing at the end.
+    ''' A list report over the given rows, one column per entry of ReportModel.HeaderTable (the
+    ''' STT column prints the row number, another without a field prints nothing): the ministry
+    ''' and school, the title and the non-empty subtitles at the top, a caption row, a row per
+    ''' data row and, with In_noi_ngay, the place and date of signing at the end.
     ''' </summary>
     Public Class Garvilin_Report_WELLERIO
         Inherits XtraReport
@@ -29,9 +29,9 @@ Namespace ESSReports
             For Each cell As CellReport In ReportModel.HeaderTable.Values
                 captions.Cells.Add(New XRTableCell With {.Text = cell.Caption, .WidthF = cell.Width, .TextAlignment = TextAlignment.MiddleCenter})
                 Dim data As New XRTableCell With {.WidthF = cell.Width, .TextAlignment = cell.Alignment, .Font = New Font("Times New Roman", Co_chu)}
-                If cell.FieldName = "" Then
+                If cell.FieldName = "" AndAlso cell.Caption = "STT" Then
                     data.Summary = New XRSummary With {.Func = SummaryFunc.RecordNumber, .Running = SummaryRunning.Report}
-                Else
+                ElseIf cell.FieldName <> "" Then
                     data.DataBindings.Add("Text", Nothing, cell.FieldName, cell.FormatString)
                 End If
                 cells.Cells.Add(data)

@@ -198,6 +198,23 @@ Public Class AdmissionsTests
     End Sub
 
     <Fact>
+    Public Sub DangKy_EditKeepsTheSpecializationLanguageAndTotalTheFormDoesNotHold()
+        HoSo()
+        Connect.Execute("UPDATE STU_HoSoSinhVienTemp SET Tong_diem = 7.5 WHERE ID_sv = 1")
+        Using f As New frmDangKyTuyenSinh
+            f.ShowDialog(1, False)
+            f.txtHo_ten_cha.Text = "Trần Văn Cha"
+            f.txtDia_chi_bao_tin.Text = "Số 5, Cầu Giấy"
+            f.cmbHinhThucNopTien.SelectedIndex = 0
+            f.txtSoTien.Text = "100"
+            Dim user As New UserAtScreen
+            user.Run(Sub() f.cmdSave.PerformClick())
+            Assert.Equal({"Lưu hồ sơ thành công"}, user.Messages)
+        End Using
+        Assert.Equal("2 Tiếng Anh 7.50", TestDb.Scalar("SELECT concat_ws(' ', ID_chuyen_nganh, Ngoai_ngu_ts, Tong_diem) FROM STU_HoSoSinhVienTemp WHERE ID_sv = 1"))
+    End Sub
+
+    <Fact>
     Public Sub List_DeleteAfterConfirmingRemovesTheApplicationAndGivesItsCodeBack()
         HoSo()
         Using f As New frmDangKyTuyenSinh_List

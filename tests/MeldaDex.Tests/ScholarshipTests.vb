@@ -352,6 +352,18 @@ Public Class ScholarshipTests
         Assert.Equal("1:2:2024-2025:1,3:2:2024-2025:1", Sql("SELECT string_agg(concat_ws(':', ID_sv, Hoc_ky, Nam_hoc, ID_doi_tuong_mien_giam), ',' ORDER BY ID_sv) FROM TC_MienGiamHocPhi"))
     End Sub
 
+    <Fact>
+    Public Sub DoiTuongMienGiam_PrintNumbersTheRowsInSttOnlyAndLeavesGhiChuEmpty()
+        Data()
+        Connect.Execute("UPDATE STU_HoSoSinhVien SET ID_doi_tuong_mien_giam = 2")
+        Dim user As New UserAtScreen
+        Using f = Open(Of lorlaVia_DanhSachSinhVien_DoiTuongMienGiam)()
+            f.trvLop.trvLop.SelectedNode = f.trvLop.trvLop.Nodes(0).Nodes(0)
+            user.Run(Sub() f.cmdPrint.PerformClick())
+        End Using
+        Assert.Contains("2 | SV02 | Trần Thị Bình |  | K60A | Hộ nghèo | " & vbCrLf, user.Reports.Single())
+    End Sub
+
     ' ---- Exemption decisions --------------------------------------------------------------------
 
     ''' <summary>Chooses the category in the row's cell of the list, as the user does in its drop-down.</summary>
@@ -388,6 +400,21 @@ Public Class ScholarshipTests
             Assert.Equal("07/QĐ-MG " & f.cmbNam_hoc.Text & " ftp://127.0.0.1:2121/" & IO.Path.GetFileName(file), Sql("SELECT So_qd || ' ' || Nam_hoc || ' ' || File_dinh_kem FROM STU_QuyetDinhMienGiam"))
         End Using
         Assert.Equal("1:1:1:500000:0.00,2:1:2:0:70.00", Sql("SELECT string_agg(concat_ws(':', ID_sv, ID_lop, ID_doi_tuong_TS, So_tien, Phan_tram), ',' ORDER BY ID_sv) FROM STU_DanhSachMienGiamHocPhi"))
+    End Sub
+
+    <Fact>
+    Public Sub QuyetDinhMienGiam_EditWithoutANewFileKeepsTheStoredLink()
+        Data()
+        Connect.Execute("INSERT INTO STU_QuyetDinhMienGiam (So_qd, Ngay_qd, Hoc_ky, Nam_hoc, File_dinh_kem) VALUES ('07/QĐ-MG', '2024-12-01', 1, '2024-2025', 'ftp://127.0.0.1:2121/qd.pdf');" &
+                        "INSERT INTO STU_DanhSachMienGiamHocPhi (ID_qd, ID_sv, ID_lop, ID_doi_tuong_TS, Hoc_ky, Nam_hoc, Phan_tram) VALUES (1, 1, 1, 1, 1, '2024-2025', 100)")
+        Dim user As New UserAtScreen
+        Using f As New lorlaVia_DanhSachQuyetDinh_MienGiamHocPhi_ThemMoi(1, True)
+            f.Show()
+            f.txtSo_QD.Text = "08/QĐ-MG"
+            user.Run(Sub() f.cmdSave.PerformClick())
+        End Using
+        Assert.Equal({"Đã cập nhật quyết định miễn giảm thành công !"}, user.Messages)
+        Assert.Equal("08/QĐ-MG ftp://127.0.0.1:2121/qd.pdf", Sql("SELECT So_qd || ' ' || File_dinh_kem FROM STU_QuyetDinhMienGiam"))
     End Sub
 
     <Fact>
