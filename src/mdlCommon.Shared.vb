@@ -61,6 +61,8 @@ Partial Module mdlCommon
         grd.SelectionMode = DataGridViewSelectionMode.FullRowSelect
         grd.BackgroundColor = Color.White
         grd.AlternatingRowsDefaultCellStyle.BackColor = Color.AliceBlue
+        ' A tick goes through to the bound row at once, as on the DevExpress grids (a toolbar button takes no focus to end its edit).
+        AddHandler grd.CellContentClick, Sub() If TypeOf grd.CurrentCell Is DataGridViewCheckBoxCell Then grd.EndEdit()
     End Sub
 
     ''' <summary>Shows the wait window over the form with the message, until Close_WaitForm.</summary>

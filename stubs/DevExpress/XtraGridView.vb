@@ -168,6 +168,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
         End Function
 
         Public Function GetRowCellDisplayText(ByVal rowHandle As Integer, ByVal column As GridColumn) As String
+            If TypeOf column.ColumnEdit Is RepositoryItemLookUpEditBase Then Return column.ColumnEdit.DisplayText(GetRowCellValue(rowHandle, column))
             Return column.DisplayFormat.GetDisplayText(GetRowCellValue(rowHandle, column))
         End Function
 
@@ -250,13 +251,14 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 mGrid = grid
                 AttachGrid(grid)
             End If
+            Dim newRows = list IsNot grid.DataSource
             mBuilding = True
             Try
                 DetachEditor()
                 Dim props = If(list Is Nothing, Nothing, ListBindingHelper.GetListItemProperties(list))
-                If Columns.Count = 0 AndAlso props IsNot Nothing Then
-                    ' Like DevExpress, a view without columns shows every field of its rows, under a
-                    ' DataTable column's Caption.
+                If Columns.Count = 0 AndAlso props IsNot Nothing AndAlso newRows Then
+                    ' Like DevExpress, a view without columns shows every field of the rows bound to
+                    ' it, under a DataTable column's Caption.
                     Dim table = TryCast(list, DataView)?.Table
                     For Each p As PropertyDescriptor In props
                         Dim caption = If(table IsNot Nothing AndAlso table.Columns.Contains(p.Name), table.Columns(p.Name).Caption, p.Name)
@@ -290,6 +292,8 @@ Namespace DevExpress.XtraGrid.Views.Grid
             mLastSelection = String.Join(",", GetSelectedRows())
             mLastFocused = NoRow
             RaiseFocusChange()
+            ' New rows reset the selection.
+            If newRows Then RaiseEvent SelectionChanged(Me, New DevExpress.Data.SelectionChangedEventArgs)
         End Sub
 
         Private Function CreateColumn(ByVal c As GridColumn, ByVal field As PropertyDescriptor, ByVal list As IList) As DataGridViewColumn

@@ -243,6 +243,18 @@ Public Class AdmissionsTests
         Assert.Equal(4L, TestDb.Scalar("SELECT count(*) FROM STU_SDH_DiemTS"))
     End Sub
 
+    <Fact>
+    Public Sub CapNhatDiem_ShowsTheSubjectColumnsOfTheSpecializationChosenAfterAListing()
+        HoSo()
+        Using f As New frmDangKyTuyenSinh_CapNhatDiem
+            f.Show()
+            f.cmdLietKe.PerformClick()
+            f.cmbID_chuyen_nganh.SelectedIndex = 1
+            Assert.Equal("Toán kinh tế", f.grvDanhSach.Columns("M_1")?.Caption)
+            Assert.Equal("7.50", f.grvDanhSach.GetRowCellDisplayText(0, f.grvDanhSach.Columns("M_1")))
+        End Using
+    End Sub
+
     ' ---- Importing a list of postgraduate applicants ------------------------------------------
 
     <Fact>

@@ -106,6 +106,21 @@ Public Class DisciplineTests
     End Sub
 
     <Fact>
+    Public Sub KyLuat_ShowsTheStudentsOfTheDecisionFocusedAfterADelete()
+        Using f = ManHinhKyLuat()
+            Connect.Execute("INSERT INTO STU_KyLuat (So_QD, Hoc_ky, Nam_hoc, ID_hanh_vi, ID_xu_ly) VALUES ('13/QĐ', 1, '" & NamHoc & "', 1, 1); " &
+                            "INSERT INTO STU_KyLuatSinhVien (ID_ky_luat, ID_sv) VALUES (2, 3)")
+            f.cmbHoc_ky.SelectedValue = 2
+            f.cmbHoc_ky.SelectedValue = 1
+            FocusRow(f.grcDanhSach, 1)
+            Assert.Equal("SV03", f.grvDanhSachSV.GetDataRow(0)("Ma_sv"))
+            Dim user As New UserAtScreen
+            user.Run(Sub() f.cmdDelete.PerformClick())
+            Assert.Equal({"SV01", "SV02"}, {0, 1}.Select(Function(i) f.grvDanhSachSV.GetDataRow(i)?("Ma_sv")))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub KyLuat_AddsADecisionWithTheStudentsPicked()
         Using f = ManHinhKyLuat()
             Dim user As New UserAtScreen
@@ -299,6 +314,25 @@ Public Class DisciplineTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub DanhHieuTapThe_MovesAClassTickedJustBeforeTheToolbarButton()
+        Seed()
+        Connect.Execute("INSERT INTO dmCapKhenThuongKyLuat (Ten_cap) VALUES ('Cấp trường')")
+        gFunctionID = Program.FunctionID("lorlaVia_DanhHieuThiDuaTapThe")
+        Using f As New lorlaVia_DanhHieuThiDuaTapThe
+            f.Show()
+            ChonKy(f.cmbHoc_ky, f.cmbNam_hoc)
+            f.cmdSeach.PerformClick()
+            Dim r = f.grdDanhSachLop.GetCellDisplayRectangle(f.grdDanhSachLop.Columns("Chon").Index, 0, False)
+            Dim click As New MouseEventArgs(MouseButtons.Left, 1, r.X + r.Width \ 2, r.Y + r.Height \ 2, 0)
+            For Each m In {"OnMouseDown", "OnMouseUp", "OnMouseClick"}
+                GetType(Control).GetMethod(m, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f.grdDanhSachLop, {click})
+            Next
+            f.cmdAdd.PerformClick()
+            Assert.Equal({"K60A"}, CType(f.grdViewDSDanhHieu.DataSource, DataView).Cast(Of DataRowView).Select(Function(x) x("Ten_lop")))
+        End Using
+    End Sub
+
     ''' <summary>The class officers' list, K60A chosen, position 1 Lớp trưởng and 2 Bí thư.</summary>
     Private Shared Function ManHinhCanBoLop() As frmEDU_DanhSach_CanBoLop
         Seed()
@@ -391,6 +425,18 @@ Public Class DisciplineTests
             d.cmdGiaoVien.SelectedIndex = 0
             d.btnChon.PerformClick()
             Assert.Equal("2", d.Tag)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub GiaoVienChuNhiem_ExportsTheFormTeachersNameTheGridShows()
+        Seed()
+        Connect.Execute("INSERT INTO Plan_GiaoVien (Ho_ten, Ma_cb) VALUES ('Phạm Thu Hà', 'CB01'); UPDATE STU_Lop SET ID_cb = 1 WHERE ID_lop = 1")
+        Using f As New lorlaVia_DanhSachGiaoVienChuNhiem
+            f.Show()
+            Dim user As New UserAtScreen With {.FileName = TempFile(".xls")}
+            user.Run(Sub() f.btnExport.PerformClick())
+            Assert.Equal("Phạm Thu Hà (CB01)", Cell(user.FileName, 1, 4))
         End Using
     End Sub
 End Class
