@@ -48,7 +48,8 @@ Public Module Program
 
     ''' <summary>The values as the types of the method's parameters.</summary>
     Private Function Typed(ByVal values As String(), ByVal method As Reflection.MethodBase) As Object()
-        Return values.Select(Function(v, i) Convert.ChangeType(v, method.GetParameters()(i).ParameterType)).ToArray()
+        ' A DataTable takes the rows of the SELECT given (lorlaVia_DSSV_ThieuGiayTo "SELECT ...").
+        Return values.Select(Function(v, i) If(method.GetParameters()(i).ParameterType Is GetType(DataTable), Connect.SelectTable(v), Convert.ChangeType(v, method.GetParameters()(i).ParameterType))).ToArray()
     End Function
 
     ''' <summary>The forms of the program that open without arguments, by class name.</summary>

@@ -286,7 +286,7 @@ Public Class lorlaVia_CanBoLop
         End Try
     End Sub
 
-    Private Sub grdDanhSachSinhVien_CurrentCellChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub grdDanhSachSinhVien_CurrentCellChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles grvDanhSachChon.FocusedRowChanged
         Fill_Form()
     End Sub
 

@@ -95,9 +95,11 @@ Public Class lorlaVia_ChonTinhHuyenXa
     Private Sub cbxHuyen_KeyUp(sender As Object, e As KeyEventArgs) Handles cbxHuyen.KeyUp
         Try
             If e.KeyCode = Keys.Delete Then
-                ' A value not in the list clears the selection, leaving Text empty, so the
-                ' district is dropped from filter and title.
-                cbxHuyen.SelectedValue = -1
+                ' Clearing the selection leaves Text empty, so the district is dropped from
+                ' filter and title. Twice, as HandleCombo_Delkey does: under Mono the first -1
+                ' falls back to the first item.
+                cbxHuyen.SelectedIndex = -1
+                cbxHuyen.SelectedIndex = -1
             End If
         Catch ex As Exception
 
@@ -109,7 +111,8 @@ Public Class lorlaVia_ChonTinhHuyenXa
             If e.KeyCode = Keys.Delete Then
                 ' As with district, clearing leaves Text empty, so the commune is left out of
                 ' filter and title.
-                cbxXa.SelectedValue = -1
+                cbxXa.SelectedIndex = -1
+                cbxXa.SelectedIndex = -1
             End If
         Catch ex As Exception
 

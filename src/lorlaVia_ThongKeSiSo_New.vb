@@ -462,10 +462,14 @@ Public Class lorlaVia_ThongKeSiSo_New
         Try
 
             If e.KeyCode = Keys.Delete Then
-                cbxNghe.SelectedIndex = -1
-                cbxKhoa_hoc.SelectedIndex = -1
-                cbxKhoa.SelectedIndex = -1
-                cbxHe.SelectedIndex = -1
+                ' Twice, as HandleCombo_Delkey does: under Mono the first -1 falls back to the
+                ' first item.
+                For i As Integer = 1 To 2
+                    cbxNghe.SelectedIndex = -1
+                    cbxKhoa_hoc.SelectedIndex = -1
+                    cbxKhoa.SelectedIndex = -1
+                    cbxHe.SelectedIndex = -1
+                Next
             End If
         Catch ex As Exception
 

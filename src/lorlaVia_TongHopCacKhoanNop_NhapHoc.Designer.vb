@@ -437,6 +437,7 @@ Partial Class lorlaVia_TongHopCacKhoanNop_NhapHoc
         Me.Controls.Add(Me.BarDockControl2)
         Me.Controls.Add(Me.BarDockControl1)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.SizableToolWindow
+        Me.KeyPreview = True
         Me.Margin = New System.Windows.Forms.Padding(4)
         Me.MaximizeBox = False
         Me.Name = "lorlaVia_TongHopCacKhoanNop_NhapHoc"

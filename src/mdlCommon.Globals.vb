@@ -89,18 +89,15 @@ Partial Module mdlCommon
         FillList(cbo, Enumerable.Range(Today.Year - 10, 12), Function(y) y.ToString(), Today.Year)
     End Sub
 
-    ''' <summary>Lets the Delete key clear the choice of every combo on the form.</summary>
+    ''' <summary>Clears the choice of the focused combo on the form (the form's KeyDown calls it on Delete).</summary>
     Public Sub HandleCombo_Delkey(ByVal parent As Control)
         For Each ctl As Control In parent.Controls
-            If TypeOf ctl Is ComboBox Then AddHandler ctl.KeyDown, AddressOf Combo_KeyDown
+            If TypeOf ctl Is ComboBox AndAlso ctl.Focused Then
+                ' Twice: under Mono the first -1 on a bound combo falls back to the first item.
+                CType(ctl, ComboBox).SelectedIndex = -1
+                CType(ctl, ComboBox).SelectedIndex = -1
+            End If
             HandleCombo_Delkey(ctl)
         Next
-    End Sub
-
-    Private Sub Combo_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs)
-        If e.KeyCode <> Keys.Delete Then Return
-        ' Twice: under Mono the first -1 on a bound combo falls back to the first item.
-        CType(sender, ComboBox).SelectedIndex = -1
-        CType(sender, ComboBox).SelectedIndex = -1
     End Sub
 End Module

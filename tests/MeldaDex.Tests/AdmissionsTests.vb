@@ -286,6 +286,39 @@ Public Class AdmissionsTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub GoiNhapHoc_ListsTheProgrammesLevelsTradesCohortsClassesAndDocuments()
+        HoSo()
+        TestDb.Reset("STU_Lop", "STU_Nganh", "dmGiayTo")
+        Connect.Execute("INSERT INTO STU_Nganh (Ten_nganh) VALUES ('Kế toán'); INSERT INTO STU_Lop (Ten_lop, Khoa_hoc) VALUES ('K60KT', 60), ('K61KT', 61);" &
+                        "INSERT INTO dmGiayTo (Ten_giay_to, Phai_nop) VALUES ('Học bạ', 1)")
+        Using f As New frmGoiNhapHoc_New
+            f.Show()
+            Assert.Equal({"Cao đẳng,Trung cấp", "THPT", "Kế toán", "60,61", "K60KT,K61KT"},
+                         {f.cboTen_he, f.cboTrinh_do, f.cboNganh, f.cboKhoa_hoc, f.cboLop_hoc}.Select(Function(c) String.Join(",", c.Items.Cast(Of Object).Select(AddressOf c.GetItemText))))
+            Assert.Equal("Trung cấp", CType(f.RepositoryItemGridLookUpEdit_StuHe.GetDataSourceRowByKeyValue(2), DataRowView)("Ten_he"))
+            Assert.Equal({"False Học bạ"}, Enumerable.Range(0, f.grvGiayTo.RowCount).Select(Function(i) f.grvGiayTo.GetRowCellValue(i, "Chon") & " " & f.grvGiayTo.GetRowCellValue(i, "Ten_giay_to")))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub DSSV_ThieuGiayTo_OpensAsTheStartMakesItOnTheSelectGivenAndListsTheChosenDocumentsStudents()
+        TestDb.Reset("STU_DanhSach", "STU_HoSoSinhVien", "dmGiayTo")
+        Connect.Execute("INSERT INTO dmGiayTo (Ten_giay_to, Phai_nop) VALUES ('Học bạ', 1), ('Giấy khai sinh', 0);" &
+                        "INSERT INTO STU_HoSoSinhVien (Ma_sv, Ho_ten) VALUES ('SV01', 'Nguyễn Văn An'), ('SV02', 'Trần Thị Bình')")
+        ' The start's values for the constructor, as from the README's ./run.sh lorlaVia_DSSV_ThieuGiayTo "SELECT ...".
+        Dim ctor = GetType(lorlaVia_DSSV_ThieuGiayTo).GetConstructors().Single()
+        Dim values = GetType(Program).GetMethod("Typed", BindingFlags.NonPublic Or BindingFlags.Static).Invoke(Nothing,
+            {New String() {"SELECT s.Ma_sv, s.Ho_ten, s.Ngay_sinh, g.ID_giay_to FROM STU_HoSoSinhVien s JOIN dmGiayTo g ON g.Phai_nop = 1"}, ctor})
+        Using f = CType(ctor.Invoke(values), lorlaVia_DSSV_ThieuGiayTo)
+            f.Show()
+            f.cmbTen_giay_to.Text = "Học bạ"
+            Assert.Equal({"SV01", "SV02"}, Enumerable.Range(0, f.grvDanhSach.RowCount).Select(Function(i) CStr(f.grvDanhSach.GetRowCellValue(i, "Ma_sv"))).OrderBy(Function(m) m))
+            f.cmbTen_giay_to.Text = "Giấy khai sinh"
+            Assert.Equal(0, f.grvDanhSach.RowCount)
+        End Using
+    End Sub
+
     ' ---- Fees paid on enrolment ---------------------------------------------------------------
 
     ''' <summary>Two students of a Kế toán class; receipts of term 1 of the school year given: P001 (both fees), P002, P003 (cancelled) by admin, P004 by thuquy.</summary>

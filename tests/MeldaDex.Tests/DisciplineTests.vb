@@ -366,6 +366,24 @@ Public Class DisciplineTests
     End Sub
 
     <Fact>
+    Public Sub CanBoLop_EditShowsTheFocusedOfficersSavedTitles()
+        Using f = ManHinhCanBoLop()
+            Connect.Execute("INSERT INTO STU_CanBoLop (ID_sv, Nam_bat_dau, ID_chuc_danh, Nam_ket_thuc, Chuc_danh_kiem) VALUES (1, 2024, 1, 2026, 'Bí thư'), (2, 2023, 2, 2025, '')")
+            f.trvLop.trvLop.SelectedNode = f.trvLop.trvLop.Nodes(0).Nodes(0).Nodes(0).Nodes(0)
+            f.grvDanhSachChon.GetDataRow(0)("Chon") = True
+            f.grvDanhSachChon.GetDataRow(1)("Chon") = True
+            Dim shown As String = Nothing
+            OnDialog(Of lorlaVia_CanBoLop)(AddressOf f.cmdEdit.PerformClick,
+                Sub(d)
+                    FocusRow(d.grcDanhSachChon, 1)
+                    shown = String.Join(" ", {d.grvDanhSachChon.GetRowCellValue(1, "Ma_sv"), d.cmbChucDanh.Text, d.cmbChucDanhKiem.Text, d.cmbTu_nam.Text, d.cmbDen_nam.Text})
+                    d.Close()
+                End Sub)
+            Assert.Equal("SV01 Lớp trưởng Bí thư 2024 2026", shown)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub GiaoVienChuNhiem_SetsAClasssFormTeacherPickedByNameAndCode()
         Seed()
         Connect.Execute("INSERT INTO Plan_GiaoVien (Ho_ten, Ma_cb, SDT) VALUES ('Phạm Thu Hà', 'CB01', '0911'), ('Đỗ Minh Tuấn', 'CB02', '0912')")

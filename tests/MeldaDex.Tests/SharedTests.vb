@@ -1,6 +1,6 @@
 Imports MeldaDex
 
-''' <summary>The piece the screens share: the user's class tree.</summary>
+''' <summary>The pieces the screens share: the user's class tree, the Delete key on a combo.</summary>
 Public Class SharedTests
 
     ''' <summary>Two programmes, cohorts and majors; K60B has left school.</summary>
@@ -64,5 +64,46 @@ Public Class SharedTests
             Connect.Execute("DELETE FROM SYS_NguoiDung_Lop; DELETE FROM SYS_NguoiDung WHERE UserName = 'gv1'")
             Program.LoadUser("admin")
         End Try
+    End Sub
+
+    ''' <summary>Presses Delete on the combo as the keyboard does: focused, down then up, the form first where KeyPreview is on.</summary>
+    Private Shared Sub PressDelete(ByVal c As ComboBox)
+        c.Focus()
+        For Each msg As Integer In {&H100, &H101}
+            GetType(Control).GetMethod("ProcessKeyMessage", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(c, {Message.Create(c.Handle, msg, New IntPtr(Keys.Delete), IntPtr.Zero)})
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub DeleteKey_EmptiesTheChosenCombosOfThreeScreensAndTheirPrintsAreUnfiltered()
+        Classes()
+        TestDb.Reset("STU_Tinh", "STU_Huyen", "STU_Xa", "ACC_LoaiThuChi")
+        Connect.Execute("INSERT INTO STU_Tinh (ID_tinh, Ten_tinh) VALUES (1, 'Nam Định'), (37, 'Hà Nội'); INSERT INTO STU_Huyen (ID_huyen, Ten_huyen, ID_tinh) VALUES (137, 'Đống Đa', 37), (138, 'Ba Đình', 37);" &
+                        "INSERT INTO STU_Xa (ID_xa, Xa_phuong_tt, ID_huyen) VALUES (1, 'Láng Hạ', 137), (2, 'Kim Liên', 137); INSERT INTO ACC_LoaiThuChi (Ten_thu_chi) VALUES ('Học phí'), ('Bảo hiểm y tế')")
+        Dim user As New UserAtScreen
+        Using f As New lorlaVia_ChonTinhHuyenXa(1)
+            f.Show()
+            f.cbxXa.SelectedIndex = 1
+            PressDelete(f.cbxXa)
+            Assert.Equal({"Đống Đa", ""}, {f.cbxHuyen.Text, f.cbxXa.Text})
+            f.cbxHuyen.SelectedIndex = 1
+            PressDelete(f.cbxHuyen)
+            Assert.Equal({"Hà Nội", "", ""}, {f.cbxTinh.Text, f.cbxHuyen.Text, f.cbxXa.Text})
+            user.Run(Sub() f.Button1.PerformClick())
+        End Using
+        Using f As New lorlaVia_ThongKeSiSo_New
+            f.Show()
+            f.cbxHe.SelectedIndex = 1
+            PressDelete(f.cbxHe)
+            user.Run(Sub() f.btnInDanhSach.PerformClick())
+        End Using
+        Using f As New lorlaVia_TongHopCacKhoanNop_NhapHoc
+            f.Show()
+            f.cmbID_thu_chi.SelectedIndex = 1
+            PressDelete(f.cmbID_thu_chi)
+            Assert.Equal("", f.cmbID_thu_chi.Text)
+        End Using
+        Assert.Equal({"DANH SÁCH SINH VIÊN NGOẠI TRÚ HỆ CHÍNH QUY", " TRONG TỈNH HÀ NỘI"}, user.Reports.Single().Split({vbCrLf}, StringSplitOptions.None).Take(2))
+        Assert.Equal({"Bạn phải chọn 1 trong các hình thức tổng hợp"}, user.Messages)
     End Sub
 End Class
