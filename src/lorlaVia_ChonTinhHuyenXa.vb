@@ -96,10 +96,8 @@ Public Class lorlaVia_ChonTinhHuyenXa
         Try
             If e.KeyCode = Keys.Delete Then
                 ' Clearing the selection leaves Text empty, so the district is dropped from
-                ' filter and title. Twice, as HandleCombo_Delkey does: under Mono the first -1
-                ' falls back to the first item.
-                cbxHuyen.SelectedIndex = -1
-                cbxHuyen.SelectedIndex = -1
+                ' filter and title.
+                ClearCombo(cbxHuyen)
             End If
         Catch ex As Exception
 
@@ -111,8 +109,7 @@ Public Class lorlaVia_ChonTinhHuyenXa
             If e.KeyCode = Keys.Delete Then
                 ' As with district, clearing leaves Text empty, so the commune is left out of
                 ' filter and title.
-                cbxXa.SelectedIndex = -1
-                cbxXa.SelectedIndex = -1
+                ClearCombo(cbxXa)
             End If
         Catch ex As Exception
 

@@ -462,14 +462,10 @@ Public Class lorlaVia_ThongKeSiSo_New
         Try
 
             If e.KeyCode = Keys.Delete Then
-                ' Twice, as HandleCombo_Delkey does: under Mono the first -1 falls back to the
-                ' first item.
-                For i As Integer = 1 To 2
-                    cbxNghe.SelectedIndex = -1
-                    cbxKhoa_hoc.SelectedIndex = -1
-                    cbxKhoa.SelectedIndex = -1
-                    cbxHe.SelectedIndex = -1
-                Next
+                ClearCombo(cbxNghe)
+                ClearCombo(cbxKhoa_hoc)
+                ClearCombo(cbxKhoa)
+                ClearCombo(cbxHe)
             End If
         Catch ex As Exception
 

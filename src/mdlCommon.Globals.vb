@@ -92,12 +92,15 @@ Partial Module mdlCommon
     ''' <summary>Clears the choice of the focused combo on the form (the form's KeyDown calls it on Delete).</summary>
     Public Sub HandleCombo_Delkey(ByVal parent As Control)
         For Each ctl As Control In parent.Controls
-            If TypeOf ctl Is ComboBox AndAlso ctl.Focused Then
-                ' Twice: under Mono the first -1 on a bound combo falls back to the first item.
-                CType(ctl, ComboBox).SelectedIndex = -1
-                CType(ctl, ComboBox).SelectedIndex = -1
-            End If
+            If TypeOf ctl Is ComboBox AndAlso ctl.Focused Then ClearCombo(ctl)
             HandleCombo_Delkey(ctl)
         Next
+    End Sub
+
+    ''' <summary>Leaves the combo with no choice.</summary>
+    Public Sub ClearCombo(ByVal cbo As ComboBox)
+        ' Twice: under Mono the first -1 on a bound combo falls back to the first item.
+        cbo.SelectedIndex = -1
+        cbo.SelectedIndex = -1
     End Sub
 End Module
