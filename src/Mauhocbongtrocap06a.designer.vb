@@ -142,7 +142,7 @@ Partial Class Mauhocbongtrocap06a
         Me.lbl_stt.Name = "lbl_stt"
         Me.lbl_stt.StylePriority.UseFont = False
         XrSummary1.Func = DevExpress.XtraReports.UI.SummaryFunc.RecordNumber
-        XrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.lbl_stt.Summary = XrSummary1
         Me.lbl_stt.Weight = 0.13219831362187678R
         '
@@ -607,7 +607,7 @@ Partial Class Mauhocbongtrocap06a
         Me.Tong_tien.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 0, 0, 0, 100.0!)
         Me.Tong_tien.StylePriority.UsePadding = False
         Me.Tong_tien.StylePriority.UseTextAlignment = False
-        XrSummary2.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary2.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.Tong_tien.Summary = XrSummary2
         Me.Tong_tien.Text = "Người lập"
         Me.Tong_tien.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
