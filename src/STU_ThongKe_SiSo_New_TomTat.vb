@@ -44,9 +44,10 @@ Public Class STU_ThongKe_SiSo_New_TomTat
         Dim dtHe As DataTable = Connect.SelectTable("Select  ID_he, Ten_he FROM STU_he WHERE ID_he IN (Select DISTINCT ID_he FROM STU_lop WHERE Ra_truong = 0)")
         ' Each active system gets four equal columns carved from the note column's width, minus a
         ' 30-unit allowance. For example, a width of 650 with 3 systems gives (650 - 30) / 12 ≈
-        ' 51.67, which the Integer assignment rounds to 52. If dtHe has no rows, the divisor is
-        ' zero, and the conversion to Integer throws OverflowException.
-        Dim w As Integer = (Me.tGhiChu.WidthF - 30) / (dtHe.Rows.Count * 4)
+        ' 51.67, which the Integer assignment rounds to 52. If dtHe has no rows, no columns are
+        ' added and w stays zero.
+        Dim w As Integer = 0
+        If dtHe.Rows.Count > 0 Then w = (Me.tGhiChu.WidthF - 30) / (dtHe.Rows.Count * 4)
 
         'Top Header
         For Each dr As DataRow In dtHe.Rows
