@@ -47,8 +47,8 @@ Public Class TreeViewLop
             If arr.Length >= 1 Then mID_he = CInt(arr(0))
             If arr.Length >= 2 Then mKhoa_hoc = CInt(arr(1))
             mID_chuyen_nganh = 0
-            mID_lop_list = "0"
-            mID_dt_list = "0"
+            mID_lop_list = ""
+            mID_dt_list = ""
             ' tìm kiếm
             For i = 0 To dtLop.Rows.Count - 1
                 If (dtLop.Rows(i)("ID_he").ToString = mID_he And dtLop.Rows(i)("Khoa_hoc").ToString = mKhoa_hoc) Then
