@@ -20,9 +20,9 @@ Public Class frmCapNhatSoDien_Nuoc
     End Sub
 
     Private Sub frmCapNhatGiaphong_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
-        Dim oBrush As Brush
-        oBrush = New System.Drawing.Drawing2D.LinearGradientBrush(New Rectangle(0, 0, Me.Width, Me.Height), gBgColor1, gBgColor2, 90.0F)
-        e.Graphics.FillRectangle(oBrush, 0, 0, Me.Width, Me.Height)
+        Using oBrush As Brush = New System.Drawing.Drawing2D.LinearGradientBrush(New Rectangle(0, 0, Me.Width, Me.Height), gBgColor1, gBgColor2, 90.0F)
+            e.Graphics.FillRectangle(oBrush, 0, 0, Me.Width, Me.Height)
+        End Using
     End Sub
     Private Sub cmdClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Me.Close()
@@ -39,14 +39,14 @@ Public Class frmCapNhatSoDien_Nuoc
             objGiaPhong = New GiaPhong
             With objGiaPhong
                 .Thang_nhap = CInt(cmbThang_nhap.Text)
-                ' If the term or year combo has no selection, CInt("") throws and the grid stays
-                ' empty with no message.
+                ' If the term or year combo has no selection, CInt("") throws, the grid stays
+                ' empty and an error message is shown.
                 .Ky = CInt(cmbHoc_ky.Text)
                 .Nam_hoc = cmbNam_hoc.Text
             End With
             grcDanhSach.DataSource = clsGiaPhong.Load_SoDienNuoc_KTX(objGiaPhong)
         Catch ex As Exception
-
+            Thongbao("Lỗi tải dữ liệu: " & ex.Message, MsgBoxStyle.Critical, "Thông báo", ContentAlignment.MiddleCenter)
         End Try
     End Sub
 
@@ -134,7 +134,7 @@ Public Class frmCapNhatSoDien_Nuoc
             Dim rpt As rpt_DienNuoc_KTX = New rpt_DienNuoc_KTX(dtime.DefaultView, TitleSub)
             ReportModel2.PrintXtraReport_v2(rpt, False)
         Catch ex As Exception
-
+            Thongbao("Lỗi in báo cáo: " & ex.Message, MsgBoxStyle.Critical, "Thông báo", ContentAlignment.MiddleCenter)
         End Try
     End Sub
 End Class
