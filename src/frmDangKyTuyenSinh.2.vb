@@ -198,7 +198,6 @@ Partial Public Class frmDangKyTuyenSinh
         HS.Nguon_du_lieu = cmdNguon_du_lieu.SelectedIndex
         HS.UserName_tiep_nhan = txtNguoi_tiep_nhan.Text
         HS.UserID_tiep_nhan = gobjNguoiDung.UserID
-        HS.Nam_nhap_hoc = cmbNam.Text
         ' Parsed from the displayed text, so the result depends on the current culture's date
         ' format.
         HS.Ngay_dang_ky = CDate(dtpNgay_dang_ky.Text)
