@@ -202,9 +202,9 @@ Public Class frmDangKyTuyenSinh_CapNhatDiem
             xlsFileName = ofdlg.FileName
             Dim _type = xlsFileName.Trim.ToLower.Substring(xlsFileName.Trim.Length - 3, 3)
             If _type = "xls" Then
+                Dim connXls As New ADODB.Connection
                 Try
                     cmbChonFile.Items.Clear()
-                    Dim connXls As New ADODB.Connection
                     Dim rogSheet As New ADODB.Recordset
                     ' The Jet 4.0 provider with Excel 8.0 reads .xls workbooks. HDR=YES makes the
                     ' first row the column names.
@@ -225,7 +225,10 @@ Public Class frmDangKyTuyenSinh_CapNhatDiem
                     If cmbChonFile.Items.Count > 0 Then
                         cmbChonFile.SelectedIndex = 0
                     End If
-                Catch
+                Catch ex As Exception
+                    Thongbao(ex.Message, MsgBoxStyle.Critical, "Thông báo", ContentAlignment.MiddleCenter)
+                Finally
+                    If connXls.State = ADODB.ObjectStateEnum.adStateOpen Then connXls.Close()
                 End Try
             End If
             Me.Cursor = Cursors.Default
@@ -264,13 +267,13 @@ Public Class frmDangKyTuyenSinh_CapNhatDiem
                     _dt_tp_excel = dt_TP
                 End If
             Catch ex As Exception
-
+                Thongbao(ex.Message, MsgBoxStyle.Critical, "Thông báo", ContentAlignment.MiddleCenter)
             End Try
         End If
         Me.Cursor = Cursors.Default
     End Sub
     ''' <summary>
-    ''' Any exception ends the whole import silently. Examples are an empty score cell, an unmapped
+    ''' Any exception ends the whole import and shows its message. Examples are an empty score cell, an unmapped
     ''' file-code column, or no sheet chosen yet. Rows written before the failure stay written.
     ''' </summary>
     Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
@@ -290,11 +293,12 @@ Public Class frmDangKyTuyenSinh_CapNhatDiem
                     ' Starts at 1 because position 0 is the file-code row. This assumes that row
                     ' is still first in the view.
                     For i As Integer = 1 To dv_tp.Count - 1
-                        Dim ten_cot_excel As String = dv_tp(i)("Ten_cot")
+                        Dim ten_cot_excel As String = dv_tp(i)("Ten_cot").ToString
                         Dim id_mon As Integer = dv_tp(i)("ID_mon")
                         ' Reads the score by column ordinal. Given sheet columns STT, Ma_HS, Toan,
-                        ' a subject mapped to Toan reads column 2, and an unmapped subject reads
-                        ' column 0 (STT).
+                        ' a subject mapped to Toan reads column 2, and an unmapped subject is
+                        ' skipped.
+                        If ten_cot_excel.Trim = "" Then Continue For
                         Dim diem As Double = dr(GetSTTByColName(ten_cot_excel))
 
                         ' The delete followed by the insert replaces any earlier score for this
@@ -302,13 +306,13 @@ Public Class frmDangKyTuyenSinh_CapNhatDiem
                         ' rows.
                         Dim str_del As String = "DELETE STU_SDH_DiemTS WHERE ID_thi_sinh = " & id_sv & " AND ID_mon = " & id_mon
                         Connect.Execute(str_del)
-                        str_del = "INSERT INTO STU_SDH_DiemTS(ID_thi_sinh,ID_mon,Diem) VALUES (" & id_sv & "," & id_mon & "," & diem & ")"
+                        str_del = "INSERT INTO STU_SDH_DiemTS(ID_thi_sinh,ID_mon,Diem) VALUES (" & id_sv & "," & id_mon & "," & diem.ToString(System.Globalization.CultureInfo.InvariantCulture) & ")"
                         Connect.Execute(str_del)
                     Next
                 End If
             Next
         Catch ex As Exception
-
+            Thongbao(ex.Message, MsgBoxStyle.Critical, "Thông báo", ContentAlignment.MiddleCenter)
         End Try
     End Sub
 
