@@ -50,6 +50,7 @@ Partial Class frmDanhSachQuanLyCCCD
         Me.AutoScaleDimensions = New System.Drawing.SizeF(8.0!, 16.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(1094, 627)
+        Me.Controls.Add(Me.GridControl1)
         Me.Name = "frmDanhSachQuanLyCCCD"
         Me.Text = "frmDanhSachQuanLyCCCD"
         CType(Me.GridControl1, System.ComponentModel.ISupportInitialize).EndInit()
