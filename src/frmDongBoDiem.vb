@@ -24,9 +24,9 @@ Public Class frmDongBoDiem
             ' sheets are listed.
             Dim efo As String = xlsFileName.Trim.ToLower.Substring(xlsFileName.Trim.Length - 3, 3)
             If efo = "xls" Then
+                Dim xlCon As New ADODB.Connection
                 Try
                     cmbChonFile.Items.Clear()
-                    Dim xlCon As New ADODB.Connection
                     Dim xlRs As New ADODB.Recordset
                     ' HDR=YES takes the sheet's first row as column names, so the combos below
                     ' list header texts rather than F1, F2 and so on.
@@ -51,6 +51,8 @@ Public Class frmDongBoDiem
                     End If
                 Catch ex As Exception
                     mdlMsg.Thongbao(ex.Message, MsgBoxStyle.Information, "Thông báo", ContentAlignment.MiddleCenter)
+                Finally
+                    If xlCon.State = ADODB.ObjectStateEnum.adStateOpen Then xlCon.Close()
                 End Try
             End If
             Cursor = Cursors.Default
@@ -93,7 +95,8 @@ Public Class frmDongBoDiem
                 FillCombo(cmbMa_sv, dt_tencot)
 
                 GridControl1.DataSource = dt
-            Catch
+            Catch ex As Exception
+                mdlMsg.Thongbao(ex.Message, MsgBoxStyle.Information, "Thông báo", ContentAlignment.MiddleCenter)
             End Try
         End If
         Cursor = Cursors.Default
@@ -111,7 +114,7 @@ Public Class frmDongBoDiem
                     ' procedure with that ID.
                     Dim ID_sv As Integer = GetID_sv(Ma_sv)
                     ' The cell text is converted to Integer here. A blank or non-numeric semester
-                    ' throws, and the empty Catch below ends the loop silently, leaving earlier
+                    ' throws, and the Catch below ends the loop and shows the error, leaving earlier
                     ' rows already saved.
                     Dim Hoc_ky As Integer = dt.Rows(i)(cmbHocKy.Text).ToString.Trim
                     Dim Nam_hoc As String = dt.Rows(i)(cmbNamhoc.Text).ToString.Trim
@@ -140,6 +143,7 @@ Public Class frmDongBoDiem
                 mdlMsg.Thongbao("Cập nhật thành công", MsgBoxStyle.Information, "Thông báo", ContentAlignment.MiddleCenter)
             End If
         Catch ex As Exception
+            mdlMsg.Thongbao(ex.Message, MsgBoxStyle.Information, "Thông báo", ContentAlignment.MiddleCenter)
         End Try
     End Sub
 
