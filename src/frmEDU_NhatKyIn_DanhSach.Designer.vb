@@ -182,7 +182,7 @@ Partial Class frmEDU_NhatKyIn_DanhSach
         'colTen_lop
         '
         Me.colTen_lop.Caption = "Thời điểm in"
-        Me.colTen_lop.DisplayFormat.FormatString = "dd/MM/yyyy hh:mm:ss"
+        Me.colTen_lop.DisplayFormat.FormatString = "dd/MM/yyyy HH:mm:ss"
         Me.colTen_lop.DisplayFormat.FormatType = DevExpress.Utils.FormatType.DateTime
         Me.colTen_lop.FieldName = "Ngay_in"
         Me.colTen_lop.Name = "colTen_lop"
