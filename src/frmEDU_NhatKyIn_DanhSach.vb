@@ -17,8 +17,9 @@ Public Class frmEDU_NhatKyIn_DanhSach
     End Sub
 
     Private Sub lorlaVia_CanBoLopList_Paint(sender As Object, e As PaintEventArgs) Handles Me.Paint
-        Dim f As Brush = New System.Drawing.Drawing2D.LinearGradientBrush(New Rectangle(0, 0, Me.Width, Me.Height), gBgColor1, gBgColor2, 90.0F)
-        e.Graphics.FillRectangle(f, 0, 0, Me.Width, Me.Height)
+        Using f As Brush = New System.Drawing.Drawing2D.LinearGradientBrush(New Rectangle(0, 0, Me.Width, Me.Height), gBgColor1, gBgColor2, 90.0F)
+            e.Graphics.FillRectangle(f, 0, 0, Me.Width, Me.Height)
+        End Using
     End Sub
 
     Private Sub cmdExport_Click(sender As Object, e As EventArgs) Handles cmdExport.Click
