@@ -46,7 +46,13 @@ Public Class frmImportNoiNgoaiTru
         If dlgOpenFile.ShowDialog = DialogResult.OK Then
             Me.Cursor = Cursors.WaitCursor
             xlsFileName = dlgOpenFile.FileName
-            workbook.LoadFromFile(xlsFileName)
+            Try
+                workbook.LoadFromFile(xlsFileName)
+            Catch ex As Exception
+                Me.Cursor = Cursors.Default
+                Call Thongbao(ex.Message, MsgBoxStyle.Information, "Thông báo", ContentAlignment.MiddleCenter)
+                Exit Sub
+            End Try
             cmbChonFile.Items.Clear()
             For i As Integer = 0 To workbook.Worksheets.Count - 1
                 cmbChonFile.Items.Add(workbook.Worksheets(i).Name)
@@ -62,8 +68,8 @@ Public Class frmImportNoiNgoaiTru
         Me.Cursor = Cursors.WaitCursor
         If xlsFileName.Trim <> "" Then
             Try
-                ' dt is replaced before reading. If the read fails, the empty Catch leaves dt as
-                ' this empty table, and a later Import finds no rows and reports success.
+                ' dt is replaced before reading. If the read fails, the Catch reports it and leaves
+                ' dt as this empty table.
                 dt = New DataTable()
                 Dim worksheet As Worksheet = workbook.Worksheets(cmbChonFile.SelectedItem)
                 dt = worksheet.ExportDataTable()
@@ -71,7 +77,7 @@ Public Class frmImportNoiNgoaiTru
                     Call Thongbao("File excel này ko chứa cột Ma_sv, cần kiểm tra lại tính đúng đắn", MsgBoxStyle.Information, "Thông báo", ContentAlignment.MiddleCenter)
                 End If
             Catch ex As Exception
-
+                Call Thongbao(ex.Message, MsgBoxStyle.Information, "Thông báo", ContentAlignment.MiddleCenter)
             End Try
         End If
         Me.Cursor = Cursors.Default
@@ -88,9 +94,8 @@ Public Class frmImportNoiNgoaiTru
             Dim objNoiTru As New ESSNoiNgoaiTru
             ' Ma_loi is added before cloning so the error table has the sheet columns plus the
             ' reason. If dt already has Ma_loi, for example a second click on the same sheet or a
-            ' reloaded error file, Add throws and the outer Catch reports it before any row is
-            ' saved.
-            dt.Columns.Add("Ma_loi")
+            ' reloaded error file, the existing column is kept.
+            If Not dt.Columns.Contains("Ma_loi") Then dt.Columns.Add("Ma_loi")
             Dim dt_error As DataTable = dt.Clone
             Dim i As Integer = 0
             For Each __dtRow As DataRow In dt.Rows
@@ -101,13 +106,10 @@ Public Class frmImportNoiNgoaiTru
                     DevExpress.XtraSplashScreen.SplashScreenManager.Default.SetWaitFormDescription("Tiến độ: " & i)
                     Try
                         Dim dtSV As DataTable = Connect.SelectTable("SELECT TOP 1 ID_sv FROM STU_HoSoSinhVien WHERE Ma_sv = N'" & __dtRow("Ma_sv").ToString.Replace("'", "''") & "'")
-                        ' A row whose student or room is not found is neither saved nor added to
-                        ' dt_error.
+                        ' A row whose student or room is not found is added to dt_error.
                         If dtSV.Rows.Count > 0 Then
-                            ' LIKE with % on both sides matches by substring, and TOP 1 has no
-                            ' ORDER BY. Room "1" can match "101" or "210", and whichever row the
-                            ' server returns first is used.
-                            Dim dt_phong As DataTable = Connect.SelectTable("SELECT TOP 1 ID_phong_ktx, So_phong_ktx FROM STU_PhongKyTucXa WHERE So_phong_ktx LIKE N'%" & __dtRow("So_phong_ktx").ToString.Replace("'", "''") & "%'")
+                            ' The room number must match exactly.
+                            Dim dt_phong As DataTable = Connect.SelectTable("SELECT TOP 1 ID_phong_ktx, So_phong_ktx FROM STU_PhongKyTucXa WHERE So_phong_ktx = N'" & __dtRow("So_phong_ktx").ToString.Replace("'", "''") & "'")
                             If dt_phong.Rows.Count > 0 Then
                                 objNoiTru.ID_phong_ktx = dt_phong.Rows(0)("ID_phong_ktx")
                                 objNoiTru.Ghi_chu = __dtRow("Ghi_chu").ToString
@@ -121,13 +123,13 @@ Public Class frmImportNoiNgoaiTru
                                     objNoiTru.Tu_ngay = Now
                                 End If
                                 Try
-                                    ' For a student who already has a record, this row goes
-                                    ' through the two CapNhat calls instead of ThemMoi_ESSNoiTru.
-                                    ' objNoiTru is not passed there, so the room found above is
-                                    ' not saved for this row.
+                                    ' For a student who already has a record, the old records go
+                                    ' through the two CapNhat calls, and the room found above is
+                                    ' then saved with ThemMoi_ESSNoiTru.
                                     If objBussines.CheckExist_svNoiNgoaiTru(dtSV.Rows(0)("ID_sv")) Then
                                         objBussines.CapNhat_ESSNoiNgoaiTru_DenNgay(dtSV.Rows(0)("ID_sv"), objNoiTru.Tu_ngay)
                                         objBussines.CapNhat_ESSNoiNgoaiTru_TrangThaiAll(dtSV.Rows(0)("ID_sv"), 1)
+                                        objBussines.ThemMoi_ESSNoiTru(objNoiTru)
                                     Else
                                         objBussines.ThemMoi_ESSNoiTru(objNoiTru)
                                     End If
@@ -135,7 +137,13 @@ Public Class frmImportNoiNgoaiTru
                                     __dtRow("Ma_loi") = ex.Message
                                     dt_error.ImportRow(__dtRow)
                                 End Try
+                            Else
+                                __dtRow("Ma_loi") = "Không tìm thấy số phòng ký túc xá"
+                                dt_error.ImportRow(__dtRow)
                             End If
+                        Else
+                            __dtRow("Ma_loi") = "Không tìm thấy mã sinh viên"
+                            dt_error.ImportRow(__dtRow)
                         End If
                     Catch ex As Exception
                         __dtRow("Ma_loi") = ex.Message
@@ -193,7 +201,7 @@ Public Class frmImportNoiNgoaiTru
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             DevExpress.XtraSplashScreen.SplashScreenManager.Default.SetWaitFormDescription("Đang khởi tạo dữ liệu...")
-            dt.Columns.Add("Ma_loi")
+            If Not dt.Columns.Contains("Ma_loi") Then dt.Columns.Add("Ma_loi")
             Dim dtLoi As DataTable = dt.Clone()
             Dim Count As Integer = 0
             For Each dRow As DataRow In dt.Rows
@@ -243,6 +251,10 @@ Public Class frmImportNoiNgoaiTru
                             Dim dtSV As DataTable = Connect.SelectTable("SELECT TOP 1 ID_sv FROM STU_HoSoSinhVien WHERE Ma_sv = N'" & dRow("Ma_sv").ToString.Replace("'", "''") & "'")
                             If dtSV.Rows.Count > 0 Then
                                 _ESSNgoaiTru.ID_sv = dtSV.Rows(0)("ID_sv")
+                            Else
+                                dRow("Ma_loi") = "Không tìm thấy mã sinh viên"
+                                dtLoi.ImportRow(dRow)
+                                Continue For
                             End If
                         End If
                     End If
@@ -295,34 +307,16 @@ Public Class frmImportNoiNgoaiTru
                         End If
                     End If
                     _ESSNgoaiTru.Lan_chuyen = max
+                    ' A student who already has records gets them closed first, then the new
+                    ' record, as the first record of a student.
                     If _NoiNgoaiTru.CheckExist_svNoiNgoaiTru(_ESSNgoaiTru.ID_sv) Then
                         _NoiNgoaiTru.CapNhat_ESSNoiNgoaiTru_DenNgay(_ESSNgoaiTru.ID_sv, _ESSNgoaiTru.Tu_ngay)
                         _NoiNgoaiTru.CapNhat_ESSNoiNgoaiTru_TrangThaiAll(_ESSNgoaiTru.ID_sv, 0)
-                        ' Only non-empty fields are added to the SET list. If all three are empty,
-                        ' nothing is left between SET and WHERE. The WHERE matches every record of
-                        ' the student, not just the newest.
-                        Dim sql As String = "UPDATE STU_NoiNgoaiTru SET "
-                        Dim separator As String = ""
-                        If _ESSNgoaiTru.Ten_chu_ho <> "" Then
-                            sql = sql & separator & " Ten_chu_ho = N'" & _ESSNgoaiTru.Ten_chu_ho.Replace("'", "''") & "'"
-                            separator = ","
-                        End If
-                        If _ESSNgoaiTru.Dia_chi <> "" Then
-                            sql = sql & separator & " Dia_chi = N'" & _ESSNgoaiTru.Dia_chi.Replace("'", "''") & "'"
-                            separator = ","
-                        End If
-                        If _ESSNgoaiTru.Dien_thoai_GD <> "" Then
-                            sql = sql & separator & " Dien_thoai_chu_ho = N'" & _ESSNgoaiTru.Dien_thoai_GD.Replace("'", "''") & "'"
-                        End If
-                        sql = sql & " WHERE ID_sv = " & _ESSNgoaiTru.ID_sv
-                        Connect.Execute(sql)
-
-                    Else
-                        _ESSNgoaiTru.Trang_thai = 0
-                        _NoiNgoaiTru.ThemMoi_ESSNgoaiTru(_ESSNgoaiTru, _ESSNgoaiTru.ID_tinh, _ESSNgoaiTru.ID_huyen, _ESSNgoaiTru.ID_xa, _ESSNgoaiTru.So_nha)
                     End If
+                    _ESSNgoaiTru.Trang_thai = 0
+                    _NoiNgoaiTru.ThemMoi_ESSNgoaiTru(_ESSNgoaiTru, _ESSNgoaiTru.ID_tinh, _ESSNgoaiTru.ID_huyen, _ESSNgoaiTru.ID_xa, _ESSNgoaiTru.So_nha)
 
-                    ' The personal phone goes to the student profile in both branches, after the
+                    ' The personal phone goes to the student profile in both cases, after the
                     ' housing record is written.
                     If _ESSNgoaiTru.Dien_thoai.ToString <> "" Then
                         Dim sql_Update As String = "UPDATE STU_HoSoSINHVIEN SET Dienthoai_canhan = '" & _ESSNgoaiTru.Dien_thoai.Replace("'", "''") & "' WHERE ID_sv = " & _ESSNgoaiTru.ID_sv
@@ -394,7 +388,13 @@ Public Class frmImportNoiNgoaiTru
         If dlgOpenFile.ShowDialog = DialogResult.OK Then
             Me.Cursor = Cursors.WaitCursor
             xlsFileName = dlgOpenFile.FileName
-            workbook.LoadFromFile(xlsFileName)
+            Try
+                workbook.LoadFromFile(xlsFileName)
+            Catch ex As Exception
+                Me.Cursor = Cursors.Default
+                Call Thongbao(ex.Message, MsgBoxStyle.Information, "Thông báo", ContentAlignment.MiddleCenter)
+                Exit Sub
+            End Try
             cmbChonFileNgoaiTru.Items.Clear()
             For i As Integer = 0 To workbook.Worksheets.Count - 1
                 cmbChonFileNgoaiTru.Items.Add(workbook.Worksheets(i).Name)
@@ -415,7 +415,7 @@ Public Class frmImportNoiNgoaiTru
                     Call Thongbao("File excel này ko chứa cột Ma_sv, cần kiểm tra lại tính đúng đắn", MsgBoxStyle.Information, "Thông báo", ContentAlignment.MiddleCenter)
                 End If
             Catch ex As Exception
-
+                Call Thongbao(ex.Message, MsgBoxStyle.Information, "Thông báo", ContentAlignment.MiddleCenter)
             End Try
         End If
         Me.Cursor = Cursors.Default
