@@ -50,7 +50,7 @@ Public Class frmQuanLyCCCD
             Dim IsThem As Integer = objBL.ThemMoi_ESSQuanLyCccd(CCCDObject)
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 End Class
