@@ -17,7 +17,7 @@ Public Class frm_DeleteReport
             Next r
             grcDanhSach.DataSource = dt
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Thông báo", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
