@@ -20,6 +20,12 @@ Public Class lorlaViaChonNamKy
 
     End Sub
 
+    Private Sub lorlaViaChonNamKy_Load(sender As Object, e As EventArgs) Handles Me.Load
+        If Type > 2 Then
+            txtHocKy.Enabled = False
+        End If
+    End Sub
+
     Private Sub SimpleButton1_Click(sender As Object, e As EventArgs) Handles SimpleButton1.Click
         If Type = 1 Then
 
