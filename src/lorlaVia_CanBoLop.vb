@@ -56,6 +56,7 @@ Public Class lorlaVia_CanBoLop
         ' An angle of 90 fills from gBgColor1 at the top to gBgColor2 at the bottom.
         Dim myBrush As Brush = New System.Drawing.Drawing2D.LinearGradientBrush(New Rectangle(0, 0, Me.Width, Me.Height), gBgColor1, gBgColor2, 90)
         e.Graphics.FillRectangle(myBrush, 0, 0, Me.Width, Me.Height)
+        myBrush.Dispose()
     End Sub
 
     Private Sub lorlaVia_CanBoLop_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
@@ -197,6 +198,7 @@ Public Class lorlaVia_CanBoLop
                 End If
 
             End If
+            frm.Dispose()
             grcDanhSachChon.DataSource = dtvSV
         End If
     End Sub
