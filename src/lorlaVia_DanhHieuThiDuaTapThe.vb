@@ -28,6 +28,7 @@ Public Class lorlaVia_DanhHieuThiDuaTapThe
     Private Sub lorlaVia_DanhHieuThiDuaTapThe_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles MyBase.Paint
         Dim myBrush As Brush = New System.Drawing.Drawing2D.LinearGradientBrush(New Rectangle(0, 0, Me.Width, Me.Height), gBgColor1, gBgColor2, 90.0F)
         e.Graphics.FillRectangle(myBrush, 0, 0, Me.Width, Me.Height)
+        myBrush.Dispose()
     End Sub
     Private Sub cmdSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSave.Click
         Try
@@ -67,7 +68,7 @@ Public Class lorlaVia_DanhHieuThiDuaTapThe
             Dim mdvChinh As New DataView
             mdvLop = grdDanhSachLop.DataSource
             mdvChinh = grdViewDSDanhHieu.DataSource
-            If mdvLop.Count <= 0 Then Exit Sub
+            If mdvLop Is Nothing OrElse mdvLop.Count <= 0 Then Exit Sub
             Dim rId As DataRow
             Dim i As Integer
             ' Walks backwards because Delete drops the row from the view at once, shifting the
@@ -97,6 +98,7 @@ Public Class lorlaVia_DanhHieuThiDuaTapThe
             txtSoLop.Text = mdvLop.Count
             txtSoLop1.Text = mdvChinh.Count
         Catch ex As Exception
+            Thongbao(ex.Message, vbInformation, "Thông báo", ContentAlignment.MiddleCenter)
         End Try
     End Sub
     Private Sub cmdXoa_ESSClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdDelete.Click
@@ -105,7 +107,7 @@ Public Class lorlaVia_DanhHieuThiDuaTapThe
             Dim mdvLop As New DataView
             mdvDanhSach = grdViewDSDanhHieu.DataSource
             mdvLop = grdDanhSachLop.DataSource
-            If mdvDanhSach.Count <= 0 Then Exit Sub
+            If mdvDanhSach Is Nothing OrElse mdvDanhSach.Count <= 0 Then Exit Sub
             Dim rId As DataRow
             Dim objSav As New ESS.Bussines.DanhHieuThiDuaTapThe_Bussines(gobjNguoiDung.dsID_lop)
             Dim i As Integer
@@ -132,6 +134,7 @@ Public Class lorlaVia_DanhHieuThiDuaTapThe
             txtSoLop.Text = mdvLop.Count
             txtSoLop1.Text = mdvDanhSach.Count
         Catch ex As Exception
+            Thongbao(ex.Message, vbInformation, "Thông báo", ContentAlignment.MiddleCenter)
         End Try
     End Sub
     Private mdvLop As DataView
@@ -236,6 +239,7 @@ Public Class lorlaVia_DanhHieuThiDuaTapThe
 
             Me.Cursor = Cursors.Default
         Catch ex As Exception
+            Me.Cursor = Cursors.Default
             Thongbao(ex.Message, vbInformation, "Thông báo", ContentAlignment.MiddleCenter)
         End Try
     End Sub
