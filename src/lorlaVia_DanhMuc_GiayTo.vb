@@ -175,6 +175,10 @@ Public Class lorlaVia_DanhMuc_GiayTo
     End Sub
 
     Private Sub bt_Sua_giay_to_Click(sender As Object, e As EventArgs) Handles bt_Sua_giay_to.Click
+        If grvDanhSach.GetFocusedDataRow() Is Nothing Then
+            MessageBox.Show("Bạn chưa chọn giấy tờ để sửa")
+            Return
+        End If
         Enable(False)
         edit = True
     End Sub
