@@ -17,7 +17,7 @@ Public Class lorlaVia_DanhSachCuuSinhVien
                 lorlaVia_DanhSachCuuSinhVien_Load(Nothing, Nothing)
             End If
         Catch ex As Exception
-
+            Thongbao(ex.Message, MsgBoxStyle.Information, "Thông báo", ContentAlignment.MiddleCenter)
         End Try
     End Sub
 
@@ -42,7 +42,7 @@ Public Class lorlaVia_DanhSachCuuSinhVien
             End If
 
         Catch ex As Exception
-
+            Thongbao(ex.Message, MsgBoxStyle.Information, "Thông báo", ContentAlignment.MiddleCenter)
         End Try
     End Sub
 
@@ -87,7 +87,7 @@ Public Class lorlaVia_DanhSachCuuSinhVien
             dv = grvDanhSach.DataSource
             For i As Integer = 0 To dv.Count - 1
                 ' Only rows with Chon ticked are deleted, one call per row by ID_ds. An exception
-                ' ends the loop silently, and deletions already sent stay done.
+                ' ends the loop with a message, and deletions already sent stay done.
                 If dv(i)("Chon") Then
                     Dim id As Integer = dv(i)("ID_ds")
                     mBus.Delete_DanhSachCuuSinhVien(id)
@@ -97,7 +97,7 @@ Public Class lorlaVia_DanhSachCuuSinhVien
             'Cập nhật lại danh sách
             lorlaVia_DanhSachCuuSinhVien_Load(Nothing, Nothing)
         Catch ex As Exception
-
+            Thongbao(ex.Message, MsgBoxStyle.Information, "Thông báo", ContentAlignment.MiddleCenter)
         End Try
     End Sub
 
