@@ -74,6 +74,7 @@ Public Class lorlaVia_DanhSachCuuSinhVien_ThemMoi
             ' failed save leaves it unchanged.
             Me.Tag = 1
         Catch ex As Exception
+            mdlMsg.Thongbao(ex.Message, MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, "Thông báo", ContentAlignment.MiddleCenter)
 
         End Try
     End Sub
