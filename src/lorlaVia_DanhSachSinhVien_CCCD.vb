@@ -31,6 +31,7 @@ Public Class lorlaVia_DanhSachSinhVien_CCCD
         Dim oBrush As Brush = New System.Drawing.Drawing2D.LinearGradientBrush(New Rectangle(0, 0, Me.Width, Me.Height), mdlCommon.gBgColor1, mdlCommon.gBgColor2, 90S)
 
         e.Graphics.FillRectangle(oBrush, 0S, 0S, Me.Width, Me.Height)
+        oBrush.Dispose()
     End Sub
 
     Private Sub trvLop_Select() Handles trvLop.TreeNodeSelected_
@@ -203,7 +204,7 @@ Public Class lorlaVia_DanhSachSinhVien_CCCD
             ReportModel.HeaderTable.Add("Ngay_QD", New CellReport("Ngày tạo", 60, "Ngay_QD", "{0:dd/MM/yyyy}", XtraPrinting.TextAlignment.MiddleCenter, ""))
             ReportModel.HeaderTable.Add("Hinh_thuc", New CellReport("Ghi chú", 130, "Hinh_thuc", "", XtraPrinting.TextAlignment.MiddleLeft, ""))
 
-            Dim tblTS As New DataTable
+            Dim tblTS As DataTable = grvDanhSachSV.DataSource.Table
 
             Dim rptReport As XtraReport
             rptReport = New Garvilin_Report_WELLERIO(tblTS.DefaultView, Drawing.Printing.PaperKind.A4, False, New Drawing.Printing.Margins(45, 30, 30, 30), 20,
