@@ -21,6 +21,7 @@ Public Class lorlaVia_DanhSachSinhVien_DoiTuongMienGiam
 
         Dim bgBrush As Brush = New System.Drawing.Drawing2D.LinearGradientBrush(New Rectangle(0, 0, Me.Width, Me.Height), gBgColor1, gBgColor2, 90)
         e.Graphics.FillRectangle(bgBrush, 0, 0, Me.Width, Me.Height)
+        bgBrush.Dispose()
     End Sub
 
     Private Sub lorlaVia_DoiTuongChinhSach_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -57,7 +58,7 @@ Public Class lorlaVia_DanhSachSinhVien_DoiTuongMienGiam
 
         ' dv is the DataView behind the grid, so its RowFilter applies. The grid's auto filter row
         ' does not, so ticked rows hidden only by that row are still updated.
-        If dv.Count <= 0 Then Exit Sub
+        If dv Is Nothing OrElse dv.Count <= 0 Then Exit Sub
         For i As Integer = 0 To dv.Count - 1
             If dv(i)("Chon") Then
                 objHoSoBus.CapNhat_ESSHoSoDTMienGiam(cmbID_doi_tuong.SelectedValue, dv(i)("ID_sv"))
@@ -75,7 +76,7 @@ Public Class lorlaVia_DanhSachSinhVien_DoiTuongMienGiam
         If Thongbao("Bạn có muốn xóa đối tượng không ?", MsgBoxStyle.YesNo, "Thông báo", ContentAlignment.MiddleCenter) = MsgBoxResult.No Then Exit Sub
 
         Dim dv As DataView = grvDanhSach.DataSource
-        If dv.Count <= 0 Then Exit Sub
+        If dv Is Nothing OrElse dv.Count <= 0 Then Exit Sub
         Dim objHoSoBus As New HoSo_Bussines
         Dim strMa_sv As String = ""
 
