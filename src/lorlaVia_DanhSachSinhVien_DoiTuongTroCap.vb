@@ -14,8 +14,9 @@ Public Class lorlaVia_DanhSachSinhVien_DoiTuongTroCap
     ''' Fills the whole form with a vertical gradient from gBgColor1 to gBgColor2.
     ''' </summary>
     Private Sub lorlaVia_DoiTuongTroCap_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
-        Dim myBrush As Brush = New System.Drawing.Drawing2D.LinearGradientBrush(New Rectangle(0, 0, Me.Width, Me.Height), gBgColor1, gBgColor2, 90.0F)
-        e.Graphics.FillRectangle(myBrush, 0, 0, Me.Width, Me.Height)
+        Using myBrush As Brush = New System.Drawing.Drawing2D.LinearGradientBrush(New Rectangle(0, 0, Me.Width, Me.Height), gBgColor1, gBgColor2, 90.0F)
+            e.Graphics.FillRectangle(myBrush, 0, 0, Me.Width, Me.Height)
+        End Using
     End Sub
 
     Private Sub lorlaVia_DoiTuongTroCap_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
