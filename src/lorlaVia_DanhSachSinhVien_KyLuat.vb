@@ -30,8 +30,9 @@ Public Class lorlaVia_DanhSachSinhVien_KyLuat
     Private Sub lorlaVia_KhenThuongList_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles MyBase.Paint
         ' An angle of 90 runs the gradient top to bottom, from gBgColor1 to gBgColor2, over the
         ' whole form size.
-        Dim LGBrush As Brush = New LinearGradientBrush(New Rectangle(0, 0, Me.Width, Me.Height), gBgColor1, gBgColor2, 90)
-        e.Graphics.FillRectangle(LGBrush, 0, 0, Me.Width, Me.Height)
+        Using LGBrush As Brush = New LinearGradientBrush(New Rectangle(0, 0, Me.Width, Me.Height), gBgColor1, gBgColor2, 90)
+            e.Graphics.FillRectangle(LGBrush, 0, 0, Me.Width, Me.Height)
+        End Using
     End Sub
     Private Sub trvLop_Select() Handles trvLop.TreeNodeSelected_
         ' An empty class list from the tree leaves both grids as they were.
@@ -69,7 +70,7 @@ Public Class lorlaVia_DanhSachSinhVien_KyLuat
             End If
             Dim row As DataRow = Me.grvDanhSach.GetFocusedDataRow
             Dim ID_kl As Integer = row.Item("ID_ky_luat").ToString
-            Dim frm As New lorlaVia_KyLuat(ID_kl, True, CInt(row.Item("Xoa_ky_luat")), CStr(row.Item("Ngay_xoa")), CStr(row.Item("Lydo_xoa")))
+            Dim frm As New lorlaVia_KyLuat(ID_kl, True, CInt(row.Item("Xoa_ky_luat")), row.Item("Ngay_xoa").ToString, row.Item("Lydo_xoa").ToString)
             frm.ShowDialog()
             grcDanhSach.DataSource = HienThi_ESSky_luat.DefaultView
         Catch ex As Exception
@@ -258,7 +259,7 @@ Public Class lorlaVia_DanhSachSinhVien_KyLuat
             txtTitlte = "DANH SÁCH KỶ LUẬT SINH VIÊN"
             txtID_kh = "Số QĐ: " & grvDanhSach.GetFocusedDataRow.Item("So_QD").ToString
             ' An empty date leaves only the label, with no date after it.
-            txtKhoahoc = "Ngày QĐ: " & IIf(grvDanhSach.GetFocusedDataRow.Item("Ngay_QD").ToString <> "", FormatDateTime(CDate(grvDanhSach.GetFocusedDataRow.Item("Ngay_QD")), DateFormat.ShortDate), "")
+            txtKhoahoc = "Ngày QĐ: " & If(grvDanhSach.GetFocusedDataRow.Item("Ngay_QD").ToString <> "", FormatDateTime(CDate(grvDanhSach.GetFocusedDataRow.Item("Ngay_QD")), DateFormat.ShortDate), "")
             txtHe_dao_tao = "Nội dung vi phạm: " & grvDanhSach.GetFocusedDataRow.Item("Noi_dung").ToString
             txtChuyen_nganh = "Hình thức xử lý: " & grvDanhSach.GetFocusedDataRow.Item("Xu_ly").ToString
 
