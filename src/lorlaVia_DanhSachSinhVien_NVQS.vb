@@ -16,6 +16,7 @@ Public Class lorlaVia_DanhSachSinhVien_NVQS
     Private Sub lorlaVia_LamThemSvList_Paint(sender As Object, e As PaintEventArgs) Handles Me.Paint
         Dim BackBrush As System.Drawing.Brush = New Drawing2D.LinearGradientBrush(New Rectangle(0, 0, Me.Width, Me.Height), gBgColor1, gBgColor2, 90.0F)
         e.Graphics.FillRectangle(BackBrush, 0, 0, Me.Width, Me.Height)
+        BackBrush.Dispose()
     End Sub
 
     Private Sub trvLop_Select() Handles trvLop.TreeNodeSelected_
@@ -75,15 +76,16 @@ Public Class lorlaVia_DanhSachSinhVien_NVQS
             Dim Data As DataView = DirectCast(grvDanhSachSV.DataSource, DataView)
             For Each dr As DataRowView In Data
                 If dr.Item("Chon") Then
+                    Dim tmp As String
+                    tmp = "UPDATE Stu_HoSoSinhVien SET So_Dk_NVQS = '" + txtSo_DK.Text.Trim.Replace("'", "''") + "', Ngay_Dk_NVQS = '" + dtmNgay_DK.Value.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) + "' WHERE Id_Sv = '" & dr.Item("ID_SV") & "'"
+                    bus.LoadDanhMuc(tmp)
                     dr.Item("So_Dk_NVQS") = txtSo_DK.Text.Trim
                     dr.Item("Ngay_Dk_NVQS") = dtmNgay_DK.Value
-                    Dim tmp As String
-                    tmp = "UPDATE Stu_HoSoSinhVien SET So_Dk_NVQS = '" + txtSo_DK.Text.Trim.Replace("'", "''") + "', Ngay_Dk_NVQS = '" + CStr(dtmNgay_DK.Value) + "' WHERE Id_Sv = '" & dr.Item("ID_SV") & "'"
-                    bus.LoadDanhMuc(tmp)
                 End If
             Next
             grcDanhSachSV.DataSource = Data
         Catch ex As Exception
+            Thongbao(ex.Message, MsgBoxStyle.Information, "Thông báo", ContentAlignment.MiddleCenter)
         End Try
     End Sub
 
@@ -157,6 +159,7 @@ WHERE ds.ID_lop IN (" & ID_lops & ") AND hs.So_Dk_NVQS IS NOT NULL AND hs.So_Dk_
                 Me.Cursor = Cursors.Default
             End If
         Catch ex As Exception
+            Me.Cursor = Cursors.Default
             Thongbao(ex.Message, MsgBoxStyle.Information, "Thông báo", ContentAlignment.MiddleCenter)
         End Try
     End Sub
@@ -301,6 +304,7 @@ WHERE ds.ID_lop IN (" & ID_lops & ") AND hs.So_Dk_NVQS IS NOT NULL AND hs.So_Dk_
 
 
         Catch ex As Exception
+            Me.Cursor = Cursors.Default
             Thongbao(ex.Message, MsgBoxStyle.Information, "Thông báo", ContentAlignment.MiddleCenter)
         End Try
     End Sub
