@@ -24,7 +24,7 @@ Public Class lorlaVia_DanhSachSinhVien_NVQS_XoaQD
                 Thongbao("Xóa thành công", MsgBoxStyle.Information, "Thông báo", ContentAlignment.MiddleCenter)
             End If
         Catch ex As Exception
-
+            Thongbao(ex.Message, MsgBoxStyle.Information, "Thông báo", ContentAlignment.MiddleCenter)
         End Try
     End Sub
 End Class
