@@ -7,6 +7,7 @@ Public Class lorlaVia_DanhSachSinhVien_NoHocPhi
         ' bottom.
         Dim b As System.Drawing.Brush = New System.Drawing.Drawing2D.LinearGradientBrush(New Rectangle(0, 0, Me.Width, Me.Height), gBgColor1, gBgColor2, 90)
         e.Graphics.FillRectangle(b, 0, 0, Me.Width, Me.Height)
+        b.Dispose()
     End Sub
     Private Sub lorlaVia_DanhSachSinhVien_NoHocPhi_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         trvLop.HienThi_ESSTreeView()
@@ -29,7 +30,7 @@ Public Class lorlaVia_DanhSachSinhVien_NoHocPhi
         Dim HS As New ESS.Objects.ESSHoSo
         Dim dtData As DataView
         dtData = grvDanhSach.DataSource
-        If dtData.Count <= 0 Then Exit Sub
+        If dtData Is Nothing OrElse dtData.Count <= 0 Then Exit Sub
         For i As Integer = 0 To dtData.Count - 1
             ' Every row in the view is written, not just the ticked ones, so saving also clears
             ' debt on rows whose box is unchecked. No_hoc_phi and Check_trang_thai_dang_ky_hoc
@@ -48,7 +49,7 @@ Public Class lorlaVia_DanhSachSinhVien_NoHocPhi
         If Thongbao("Bạn có muốn xóa thông tin nợ học phí không ?", MsgBoxStyle.YesNo, "Thông báo", ContentAlignment.MiddleCenter) = MsgBoxResult.No Then Exit Sub
         Dim dtData As DataView
         dtData = grvDanhSach.DataSource
-        If dtData.Count <= 0 Then Exit Sub
+        If dtData Is Nothing OrElse dtData.Count <= 0 Then Exit Sub
         Dim ese As New ESS.Bussines.HoSo_Bussines
         Dim strLog As String = ""
         For i As Integer = 0 To dtData.Count - 1
