@@ -100,40 +100,42 @@ Public Class lorlaVia_DanhSach_PhongHoc
         Dim myBrush As Brush = New LinearGradientBrush(New Rectangle(0, 0, Me.Width, Me.Height), _
                                gBgColor1, gBgColor2, 90.0F)
         e.Graphics.FillRectangle(myBrush, 0, 0, Me.Width, Me.Height)
+        myBrush.Dispose()
     End Sub
     Private Sub cmdAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAdd.Click
         Try
 
             Dim mModel As ESSPhongKyTucXa = New ESSPhongKyTucXa
-            Dim mfrmPhongHoc As New lorlaVia_PhongHoc
+            Using mfrmPhongHoc As New lorlaVia_PhongHoc
 
-            ' The dialog reopens until the room number is unique or the user exits it. Thoat is
-            ' True when the dialog was left without saving.
-            Do
-                ' Kiem tra cho khai bao tu danh sach phong hoc hay tu treeveiw
-                If mNode IsNot Nothing AndAlso (mNode.Tag IsNot Nothing AndAlso CStr(mNode.Tag) <> "" And Loader = True) Then
-                    Dim mTags As String() = CStr(mNode.Tag).Split(CType("#", Char))
-                    mModel.ID_co_so = CInt(mTags(0))
-                    If mTags.Length >= 2 Then mModel.ID_nha_ktx = CInt(mTags(1))
-                    If mTags.Length >= 3 Then mModel.ID_tang = CInt(mTags(2))
-                    mfrmPhongHoc.setValueToUI(mModel)
-                End If
-
-                mfrmPhongHoc.ShowDialog()
-                If mfrmPhongHoc.Thoat = False Then
-                    mModel = mfrmPhongHoc.getValueFromUI
-                    If objPhongKTX_bll.CheckExist_TenPhongKyTucXa(mModel.ID_co_so, mModel.ID_nha_ktx, mModel.ID_tang, mModel.So_phong_ktx) = False Then
-                        objPhongKTX_bll.ThemMoi_ESSPhongKyTucXa(mModel)
-                        mdlMsg.Thongbao("Đã cập nhật thành công !", vbOKOnly, "Thông báo", ContentAlignment.MiddleCenter)
-                        Call Reload()
-                        Exit Do
-                    Else
-                        mdlMsg.Thongbao("Số phòng này đã tồn tại !", vbOKOnly, "Thông báo", ContentAlignment.MiddleCenter)
+                ' The dialog reopens until the room number is unique or the user exits it. Thoat is
+                ' True when the dialog was left without saving.
+                Do
+                    ' Kiem tra cho khai bao tu danh sach phong hoc hay tu treeveiw
+                    If mNode IsNot Nothing AndAlso (mNode.Tag IsNot Nothing AndAlso CStr(mNode.Tag) <> "" And Loader = True) Then
+                        Dim mTags As String() = CStr(mNode.Tag).Split(CType("#", Char))
+                        mModel.ID_co_so = CInt(mTags(0))
+                        If mTags.Length >= 2 Then mModel.ID_nha_ktx = CInt(mTags(1))
+                        If mTags.Length >= 3 Then mModel.ID_tang = CInt(mTags(2))
+                        mfrmPhongHoc.setValueToUI(mModel)
                     End If
-                Else
-                    Exit Do
-                End If
-            Loop
+
+                    mfrmPhongHoc.ShowDialog()
+                    If mfrmPhongHoc.Thoat = False Then
+                        mModel = mfrmPhongHoc.getValueFromUI
+                        If objPhongKTX_bll.CheckExist_TenPhongKyTucXa(mModel.ID_co_so, mModel.ID_nha_ktx, mModel.ID_tang, mModel.So_phong_ktx) = False Then
+                            objPhongKTX_bll.ThemMoi_ESSPhongKyTucXa(mModel)
+                            mdlMsg.Thongbao("Đã cập nhật thành công !", vbOKOnly, "Thông báo", ContentAlignment.MiddleCenter)
+                            Call Reload()
+                            Exit Do
+                        Else
+                            mdlMsg.Thongbao("Số phòng này đã tồn tại !", vbOKOnly, "Thông báo", ContentAlignment.MiddleCenter)
+                        End If
+                    Else
+                        Exit Do
+                    End If
+                Loop
+            End Using
         Catch ex As Exception
             mdlMsg.Thongbao(ex.Message, vbInformation, "Thông báo", ContentAlignment.MiddleCenter)
         End Try
@@ -141,50 +143,51 @@ Public Class lorlaVia_DanhSach_PhongHoc
     Private Sub cmdEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdEdit.Click
         Try
             Dim mModel As ESSPhongKyTucXa = New ESSPhongKyTucXa
-            Dim mfrmPhongHoc As New lorlaVia_PhongHoc
-            Dim mTenPhong As String = ""
-            ' An empty selection makes GetValue(0) throw, and the Catch below shows the message.
-            Dim dr As DataRow = grvDanhSach.GetDataRow(grvDanhSach.GetSelectedRows().GetValue(0))
-            If dr IsNot Nothing Then
-                mID_phong = CInt(dr("ID_phong_ktx"))
-                mTenPhong = CStr(dr("So_phong_ktx"))
-                mModel = objPhongKTX_bll.GetPhongKyTucXa(mID_phong)
-            Else
-                mdlMsg.Thongbao("Bạn hãy chọn 1 phòng để sửa !", vbOKOnly, "Thông báo", ContentAlignment.MiddleCenter)
-                Return
-            End If
+            Using mfrmPhongHoc As New lorlaVia_PhongHoc
+                Dim mTenPhong As String = ""
+                ' An empty selection makes GetValue(0) throw, and the Catch below shows the message.
+                Dim dr As DataRow = grvDanhSach.GetDataRow(grvDanhSach.GetSelectedRows().GetValue(0))
+                If dr IsNot Nothing Then
+                    mID_phong = CInt(dr("ID_phong_ktx"))
+                    mTenPhong = CStr(dr("So_phong_ktx"))
+                    mModel = objPhongKTX_bll.GetPhongKyTucXa(mID_phong)
+                Else
+                    mdlMsg.Thongbao("Bạn hãy chọn 1 phòng để sửa !", vbOKOnly, "Thông báo", ContentAlignment.MiddleCenter)
+                    Return
+                End If
 
-            Do
-                mfrmPhongHoc.setValueToUI(mModel)
-                mfrmPhongHoc.ShowDialog()
+                Do
+                    mfrmPhongHoc.setValueToUI(mModel)
+                    mfrmPhongHoc.ShowDialog()
 
-                If mfrmPhongHoc.Thoat = False Then
-                    mModel = mfrmPhongHoc.getValueFromUI
+                    If mfrmPhongHoc.Thoat = False Then
+                        mModel = mfrmPhongHoc.getValueFromUI
 
-                    ' The edited record keeps the ID of the selected row, whatever the dialog
-                    ' returns.
-                    mModel.ID_phong_ktx = mID_phong
+                        ' The edited record keeps the ID of the selected row, whatever the dialog
+                        ' returns.
+                        mModel.ID_phong_ktx = mID_phong
 
-                    If mModel.ID_phong_ktx > 0 Then
-                        objPhongKTX_bll.CapNhat_ESSPhongHocKyTucXa(mModel, mID_phong)
-                        mdlMsg.Thongbao("Đã cập nhật thành công !", vbOKOnly, "Thông báo", ContentAlignment.MiddleCenter)
-                        Call Reload()
-                        Exit Do
-                    Else
-                        If objPhongKTX_bll.CheckExist_TenPhongKyTucXa(mModel.ID_co_so, mModel.ID_nha_ktx, mModel.ID_tang, mModel.So_phong_ktx) = False Then
+                        If CStr(mModel.So_phong_ktx) = mTenPhong Then
                             objPhongKTX_bll.CapNhat_ESSPhongHocKyTucXa(mModel, mID_phong)
                             mdlMsg.Thongbao("Đã cập nhật thành công !", vbOKOnly, "Thông báo", ContentAlignment.MiddleCenter)
                             Call Reload()
                             Exit Do
                         Else
-                            mdlMsg.Thongbao("Mã Bộ môn này đã tồn tại !", vbOKOnly, "Thông báo", ContentAlignment.MiddleCenter)
+                            If objPhongKTX_bll.CheckExist_TenPhongKyTucXa(mModel.ID_co_so, mModel.ID_nha_ktx, mModel.ID_tang, mModel.So_phong_ktx) = False Then
+                                objPhongKTX_bll.CapNhat_ESSPhongHocKyTucXa(mModel, mID_phong)
+                                mdlMsg.Thongbao("Đã cập nhật thành công !", vbOKOnly, "Thông báo", ContentAlignment.MiddleCenter)
+                                Call Reload()
+                                Exit Do
+                            Else
+                                mdlMsg.Thongbao("Mã Bộ môn này đã tồn tại !", vbOKOnly, "Thông báo", ContentAlignment.MiddleCenter)
+                            End If
                         End If
-                    End If
 
-                Else
-                    Exit Do
-                End If
-            Loop
+                    Else
+                        Exit Do
+                    End If
+                Loop
+            End Using
 
         Catch ex As Exception
             mdlMsg.Thongbao(ex.Message, vbInformation, "Thông báo", ContentAlignment.MiddleCenter)
@@ -207,6 +210,7 @@ Public Class lorlaVia_DanhSach_PhongHoc
             End If
 
         Catch ex As Exception
+            mdlMsg.Thongbao(ex.Message, vbInformation, "Thông báo", ContentAlignment.MiddleCenter)
         End Try
     End Sub
     Private Sub cmdClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdClose.Click
