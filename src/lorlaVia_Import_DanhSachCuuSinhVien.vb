@@ -31,16 +31,22 @@ Public Class lorlaVia_Import_DanhSachCuuSinhVien
         End With
         If dlgOpenFile.ShowDialog() = DialogResult.OK Then
             Cursor = Cursors.WaitCursor
-            xlsFileName = dlgOpenFile.FileName
+            Try
+                xlsFileName = dlgOpenFile.FileName
+                dt = New DataTable
 
-            workbook.LoadFromFile(xlsFileName)
+                workbook.LoadFromFile(xlsFileName)
 
-            ' dt keeps the previous sheet's data until a sheet from the new file is chosen.
-            cmbChonFile.Items.Clear()
-            For i = 0 To workbook.Worksheets.Count - 1
-                cmbChonFile.Items.Add(workbook.Worksheets(i).Name)
-            Next
-            Cursor = Cursors.Default
+                ' dt stays empty until a sheet from the new file is chosen.
+                cmbChonFile.Items.Clear()
+                For i = 0 To workbook.Worksheets.Count - 1
+                    cmbChonFile.Items.Add(workbook.Worksheets(i).Name)
+                Next
+            Catch ex As Exception
+                Thongbao(ex, MsgBoxStyle.Information, "Thông báo", ContentAlignment.MiddleCenter)
+            Finally
+                Cursor = Cursors.Default
+            End Try
         End If
     End Sub
 
@@ -57,7 +63,7 @@ Public Class lorlaVia_Import_DanhSachCuuSinhVien
                 dt = CType(workbook.Worksheets.Item(cmbChonFile.SelectedItem), Spire.Xls.Worksheet).ExportDataTable
 
             Catch ex As Exception
-
+                Thongbao(ex, MsgBoxStyle.Information, "Thông báo", ContentAlignment.MiddleCenter)
             End Try
         End If
         Cursor = Cursors.Default
