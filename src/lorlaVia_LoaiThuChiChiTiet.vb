@@ -25,6 +25,7 @@ Public Class lorlaVia_LoaiThuChiChiTiet
         ' An angle of 90 runs the gradient top to bottom, from gBgColor1 to gBgColor2.
         Dim LGB As Brush = New System.Drawing.Drawing2D.LinearGradientBrush(New Rectangle(0, 0, Me.Width, Me.Height), gBgColor1, gBgColor2, 90)
         e.Graphics.FillRectangle(LGB, 0, 0, Me.Width, Me.Height)
+        LGB.Dispose()
     End Sub
 
     Private Sub cmdAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAdd.Click
@@ -97,6 +98,10 @@ Public Class lorlaVia_LoaiThuChiChiTiet
                     id_thu_chi = objDm.ThemMoi_ESSLoaiThuChi(objdt)
                     objdt.ID_thu_chi = id_thu_chi
                     objDm.ThemMoi_ESSObject(objdt)
+                Else
+                    Thongbao("Loại thu chi này đã tồn tại !", MsgBoxStyle.Information + MsgBoxStyle.OkOnly,
+                             "Thông báo", ContentAlignment.MiddleCenter)
+                    Exit Sub
                 End If
             End If
             Dim dt As DataTable = objDm.HienThi_ESSLoaiThuChi()
