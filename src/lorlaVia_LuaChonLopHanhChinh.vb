@@ -39,7 +39,7 @@ Public Class lorlaVia_LuaChonLopHanhChinh
             grcDanhSach.DataSource = dttDag
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
