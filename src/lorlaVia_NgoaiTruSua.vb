@@ -40,8 +40,9 @@ Public Class lorlaVia_NgoaiTruSua
 
     Private Sub lorlaVia_NgoaiTru_Paint(sender As Object, e As PaintEventArgs) Handles MyBase.Paint
         ' The 90-degree angle gives a top-to-bottom gradient over the whole form.
-        Dim oBrush As Brush = New System.Drawing.Drawing2D.LinearGradientBrush(New Rectangle(0, 0, Me.Width, Me.Height), gBgColor1, gBgColor2, 90.0F)
-        e.Graphics.FillRectangle(oBrush, 0, 0, Me.Width, Me.Height)
+        Using oBrush As Brush = New System.Drawing.Drawing2D.LinearGradientBrush(New Rectangle(0, 0, Me.Width, Me.Height), gBgColor1, gBgColor2, 90.0F)
+            e.Graphics.FillRectangle(oBrush, 0, 0, Me.Width, Me.Height)
+        End Using
     End Sub
 
     Private Sub cmdSave_Click(sender As Object, e As EventArgs) Handles cmdSave.Click
