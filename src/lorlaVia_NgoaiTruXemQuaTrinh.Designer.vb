@@ -96,6 +96,9 @@ Partial Class lorlaVia_NgoaiTruXemQuaTrinh
         'Den_ngay
         '
         Me.Den_ngay.DataPropertyName = "Den_ngay"
+        DataGridViewCellStyle4.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
+        DataGridViewCellStyle4.Format = "dd/MM/yyyy"
+        Me.Den_ngay.DefaultCellStyle = DataGridViewCellStyle4
         Me.Den_ngay.HeaderText = "Đến ngày"
         Me.Den_ngay.MinimumWidth = 110
         Me.Den_ngay.Name = "Den_ngay"
@@ -104,9 +107,6 @@ Partial Class lorlaVia_NgoaiTruXemQuaTrinh
         'Ten_phuong
         '
         Me.Ten_phuong.DataPropertyName = "Ten_phuong"
-        DataGridViewCellStyle4.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
-        DataGridViewCellStyle4.Format = "dd/MM/yyyy"
-        Me.Ten_phuong.DefaultCellStyle = DataGridViewCellStyle4
         Me.Ten_phuong.HeaderText = "Phường"
         Me.Ten_phuong.MinimumWidth = 111
         Me.Ten_phuong.Name = "Ten_phuong"
