@@ -19,8 +19,9 @@ Public Class lorlaVia_NgoaiTruXemQuaTrinh
     End Sub
 
     Private Sub lorlaVia_NgoaiTru_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles MyBase.Paint
-        Dim myBrush As Brush = New LinearGradientBrush(New Rectangle(0, 0, Me.Width, Me.Height), gBgColor1, gBgColor2, 90.0F)
-        e.Graphics.FillRectangle(myBrush, 0, 0, Me.Width, Me.Height)
+        Using myBrush As Brush = New LinearGradientBrush(New Rectangle(0, 0, Me.Width, Me.Height), gBgColor1, gBgColor2, 90.0F)
+            e.Graphics.FillRectangle(myBrush, 0, 0, Me.Width, Me.Height)
+        End Using
     End Sub
 
     Private Sub cmdEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdEdit.Click
