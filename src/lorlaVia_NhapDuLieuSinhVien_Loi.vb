@@ -29,6 +29,7 @@ Public Class lorlaVia_NhapDuLieuSinhVien_Loi
         Dim bgbrush As Brush = New Drawing2D.LinearGradientBrush(New Rectangle(0, 0, Me.Width, Me.Height), mdlCommon.gBgColor1, mdlCommon.gBgColor2, 90.0F)
         ' Vẽ để đè lên background cũ của form
         e.Graphics.FillRectangle(bgbrush, 0, 0, Me.Width, Me.Height)
+        bgbrush.Dispose()
     End Sub
 
 
