@@ -31,9 +31,10 @@ Public Class lorlaVia_NhapDuLieuSinhVien_Xem
     ''' </summary>
     Private Sub lorlaVia_ChuyenDuLieuView_Paint(sender As Object, e As PaintEventArgs) Handles MyBase.Paint
         ' Tạo ra một brush
-        Dim bgbrush As Brush = New Drawing2D.LinearGradientBrush(New Rectangle(0, 0, Me.Width, Me.Height), mdlCommon.gBgColor1, mdlCommon.gBgColor2, 90.0F)
-        ' Vẽ để đè lên background cũ của form
-        e.Graphics.FillRectangle(bgbrush, 0, 0, Me.Width, Me.Height)
+        Using bgbrush As Brush = New Drawing2D.LinearGradientBrush(New Rectangle(0, 0, Me.Width, Me.Height), mdlCommon.gBgColor1, mdlCommon.gBgColor2, 90.0F)
+            ' Vẽ để đè lên background cũ của form
+            e.Graphics.FillRectangle(bgbrush, 0, 0, Me.Width, Me.Height)
+        End Using
     End Sub
 
     Private Sub cmdClose_Click(sender As Object, e As EventArgs) Handles cmdClose.Click
