@@ -15,8 +15,9 @@ Partial Public Class lorlaVia_PhanLopChoSinhVien
     Private Sub lorlaVia_PhanLop_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
         ' A 90-degree angle runs the gradient vertically, from gBgColor1 at the top to gBgColor2
         ' at the bottom.
-        Dim oLinear As Brush = New LinearGradientBrush(New Rectangle(0, 0, Me.Width, Me.Height), gBgColor1, gBgColor2, 90.0F)
-        e.Graphics.FillRectangle(oLinear, 0, 0, Me.Width, Me.Height)
+        Using oLinear As Brush = New LinearGradientBrush(New Rectangle(0, 0, Me.Width, Me.Height), gBgColor1, gBgColor2, 90.0F)
+            e.Graphics.FillRectangle(oLinear, 0, 0, Me.Width, Me.Height)
+        End Using
     End Sub
 
     Private Sub lorlaVia_PhanLop_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
