@@ -50,11 +50,15 @@ Public Class lorlaVia_QDHocBong
             Dim dv As DataView = grvDanhSachSV.DataSource
             If dv Is Nothing Then Exit Sub
             ' Only the first selected row is removed, even when several are selected.
-            Dim index As Integer = grvDanhSachSV.GetSelectedRows.GetValue(0)
-            dv(index).Delete()
+            Dim selectedRows() As Integer = grvDanhSachSV.GetSelectedRows
+            If selectedRows Is Nothing OrElse selectedRows.Length = 0 Then Exit Sub
+            Dim index As Integer = selectedRows(0)
+            Dim drChon As DataRow = grvDanhSachSV.GetDataRow(index)
+            If drChon Is Nothing Then Exit Sub
+            drChon.Delete()
             grcDanhSachSV.DataSource = dv
         Catch ex As Exception
-            Throw ex
+            mdlMsg.Thongbao(ex.Message, MsgBoxStyle.Information, "Thông báo", ContentAlignment.MiddleCenter)
         End Try
     End Sub
 
@@ -70,7 +74,7 @@ Public Class lorlaVia_QDHocBong
             dt_ = formTimKiem.mdtChon
 
             ' With no list bound yet, the picked table itself becomes the grid's source.
-            If dv Is Nothing Then
+            If dv Is Nothing OrElse dv.Table Is Nothing Then
                 dv = dt_.DefaultView
             Else
                 Dim i As Integer = 0
@@ -83,6 +87,7 @@ Public Class lorlaVia_QDHocBong
                 Next
             End If
         End If
+        formTimKiem.Dispose()
         grcDanhSachSV.DataSource = dv
     End Sub
 
@@ -95,9 +100,10 @@ Public Class lorlaVia_QDHocBong
 #End Region
             Dim ess As New ESSDanhSachHocBong
             Dim essbussines As New DanhSachHocBong_Bussines
+            Dim bLoi As Boolean = False
             Dim dv As DataView = grvDanhSachSV.DataSource
             ' With no list bound, the save stops here without uploading or writing anything.
-            If dv Is Nothing Then Exit Sub
+            If dv Is Nothing OrElse dv.Table Is Nothing Then Exit Sub
 #Region "Upload"
             ' The upload runs before any database write. If it throws, the catch shows the message
             ' and nothing is saved.
@@ -111,10 +117,13 @@ Public Class lorlaVia_QDHocBong
                 reqFTP.Method = Net.WebRequestMethods.Ftp.UploadFile
                 Dim fileSource() As Byte
                 fileSource = IO.File.ReadAllBytes(txtFile.Text)
-                Dim strz As IO.Stream = reqFTP.GetRequestStream()
-                strz.Write(fileSource, 0, fileSource.Length)
-                strz.Close()
-                strz.Dispose()
+                Using strz As IO.Stream = reqFTP.GetRequestStream()
+                    strz.Write(fileSource, 0, fileSource.Length)
+                    strz.Close()
+                    strz.Dispose()
+                End Using
+                Using respFTP As Net.FtpWebResponse = DirectCast(reqFTP.GetResponse(), Net.FtpWebResponse)
+                End Using
             End If
 
 #End Region
@@ -136,6 +145,7 @@ Public Class lorlaVia_QDHocBong
                 ' The loop reads the underlying table, not the filtered grid view, so every row is
                 ' saved whether or not its Chon box is ticked.
                 For Each dr As DataRow In dv.Table.Rows
+                    If dr.RowState = DataRowState.Deleted Then Continue For
                     ess.ID_qd_hb = ID_qd_hb
                     ess.ID_phan_bo = dr("ID_phan_bo")
                     ess.ID_sv = dr("ID_sv")
@@ -161,6 +171,8 @@ Public Class lorlaVia_QDHocBong
                     ess.Dat_tien_do = IIf(dr("Dat_tien_do").ToString = "", False, dr("Dat_tien_do"))
                     ess.Dat_hb = IIf(dr("Dat_hb").ToString = "", -1, dr("Dat_hb"))
                     If essbussines.ThemMoi_ESSDanhSachHocBongQD(ess) Then
+                    Else
+                        bLoi = True
                     End If
                 Next
             Else
@@ -175,6 +187,7 @@ Public Class lorlaVia_QDHocBong
                 ' below uses it as its ID_qd_hb, so this call must come before the loop.
                 ID_qd_hb = Connect.ExecuteSP("HB_DanhSachQuyetDinh_Insert", param)
                 For Each dr As DataRow In dv.Table.Rows
+                    If dr.RowState = DataRowState.Deleted Then Continue For
                     ess.ID_qd_hb = ID_qd_hb
                     ess.ID_phan_bo = dr("ID_phan_bo")
                     ess.ID_sv = dr("ID_sv")
@@ -197,11 +210,17 @@ Public Class lorlaVia_QDHocBong
                     ess.Dat_tien_do = IIf(dr("Dat_tien_do").ToString = "", False, dr("Dat_tien_do"))
                     ess.Dat_hb = IIf(dr("Dat_hb").ToString = "", -1, dr("Dat_hb"))
                     If essbussines.ThemMoi_ESSDanhSachHocBongQD(ess) Then
+                    Else
+                        bLoi = True
                     End If
                 Next
             End If
 
-            mdlMsg.Thongbao("Đã cập nhật quyết định khen thưởng thành công !", MsgBoxStyle.Information, "Thông báo", ContentAlignment.MiddleCenter)
+            If bLoi Then
+                mdlMsg.Thongbao("Một số sinh viên chưa được cập nhật vào quyết định !", MsgBoxStyle.Critical, "Thông báo", ContentAlignment.MiddleCenter)
+            Else
+                mdlMsg.Thongbao("Đã cập nhật quyết định khen thưởng thành công !", MsgBoxStyle.Information, "Thông báo", ContentAlignment.MiddleCenter)
+            End If
             Me.Close()
         Catch ex As Exception
             mdlMsg.Thongbao(ex.Message, MsgBoxStyle.Information, "Thông báo", ContentAlignment.MiddleCenter)
@@ -276,6 +295,7 @@ Public Class lorlaVia_QDHocBong
                 ' An import replaces the whole list, unlike Add, which appends to it.
                 grcDanhSachSV.DataSource = frmImpotSV.dt_
             End If
+            frmImpotSV.Dispose()
         Catch ex As Exception
             Dim str As String = ex.Message
             mdlMsg.Thongbao("Qúa trình đồng bộ lỗi, kiểm tra lại file excel trước khi thao tác được tiếp tục", MsgBoxStyle.Information, "Thông báo", ContentAlignment.MiddleCenter)
