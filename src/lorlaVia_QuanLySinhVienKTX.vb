@@ -39,7 +39,7 @@ Public Class lorlaVia_QuanLySinhVienKTX
     Private Sub cmbCo_so_dao_tao_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles cmbCo_so_dao_tao.SelectedIndexChanged
         If cmbCo_so_dao_tao.SelectedIndex > -1 Then
             Dim sql As String
-            sql = "select t.ID_nha_ktx, t.Ten_nha, c.ID_co_so from STU_PhongKyTucXa p "
+            sql = "select distinct t.ID_nha_ktx, t.Ten_nha, c.ID_co_so from STU_PhongKyTucXa p "
             sql += " inner join STU_ToaNhaKyTucXa t ON t.ID_nha_ktx = p.ID_nha_KTX "
             sql += " left join PLAN_COSODAOTAO c ON c.ID_co_so = p.ID_co_so "
             sql += " where 1=1 "
@@ -52,7 +52,7 @@ Public Class lorlaVia_QuanLySinhVienKTX
     Private Sub cmbToa_nha_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles cmbToa_nha.SelectedIndexChanged
         If cmbToa_nha.SelectedIndex > -1 Then
             Dim sql As String
-            sql = "select p.ID_tang from STU_PhongKyTucXa p "
+            sql = "select distinct p.ID_tang from STU_PhongKyTucXa p "
             sql += " inner join STU_ToaNhaKyTucXa t ON t.ID_nha_ktx = p.ID_nha_KTX "
             sql += " left join PLAN_COSODAOTAO c ON c.ID_co_so = p.ID_co_so "
             sql += " where 1 = 1 "
