@@ -93,6 +93,10 @@ Public Class lorlaVia_QuanLyTheSinhVien
 
     Private Sub cmdSave_Click(sender As System.Object, e As System.EventArgs) Handles cmdSave.Click
         Dim _dt As DataView = grvDanhSach.DataSource
+        If _dt Is Nothing Then
+            Thongbao("Vui lòng chọn sinh viên để cập nhật", MsgBoxStyle.Information, "Thông báo", ContentAlignment.MiddleCenter)
+            Exit Sub
+        End If
         Dim _dem As Integer = 0
         ' Students who already have a card get a reissue request keyed by ID_the_sv. The other two
         ' modes create a card from ID_sv, and a returned ID above 0 counts as success.
