@@ -7,6 +7,7 @@ Public Class lorlaVia_ThamSoHocBong
             ' Grid columns bind by FieldName, so table column names must match them.
             grcDanhSach.DataSource = dt
         Catch ex As Exception
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
 
         End Try
     End Sub
