@@ -30,9 +30,10 @@ Public Class lorlaVia_ThongKe_BienDongSinhVien
 
         Dim Rect As System.Drawing.Rectangle = New System.Drawing.Rectangle(0, 0, Me.Width, Me.Height)
         ' An angle of 90 runs the gradient from top to bottom.
-        Dim LinearBrush As LinearGradientBrush = New LinearGradientBrush(Rect, gBgColor1, gBgColor2, 90)
+        Using LinearBrush As LinearGradientBrush = New LinearGradientBrush(Rect, gBgColor1, gBgColor2, 90)
 
-        e.Graphics.FillRectangle(LinearBrush, 0, 0, Me.Width, Me.Height)
+            e.Graphics.FillRectangle(LinearBrush, 0, 0, Me.Width, Me.Height)
+        End Using
 
     End Sub
     Private Sub Fill_Combo()
