@@ -24,8 +24,9 @@ Public Class lorlaVia_ThongKe_KhenThuong
     Private Sub lorlaVia_ThongKeKhenThuong_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles MyBase.Paint
         ' A 90-degree angle gives a vertical gradient from gBgColor1 at the top to gBgColor2 at
         ' the bottom, covering the whole form.
-        Dim cBrush As System.Drawing.Brush = New System.Drawing.Drawing2D.LinearGradientBrush(New System.Drawing.Rectangle(0, 0, Me.Width, Me.Height), gBgColor1, gBgColor2, 90.0!)
-        e.Graphics.FillRectangle(cBrush, 0, 0, Me.Width, Me.Height)
+        Using cBrush As System.Drawing.Brush = New System.Drawing.Drawing2D.LinearGradientBrush(New System.Drawing.Rectangle(0, 0, Me.Width, Me.Height), gBgColor1, gBgColor2, 90.0!)
+            e.Graphics.FillRectangle(cBrush, 0, 0, Me.Width, Me.Height)
+        End Using
     End Sub
     Private Sub Fill_Combo()
         Dim Oclass As New ESS.Bussines.Lop_Bussines(gobjNguoiDung.dsID_lop, -1, -1, 1)
