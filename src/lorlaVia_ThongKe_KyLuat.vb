@@ -24,6 +24,7 @@ Public Class lorlaVia_ThongKe_KyLuat
         ' bottom.
         mybrush = New Drawing2D.LinearGradientBrush(New Rectangle(0, 0, Width, Height), gBgColor1, gBgColor2, 90.0F)
         e.Graphics.FillRectangle(mybrush, 0, 0, Width, Height)
+        mybrush.Dispose()
     End Sub
 
     Private Sub Fill_Combo()
