@@ -316,7 +316,7 @@ Public Class lorlaVia_TongHopCacKhoanNop_NhapHoc
 
 
         Catch ex As Exception
-
+            Thongbao(ex.Message, MsgBoxStyle.Information, "Thông báo", System.Drawing.ContentAlignment.MiddleCenter)
         End Try
 
     End Sub
@@ -326,11 +326,11 @@ Public Class lorlaVia_TongHopCacKhoanNop_NhapHoc
     ''' by clerk, dates and cancelled status before printing.
     ''' </summary>
     Private Sub BarButtonItem5_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem5.ItemClick
+        Dim ProgressBar As ESSUtility.lorlaVia_ProgressBar = Nothing
         Try
             Dim Master_Table As DataTable
             Dim Slave_Table As DataTable
             Dim Binding_Table As DataTable
-            Dim ProgressBar As ESSUtility.lorlaVia_ProgressBar
             Dim RowFilter As String
             Dim TieuDe As String = ""
             Dim Info As String = ""
@@ -397,6 +397,7 @@ Public Class lorlaVia_TongHopCacKhoanNop_NhapHoc
                 Master_Table.Rows(i)("Tong_tien_thu") = iTongSoTien
             Next
             ProgressBar.Close()
+            ProgressBar = Nothing
 
             Dim myDv As DataView
             myDv = Master_Table.DefaultView
@@ -449,6 +450,7 @@ Public Class lorlaVia_TongHopCacKhoanNop_NhapHoc
             ' not leave the wait cursor showing.
             Cursor = Cursors.Default
         Catch ex As Exception
+            If ProgressBar IsNot Nothing Then ProgressBar.Close()
             Cursor = Cursors.Default
             Thongbao(ex.Message, MsgBoxStyle.Information, "Thông báo", System.Drawing.ContentAlignment.MiddleCenter)
             Exit Sub
