@@ -24,6 +24,7 @@ Public Class lorlaVia_TongHop_XuLyViPham
     Private Sub lorlaVia_DiemRenLuyenKy_Paint(sender As Object, e As PaintEventArgs) Handles Me.Paint
         Dim gBrush As Brush = New LinearGradientBrush(New Rectangle(0, 0, Me.Width, Me.Height), mdlCommon.gBgColor1, mdlCommon.gBgColor2, 90.0F)
         e.Graphics.FillRectangle(gBrush, 0, 0, Me.Width, Me.Height)
+        gBrush.Dispose()
     End Sub
 
     Private Sub trvLop_Select() Handles trvLop.TreeNodeSelected_
@@ -109,11 +110,11 @@ Public Class lorlaVia_TongHop_XuLyViPham
 
     Private Sub cmdTongHop_Click(sender As Object, e As EventArgs) Handles cmdTongHop.Click
         Try
-            ' ID_lops only gates the query. The class list sent is read from trvLop at click time.
+            ' ID_lops gates the query and is also the class list sent.
             If ID_lops <> "" Then
                 Dim xuly_vipham_bussines As New ESS.Bussines.XuLyViPham_Bussines
                 Dim dv As New DataView
-                dv = xuly_vipham_bussines.TongHop_XuLyViPham(CInt(cmbHoc_ky.SelectedValue), cmbNam_hoc.Text, trvLop.ID_lop_list).DefaultView
+                dv = xuly_vipham_bussines.TongHop_XuLyViPham(CInt(cmbHoc_ky.SelectedValue), cmbNam_hoc.Text, ID_lops).DefaultView
                 dv.AllowDelete = False
                 dv.AllowEdit = False
                 dv.AllowEdit = False
