@@ -56,6 +56,7 @@ Public Class lorlaVia_XetHocTiep_ChonMonChuyenDiem
             LoadMonCTDTCu()
             LoadMonCTDTMoi()
         Catch ex As Exception
+            Thongbao(ex.Message, MsgBoxStyle.Critical, "Thông báo", ContentAlignment.MiddleCenter)
 
         End Try
     End Sub
