@@ -21,8 +21,9 @@ Public Class lorlaVia_XoaAnKyLuat
     End Sub
 
     Private Sub lorlaVia_KyLuatXoaAn_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles MyBase.Paint
-        Dim brBackground As Brush = New LinearGradientBrush(New Rectangle(0, 0, Me.Width, Me.Height), gBgColor1, gBgColor2, 90)
-        e.Graphics.FillRectangle(brBackground, 0, 0, Me.Width, Me.Height)
+        Using brBackground As Brush = New LinearGradientBrush(New Rectangle(0, 0, Me.Width, Me.Height), gBgColor1, gBgColor2, 90)
+            e.Graphics.FillRectangle(brBackground, 0, 0, Me.Width, Me.Height)
+        End Using
     End Sub
 
     Private Sub cmdClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdClose.Click
