@@ -58,19 +58,21 @@ Public Class rptTheSinhVien
             Dim Path As String = Report.GetCurrentColumnValue("ImageAnhThe").ToString
             ' A DBNull photo column gives "" from ToString and clears the picture.
             If Path <> "" Then
-                Dim wc As New WebClient
-                Dim value1 As String = "<ENCRYPTED_USER_NAME>"
-                Dim value2 As String = "<ENCRYPTED_PASSWORD>"
-                wc.Credentials = New NetworkCredential(AES_Decrypt(value1), AES_Decrypt(value2))
-                Dim fileData As Byte() = wc.DownloadData(Path)
-                Dim ms As New System.IO.MemoryStream(fileData)
-                ' GDI+ needs the stream open for the image's lifetime, so ms is left
-                ' undisposed.
-                XrPictureBox2.Image = Image.FromStream(ms)
+                Using wc As New WebClient
+                    Dim value1 As String = "<ENCRYPTED_USER_NAME>"
+                    Dim value2 As String = "<ENCRYPTED_PASSWORD>"
+                    wc.Credentials = New NetworkCredential(AES_Decrypt(value1), AES_Decrypt(value2))
+                    Dim fileData As Byte() = wc.DownloadData(Path)
+                    Dim ms As New System.IO.MemoryStream(fileData)
+                    ' GDI+ needs the stream open for the image's lifetime, so ms is left
+                    ' undisposed.
+                    XrPictureBox2.Image = Image.FromStream(ms)
+                End Using
             Else
                 XrPictureBox2.Image = Nothing
             End If
         Catch ex As Exception
+            XrPictureBox2.Image = Nothing
 
         End Try
     End Sub
