@@ -75,6 +75,7 @@ Public Class rptTheSinhVien_Sau
                 XrPictureBox2.Image = Nothing
             End If
         Catch ex As Exception
+            XrPictureBox2.Image = Nothing
         End Try
     End Sub
     Private Sub Ten_lop_BeforePrint(sender As Object, e As PrintEventArgs) Handles Ten_lop.BeforePrint
