@@ -35,7 +35,6 @@ Public Class rptThongKeSLHocBong
 
         Me.gTy_le.DataBindings.Add("Text", Me.DataSource, "Tong_sv_hb")
         Me.sTy_le.DataBindings.Add("Text", Me.DataSource, "Tong_sv_hb")
-        Me.gTen_khoa.DataBindings.Add("Text", Me.DataSource, "Ten_nganh")
         Me.Khoa_hoc.DataBindings.Add("Text", Me.DataSource, "Khoa_hoc")
         Me.Tong_sv.DataBindings.Add("Text", Me.DataSource, "Tong_sv")
         Me.Tong_sv_hb.DataBindings.Add("Text", Me.DataSource, "Tong_sv_hb")
