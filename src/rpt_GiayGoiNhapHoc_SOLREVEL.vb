@@ -59,6 +59,6 @@ Public Class rpt_GiayGoiNhapHoc_SOLREVEL
 
     Private Sub Loai_giay_to_BeforePrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles Loai_giay_to.BeforePrint
         Dim Group1 As New DevExpress.XtraReports.UI.GroupField("Loai_giay_to")
-        Me.GroupHeader1.GroupFields.Add(Group1)
+        If Me.GroupHeader1.GroupFields.Count = 0 Then Me.GroupHeader1.GroupFields.Add(Group1)
     End Sub
 End Class
