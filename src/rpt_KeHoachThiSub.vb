@@ -14,8 +14,8 @@ Public Class rpt_KeHoachThiSub
         Ma_mon.DataBindings.Add("Text", Me.DataSource, "Ma_mon")
         Ten_mon.DataBindings.Add("Text", Me.DataSource, "Ten_mon")
         DetailGhiChu.DataBindings.Add("Text", Me.DataSource, "Ghi_chu")
-        So_tc.DataBindings.Add("Text", Me.DataMember, "So_tin_chi")
-        So_sv.DataBindings.Add("Text", Me.DataMember, "So_sv")
+        So_tc.DataBindings.Add("Text", Me.DataSource, "So_tin_chi")
+        So_sv.DataBindings.Add("Text", Me.DataSource, "So_sv")
     End Sub
     ''' <summary>
     ''' Grey when this column's next value is non-empty, white otherwise; always returns 0.
