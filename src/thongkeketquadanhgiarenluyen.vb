@@ -14,6 +14,8 @@ Public Class thongkeketquadanhgiarenluyen
 
         ' Add any initialization after the InitializeComponent() call.
         Me.DataSource = dt
+        ' Grouping on Ten_khoa is what restarts the footer totals at each faculty.
+        Me.GroupHeader1.GroupFields.Add(New DevExpress.XtraReports.UI.GroupField("Ten_khoa"))
         ' Binding reads Me.DataSource, so it must run after the table is assigned.
         Binding()
     End Sub
@@ -66,8 +68,6 @@ Public Class thongkeketquadanhgiarenluyen
 
     Private Sub GroupHeader1_BeforePrint(sender As Object, e As System.Drawing.Printing.PrintEventArgs) Handles GroupHeader1.BeforePrint
         Try
-            ' Grouping on Ten_khoa is what restarts the footer totals at each faculty.
-            Me.GroupHeader1.GroupFields.Add(New DevExpress.XtraReports.UI.GroupField("Ten_khoa"))
         Catch ex As Exception
         End Try
     End Sub
