@@ -14,6 +14,7 @@ Public Class frmEDU_DanhSach_CanBoLop
         ' gBgColor2 at the bottom.
         Dim br As Brush = New Drawing2D.LinearGradientBrush(New Rectangle(0, 0, Me.Width, Me.Height), gBgColor1, gBgColor2, 90.0F)
         e.Graphics.FillRectangle(br, 0, 0, Me.Width, Me.Height)
+        br.Dispose()
     End Sub
     Private Sub trvLop_Select() Handles trvLop.TreeNodeSelected_
         ' An empty ID list means no class is chosen, and the grid keeps what it showed before.

@@ -84,6 +84,7 @@ Public Class lorlaVia_CCCD
 
         oBrush = New System.Drawing.Drawing2D.LinearGradientBrush(rect, gBgColor1, gBgColor2, ANGLE)
         e.Graphics.FillRectangle(oBrush, 0, 0, Me.Width, Me.Height)
+        oBrush.Dispose()
     End Sub
 
     Private Sub cmdClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdClose.Click

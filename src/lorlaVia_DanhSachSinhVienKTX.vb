@@ -103,6 +103,7 @@ Public Class lorlaVia_DanhSachSinhVienKTX
         ' Vertical gradient over the whole form: gBgColor1 at the top, gBgColor2 at the bottom.
         brush = New System.Drawing.Drawing2D.LinearGradientBrush(New Rectangle(0, 0, Me.Width, Me.Height), gBgColor1, gBgColor2, 90.0F)
         e.Graphics.FillRectangle(brush, 0, 0, Me.Width, Me.Height)
+        brush.Dispose()
     End Sub
     ''' <summary>
     ''' Checks the fields for a move-in or a move. Every failing field is flagged, and focus goes to

@@ -41,6 +41,7 @@ Public Class lorlaVia_HoTroNhapDiemTuExcel
         ' An angle of 90 runs the gradient from top to bottom over the whole form.
         Dim GradientBrush As System.Drawing.Brush = New System.Drawing.Drawing2D.LinearGradientBrush(New Rectangle(0, 0, Me.Width, Me.Height), gBgColor1, gBgColor2, 90)
         e.Graphics.FillRectangle(GradientBrush, 0, 0, Me.Width, Me.Height)
+        GradientBrush.Dispose()
 
     End Sub
 

@@ -27,6 +27,7 @@ Public Class lorlaVia_Import_DoiTuongHocBong
         ' gBgColor2.
         Dim br As System.Drawing.Brush = New System.Drawing.Drawing2D.LinearGradientBrush(New Drawing.Rectangle(0, 0, Me.Width, Me.Height), gBgColor1, gBgColor2, 90.0F)
         e.Graphics.FillRectangle(br, 0, 0, Me.Width, Me.Height)
+        br.Dispose()
     End Sub
 
     Private Sub cmdOpen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOpen.Click

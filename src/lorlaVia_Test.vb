@@ -125,6 +125,7 @@ Public Class lorlaVia_Test
     Private Sub lorlaVia_Test_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles MyBase.Paint
         Dim linGrBrush As Brush = New System.Drawing.Drawing2D.LinearGradientBrush(New Rectangle(0, 0, Width, Height), gBgColor1, gBgColor2, 90.0F)
         e.Graphics.FillRectangle(linGrBrush, 0, 0, Width, Height)
+        linGrBrush.Dispose()
     End Sub
 
 End Class
