@@ -8,12 +8,25 @@ Namespace ADODB
         adSchemaTables = 20
     End Enum
 
+    Public Enum ObjectStateEnum
+        adStateClosed = 0
+        adStateOpen = 1
+    End Enum
+
     Public Class Connection
         Private mFile As String
+
+        ''' <summary>adStateOpen from Open until Close.</summary>
+        Public ReadOnly Property State As Integer
 
         Public Sub Open(ByVal ConnectionString As String)
             mFile = ExcelSheets.FileOf(ConnectionString)
             If Not IO.File.Exists(mFile) Then Throw New IO.FileNotFoundException("Không tìm thấy tệp " & mFile, mFile)
+            _State = ObjectStateEnum.adStateOpen
+        End Sub
+
+        Public Sub Close()
+            _State = ObjectStateEnum.adStateClosed
         End Sub
 
         Public Function OpenSchema(ByVal Schema As SchemaEnum) As Recordset
