@@ -449,7 +449,7 @@ Public Class DormitoryTests
             user.Run(Sub() f.btnImport.PerformClick())
             f.cmbChonFile.SelectedIndex = 0
             user.Run(Sub() f.btnDong_bo.PerformClick())
-            Assert.Equal("Thành công", user.Messages.Last())
+            Assert.Equal("Phát hiện có dữ liệu lỗi, nhấn Yes để tải về dữ liệu lỗi", user.Messages.Last())
             Assert.Equal({"1 2024-09-01 3 1 1 Đầu năm"}, Rows("SELECT ID_sv, Tu_ngay::date::text, ID_phong_ktx, Lan_chuyen, Trang_thai, Ghi_chu FROM STU_NoiNgoaiTru"))
         End Using
     End Sub
@@ -563,5 +563,41 @@ Public Class DormitoryTests
                           "1 | SV02 | Trần Thị Bình | 06/05/2004 | K60A | 12 Láng Hạ | Ngô Văn Hộ | 0912345678", "2 | SV03 | Lê Văn Cường | 08/07/2004 | K60A | 3 Kim Mã | Đỗ Văn Hòa | "},
                          user.Reports(1).Split({vbCrLf}, StringSplitOptions.None).Skip(1))
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub ImportNoiNgoaiTru_MovesAStudentWithAStayIntoTheRoomOfTheSheet()
+        Students()
+        Connect.Execute("INSERT INTO STU_NoiNgoaiTru (ID_sv, Tu_ngay, ID_phong_ktx, Trang_thai) VALUES (1, '2024-09-01', 1, 1)")
+        Using f As New frmImportNoiNgoaiTru
+            f.Show()
+            Dim user As New UserAtScreen With {.FileName = TempFile(".xlsx")}
+            user.Run(Sub() f.btnTaiFileNoiTru.PerformClick())
+            AddRows(user.FileName, {"SV01", "201", "01/15/2025", ""})
+            user.Run(Sub() f.btnImport.PerformClick())
+            f.cmbChonFile.SelectedIndex = 0
+            user.Run(Sub() f.btnDong_bo.PerformClick())
+            Assert.Equal("Thành công", user.Messages.Last())
+        End Using
+        Assert.Equal({"2024-09-01 2025-01-15 1 1", "2025-01-15  3 2"}, Rows("SELECT Tu_ngay::date::text, Den_ngay::date::text, ID_phong_ktx, Lan_chuyen FROM STU_NoiNgoaiTru ORDER BY Tu_ngay"))
+    End Sub
+
+    <Fact>
+    Public Sub ImportNoiNgoaiTru_MovesAStudentWithStaysOffCampusToTheAddressOfTheSheet()
+        Students()
+        Connect.Execute("INSERT INTO STU_NoiNgoaiTru (ID_sv, Tu_ngay, Den_ngay, Lan_chuyen, Dia_chi, Ten_chu_ho) VALUES " &
+                        "(2, '2024-01-10', '2024-08-31', 1, '5 Kim Mã', 'Đỗ Văn Hòa'), (2, '2024-09-01', NULL, 2, '12 Láng Hạ', 'Ngô Văn Hộ')")
+        Using f As New frmImportNoiNgoaiTru
+            f.Show()
+            Dim user As New UserAtScreen With {.FileName = TempFile(".xlsx")}
+            user.Run(Sub() f.btnTaiFileNgoaiTru.PerformClick())
+            AddRows(user.FileName, {"SV02", "", "02/01/2025", "3 Kim Liên", "Phan Văn Tú", "", "", "", "", ""})
+            user.Run(Sub() f.btnMoFileNgoaiTru.PerformClick())
+            f.cmbChonFileNgoaiTru.SelectedIndex = 0
+            user.Run(Sub() f.btnDong_bo_ngoai_tru.PerformClick())
+            Assert.Equal("Thành công", user.Messages.Last())
+        End Using
+        Assert.Equal({"2024-01-10 2024-08-31 5 Kim Mã Đỗ Văn Hòa", "2024-09-01 2025-02-01 12 Láng Hạ Ngô Văn Hộ", "2025-02-01  3 Kim Liên Phan Văn Tú"},
+                     Rows("SELECT Tu_ngay::date::text, Den_ngay::date::text, Dia_chi, Ten_chu_ho FROM STU_NoiNgoaiTru ORDER BY Tu_ngay"))
     End Sub
 End Class
