@@ -472,4 +472,22 @@ Public Class AdmissionsTests
                      lines.SkipWhile(Function(l) Not l.StartsWith("Đã kiểm tra")).Take(6))
         Assert.Contains("Tổng số đã nộp: 2 | loại (viết bằng chữ: Hai)", lines)
     End Sub
+
+    <Fact>
+    Public Sub CapNhatDiem_ASubjectLeftUnmapped_KeepsItsScore()
+        HoSo()
+        Dim file = ExcelFile(".xls", "Diem", {New Object() {"STT", "Ma_HS", "TaiChinh"}, New Object() {1.0, "00001", 6.5}})
+        Using f As New frmDangKyTuyenSinh_CapNhatDiem
+            f.Show()
+            f.cmbID_chuyen_nganh.SelectedIndex = 1
+            Dim user As New UserAtScreen With {.FileName = file}
+            user.Run(Sub() f.cmdBrowse.PerformClick())
+            Dim mon = CType(f.grvMonThi.DataSource, DataView)
+            mon(0)("Ten_cot") = "Ma_HS"
+            mon(2)("Ten_cot") = "TaiChinh"
+            user.Run(Sub() f.btnSave.PerformClick())
+            Assert.Empty(user.Messages)
+        End Using
+        Assert.Equal("1:7.50,2:6.50", TestDb.Scalar("SELECT string_agg(ID_mon || ':' || Diem, ',' ORDER BY ID_mon) FROM STU_SDH_DiemTS WHERE ID_thi_sinh = 1"))
+    End Sub
 End Class
