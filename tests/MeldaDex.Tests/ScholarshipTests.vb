@@ -571,4 +571,27 @@ Public Class ScholarshipTests
         Assert.Equal("2:2:2024-2025:Kinh tế học:7.5:3,4:2:2024-2025:Kinh tế học:9:2",
                      Sql("SELECT string_agg(concat_ws(':', ID_sv, Hoc_ky, Nam_hoc, Ten_mon, Diem, So_hoc_trinh), ',' ORDER BY ID_sv) FROM STU_HocBong_Diem WHERE Hoc_ky = 2"))
     End Sub
+
+    <Fact>
+    Public Sub QDHocBong_Edit_SavesThePickedStudentsLessTheOneDeleted()
+        Data()
+        Decisions()
+        gFunctionID = Program.FunctionID(NameOf(lorlaVia_QDHocBong))
+        Dim user As New UserAtScreen
+        Using f As New lorlaVia_QDHocBong(1, True)
+            f.Show()
+            OnDialog(Of lorlaVia_TimKiemSinhVienHocBong)(Sub(d)
+                                                              Tick(d.grdDanhSach, "SV01", "SV03")
+                                                              d.cmbXep_loai.SelectedValue = 2
+                                                              d.cmdChon.PerformClick()
+                                                          End Sub)
+            f.cmdAdd.PerformClick()
+            f.cmdDelete.PerformClick()
+            f.txtSo_QD.Text = "01/QĐ"
+            f.txtGhi_chu.Text = "Khuyến khích học tập"
+            user.Run(Sub() f.cmdSave.PerformClick())
+        End Using
+        Assert.Equal({"Đã cập nhật quyết định khen thưởng thành công !"}, user.Messages)
+        Assert.Equal("3:2", Sql("SELECT string_agg(ID_sv || ':' || ID_xep_loai_hb, ',') FROM HB_DanhSachQuyetDinhChiTiet WHERE ID_qd_hb = 1"))
+    End Sub
 End Class
