@@ -600,4 +600,22 @@ Public Class DormitoryTests
         Assert.Equal({"2024-01-10 2024-08-31 5 Kim Mã Đỗ Văn Hòa", "2024-09-01 2025-02-01 12 Láng Hạ Ngô Văn Hộ", "2025-02-01  3 Kim Liên Phan Văn Tú"},
                      Rows("SELECT Tu_ngay::date::text, Den_ngay::date::text, Dia_chi, Ten_chu_ho FROM STU_NoiNgoaiTru ORDER BY Tu_ngay"))
     End Sub
+
+    <Fact>
+    Public Sub DanhSachPhongHoc_EditRefusesANumberTakenOnTheFloor()
+        Rooms()
+        gFunctionID = Program.FunctionID(NameOf(lorlaVia_DanhSach_PhongHoc))
+        Using f As New lorlaVia_DanhSach_PhongHoc
+            f.Show()
+            FocusRow(f.grcDanhSach, 1)
+            Dim numbers As New Queue(Of String)({"101", "103"})
+            Dim user As New UserAtScreen
+            AtDialog(Of lorlaVia_PhongHoc)(Sub(d)
+                                               d.txtSo_phong_ktx.Text = numbers.Dequeue()
+                                               d.cmdSave.PerformClick()
+                                           End Sub, Sub() user.Run(Sub() f.cmdEdit.PerformClick()))
+            Assert.Equal({"Mã Bộ môn này đã tồn tại !", "Đã cập nhật thành công !"}, user.Messages)
+            Assert.Equal({"101", "103", "201"}, Rows("SELECT So_phong_ktx FROM STU_PhongKyTucXa ORDER BY 1"))
+        End Using
+    End Sub
 End Class
