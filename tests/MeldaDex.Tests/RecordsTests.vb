@@ -598,4 +598,14 @@ Public Class RecordsTests
                      New rptTheSinhVien_BaoChi(dt.DefaultView).RenderedText())
     End Sub
 
+    <Fact>
+    Public Sub TheSinhVien_SaveBeforeAClassIsChosen_AsksToChooseStudents()
+        Students("lorlaVia_QuanLyTheSinhVien")
+        Dim user As New UserAtScreen
+        Using f As New lorlaVia_QuanLyTheSinhVien
+            f.Show()
+            user.Run(Sub() f.cmdSave.PerformClick())
+        End Using
+        Assert.Equal({"Vui lòng chọn sinh viên để cập nhật"}, user.Messages)
+    End Sub
 End Class
