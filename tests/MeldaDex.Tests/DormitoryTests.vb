@@ -618,4 +618,12 @@ Public Class DormitoryTests
             Assert.Equal({"101", "103", "201"}, Rows("SELECT So_phong_ktx FROM STU_PhongKyTucXa ORDER BY 1"))
         End Using
     End Sub
+
+    <Fact>
+    Public Sub QuanLySinhVienKTX_ListsEachBuildingAndFloorOnce()
+        Using f = TermList()
+            Assert.Equal({"KTX A", "KTX B"}, f.cmbToa_nha.Items.Cast(Of DataRowView).Select(Function(r) r("Ten_nha")))
+            Assert.Equal(1, f.cmbTang.Items.Count)
+        End Using
+    End Sub
 End Class
