@@ -608,4 +608,20 @@ Public Class RecordsTests
         End Using
         Assert.Equal({"Vui lòng chọn sinh viên để cập nhật"}, user.Messages)
     End Sub
+
+    <Fact>
+    Public Sub DanhMuc_GiayTo_EditWithNoDocument_SaysToChooseOneAndSavesNothing()
+        TestDb.Reset("dmGiayTo", "dmDoiTuongMienGiam", "STU_He")
+        Connect.Execute("INSERT INTO STU_He (Ten_he) VALUES ('Chính quy'); INSERT INTO dmDoiTuongMienGiam (Ten_dt) VALUES ('Không')")
+        Dim user As New UserAtScreen
+        Using f As New lorlaVia_DanhMuc_GiayTo
+            f.Show()
+            user.Run(Sub() f.bt_Sua_giay_to.PerformClick())
+            f.txt_Ten_giay_to.Text = "Căn cước"
+            f.cb_Loai_giay_to.SelectedIndex = 0
+            f.bt_Luu.PerformClick()
+        End Using
+        Assert.Equal({"Bạn chưa chọn giấy tờ để sửa"}, user.Messages)
+        Assert.Equal(0L, TestDb.Scalar("SELECT count(*) FROM dmGiayTo"))
+    End Sub
 End Class
