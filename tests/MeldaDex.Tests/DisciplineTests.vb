@@ -457,4 +457,17 @@ Public Class DisciplineTests
             Assert.Equal("Phạm Thu Hà (CB01)", Cell(user.FileName, 1, 4))
         End Using
     End Sub
+
+    <Fact>
+    Public Sub KyLuat_PrintsTheStudentsOfADecisionWithoutADate()
+        Using f = ManHinhKyLuat()
+            Connect.Execute("UPDATE STU_KyLuat SET Ngay_QD = NULL")
+            f.cmbHoc_ky.SelectedValue = 2
+            f.cmbHoc_ky.SelectedValue = 1
+            Dim user As New UserAtScreen
+            user.Run(Sub() f.cmdPrint1.PerformClick())
+            Assert.Empty(user.Messages)
+            Assert.Contains("1 | SV01 | Nguyễn Văn An | 02/03/2004 | K60A", user.Reports.Single())
+        End Using
+    End Sub
 End Class
