@@ -594,4 +594,15 @@ Public Class ScholarshipTests
         Assert.Equal({"Đã cập nhật quyết định khen thưởng thành công !"}, user.Messages)
         Assert.Equal("3:2", Sql("SELECT string_agg(ID_sv || ':' || ID_xep_loai_hb, ',') FROM HB_DanhSachQuyetDinhChiTiet WHERE ID_qd_hb = 1"))
     End Sub
+
+    <Fact>
+    Public Sub DoiTuongMienGiam_SaveWithNoClassToChoose_SavesNothing()
+        Data()
+        Connect.Execute("DELETE FROM STU_DanhSach; DELETE FROM STU_Lop")
+        Using f = Open(Of lorlaVia_DanhSachSinhVien_DoiTuongMienGiam)()
+            f.cmbID_doi_tuong.SelectedValue = 2
+            f.cmdSave.PerformClick()
+        End Using
+        Assert.Equal("0,0,0,0", Sql("SELECT string_agg(ID_doi_tuong_mien_giam::text, ',' ORDER BY ID_sv) FROM STU_HoSoSinhVien"))
+    End Sub
 End Class
