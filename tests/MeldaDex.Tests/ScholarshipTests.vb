@@ -605,4 +605,16 @@ Public Class ScholarshipTests
         End Using
         Assert.Equal("0,0,0,0", Sql("SELECT string_agg(ID_doi_tuong_mien_giam::text, ',' ORDER BY ID_sv) FROM STU_HoSoSinhVien"))
     End Sub
+
+    <Fact>
+    Public Sub NoHocPhi_SaveAndDeleteWithNoClassToChoose_DoNothing()
+        Data()
+        Connect.Execute("DELETE FROM STU_DanhSach; DELETE FROM STU_Lop")
+        Dim user As New UserAtScreen With {.Answer = DialogResult.Yes}
+        Using f = Open(Of lorlaVia_DanhSachSinhVien_NoHocPhi)()
+            f.cmdSave.PerformClick()
+            user.Run(Sub() f.cmdDelete.PerformClick())
+        End Using
+        Assert.Equal({"Bạn có muốn xóa thông tin nợ học phí không ?"}, user.Messages)
+    End Sub
 End Class
