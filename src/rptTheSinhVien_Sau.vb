@@ -55,20 +55,21 @@ Public Class rptTheSinhVien_Sau
         Try
             Dim url As String = Report.GetCurrentColumnValue("ImageAnhThe").ToString()
             If url <> "" Then
-                Dim wc As New WebClient
+                Using wc As New WebClient
 
-                Dim username As String = "ENCRYPTED_USERNAME_PLACEHOLDER"
-                Dim password As String = "ENCRYPTED_PASSWORD_PLACEHOLDER"
+                    Dim username As String = "ENCRYPTED_USERNAME_PLACEHOLDER"
+                    Dim password As String = "ENCRYPTED_PASSWORD_PLACEHOLDER"
 
-                wc.Credentials = New NetworkCredential(AES_Decrypt(username), AES_Decrypt(password))
+                    wc.Credentials = New NetworkCredential(AES_Decrypt(username), AES_Decrypt(password))
 
-                Dim myImageBinay As Byte() = wc.DownloadData(url)
+                    Dim myImageBinay As Byte() = wc.DownloadData(url)
 
-                Dim ms As New IO.MemoryStream(myImageBinay)
+                    Dim ms As New IO.MemoryStream(myImageBinay)
 
-                ' Image.FromStream needs its stream to stay open for the life of the image, so the
-                ' stream is not disposed here.
-                XrPictureBox2.Image = Image.FromStream(ms)
+                    ' Image.FromStream needs its stream to stay open for the life of the image, so the
+                    ' stream is not disposed here.
+                    XrPictureBox2.Image = Image.FromStream(ms)
+                End Using
             Else
                 ' Clearing the picture keeps the previous card's photo from printing on a row with
                 ' no address.
