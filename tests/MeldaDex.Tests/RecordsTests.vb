@@ -624,4 +624,21 @@ Public Class RecordsTests
         Assert.Equal({"Bạn chưa chọn giấy tờ để sửa"}, user.Messages)
         Assert.Equal(0L, TestDb.Scalar("SELECT count(*) FROM dmGiayTo"))
     End Sub
+
+    <Fact>
+    Public Sub TheSinhVien_APhotoThatCannotBeFetchedLeavesThatCardWithoutThePreviousOne()
+        Call New WebClient().UploadData(ImageServer & "the-sv01.jpg", "PUT", IO.File.ReadAllBytes(Photo()))
+        Dim dt As New DataTable
+        For Each c In {"Ten_lop", "Ten_nganh", "Ten_he", "Ma_sv", "ImageAnhThe"}
+            dt.Columns.Add(c)
+        Next
+        dt.Columns.Add("Ngay_sinh", GetType(Date))
+        dt.Rows.Add("K60A", "Phần mềm", "Chính quy", "SV01", ImageServer & "the-sv01.jpg", #3/2/2004#)
+        dt.Rows.Add("K60A", "Phần mềm", "Chính quy", "SV02", ImageServer & "the-sv02-missing.jpg", #5/6/2004#)
+        Dim cards As String = String.Join(vbCrLf, "[image] | Ngày sinh: | Lớp: | K60A | 02/03/2004", "Ngành: | Phần mềm", "Trình độ: | Thạc sĩ | Hệ: | Chính quy", "Mã học viên: | SV01",
+                                          "Ngày sinh: | 06/05/2004", "Lớp: | K60A", "Ngành: | Phần mềm", "Trình độ: | Thạc sĩ | Hệ: | Chính quy", "Mã học viên: | SV02")
+        Assert.Equal(cards, New rptTheSinhVien(dt).RenderedText())
+        Assert.Equal(cards, New rptTheSinhVien_Sau(dt).RenderedText())
+    End Sub
+
 End Class
