@@ -129,9 +129,9 @@ Public Class frmCapNhatSoDien_Nuoc
     Private Sub cmbInTienDienNuoc_Click(sender As Object, e As EventArgs) Handles cmbInTienDienNuoc.Click
         Try
             ' The report covers a whole term and school year, not the chosen month.
-            Dim dtime As DataTable = clsPhong.Load_rpt_TienDienNuoc_KTX(CInt(cmbHoc_ky.Text), cmbNam_hoc.Text)
+            Dim dtDienNuoc As DataTable = clsPhong.Load_rpt_TienDienNuoc_KTX(CInt(cmbHoc_ky.Text), cmbNam_hoc.Text)
             Dim TitleSub As String = "Kỳ " & cmbHoc_ky.Text & " Năm học " & cmbNam_hoc.Text
-            Dim rpt As rpt_DienNuoc_KTX = New rpt_DienNuoc_KTX(dtime.DefaultView, TitleSub)
+            Dim rpt As rpt_DienNuoc_KTX = New rpt_DienNuoc_KTX(dtDienNuoc.DefaultView, TitleSub)
             ReportModel2.PrintXtraReport_v2(rpt, False)
         Catch ex As Exception
             Thongbao("Lỗi in báo cáo: " & ex.Message, MsgBoxStyle.Critical, "Thông báo", ContentAlignment.MiddleCenter)

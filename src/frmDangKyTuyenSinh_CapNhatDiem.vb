@@ -205,23 +205,23 @@ Public Class frmDangKyTuyenSinh_CapNhatDiem
                 Dim connXls As New ADODB.Connection
                 Try
                     cmbChonFile.Items.Clear()
-                    Dim rogSheet As New ADODB.Recordset
+                    Dim rsSheet As New ADODB.Recordset
                     ' The Jet 4.0 provider with Excel 8.0 reads .xls workbooks. HDR=YES makes the
                     ' first row the column names.
                     connXls.Open("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & xlsFileName & ";Extended Properties=""Excel 8.0;HDR=YES;""")
                     'Lấy danh sách sheet
-                    rogSheet = connXls.OpenSchema(ADODB.SchemaEnum.adSchemaTables)
-                    Do Until rogSheet.EOF
-                        If rogSheet.Fields.Item("TABLE_NAME").Value.ToString.Length > 0 Then
+                    rsSheet = connXls.OpenSchema(ADODB.SchemaEnum.adSchemaTables)
+                    Do Until rsSheet.EOF
+                        If rsSheet.Fields.Item("TABLE_NAME").Value.ToString.Length > 0 Then
                             ' Keeps only table names that end in "$", which Jet uses for
                             ' worksheets.
-                            If rogSheet.Fields.Item("TABLE_NAME").Value.ToString.Substring(rogSheet.Fields.Item("TABLE_NAME").Value.ToString.Length - 1, 1) = "$" Then
-                                cmbChonFile.Items.Add(rogSheet.Fields.Item("TABLE_NAME").Value)
+                            If rsSheet.Fields.Item("TABLE_NAME").Value.ToString.Substring(rsSheet.Fields.Item("TABLE_NAME").Value.ToString.Length - 1, 1) = "$" Then
+                                cmbChonFile.Items.Add(rsSheet.Fields.Item("TABLE_NAME").Value)
                             End If
                         End If
-                        rogSheet.MoveNext()
+                        rsSheet.MoveNext()
                     Loop
-                    rogSheet.Close()
+                    rsSheet.Close()
                     If cmbChonFile.Items.Count > 0 Then
                         cmbChonFile.SelectedIndex = 0
                     End If

@@ -22,8 +22,8 @@ Public Class frmDongBoDiem
             xlsFileName = dlgOpenFile.FileName
             ' Compares only the last three characters, so an ".xlsx" file ends in "lsx" and no
             ' sheets are listed.
-            Dim efo As String = xlsFileName.Trim.ToLower.Substring(xlsFileName.Trim.Length - 3, 3)
-            If efo = "xls" Then
+            Dim ext As String = xlsFileName.Trim.ToLower.Substring(xlsFileName.Trim.Length - 3, 3)
+            If ext = "xls" Then
                 Dim xlCon As New ADODB.Connection
                 Try
                     cmbChonFile.Items.Clear()

@@ -4,7 +4,7 @@ Public Class frmEDU_NhatKyIn_DanhSach
     Dim ID_lops As String = ""
 
     Private Sub lorlaVia_CanBoLopList_Load(sender As Object, e As EventArgs) Handles Me.Load
-        Dim objDacn As New DanhMuc_Bussines
+        Dim objDanhMuc As New DanhMuc_Bussines
         Dim strSQL As String
         Dim tableDanhSach As DataTable
         ' The grid columns bind by name to Ma_sv, Ho_ten, Ngay_sinh, Ten_lop, FullName, Ngay_in
@@ -12,7 +12,7 @@ Public Class frmEDU_NhatKyIn_DanhSach
         ' records lacking a matching user, student or class, and repeat a record once per class
         ' row in STU_DanhSach.
         strSQL = "SELECT Ma_sv,c.Ho_ten,Ngay_sinh,Ten_lop,b.FullName,Ngay_in,Ma_Mau FROM STU_XacNhan_InVB a INNER JOIN Plan_GiaoVien b ON a.UserID=b.UserID INNER JOIN STU_HoSoSinhVien c ON a.ID_sv=c.ID_sv INNER JOIN STU_DanhSach  d ON c.ID_sv=d.ID_sv INNER JOIN STU_Lop e ON d.ID_lop=e.ID_lop"
-        tableDanhSach = objDacn.LoadDanhMuc(strSQL)
+        tableDanhSach = objDanhMuc.LoadDanhMuc(strSQL)
         Me.grcDanhSachChon.DataSource = tableDanhSach.DefaultView
     End Sub
 

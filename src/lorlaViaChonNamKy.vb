@@ -30,15 +30,15 @@ Public Class lorlaViaChonNamKy
         If Type = 1 Then
 
             Try
-                Dim Clas2(1) As SqlClient.SqlParameter
-                Clas2(0) = New SqlClient.SqlParameter("@Nam_hoc", txtNamHoc.Text)
+                Dim param(1) As SqlClient.SqlParameter
+                param(0) = New SqlClient.SqlParameter("@Nam_hoc", txtNamHoc.Text)
                 ' A semester that is empty or not a whole number makes Convert.ToInt32 throw, so
                 ' the Catch shows the message and nothing prints.
-                Clas2(1) = New SqlClient.SqlParameter("@Hoc_ky", Convert.ToInt32(txtHocKy.Text))
-                Dim dt As DataTable = ESSConnect.Connect.SelectTableSP("STU_ThongKeRenLuyenTheoKy_GV", Clas2)
-                Dim Nam22 As String = "Học kỳ: " & txtHocKy.Text & "   Năm học " & txtNamHoc.Text
-                Dim title11 As String = "BẢNG THỐNG KÊ KẾT QUẢ RÈN LUYỆN HỌC KỲ THEO GIẢNG VIÊN"
-                Dim Bc As New ESSReports.rptThongKeRLTheoKyGV(dt, title11, Nam22)
+                param(1) = New SqlClient.SqlParameter("@Hoc_ky", Convert.ToInt32(txtHocKy.Text))
+                Dim dt As DataTable = ESSConnect.Connect.SelectTableSP("STU_ThongKeRenLuyenTheoKy_GV", param)
+                Dim Tieu_de_phu As String = "Học kỳ: " & txtHocKy.Text & "   Năm học " & txtNamHoc.Text
+                Dim Tieu_de As String = "BẢNG THỐNG KÊ KẾT QUẢ RÈN LUYỆN HỌC KỲ THEO GIẢNG VIÊN"
+                Dim Bc As New ESSReports.rptThongKeRLTheoKyGV(dt, Tieu_de, Tieu_de_phu)
                 Call ESSReports.ReportModel2.PrintXtraReport_v2(Bc, False)
             Catch ex As Exception
                 Thongbao(ex.Message, MsgBoxStyle.Information, "Thông báo", ContentAlignment.MiddleCenter)
@@ -47,15 +47,15 @@ Public Class lorlaViaChonNamKy
         ElseIf Type = 2 Then
 
             Try
-                Dim Clas2(1) As SqlClient.SqlParameter
-                Clas2(0) = New SqlClient.SqlParameter("@Nam_hoc", txtNamHoc.Text)
-                Clas2(1) = New SqlClient.SqlParameter("@Hoc_ky", Convert.ToInt32(txtHocKy.Text))
-                Dim dt As DataTable = ESSConnect.Connect.SelectTableSP("STU_ThongKeRenLuyenTheoKy_HD", Clas2)
-                Dim Nam22 As String = "Học kỳ: " & txtHocKy.Text & "   Năm học " & txtNamHoc.Text
-                Dim title11 As String = "BẢNG THỐNG KÊ KẾT QUẢ RÈN LUYỆN HỌC KỲ THEO HỘI ĐỒNG"
+                Dim param(1) As SqlClient.SqlParameter
+                param(0) = New SqlClient.SqlParameter("@Nam_hoc", txtNamHoc.Text)
+                param(1) = New SqlClient.SqlParameter("@Hoc_ky", Convert.ToInt32(txtHocKy.Text))
+                Dim dt As DataTable = ESSConnect.Connect.SelectTableSP("STU_ThongKeRenLuyenTheoKy_HD", param)
+                Dim Tieu_de_phu As String = "Học kỳ: " & txtHocKy.Text & "   Năm học " & txtNamHoc.Text
+                Dim Tieu_de As String = "BẢNG THỐNG KÊ KẾT QUẢ RÈN LUYỆN HỌC KỲ THEO HỘI ĐỒNG"
                 ' The council semester report reuses the lecturer report class; only the procedure
                 ' and title differ.
-                Dim Bc As New ESSReports.rptThongKeRLTheoKyGV(dt, title11, Nam22)
+                Dim Bc As New ESSReports.rptThongKeRLTheoKyGV(dt, Tieu_de, Tieu_de_phu)
                 Call ESSReports.ReportModel2.PrintXtraReport_v2(Bc, False)
             Catch ex As Exception
                 Thongbao(ex.Message, MsgBoxStyle.Information, "Thông báo", ContentAlignment.MiddleCenter)
@@ -66,12 +66,12 @@ Public Class lorlaViaChonNamKy
             Try
                 ' The yearly procedures take only the year, so the semester box is never read and
                 ' cannot fail here.
-                Dim Clas2(0) As SqlClient.SqlParameter
-                Clas2(0) = New SqlClient.SqlParameter("@Nam_hoc", txtNamHoc.Text)
-                Dim dt As DataTable = ESSConnect.Connect.SelectTableSP("STU_ThongKeRenLuyenTheoNam_GV", Clas2)
-                Dim Nam22 As String = "Năm học " & txtNamHoc.Text
-                Dim title11 As String = "BẢNG THỐNG KÊ KẾT QUẢ RÈN LUYỆN NĂM THEO GIẢNG VIÊN"
-                Dim Bc As New ESSReports.rptThongKeRLTheoNamGV(dt, title11, Nam22)
+                Dim param(0) As SqlClient.SqlParameter
+                param(0) = New SqlClient.SqlParameter("@Nam_hoc", txtNamHoc.Text)
+                Dim dt As DataTable = ESSConnect.Connect.SelectTableSP("STU_ThongKeRenLuyenTheoNam_GV", param)
+                Dim Tieu_de_phu As String = "Năm học " & txtNamHoc.Text
+                Dim Tieu_de As String = "BẢNG THỐNG KÊ KẾT QUẢ RÈN LUYỆN NĂM THEO GIẢNG VIÊN"
+                Dim Bc As New ESSReports.rptThongKeRLTheoNamGV(dt, Tieu_de, Tieu_de_phu)
                 Call ESSReports.ReportModel2.PrintXtraReport_v2(Bc, False)
             Catch ex As Exception
                 Thongbao(ex.Message, MsgBoxStyle.Information, "Thông báo", ContentAlignment.MiddleCenter)
@@ -80,12 +80,12 @@ Public Class lorlaViaChonNamKy
         ElseIf Type = 4 Then
 
             Try
-                Dim Clas2(0) As SqlClient.SqlParameter
-                Clas2(0) = New SqlClient.SqlParameter("@Nam_hoc", txtNamHoc.Text)
-                Dim dt As DataTable = ESSConnect.Connect.SelectTableSP("STU_ThongKeRenLuyenTheoNam_HD", Clas2)
-                Dim Nam22 As String = "Năm học " & txtNamHoc.Text
-                Dim title11 As String = "BẢNG THỐNG KÊ KẾT QUẢ RÈN LUYỆN NĂM THEO HỘI ĐỒNG"
-                Dim Bc As New ESSReports.rptThongKeRLTheoNamGV(dt, title11, Nam22)
+                Dim param(0) As SqlClient.SqlParameter
+                param(0) = New SqlClient.SqlParameter("@Nam_hoc", txtNamHoc.Text)
+                Dim dt As DataTable = ESSConnect.Connect.SelectTableSP("STU_ThongKeRenLuyenTheoNam_HD", param)
+                Dim Tieu_de_phu As String = "Năm học " & txtNamHoc.Text
+                Dim Tieu_de As String = "BẢNG THỐNG KÊ KẾT QUẢ RÈN LUYỆN NĂM THEO HỘI ĐỒNG"
+                Dim Bc As New ESSReports.rptThongKeRLTheoNamGV(dt, Tieu_de, Tieu_de_phu)
                 Call ESSReports.ReportModel2.PrintXtraReport_v2(Bc, False)
             Catch ex As Exception
                 Thongbao(ex.Message, MsgBoxStyle.Information, "Thông báo", ContentAlignment.MiddleCenter)

@@ -139,8 +139,8 @@ Public Class lorlaVia_CCCD
                 If IsNothing(Picture_matTruoc.Image) = False Then
                     If dt(0)("ImageAnhCMND").ToString.IndexOf(".") < 0 Then dt(0)("ImageAnhCMND") = mId_sv & "_CCCD.jpg"
                     Dim vitrimoi As Integer = dt(0)("ImageAnhCMND").ToString.IndexOf(".")
-                    Dim namecu As Integer = dt(0)("ImageAnhCMND").ToString.Length
-                    Dim filetype As String = dt(0)("ImageAnhCMND").ToString.Substring(vitrimoi, namecu - vitrimoi)
+                    Dim do_dai As Integer = dt(0)("ImageAnhCMND").ToString.Length
+                    Dim filetype As String = dt(0)("ImageAnhCMND").ToString.Substring(vitrimoi, do_dai - vitrimoi)
                     Dim filenamenew As String = dt(0)("ImageAnhCMND").ToString.Substring(0, vitrimoi) & Date.Now.ToString("yyy-MM-dd-HH-mm-ss") & filetype
                     Picture_matTruoc.Name = filenamenew
                     Dim image = ImageToByteArray(Picture_matTruoc.Image)
@@ -157,8 +157,8 @@ Public Class lorlaVia_CCCD
                 If IsNothing(Picture_MatSau.Image) = False Then
                     If dt(0)("ImageAnhCMNDMatSau").ToString.IndexOf(".") < 0 Then dt(0)("ImageAnhCMNDMatSau") = mId_sv & "_CCCD_MatSau.jpg"
                     Dim vitrimoi As Integer = dt(0)("ImageAnhCMNDMatSau").ToString.IndexOf(".")
-                    Dim namecu As Integer = dt(0)("ImageAnhCMNDMatSau").ToString.Length
-                    Dim filetype As String = dt(0)("ImageAnhCMNDMatSau").ToString.Substring(vitrimoi, namecu - vitrimoi)
+                    Dim do_dai As Integer = dt(0)("ImageAnhCMNDMatSau").ToString.Length
+                    Dim filetype As String = dt(0)("ImageAnhCMNDMatSau").ToString.Substring(vitrimoi, do_dai - vitrimoi)
                     Dim filenamenew As String = dt(0)("ImageAnhCMNDMatSau").ToString.Substring(0, vitrimoi) & Date.Now.ToString("yyy-MM-dd-HH-mm-ss") & filetype
                     Picture_MatSau.Name = filenamenew
                     Dim image = ImageToByteArray(Picture_MatSau.Image)

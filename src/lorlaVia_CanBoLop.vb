@@ -36,10 +36,10 @@ Public Class lorlaVia_CanBoLop
         Call Add_Nam(cmbTu_nam)
         Call Add_Nam(cmbDen_nam)
         ''Khoi tao gia tri cho cac control tren form
-        Dim objfrm As New DanhMuc_Bussines
-        Dim dt As DataTable = objfrm.DanhMuc_Load("dmChucDanhSinhVien", "ID_chuc_danh", "Chuc_danh")
+        Dim objDanhMuc As New DanhMuc_Bussines
+        Dim dt As DataTable = objDanhMuc.DanhMuc_Load("dmChucDanhSinhVien", "ID_chuc_danh", "Chuc_danh")
 
-        Dim dt1 As DataTable = objfrm.DanhMuc_Load("dmChucDanhSinhVien", "ID_chuc_danh", "Chuc_danh")
+        Dim dt1 As DataTable = objDanhMuc.DanhMuc_Load("dmChucDanhSinhVien", "ID_chuc_danh", "Chuc_danh")
 
         Call FillCombo(cmbChucDanh, dt)
         Call FillCombo(cmbChucDanhKiem, dt1)

@@ -34,26 +34,26 @@ Public Class lorlaVia_DanhHieuThiDuaTapThe
         Try
             If Not CheckInputData() Then Exit Sub
 
-            Dim objSav As New ESS.Bussines.DanhHieuThiDuaTapThe_Bussines(gobjNguoiDung.dsID_lop)     'Nguoi dung truy cap
+            Dim objDanhHieuBus As New ESS.Bussines.DanhHieuThiDuaTapThe_Bussines(gobjNguoiDung.dsID_lop)     'Nguoi dung truy cap
             Dim mdv As DataView = grdViewDSDanhHieu.DataSource
             ' One object is reused for every row. Each pass overwrites all six fields before the
             ' call.
-            Dim objSauci As New ESS.Objects.ESSDanhHieuThiDuaTapThe
+            Dim objDanhHieu As New ESS.Objects.ESSDanhHieuThiDuaTapThe
             Dim i As Integer
             For i = 0 To mdv.Count - 1
                 ' Semester and year come from the combos at save time, not from the rows.
-                objSauci.Hoc_ky = cmbHoc_ky.SelectedValue
-                objSauci.ID_danh_hieu = mdv(i).Item("ID_danh_hieu")
-                objSauci.Ly_do = mdv(i).Item("Ly_do")
-                objSauci.ID_lop = mdv(i).Item("ID_lop")
-                objSauci.Nam_hoc = cmbNam_hoc.Text
-                objSauci.ID_cap = mdv(i).Item("ID_cap")
+                objDanhHieu.Hoc_ky = cmbHoc_ky.SelectedValue
+                objDanhHieu.ID_danh_hieu = mdv(i).Item("ID_danh_hieu")
+                objDanhHieu.Ly_do = mdv(i).Item("Ly_do")
+                objDanhHieu.ID_lop = mdv(i).Item("ID_lop")
+                objDanhHieu.Nam_hoc = cmbNam_hoc.Text
+                objDanhHieu.ID_cap = mdv(i).Item("ID_cap")
                 ' The record key is semester, year and class only. A class keeps one title per
                 ' semester and year, and a second save overwrites its title, level and reason.
-                If objSav.CheckExist_svDanhHieuThiDuaTapThe(objSauci.Hoc_ky, objSauci.Nam_hoc, objSauci.ID_lop) Then
-                    objSav.CapNhat_ESSDanhHieuThiDuaTapThe(objSauci)
+                If objDanhHieuBus.CheckExist_svDanhHieuThiDuaTapThe(objDanhHieu.Hoc_ky, objDanhHieu.Nam_hoc, objDanhHieu.ID_lop) Then
+                    objDanhHieuBus.CapNhat_ESSDanhHieuThiDuaTapThe(objDanhHieu)
                 Else
-                    objSav.ThemMoi_ESSDanhHieuThiDuaTapThe(objSauci)
+                    objDanhHieuBus.ThemMoi_ESSDanhHieuThiDuaTapThe(objDanhHieu)
                 End If
             Next
             Thongbao("Đã cập nhật thành công danh sách sinh viên xét danh hiệu thi đua !", vbInformation, "Thông báo", ContentAlignment.MiddleCenter)
@@ -69,27 +69,27 @@ Public Class lorlaVia_DanhHieuThiDuaTapThe
             mdvLop = grdDanhSachLop.DataSource
             mdvChinh = grdViewDSDanhHieu.DataSource
             If mdvLop Is Nothing OrElse mdvLop.Count <= 0 Then Exit Sub
-            Dim rId As DataRow
+            Dim drNew As DataRow
             Dim i As Integer
             ' Walks backwards because Delete drops the row from the view at once, shifting the
             ' indexes of later rows.
             For i = mdvLop.Count - 1 To 0 Step -1
                 If mdvLop(i).Item("Chon") Then
-                    rId = mdvChinh.Table.NewRow
-                    rId.Item("Chon") = False
-                    rId.Item("ID_lop") = mdvLop(i).Item("ID_lop")
-                    rId.Item("Ten_lop") = mdvLop(i).Item("Ten_lop")
-                    rId.Item("Khoa_hoc") = mdvLop(i).Item("Khoa_hoc")
-                    rId.Item("Ten_he") = mdvLop(i).Item("Ten_he")
-                    rId.Item("Ten_khoa") = mdvLop(i).Item("Ten_khoa")
-                    rId.Item("Chuyen_nganh") = mdvLop(i).Item("Chuyen_nganh")
+                    drNew = mdvChinh.Table.NewRow
+                    drNew.Item("Chon") = False
+                    drNew.Item("ID_lop") = mdvLop(i).Item("ID_lop")
+                    drNew.Item("Ten_lop") = mdvLop(i).Item("Ten_lop")
+                    drNew.Item("Khoa_hoc") = mdvLop(i).Item("Khoa_hoc")
+                    drNew.Item("Ten_he") = mdvLop(i).Item("Ten_he")
+                    drNew.Item("Ten_khoa") = mdvLop(i).Item("Ten_khoa")
+                    drNew.Item("Chuyen_nganh") = mdvLop(i).Item("Chuyen_nganh")
                     ' Every class moved in one click gets the same title, level and reason.
-                    rId.Item("ID_danh_hieu") = cmbID_danh_hieu.SelectedValue
-                    rId.Item("ID_cap") = cmbID_cap.SelectedValue
-                    rId.Item("Ly_do") = txtLy_do.Text
-                    rId.Item("Danh_hieu") = cmbID_danh_hieu.Text
+                    drNew.Item("ID_danh_hieu") = cmbID_danh_hieu.SelectedValue
+                    drNew.Item("ID_cap") = cmbID_cap.SelectedValue
+                    drNew.Item("Ly_do") = txtLy_do.Text
+                    drNew.Item("Danh_hieu") = cmbID_danh_hieu.Text
                     mdvLop(i).Row.Delete()
-                    mdvChinh.Table.Rows.Add(rId)
+                    mdvChinh.Table.Rows.Add(drNew)
                 End If
             Next
             ' Commits the moves in memory only. Nothing reaches the database until Save.
@@ -108,25 +108,25 @@ Public Class lorlaVia_DanhHieuThiDuaTapThe
             mdvDanhSach = grdViewDSDanhHieu.DataSource
             mdvLop = grdDanhSachLop.DataSource
             If mdvDanhSach Is Nothing OrElse mdvDanhSach.Count <= 0 Then Exit Sub
-            Dim rId As DataRow
-            Dim objSav As New ESS.Bussines.DanhHieuThiDuaTapThe_Bussines(gobjNguoiDung.dsID_lop)
+            Dim drNew As DataRow
+            Dim objDanhHieuBus As New ESS.Bussines.DanhHieuThiDuaTapThe_Bussines(gobjNguoiDung.dsID_lop)
             Dim i As Integer
             ' Backwards for the same index-shift reason as in cmdAdd_Click.
             For i = mdvDanhSach.Count - 1 To 0 Step -1
                 If mdvDanhSach(i).Item("Chon") Then
                     ' Deletion is written to the database row by row, before the in-memory move.
                     ' If a later row fails, earlier deletions stay.
-                    objSav.Xoa_ESSDanhHieuThiDuaTapThe(cmbHoc_ky.SelectedValue, cmbNam_hoc.Text, mdvDanhSach(i).Item("ID_lop"))
-                    rId = mdvLop.Table.NewRow
-                    rId.Item("Chon") = False
-                    rId.Item("ID_lop") = mdvDanhSach(i).Item("ID_lop")
-                    rId.Item("Ten_lop") = mdvDanhSach(i).Item("Ten_lop")
-                    rId.Item("Khoa_hoc") = mdvDanhSach(i).Item("Khoa_hoc")
-                    rId.Item("Ten_he") = mdvDanhSach(i).Item("Ten_he")
-                    rId.Item("Ten_khoa") = mdvDanhSach(i).Item("Ten_khoa")
-                    rId.Item("Chuyen_nganh") = mdvDanhSach(i).Item("Chuyen_nganh")
+                    objDanhHieuBus.Xoa_ESSDanhHieuThiDuaTapThe(cmbHoc_ky.SelectedValue, cmbNam_hoc.Text, mdvDanhSach(i).Item("ID_lop"))
+                    drNew = mdvLop.Table.NewRow
+                    drNew.Item("Chon") = False
+                    drNew.Item("ID_lop") = mdvDanhSach(i).Item("ID_lop")
+                    drNew.Item("Ten_lop") = mdvDanhSach(i).Item("Ten_lop")
+                    drNew.Item("Khoa_hoc") = mdvDanhSach(i).Item("Khoa_hoc")
+                    drNew.Item("Ten_he") = mdvDanhSach(i).Item("Ten_he")
+                    drNew.Item("Ten_khoa") = mdvDanhSach(i).Item("Ten_khoa")
+                    drNew.Item("Chuyen_nganh") = mdvDanhSach(i).Item("Chuyen_nganh")
                     mdvDanhSach(i).Row.Delete()
-                    mdvLop.Table.Rows.Add(rId)
+                    mdvLop.Table.Rows.Add(drNew)
                 End If
             Next
             mdvDanhSach.Table.AcceptChanges()
@@ -244,30 +244,30 @@ Public Class lorlaVia_DanhHieuThiDuaTapThe
         End Try
     End Sub
     Private Function CheckInputData() As Boolean
-        Dim skipCtl As Control = Nothing
+        Dim ctrlFocus As Control = Nothing
         If Not (ErrorProvider1 Is Nothing) Then
             ErrorProvider1.Dispose()
         End If
 
         If (cmbID_danh_hieu.SelectedValue Is Nothing) Then
             SetErrPro(cmbID_danh_hieu, ErrorProvider1, "Bạn hãy chọn danh hiệu thi đua !", ErrorIconAlignment.MiddleLeft)
-            If (skipCtl Is Nothing) Then
-                skipCtl = cmbID_danh_hieu
+            If (ctrlFocus Is Nothing) Then
+                ctrlFocus = cmbID_danh_hieu
             End If
         End If
         If (cmbID_cap.SelectedValue Is Nothing) Then
             SetErrPro(cmbID_cap, ErrorProvider1, "Bạn hãy chọn cấp công nhận danh hiệu khen thưởng !", ErrorIconAlignment.MiddleLeft)
-            If (skipCtl Is Nothing) Then
-                skipCtl = cmbID_cap
+            If (ctrlFocus Is Nothing) Then
+                ctrlFocus = cmbID_cap
             End If
         End If
-        ' skipCtl holds the first failing control, so focus goes to the title combo before the
+        ' ctrlFocus holds the first failing control, so focus goes to the title combo before the
         ' level combo.
-        If (Not (skipCtl) Is Nothing) Then
+        If (Not (ctrlFocus) Is Nothing) Then
             Beep()
             Thongbao("Hãy nhập lại các thông tin trong hộp có dấu đỏ bên cạnh", vbCritical, "Thông báo", ContentAlignment.MiddleCenter)
             CheckInputData = False
-            skipCtl.Focus()
+            ctrlFocus.Focus()
             Exit Function
         End If
         CheckInputData = True

@@ -108,8 +108,8 @@ Public Class lorlaVia_DanhSachQuyetDinh_MienGiamHocPhi_ThemMoi
         Dim dr As DataRowView = TryCast(edit.Properties.GetDataSourceRowByKeyValue(edit.EditValue), DataRowView)
         ' Copies only the chosen category's default percentage into the focused row. So_tien is
         ' left as it was.
-        Dim Ma_qg As String = dr("Phan_tram_mien_giam").ToString()
-        grvDanhSachSV.SetFocusedRowCellValue("Phan_tram", Ma_qg)
+        Dim Phan_tram As String = dr("Phan_tram_mien_giam").ToString()
+        grvDanhSachSV.SetFocusedRowCellValue("Phan_tram", Phan_tram)
     End Sub
     Private Sub cmdSave_Click(sender As Object, e As EventArgs) Handles cmdSave.Click
         Dim ID_qd As Integer

@@ -136,8 +136,8 @@ Public Class lorlaVia_DanhSachSinhVien_DoiTuongMienGiam
             ReportModel.HeaderTable.Add("Doi_tuong_mien_giam", New CellReport("Tên đối tượng", 180, "Doi_tuong_mien_giam", "", DevExpress.XtraPrinting.TextAlignment.MiddleCenter, ""))
             ReportModel.HeaderTable.Add("Ghi_chu", New CellReport("Ghi chú", 40, "", "", DevExpress.XtraPrinting.TextAlignment.MiddleCenter, ""))
 
-            Dim xls As New ESSReports.Garvilin_Report_WELLERIO(dv, System.Drawing.Printing.PaperKind.A4, False, New System.Drawing.Printing.Margins(45, 30, 30, 30), 20, strHeader, strHe_dao_tao, strChuyen_nganh, strMa_sv, strHo_ten, strLop, strKhoa_hoc, "", "", "", True, 10, 10, "")
-            ESSReports.ReportModel2.PrintXtraReport_v2(xls, False)
+            Dim rpt As New ESSReports.Garvilin_Report_WELLERIO(dv, System.Drawing.Printing.PaperKind.A4, False, New System.Drawing.Printing.Margins(45, 30, 30, 30), 20, strHeader, strHe_dao_tao, strChuyen_nganh, strMa_sv, strHo_ten, strLop, strKhoa_hoc, "", "", "", True, 10, 10, "")
+            ESSReports.ReportModel2.PrintXtraReport_v2(rpt, False)
             Cursor = Cursors.Default
         Catch ex As Exception
             Cursor = Cursors.Default

@@ -130,7 +130,7 @@ Public Class lorlaVia_Import_DoiTuongHocBong
             prs.Master_Max = dt.Rows.Count
             prs.Slave_Max = dt.Rows.Count
 
-            Dim ma_sv As String = ""
+            Dim ID_sv As String = ""
             Dim cls_hs As New HoSo_Bussines
             For i As Integer = 0 To dt.Rows.Count - 1
                 ' Check_valid has already ensured a category is selected, so SelectedValue is set
@@ -151,11 +151,11 @@ Public Class lorlaVia_Import_DoiTuongHocBong
                         id_doi_tuong = dt1.Rows(0)(0)
                     End If
                 End If
-                ma_sv = ""
-                ma_sv = clsDS.getID_sv(Masv)
+                ID_sv = ""
+                ID_sv = clsDS.getID_sv(Masv)
                 ' An empty result from getID_sv is treated as "student not in the database".
-                If ma_sv <> "" Then
-                    cls_hs.CapNhat_ESSHoSoDTTroCap(id_doi_tuong, ma_sv)
+                If ID_sv <> "" Then
+                    cls_hs.CapNhat_ESSHoSoDTTroCap(id_doi_tuong, ID_sv)
                 Else
                     Thongbao("Không tồn tại sinh viên có Mã:  " & Masv & " - " & dt.Rows(i)("f_holotvn").ToString.Trim & " " & dt.Rows(i)("f_tenvn").ToString.Trim & " trong CSDL.", MsgBoxStyle.Information, "Thông báo", ContentAlignment.MiddleCenter)
                 End If

@@ -135,28 +135,28 @@ Public Class lorlaVia_LoaiThuChiChiTiet
     ''' True when the amount is a positive number.
     ''' </summary>
     Private Function CheckInputData() As Boolean
-        Dim frm As Control = Nothing
+        Dim ctrlFocus As Control = Nothing
         If ErrorProvider1 IsNot Nothing Then ErrorProvider1.Dispose()
         If txtSo_tien.Text.Trim = "" Then
             SetErrPro(txtSo_tien, ErrorProvider1, "Bạn hãy nhập Số tiền !",
                       ErrorIconAlignment.MiddleLeft)
-            If frm Is Nothing Then frm = txtSo_tien
+            If ctrlFocus Is Nothing Then ctrlFocus = txtSo_tien
         ElseIf Not IsNumeric(txtSo_tien.Text.Trim) Then
             SetErrPro(txtSo_tien, ErrorProvider1, "Bạn hãy nhập Số tiền là kiểu số !",
                       ErrorIconAlignment.MiddleLeft)
-            If frm Is Nothing Then frm = txtSo_tien
+            If ctrlFocus Is Nothing Then ctrlFocus = txtSo_tien
         ElseIf CInt(txtSo_tien.Text.Trim) <= 0 Then
             SetErrPro(txtSo_tien, ErrorProvider1, "Bạn hãy nhập Số tiền > 0 !",
                       ErrorIconAlignment.MiddleLeft)
-            If frm Is Nothing Then frm = txtSo_tien
+            If ctrlFocus Is Nothing Then ctrlFocus = txtSo_tien
         End If
 
-        If frm IsNot Nothing Then
+        If ctrlFocus IsNot Nothing Then
             Beep()
             ThongBao("Hãy nhập lại các thông tin trong hộp có dấu đỏ bên cạnh", MsgBoxStyle.Critical,
                      "Thông báo", ContentAlignment.MiddleCenter)
             CheckInputData = False
-            frm.Focus()
+            ctrlFocus.Focus()
             Exit Function
         End If
         CheckInputData = True

@@ -23,7 +23,7 @@ Public Class lorlaVia_LuaChonLopHanhChinh
             ' grid stays empty.
             If Not Long.TryParse(mID_he, idHe) Then Return
             ' Chon starts as bit 0, an unticked box; only classes with Ra_truong = 0 are listed.
-            Dim dttDag As DataTable = Connect.SelectTable(" SELECT Convert(bit,0) as Chon, e.Ten_co_so, c.Ten_he, d.Ten_khoa, b.Chuyen_nganh, a.ID_lop, a.Khoa_hoc, a.Ten_lop, (SELECT COUNT(*) FROM STU_DanhSach WHERE ID_lop = a.ID_lop) AS Si_so " _
+            Dim dtLop As DataTable = Connect.SelectTable(" SELECT Convert(bit,0) as Chon, e.Ten_co_so, c.Ten_he, d.Ten_khoa, b.Chuyen_nganh, a.ID_lop, a.Khoa_hoc, a.Ten_lop, (SELECT COUNT(*) FROM STU_DanhSach WHERE ID_lop = a.ID_lop) AS Si_so " _
                                                             & " FROM STU_Lop a " _
                                                             & " JOIN  dmChuyenNganh b ON b.ID_chuyen_nganh = a.ID_chuyen_nganh " _
                                                             & " JOIN  dmHe c ON c.ID_he = a.ID_he " _
@@ -31,12 +31,12 @@ Public Class lorlaVia_LuaChonLopHanhChinh
                                                             & " JOIN  PLAN_COSODAOTAO e ON a.ID_co_so_dt = e.ID_co_so " _
                                                             & " WHERE a.Ra_truong = 0 AND a.ID_he = " & idHe.ToString() _
                                                             & " ORDER BY a.ID_co_so_dt, a.ID_he, a.ID_khoa, a.Khoa_hoc")
-            For i As Integer = 0 To dttDag.Rows.Count - 1
-                If dttDag.Rows(i).Item("ID_lop").ToString.Contains(mID_lops) Then
+            For i As Integer = 0 To dtLop.Rows.Count - 1
+                If dtLop.Rows(i).Item("ID_lop").ToString.Contains(mID_lops) Then
 
                 End If
             Next
-            grcDanhSach.DataSource = dttDag
+            grcDanhSach.DataSource = dtLop
 
         Catch ex As Exception
             MessageBox.Show(ex.Message)
@@ -45,18 +45,18 @@ Public Class lorlaVia_LuaChonLopHanhChinh
 
     Private Sub btnLuu_Click(sender As Object, e As EventArgs) Handles btnLuu.Click
         Try
-            Dim dttDag As DataTable
+            Dim dtChon As DataTable
             ' ToTable copies, so removing unticked rows leaves the grid's data as is.
-            dttDag = CType(grvDanhSach.DataSource, DataView).ToTable
+            dtChon = CType(grvDanhSach.DataSource, DataView).ToTable
             ' Walk backwards so a removal never shifts rows not yet checked.
-            For i As Integer = dttDag.Rows.Count - 1 To 0 Step -1
-                If dttDag.Rows(i).Item("Chon") = False Then
-                    dttDag.Rows.Remove(dttDag.Rows(i))
+            For i As Integer = dtChon.Rows.Count - 1 To 0 Step -1
+                If dtChon.Rows(i).Item("Chon") = False Then
+                    dtChon.Rows.Remove(dtChon.Rows(i))
                 End If
             Next
             ' The caller reads the ticked rows from Tag after close; none ticked gives an empty
             ' table.
-            MyBase.Tag = dttDag
+            MyBase.Tag = dtChon
             Me.Close()
         Catch ex As Exception
 
@@ -65,14 +65,14 @@ Public Class lorlaVia_LuaChonLopHanhChinh
 
     Private Sub chkAll_CheckedChanged(sender As Object, e As EventArgs) Handles chkAll.CheckedChanged
         Try
-            Dim rowView As DataView = CType(grvDanhSach.DataSource, DataView)
+            Dim dvLop As DataView = CType(grvDanhSach.DataSource, DataView)
             Dim dtCheck As DataTable = GetFilteredGirdView(grvDanhSach).ToTable
-            For i As Integer = 0 To rowView.Count - 1
+            For i As Integer = 0 To dvLop.Count - 1
                 ' ID_lop is compared unquoted, so it must be numeric; rows missing from the
                 ' filtered table keep their tick.
-                Dim rowExpression() As DataRow = dtCheck.Select("ID_lop = " & rowView(i).Item("ID_lop"))
-                If rowExpression.Length > 0 Then
-                    rowView(i).Item("Chon") = chkAll.Checked
+                Dim drLoc() As DataRow = dtCheck.Select("ID_lop = " & dvLop(i).Item("ID_lop"))
+                If drLoc.Length > 0 Then
+                    dvLop(i).Item("Chon") = chkAll.Checked
                 End If
             Next
         Catch ex As Exception

@@ -310,38 +310,38 @@ Partial Public Class lorlaVia_PhanLopChoSinhVien
 
 
     Public Function CheckInputData() As Boolean
-        Dim objInav As System.Windows.Forms.Control = Nothing
+        Dim objInvalid As System.Windows.Forms.Control = Nothing
         If Not ErrPro Is Nothing Then ErrPro.Dispose()
         If cmbF1.Text <> "" Then
             If cmbOpera.SelectedValue Is Nothing Then
                 SetErrPro(cmbOpera, ErrPro, "Bạn hãy nhập điều kiện tìm kiếm !", ErrorIconAlignment.MiddleLeft)
-                If objInav Is Nothing Then
-                    objInav = cmbOpera
+                If objInvalid Is Nothing Then
+                    objInvalid = cmbOpera
                 End If
             ElseIf cmbValue.Text.ToString = "" Then
                 SetErrPro(cmbValue, ErrPro, "Bạn hãy nhập Giá trị tìm kiếm !", ErrorIconAlignment.MiddleLeft)
-                If objInav Is Nothing Then
-                    objInav = cmbValue
+                If objInvalid Is Nothing Then
+                    objInvalid = cmbValue
                 End If
             ElseIf cmbF1.SelectedValue = "Tong_diem" And Not IsNumeric(cmbValue.Text) Then
                 SetErrPro(cmbValue, ErrPro, "Bạn hãy nhập Giá trị tìm kiếm là dạng số nguyên !", ErrorIconAlignment.MiddleLeft)
-                If objInav Is Nothing Then
-                    objInav = cmbValue
+                If objInvalid Is Nothing Then
+                    objInvalid = cmbValue
                 End If
             End If
 
             If cmbF2.SelectedValue = "Tong_diem" And Not IsNumeric(cmbValue2.Text) Then
                 SetErrPro(cmbValue2, ErrPro, "Bạn hãy nhập Giá trị tìm kiếm là dạng số nguyên !", ErrorIconAlignment.MiddleLeft)
-                If objInav Is Nothing Then
-                    objInav = cmbValue2
+                If objInvalid Is Nothing Then
+                    objInvalid = cmbValue2
                 End If
             End If
         End If
 
-        If Not objInav Is Nothing Then
+        If Not objInvalid Is Nothing Then
             Beep()
             Thongbao("Hãy nhập lại các thông tin trong hộp có dấu đỏ bên cạnh", MsgBoxStyle.Critical, "Thông báo", ContentAlignment.MiddleCenter)
-            objInav.Focus()
+            objInvalid.Focus()
             Return False
         End If
         Return True

@@ -117,10 +117,10 @@ Public Class lorlaVia_QDHocBong
                 reqFTP.Method = Net.WebRequestMethods.Ftp.UploadFile
                 Dim fileSource() As Byte
                 fileSource = IO.File.ReadAllBytes(txtFile.Text)
-                Using strz As IO.Stream = reqFTP.GetRequestStream()
-                    strz.Write(fileSource, 0, fileSource.Length)
-                    strz.Close()
-                    strz.Dispose()
+                Using streamFTP As IO.Stream = reqFTP.GetRequestStream()
+                    streamFTP.Write(fileSource, 0, fileSource.Length)
+                    streamFTP.Close()
+                    streamFTP.Dispose()
                 End Using
                 Using respFTP As Net.FtpWebResponse = DirectCast(reqFTP.GetResponse(), Net.FtpWebResponse)
                 End Using

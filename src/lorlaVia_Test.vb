@@ -26,8 +26,8 @@ Public Class lorlaVia_Test
             If dtTmp.Count = 0 Then
                 Thongbao("Không có dữ liệu", MsgBoxStyle.Information, "Thông báo")
             End If
-            Dim _la As New ESSReports.lorlaVia_ReportView(gobjNguoiDung, "rptSTU_ThongKeSoLuongSinhVien_Lop_KhoaHoc", dtTmp, strTitle, strSchoolYear, "", "", "", "", "")
-            _la.ShowDialog(False)
+            Dim frmReport As New ESSReports.lorlaVia_ReportView(gobjNguoiDung, "rptSTU_ThongKeSoLuongSinhVien_Lop_KhoaHoc", dtTmp, strTitle, strSchoolYear, "", "", "", "", "")
+            frmReport.ShowDialog(False)
             Me.Cursor = Cursors.Default
         Catch ex As Exception
             Thongbao(ex.Message, MsgBoxStyle.Information, "Thông báo")

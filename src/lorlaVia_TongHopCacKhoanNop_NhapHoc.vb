@@ -403,32 +403,32 @@ Public Class lorlaVia_TongHopCacKhoanNop_NhapHoc
             myDv = Master_Table.DefaultView
             Dim strRowfilter As String = " AND 1=1"
 
-            Dim tilefilter As String = "1=1"
+            Dim strFilter As String = "1=1"
 
-            If Not txtNguoi_tiep_nhan.Text = "" Then tilefilter = tilefilter & " AND Nguoi_thu='" & Replace(txtNguoi_tiep_nhan.Text, "'", "''") & "'"
+            If Not txtNguoi_tiep_nhan.Text = "" Then strFilter = strFilter & " AND Nguoi_thu='" & Replace(txtNguoi_tiep_nhan.Text, "'", "''") & "'"
             If dtpTu_ngay.Checked Then
-                tilefilter = tilefilter & " AND Ngay_thu>='" & dtpTu_ngay.Value.ToShortDateString() & "'"
+                strFilter = strFilter & " AND Ngay_thu>='" & dtpTu_ngay.Value.ToShortDateString() & "'"
             End If
             If dtpDen_ngay.Checked Then
-                tilefilter = tilefilter & " AND Ngay_thu<'" & dtpDen_ngay.Value.AddDays(1).ToShortDateString() & "'"
+                strFilter = strFilter & " AND Ngay_thu<'" & dtpDen_ngay.Value.AddDays(1).ToShortDateString() & "'"
             End If
 
             ' Huy_phieu=1 keeps only cancelled receipts, Huy_phieu=0 keeps only valid ones, and
             ' the third choice applies no cancelled filter.
             If rb_PhieuHuy.Checked = True Then 'PHIEU HUY
-                tilefilter = tilefilter & " AND Huy_phieu=1"
-                tilefilter = tilefilter & strRowfilter
-                myDv.RowFilter = tilefilter
+                strFilter = strFilter & " AND Huy_phieu=1"
+                strFilter = strFilter & strRowfilter
+                myDv.RowFilter = strFilter
                 TieuDe = "BẢNG TỔNG HỢP NỘP TIỀN NHẬP TRƯỜNG (PHIẾU HỦY) HỌC KỲ " & cboHoc_ky.Text & " NĂM HỌC " & cboNam_hoc.Text
             ElseIf rb_PhieuOHuy.Checked = True Then 'PHIEU 0 HUY
-                tilefilter = tilefilter & " AND Huy_phieu=0"
-                tilefilter = tilefilter & strRowfilter
-                myDv.RowFilter = tilefilter
+                strFilter = strFilter & " AND Huy_phieu=0"
+                strFilter = strFilter & strRowfilter
+                myDv.RowFilter = strFilter
                 TieuDe = "BẢNG TỔNG HỢP NỘP TIỀN NHẬP TRƯỜNG HỌC KỲ " & cboHoc_ky.Text & " NĂM HỌC " & cboNam_hoc.Text
 
             Else
-                tilefilter = tilefilter & strRowfilter
-                myDv.RowFilter = tilefilter
+                strFilter = strFilter & strRowfilter
+                myDv.RowFilter = strFilter
                 TieuDe = "BẢNG TỔNG HỢP NỘP TIỀN NHẬP TRƯỜNG (GỒM CẢ PHIẾU HỦY) HỌC KỲ " & cboHoc_ky.Text & " NĂM HỌC " & cboNam_hoc.Text
 
             End If
