@@ -131,7 +131,7 @@ Public Class lorlaVia_CCCD
             Else
                 gioi_tinh = 0
             End If
-            Dim strSql As String = "UPDATE Stu_hososinhvien SET Ho_ten = N'" & Replace(txtHoTen.Text, "'", "''") & "', Id_gioi_tinh =" & gioi_tinh & ", CMND = '" & Replace(txtSoCCCD.Text, "'", "''") & "' , Ngay_sinh =  '" & Convert.ToDateTime(dtNgaySinh.Value).ToString("yyyy-MM-dd") & "' WHERE Id_sv = '" & Replace(mId_sv, "'", "''") & "'"
+            Dim strSql As String = "UPDATE Stu_hososinhvien SET Ho_ten = N'" & Replace(txtHoTen.Text, "'", "''") & "', Id_gioi_tinh =" & gioi_tinh & ", CMND = '" & Replace(txtSoCCCD.Text, "'", "''") & "' , Ngay_sinh =  '" & dtNgaySinh.Value.ToString("yyyy-MM-dd") & "' WHERE Id_sv = '" & Replace(mId_sv, "'", "''") & "'"
 
             Try
                 Dim WebClient As New System.Net.WebClient()

@@ -318,7 +318,7 @@ Partial Public Class lorlaVia_PhanLopChoSinhVien
                 If objInvalid Is Nothing Then
                     objInvalid = cmbOpera
                 End If
-            ElseIf cmbValue.Text.ToString = "" Then
+            ElseIf cmbValue.Text = "" Then
                 SetErrPro(cmbValue, ErrPro, "Bạn hãy nhập Giá trị tìm kiếm !", ErrorIconAlignment.MiddleLeft)
                 If objInvalid Is Nothing Then
                     objInvalid = cmbValue

@@ -307,7 +307,7 @@ Public Class lorlaVia_TongHopCacKhoanNop_NhapHoc
             If dtpDen_ngay.Checked And dtpTu_ngay.Checked Then
                 sTuNgayDenNgay = "(TỪ NGÀY " & dtpTu_ngay.Text & " ĐẾN NGÀY " & dtpDen_ngay.Text & " )"
             Else
-                sTuNgayDenNgay = "".ToString
+                sTuNgayDenNgay = ""
             End If
 
 
@@ -436,7 +436,7 @@ Public Class lorlaVia_TongHopCacKhoanNop_NhapHoc
             If dtpDen_ngay.Checked And dtpTu_ngay.Checked Then
                 Info = "(TỪ NGÀY " & dtpTu_ngay.Text & " ĐẾN NGÀY " & dtpDen_ngay.Text & " )"
             Else
-                Info = "".ToString
+                Info = ""
             End If
 
             Dim rptThu As rptDSDaNopHocPhi = New rptDSDaNopHocPhi(myDv, Slave_Table, TieuDe, Info)
