@@ -17,7 +17,7 @@ Public Class lorlaVia_TraLog
             mFunction = gFunctionID
         End If
         ' Keeps the 500 highest ID_su_kien rows for this function, newest first.
-        Dim _str As String = "SELECT TOP 500 * FROM SYS_SuKienNguoiDung WHERE Chuc_nang = " & mFunction & " AND ID_phan_he = " & CByte(11) & " ORDER BY ID_su_kien DESC" & vbTab
+        Dim _str As String = "SELECT TOP 500 * FROM SYS_SuKienNguoiDung WHERE Chuc_nang = " & mFunction & " AND ID_phan_he = " & ID_PHAN_HE & " ORDER BY ID_su_kien DESC" & vbTab
         grcDanhSach.DataSource = Connect.SelectTable(_str)
         Me.Text = "TRA CỨU LỊCH SỬ CHỨC NĂNG: QUẢN LÝ NGỪNG HỌC THÔI HỌC"
     End Sub

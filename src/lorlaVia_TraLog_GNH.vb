@@ -18,7 +18,7 @@ Public Class lorlaVia_TraLog_GNH
         End If
         ' Keeps only rows whose Noi_dung ends with frmGoiNhapHoc_New, the 500 highest ID_su_kien
         ' first.
-        Dim _str As String = "SELECT TOP 500 * FROM SYS_SuKienNguoiDung WHERE Chuc_nang = " & mFunction & " AND ID_phan_he = " & CByte(11) & " AND Noi_dung like '%frmGoiNhapHoc_New' ORDER BY ID_su_kien DESC" & vbTab
+        Dim _str As String = "SELECT TOP 500 * FROM SYS_SuKienNguoiDung WHERE Chuc_nang = " & mFunction & " AND ID_phan_he = " & ID_PHAN_HE & " AND Noi_dung like '%frmGoiNhapHoc_New' ORDER BY ID_su_kien DESC" & vbTab
         grcDanhSach.DataSource = Connect.SelectTable(_str)
         Me.Text = "TRA CỨU LỊCH SỬ CHỨC NĂNG: GỌI NHẬP HỌC"
     End Sub

@@ -10,7 +10,7 @@ Partial Module mdlCommon
     Public gBgColor1 As Color = Color.White
     Public gBgColor2 As Color = Color.LightSteelBlue
     ''' <summary>This subsystem's number in SYS_SuKienNguoiDung.ID_phan_he.</summary>
-    Private Const ID_PHAN_HE As Byte = 11
+    Friend Const ID_PHAN_HE As Byte = 11
 
     ''' <summary>
     ''' Fills a combo from a DataTable, a DataView or a SELECT: the value is valueMember (else
