@@ -255,9 +255,7 @@ Public Class lorlaVia_CanBoLop
         Else
             Dim objsv As New DanhSachSinhVien_Bussines(mID_lops, False)
 
-            Dim dtvsv As DataView = objsv.Danh_sach_sinh_vien_can_bo(marrID_sv).DefaultView
-
-            Return dtvsv
+            Return objsv.Danh_sach_sinh_vien_can_bo(marrID_sv).DefaultView
 
         End If
 

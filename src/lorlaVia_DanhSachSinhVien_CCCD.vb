@@ -53,10 +53,8 @@ Public Class lorlaVia_DanhSachSinhVien_CCCD
 
     Private Function HienThi_ESSCccd() As DataView
         Try
-            Dim tblCCCD As New DataView
             Dim CccdSv_Bussiness As New ESS.Bussines.CccdSv_Bussiness(ID_lops)
-            tblCCCD = CccdSv_Bussiness.HienThi_ESSCccdSv().DefaultView
-            Return tblCCCD
+            Return CccdSv_Bussiness.HienThi_ESSCccdSv().DefaultView
         Catch ex As Exception
             Throw ex
         End Try

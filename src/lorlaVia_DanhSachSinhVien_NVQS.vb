@@ -34,10 +34,8 @@ Public Class lorlaVia_DanhSachSinhVien_NVQS
 
     Private Function HienThi_ESSCccd() As DataView
         Try
-            Dim dtView As New DataView
             Dim busCccdSv As New CccdSv_Bussiness(ID_lops)
-            dtView = busCccdSv.HienThi_ESSCccdSv.DefaultView
-            Return dtView
+            Return busCccdSv.HienThi_ESSCccdSv.DefaultView
         Catch ex As Exception
             Throw ex
         End Try

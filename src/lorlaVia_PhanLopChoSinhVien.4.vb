@@ -373,8 +373,7 @@ Partial Public Class lorlaVia_PhanLopChoSinhVien
         Dim jsonMessage As String = JsonConvert.SerializeObject(obj)
         Dim url_API As String = My.Settings.SsoApiUrl & "api/AspNetUsers/UserSync"
         Dim jsonResult As String = Send_API(url_API, jsonMessage, "application/json;charset=UTF-8", "POST")
-        Dim objResponseAPI As ResponseAPI = JsonConvert.DeserializeObject(Of ResponseAPI)(jsonResult)
-        Return objResponseAPI
+        Return JsonConvert.DeserializeObject(Of ResponseAPI)(jsonResult)
     End Function
 
     Private Sub CheckLibraryJson()
