@@ -47,7 +47,7 @@ Public Class frmQuanLyCCCD
             CCCDObject.Image_MatTruoc = PictureEdit_MatTruoc.Text
             CCCDObject.Ngay_cap = dtNgaySinh.Value
             CCCDObject.So_Cccd = txtSoCMND.Text
-            Dim IsThem As Integer = objBL.ThemMoi_ESSQuanLyCccd(CCCDObject)
+            objBL.ThemMoi_ESSQuanLyCccd(CCCDObject)
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)

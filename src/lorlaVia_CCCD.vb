@@ -149,8 +149,7 @@ Public Class lorlaVia_CCCD
                         If webClientData.Count > 0 Then
                             Dim sql As String
                             sql = "UPDATE Stu_hososinhvien SET ImageAnhCMND = N'" & Replace(filenamenew, "'", "''") & "' WHERE Id_sv = '" & Replace(mId_sv, "'", "''") & "'"
-                            Dim dt As DataTable
-                            dt = DanhMuc_Bussines.LoadDanhMuc(sql)
+                            DanhMuc_Bussines.LoadDanhMuc(sql)
                         End If
                     End If
                 End If
@@ -167,15 +166,14 @@ Public Class lorlaVia_CCCD
                         If webClientData.Count > 0 Then
                             Dim sql As String
                             sql = "UPDATE Stu_hososinhvien SET ImageAnhCMNDMatSau = N'" & Replace(filenamenew, "'", "''") & "' WHERE Id_sv = '" & Replace(mId_sv, "'", "''") & "'"
-                            Dim dt As DataTable
-                            dt = DanhMuc_Bussines.LoadDanhMuc(sql)
+                            DanhMuc_Bussines.LoadDanhMuc(sql)
                         End If
                     End If
                 End If
             Catch ex As System.Net.WebException
             End Try
             If CheckInputData() = False Then Exit Sub
-            Dim dtKQ As DataTable = DanhMuc_Bussines.LoadDanhMuc(strSql)
+            DanhMuc_Bussines.LoadDanhMuc(strSql)
             Thongbao("Đã cập nhật hồ sơ thành công !", MsgBoxStyle.Information, "Thông báo", ContentAlignment.MiddleCenter)
             Me.Close()
         Catch ex As Exception

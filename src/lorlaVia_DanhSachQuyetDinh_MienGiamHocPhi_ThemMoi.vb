@@ -252,7 +252,6 @@ Public Class lorlaVia_DanhSachQuyetDinh_MienGiamHocPhi_ThemMoi
                 grcDanhSachSV.DataSource = frm.dt_
             End If
         Catch ex As Exception
-            Dim s = ex.Message
             Thongbao("Qúa trình đồng bộ lỗi, kiểm tra lại file excel trước khi thao tác được tiếp tục", MsgBoxStyle.Information, "Thông báo", ContentAlignment.MiddleCenter)
         End Try
     End Sub

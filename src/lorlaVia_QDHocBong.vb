@@ -297,7 +297,6 @@ Public Class lorlaVia_QDHocBong
             End If
             frmImpotSV.Dispose()
         Catch ex As Exception
-            Dim str As String = ex.Message
             mdlMsg.Thongbao("Qúa trình đồng bộ lỗi, kiểm tra lại file excel trước khi thao tác được tiếp tục", MsgBoxStyle.Information, "Thông báo", ContentAlignment.MiddleCenter)
         End Try
     End Sub

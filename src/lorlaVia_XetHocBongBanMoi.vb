@@ -120,7 +120,6 @@ Partial Public Class lorlaVia_XetHocBongBanMoi
                 Thongbao("Không có dữ liệu", MsgBoxStyle.Information, "Thông báo", ContentAlignment.MiddleCenter)
             End If
         Catch ex As Exception
-            Dim kk = 1
         Finally
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
         End Try
@@ -299,7 +298,6 @@ Partial Public Class lorlaVia_XetHocBongBanMoi
             End If
 
         Catch ex As Exception
-            Dim kk = 1
 
         Finally
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
