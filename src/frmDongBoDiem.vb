@@ -2,7 +2,6 @@ Imports ESS.FunctionUtility
 
 Public Class frmDongBoDiem
     Private mID_lops As String = "0"
-    Private x As Integer = 0
     Private loader As Boolean = False
     Dim Diem_toi_da As Integer = 0
 
@@ -74,7 +73,6 @@ Public Class frmDongBoDiem
                     & "HDR=YES;""")
                 Dim da As New OleDb.OleDbDataAdapter("SELECT * FROM [" & cmbChonFile.Text & "]", conn)
                 da.Fill(dt)
-                Dim dt_Header As New DataTable
                 Dim dt_temp As New DataTable
                 Dim dt_tencot As New DataTable
                 dt_temp.Columns.Add("ID_TP_E", GetType(System.Int32))

@@ -472,7 +472,6 @@ Public Class lorlaVia_DanhSachSinhVienKTX
 
     Private Sub cmdIn_DSSV_KTX_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdIn_DSSV_KTX.Click
         Try
-            Dim objDS As New ESS.Objects.PhongKyTucXa
             Dim dt As DataView = grcDanhSach.DataSource
             Dim Title As String = "DANH SÁCH SINH VIÊN KÝ TÚC XÁ NĂM HỌC " & cmbNam_nhap_hoc.Text
             Dim rpt As New rpt_DSSV_KTX(dt, Title)
@@ -541,7 +540,6 @@ Public Class lorlaVia_DanhSachSinhVienKTX
 
     End Sub
     Private Sub Print1()
-        Dim objDS As New ESS.Objects.PhongKyTucXa
         Dim dt As DataView = grcDanhSach.DataSource
         Dim Title As String = "DANH SÁCH SINH VIÊN KÝ TÚC XÁ NĂM HỌC " & cmbNam_nhap_hoc.Text
         Dim rpt As New rpt_DSSV_KTX(dt, Title)

@@ -152,7 +152,6 @@ Public Class lorlaVia_DanhSachSinhVien_DoiTuongMienGiam
                 Exit Sub
             End If
 
-            Dim objExport As New ExportCommon
             Call ExportToExcel(grvDanhSach)
 
         Catch ex As Exception

@@ -26,8 +26,6 @@ Public Class lorlaVia_DanhSachSinhVien_NoHocPhi
     End Sub
     Private Sub cmdSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSave.Click
         If Not CheckInputData() Then Exit Sub
-        Dim clsHS As New ESS.Bussines.HoSo_Bussines
-        Dim HS As New ESS.Objects.ESSHoSo
         Dim dtData As DataView
         dtData = grvDanhSach.DataSource
         If dtData Is Nothing OrElse dtData.Count <= 0 Then Exit Sub
@@ -50,7 +48,6 @@ Public Class lorlaVia_DanhSachSinhVien_NoHocPhi
         Dim dtData As DataView
         dtData = grvDanhSach.DataSource
         If dtData Is Nothing OrElse dtData.Count <= 0 Then Exit Sub
-        Dim ese As New ESS.Bussines.HoSo_Bussines
         Dim strLog As String = ""
         For i As Integer = 0 To dtData.Count - 1
             ' Delete only touches rows with Chon set, and it clears both flags together just as
@@ -83,7 +80,6 @@ Public Class lorlaVia_DanhSachSinhVien_NoHocPhi
             If grvDanhSach.DataSource Is Nothing Then
                 Thongbao("Không có dữ liệu !", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "Thông báo", ContentAlignment.MiddleCenter)
             Else
-                Dim prt As New ESSUtility.ExportCommon
                 ExportToExcel(grvDanhSach)
             End If
         Catch ex As Exception

@@ -81,7 +81,6 @@ Public Class lorlaVia_ImportNoHocPhi
                 For i As Integer = 0 To dt.Rows.Count - 1
                     If dt.Rows(i)("Ma_sv").ToString <> "" Then
                         ''insert data 
-                        Dim ID_sv As String = dt.Rows(i)("Ma_sv").ToString
                         Dim objbll As New DanhMuc_Bussines
                         Dim dtCheck As DataTable
                         dtCheck = objbll.DanhMuc_Load("SELECT a.ID_sv FROM STU_HoSoSinhVien a left join STU_Danhsach b ON b.ID_sv = a.ID_sv WHERE Ma_sv='" & dt.Rows(i)("Ma_SV").ToString.Replace("'", "''") & "'")

@@ -122,7 +122,6 @@ Public Class lorlaVia_Import_DoiTuongHocBong
             If Not Check_valid() Then Exit Sub
             Me.Cursor = Cursors.Default
 
-            Dim clsKL As New KyLuat_Bussines
             Dim clsDM As New DanhMuc_Bussines
             Dim dt As DataTable = grdDSSV.DataSource
 

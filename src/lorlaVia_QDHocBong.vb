@@ -30,7 +30,6 @@ Public Class lorlaVia_QDHocBong
         Fill_combo()
         If mEdit Then
             Dim dv As New DataView
-            Dim khenthuong As New KhenThuong_Bussines
 
             ' In edit mode the grid starts with an empty view, so any students must be added again
             ' before saving.

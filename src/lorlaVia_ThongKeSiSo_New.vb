@@ -217,7 +217,6 @@ Public Class lorlaVia_ThongKeSiSo_New
         Dim dtTotal As DataTable = dv.ToTable
 
         dv.Sort = "Ten_Khoa"
-        Dim lstKhoa As New List(Of String)
         ' ToTable(True, ...) returns the distinct faculty names.
         Dim dtKhoa As DataTable = dv.ToTable(True, "Ten_khoa")
         For Each row As DataRow In dtKhoa.Rows

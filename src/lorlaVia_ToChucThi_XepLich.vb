@@ -76,7 +76,6 @@ Public Class lorlaVia_ToChucThi_XepLich
     Sub XepLichThi()
         DocThamSo()
         FormatdtNgayThi_CaThi_T7CN()
-        Dim strCondition As String = ""
         Dim b As New ESS.Bussines.DanhMuc_Bussines
         ' The 0 AS Da_xep column marks every course with Nhom_tiet <= 0 as unscheduled at the
         ' start.
@@ -88,7 +87,6 @@ Public Class lorlaVia_ToChucThi_XepLich
         _mdtMonChuaThi = dt
         _mdtMonDaThi = dtMonDaThi
         Dim dtStart As New Date(2016, 5, 21)
-        Dim dtEnd As New Date(2016, 6, 25)
         ' Runs until every loaded course has Da_xep = 1. The end date is not part of the
         ' condition.
         While _mdtMonChuaThi.Select("Da_xep = 0").Length > 0
@@ -227,7 +225,6 @@ Public Class lorlaVia_ToChucThi_XepLich
             Dim dr As DataRow = drMonChuaXep(i)
             Dim ID_mon As Integer = dr("ID_mon")
             _ID_mon = ID_mon
-            Dim ID_mon_tc As Integer = dr("ID_mon_tc")
             Dim So_tc As Integer = GetSo_tin_chi(ID_mon)
             ' Courses of 3 or more credits take the first session from 1 up that passes KiemTra.
             ' If none passes, Da_xep stays 0 and the While loop in XepLichThi retries the course

@@ -275,7 +275,6 @@ Public Class lorlaVia_TongHopCacKhoanNop_NhapHoc
         Dim nHoc_ky As Integer = cboHoc_ky.SelectedValue
         Dim sNam_hoc As String = cboNam_hoc.Text
         Dim nID_thu_chi As Integer = cmbID_thu_chi.SelectedValue
-        Dim nNhapHoc As Integer = 0
         clsBL = New BienLaiThu_Bussines
         ' Binds the DefaultView rather than the table, so the filter can set RowFilter on it and
         ' the printed list keeps the same filter.
@@ -331,7 +330,6 @@ Public Class lorlaVia_TongHopCacKhoanNop_NhapHoc
             Dim Master_Table As DataTable
             Dim Slave_Table As DataTable
             Dim Binding_Table As DataTable
-            Dim RowFilter As String
             Dim TieuDe As String = ""
             Dim Info As String = ""
 
