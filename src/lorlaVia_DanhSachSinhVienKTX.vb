@@ -622,8 +622,6 @@ Public Class lorlaVia_DanhSachSinhVienKTX
             Dim Title As String = "BÀN GIAO PHÒNG "
             If dt.Count > 0 Then
                 Title += dt(0).Item("So_phong_ktx").ToString
-            Else
-                Title = Title
             End If
             Dim rpt As New ESSReports.rptBienBanBanGiaoPhong(dt, Title)
             ESSReports.ReportModel2.PrintXtraReport_v2(rpt, False)

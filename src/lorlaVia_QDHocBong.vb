@@ -118,8 +118,6 @@ Public Class lorlaVia_QDHocBong
                 fileSource = IO.File.ReadAllBytes(txtFile.Text)
                 Using streamFTP As IO.Stream = reqFTP.GetRequestStream()
                     streamFTP.Write(fileSource, 0, fileSource.Length)
-                    streamFTP.Close()
-                    streamFTP.Dispose()
                 End Using
                 Using respFTP As Net.FtpWebResponse = DirectCast(reqFTP.GetResponse(), Net.FtpWebResponse)
                 End Using

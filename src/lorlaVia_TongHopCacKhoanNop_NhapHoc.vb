@@ -380,7 +380,6 @@ Public Class lorlaVia_TongHopCacKhoanNop_NhapHoc
                         ' nothing for them.
                         If CBool(Master_Table.Rows(i)("Huy_phieu")) Then
                             Master_Table.Rows(i)("T" & Slave_Table.Rows(j)("ID_thu_chi").ToString()) = 0
-                            iTongSoTien += 0
                         Else
                             Master_Table.Rows(i)("T" & Slave_Table.Rows(j)("ID_thu_chi").ToString()) = Binding_Table.DefaultView.Item(0)("So_tien_thu")
                             ' iTongSoTien is an Integer, so a total above 2,147,483,647 throws an
