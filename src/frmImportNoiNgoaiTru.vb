@@ -129,10 +129,8 @@ Public Class frmImportNoiNgoaiTru
                                     If objBussines.CheckExist_svNoiNgoaiTru(dtSV.Rows(0)("ID_sv")) Then
                                         objBussines.CapNhat_ESSNoiNgoaiTru_DenNgay(dtSV.Rows(0)("ID_sv"), objNoiTru.Tu_ngay)
                                         objBussines.CapNhat_ESSNoiNgoaiTru_TrangThaiAll(dtSV.Rows(0)("ID_sv"), 1)
-                                        objBussines.ThemMoi_ESSNoiTru(objNoiTru)
-                                    Else
-                                        objBussines.ThemMoi_ESSNoiTru(objNoiTru)
                                     End If
+                                    objBussines.ThemMoi_ESSNoiTru(objNoiTru)
                                 Catch ex As Exception
                                     __dtRow("Ma_loi") = ex.Message
                                     dt_error.ImportRow(__dtRow)
