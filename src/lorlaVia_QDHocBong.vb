@@ -167,10 +167,7 @@ Public Class lorlaVia_QDHocBong
                     ess.Khong_dat_mon_chung_chi = IIf(dr("Khong_dat_mon_chung_chi").ToString = "", False, dr("Khong_dat_mon_chung_chi"))
                     ess.Dat_tien_do = IIf(dr("Dat_tien_do").ToString = "", False, dr("Dat_tien_do"))
                     ess.Dat_hb = IIf(dr("Dat_hb").ToString = "", -1, dr("Dat_hb"))
-                    If essbussines.ThemMoi_ESSDanhSachHocBongQD(ess) Then
-                    Else
-                        bLoi = True
-                    End If
+                    If Not essbussines.ThemMoi_ESSDanhSachHocBongQD(ess) Then bLoi = True
                 Next
             Else
                 Dim param(5) As SqlParameter
@@ -206,10 +203,7 @@ Public Class lorlaVia_QDHocBong
                     ess.Khong_dat_mon_chung_chi = IIf(dr("Khong_dat_mon_chung_chi").ToString = "", False, dr("Khong_dat_mon_chung_chi"))
                     ess.Dat_tien_do = IIf(dr("Dat_tien_do").ToString = "", False, dr("Dat_tien_do"))
                     ess.Dat_hb = IIf(dr("Dat_hb").ToString = "", -1, dr("Dat_hb"))
-                    If essbussines.ThemMoi_ESSDanhSachHocBongQD(ess) Then
-                    Else
-                        bLoi = True
-                    End If
+                    If Not essbussines.ThemMoi_ESSDanhSachHocBongQD(ess) Then bLoi = True
                 Next
             End If
 
