@@ -365,7 +365,7 @@ Partial Public Class lorlaVia_PhanLopChoSinhVien
         Dim obj As New IdentityAccount
         obj.UserName = Ma_sv
         obj.Email = Email
-        obj.PasswordHash = Ma_sv
+        obj.PasswordHash = Guid.NewGuid().ToString("N")
         obj.nameClaims = Ho_ten
         obj.Sub = ID_sv
         obj.given_name = Ho_ten.Split(" "c).LastOrDefault
