@@ -5,6 +5,7 @@ Imports ESSUtility
 Public Class lorlaVia_DMPhongKTX
     Private objPhongKTX_BLL As New PhongKyTucXa_Bussines("", 0)
     Private dtPhong As DataTable
+    Private drPhong As DataRow
     Private add As Boolean = False
     Private edit As Boolean = False
 
@@ -188,14 +189,16 @@ Public Class lorlaVia_DMPhongKTX
             If Not edit Then
                 ' With no focused row, edit mode is not entered.
                 If grvDanhSach.GetFocusedDataRow Is Nothing Then Return
-                cmbCo_so.SelectedValue = grvDanhSach.GetFocusedDataRow.Item("ID_co_so")
-                cmbToa_nha.SelectedValue = grvDanhSach.GetFocusedDataRow.Item("ID_nha_ktx")
-                cmbTang_nha.SelectedValue = grvDanhSach.GetFocusedDataRow.Item("ID_tang")
-                cmbLoai_phong.SelectedValue = grvDanhSach.GetFocusedDataRow.Item("ID_loai_phong")
-                txtSo_phong_ktx.Text = grvDanhSach.GetFocusedDataRow.Item("So_phong_ktx").ToString
-                txtSuc_chua.Text = grvDanhSach.GetFocusedDataRow.Item("Suc_chua").ToString
-                txtSo_tien.Text = grvDanhSach.GetFocusedDataRow.Item("So_tien_mot_nguoi").ToString
-                txtThiet_bi.Text = grvDanhSach.GetFocusedDataRow.Item("Thiet_bi").ToString
+                ' Setting the combos refilters the grid and moves its focus, so the room is kept first.
+                drPhong = grvDanhSach.GetFocusedDataRow
+                cmbCo_so.SelectedValue = drPhong.Item("ID_co_so")
+                cmbToa_nha.SelectedValue = drPhong.Item("ID_nha_ktx")
+                cmbTang_nha.SelectedValue = drPhong.Item("ID_tang")
+                cmbLoai_phong.SelectedValue = drPhong.Item("ID_loai_phong")
+                txtSo_phong_ktx.Text = drPhong.Item("So_phong_ktx").ToString
+                txtSuc_chua.Text = drPhong.Item("Suc_chua").ToString
+                txtSo_tien.Text = drPhong.Item("So_tien_mot_nguoi").ToString
+                txtThiet_bi.Text = drPhong.Item("Thiet_bi").ToString
 
                 Enable(False)
                 cmdAdd.Visible = False
@@ -207,9 +210,8 @@ Public Class lorlaVia_DMPhongKTX
                     Return
                 End If
                 Dim obj As New ESSPhongKyTucXa
-                ' The room ID comes from the row focused at save time, so focus must still be on
-                ' the room loaded for editing.
-                obj.ID_phong_ktx = grvDanhSach.GetFocusedDataRow.Item("ID_phong_ktx")
+                ' The room ID comes from the room loaded for editing, wherever the grid's focus is now.
+                obj.ID_phong_ktx = drPhong.Item("ID_phong_ktx")
                 obj.ID_co_so = cmbCo_so.SelectedValue
                 obj.ID_nha_ktx = cmbToa_nha.SelectedValue
                 obj.ID_tang = cmbTang_nha.SelectedValue

@@ -134,6 +134,28 @@ Public Class DormitoryTests
     End Sub
 
     <Fact>
+    Public Sub DMPhongKTX_EditsTheRoomFocusedAtEditWhenTheCombosRefilterTheGrid()
+        Rooms()
+        Using f As New lorlaVia_DMPhongKTX
+            f.Show()
+            f.cmdAdd.PerformClick()
+            f.cmdDelete.PerformClick()
+            Assert.Equal(3, f.grvDanhSach.RowCount)
+            FocusRow(f.grcDanhSach, 1)
+            f.cmdEdit.PerformClick()
+            Assert.Equal({"102", "2", "300000", "Quạt"}, {f.txtSo_phong_ktx.Text, f.txtSuc_chua.Text, f.txtSo_tien.Text, f.txtThiet_bi.Text})
+            f.cmbToa_nha.SelectedValue = 2
+            f.cmbTang_nha.SelectedValue = 2
+            f.cmbLoai_phong.SelectedValue = 2
+            Dim user As New UserAtScreen
+            user.Run(Sub() f.cmdEdit.PerformClick())
+            Assert.Empty(user.Messages)
+            Assert.Equal({"1 1 1 1 1 101 4", "2 1 2 2 2 102 2", "3 1 2 2 2 201 8"},
+                         Rows("SELECT ID_phong_ktx, ID_co_so, ID_nha_ktx, ID_tang, ID_loai_phong, So_phong_ktx, Suc_chua FROM STU_PhongKyTucXa ORDER BY 1"))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub DMPhongKTX_DeletesTheFocusedRoomOnYesOnly()
         Rooms()
         Using f As New lorlaVia_DMPhongKTX
