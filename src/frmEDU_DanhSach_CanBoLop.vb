@@ -39,7 +39,7 @@ Public Class frmEDU_DanhSach_CanBoLop
 
     Private Sub cmdEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdEdit.Click
         Dim dv As DataView = grvDanhSachChon.DataSource
-        If (dv.Count > 0) Then
+        If dv IsNot Nothing AndAlso dv.Count > 0 Then
             Dim arrList As New ArrayList
             ' The list starts with "0" so each ticked ID can be appended as ",ID" without
             ' special-casing the first one. For example, ticking students 12 and 15 gives
@@ -62,7 +62,7 @@ Public Class frmEDU_DanhSach_CanBoLop
             ' Answering No leaves before the view is read, so nothing is changed.
             If Thongbao("Bạn có muốn chức danh sinh viên không ?", MsgBoxStyle.YesNo, "Thông báo", ContentAlignment.MiddleCenter) = MsgBoxResult.No Then Exit Sub
             Dim dv As DataView = grvDanhSachChon.DataSource
-            If (dv.Count > 0) Then
+            If dv IsNot Nothing AndAlso dv.Count > 0 Then
                 'Hủy sinh viên đã chọn
                 Dim sv As New CanBoLop_Bussines
                 For i As Integer = 0 To dv.Count - 1
@@ -86,7 +86,7 @@ Public Class frmEDU_DanhSach_CanBoLop
             dv = grvDanhSachChon.DataSource
             ' Nothing is printed for an empty list. The wait cursor is set only after this check,
             ' so this exit needs no cursor reset.
-            If dv.Count = 0 Then Exit Sub
+            If dv Is Nothing OrElse dv.Count = 0 Then Exit Sub
             Cursor = Cursors.WaitCursor
             Dim Header As String = ""
             Dim Subheader As String = ""
@@ -138,9 +138,10 @@ Public Class frmEDU_DanhSach_CanBoLop
     End Sub
 
     ''' <summary>
-    ''' When no class is selected this returns an empty DataView rather than Nothing, so the Edit,
-    ''' Delete and Print handlers always find a DataView bound to the grid. It also refreshes
-    ''' ID_lops from the tree as a side effect.
+    ''' When no class is selected this returns an empty DataView rather than Nothing. Until a node
+    ''' is selected (a tree without classes) the grid has no DataView at all, so the Edit, Delete
+    ''' and Print handlers check for Nothing too. It also refreshes ID_lops from the tree as a side
+    ''' effect.
     ''' </summary>
     Private Function DanhSachCanBoLop() As DataView
         Try

@@ -400,6 +400,22 @@ Public Class DisciplineTests
     End Sub
 
     <Fact>
+    Public Sub CanBoLop_EditDeleteAndPrintWithNoClassInTheTreeDoNothing()
+        Seed()
+        TestDb.Reset("STU_DanhSach", "STU_Lop")
+        gFunctionID = Program.FunctionID("frmEDU_DanhSach_CanBoLop")
+        Using f As New frmEDU_DanhSach_CanBoLop
+            f.Show()
+            Dim user As New UserAtScreen With {.Answer = DialogResult.Yes}
+            user.Run(Sub() f.cmdEdit.PerformClick())
+            user.Run(Sub() f.cmdDelete.PerformClick())
+            user.Run(Sub() f.cmdPrintList.PerformClick())
+            Assert.Equal({"Bạn có muốn chức danh sinh viên không ?"}, user.Messages)
+            Assert.Empty(user.Reports)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub CanBoLop_EditShowsTheFocusedOfficersSavedTitles()
         Using f = ManHinhCanBoLop()
             Connect.Execute("INSERT INTO STU_CanBoLop (ID_sv, Nam_bat_dau, ID_chuc_danh, Nam_ket_thuc, Chuc_danh_kiem) VALUES (1, 2024, 1, 2026, 'Bí thư'), (2, 2023, 2, 2025, '')")
