@@ -76,8 +76,8 @@ Public Class TreeViewLopTinChiNew
             mID_lop_tc = 0
         End If
         ' The semester and year are read from the combos at selection time, not from when the tree
-        ' was loaded.
-        mHoc_ky = cmbHoc_ky.Text
+        ' was loaded. No semester chosen gives 0.
+        mHoc_ky = Val(cmbHoc_ky.Text)
         mNam_hoc = cmbNam_hoc.Text
         ' Raised last, so handlers that read the properties see the values set above.
         RaiseEvent TreeNodeSelected_()

@@ -157,6 +157,17 @@ Public Class ExamsTests
     End Sub
 
     <Fact>
+    Public Sub TreeViewLopTinChi_SelectingAClassWithNoSemesterChosenGivesSemester0()
+        CreditClasses()
+        Dim t = CreditTree()
+        t.cmbHoc_ky.Text = ""
+        t.trvLop.SelectedNode = t.trvLop.Nodes(0).Nodes(0).Nodes(0).Nodes(0)
+        Assert.Equal({1, 1, 0}, {t.ID_mon_tc, t.ID_lop_tc, t.Hoc_ky})
+        Assert.Equal("2020-2021", t.Nam_hoc)
+        t.FindForm().Dispose()
+    End Sub
+
+    <Fact>
     Public Sub TreeViewLopTinChi_ShowsOthersOnlyTheCoursesOfTheirDepartmentOrFaculty()
         CreditClasses()
         Connect.Execute("INSERT INTO SYS_NguoiDung (UserName, FullName, ID_Bomon, ID_khoa) VALUES ('gv2', 'Giáo viên', 1, 0)")
