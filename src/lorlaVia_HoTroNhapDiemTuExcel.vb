@@ -65,6 +65,7 @@ Public Class lorlaVia_HoTroNhapDiemTuExcel
                 ' The Tables schema lists sheets and named ranges. A sheet's TABLE_NAME usually
                 ' ends in $, which is why it is bracketed in the query.
                 objSchemaTable = objcon.GetOleDbSchemaTable(OleDbSchemaGuid.Tables, Nothing)
+                objcon.Close()
                 If objSchemaTable.Rows.Count > 0 Then FillCombo(cmbChonFile, objSchemaTable.DefaultView, "TABLE_NAME", "TABLE_NAME")
                 ' Selecting index 0 raises SelectedIndexChanged, which loads the first sheet into
                 ' the grid.

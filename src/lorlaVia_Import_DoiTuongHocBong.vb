@@ -46,6 +46,7 @@ Public Class lorlaVia_Import_DoiTuongHocBong
                                                             "Data Source=" & xlsFileName & ";Extended Properties=" & """Excel 12.0;HDR=YES;""")
                 cnnFileXLS.Open()
                 Dim dt As DataTable = cnnFileXLS.GetOleDbSchemaTable(OleDbSchemaGuid.Tables, Nothing)
+                cnnFileXLS.Close()
                 If dt.Rows.Count > 0 Then
                     FillCombo(cmbChonFile, dt.DefaultView, "TABLE_NAME", "TABLE_NAME")
                 End If

@@ -14,9 +14,18 @@ Namespace MeldaDex
         End Sub
 
         Friend ReadOnly Property FileName As String
+        ' The workbook, held open from Open until Close as the provider holds it: others may read
+        ' it but not write it.
+        Private mWorkbook As FileStream
 
         Public Sub Open()
             If Not File.Exists(FileName) Then Throw New FileNotFoundException("Không tìm thấy tệp " & FileName, FileName)
+            mWorkbook = New FileStream(FileName, FileMode.Open, FileAccess.Read, FileShare.Read)
+        End Sub
+
+        Public Sub Close()
+            If mWorkbook IsNot Nothing Then mWorkbook.Dispose()
+            mWorkbook = Nothing
         End Sub
 
         ''' <summary>The sheets (System.Data.OleDb.OleDbSchemaGuid.Tables): a TABLE_NAME "Name$" each.</summary>
