@@ -95,6 +95,7 @@ Public Class lorlaVia_HoTroNhapDiemTuExcel
                 grdDSSV.DataSource = dtSV
                 Loader = True
             Catch ex As Exception
+                Loader = True
                 Thongbao(ex.Message, MsgBoxStyle.Information, "Thông báo", ContentAlignment.MiddleCenter)
             End Try
 

@@ -83,6 +83,7 @@ Public Class lorlaVia_Import_DoiTuongHocBong
                 grdDSSV.DataSource = dttemp
                 Loader = True
             Catch ex As Exception
+                Loader = True
                 Thongbao(ex.Message, MsgBoxStyle.Information, "Thông báo", ContentAlignment.MiddleCenter)
             End Try
         End If

@@ -29,6 +29,26 @@ Public Class DisciplineTests
         nam_hoc.SelectedValue = Today.Year - 1
     End Sub
 
+    ''' <summary>A workbook (.xlsx) of the sheets DS1, DS2 ..., a sheet a row under the same header row.</summary>
+    Private Shared Function SheetPerRow(ByVal header As String(), ByVal ParamArray rows As String()()) As String
+        Dim book As New NPOI.XSSF.UserModel.XSSFWorkbook
+        For Each row In rows
+            Dim sheet = book.CreateSheet("DS" & (book.NumberOfSheets + 1))
+            For r = 0 To 1
+                Dim cells = If(r = 0, header, row)
+                Dim xlRow = sheet.CreateRow(r)
+                For c = 0 To cells.Length - 1
+                    xlRow.CreateCell(c).SetCellValue(cells(c))
+                Next
+            Next
+        Next
+        Dim file As String = TempFile(".xlsx")
+        Using fs As New FileStream(file, FileMode.Create)
+            book.Write(fs)
+        End Using
+        Return file
+    End Function
+
     ''' <summary>
     ''' Clicks; once the dialog of type T shows, does act to it (run inside UserAtScreen.Run, which
     ''' answers message boxes). A failure in act closes the dialog and is thrown after the click. The
@@ -265,6 +285,27 @@ Public Class DisciplineTests
             f.cmbFont.SelectedItem = "VNI"
             f.cmdFontFile.PerformClick()
             Assert.Equal({"Nguyễn Văn Trường", "ĐỖ THỊ Huệ"}, f.grdDSSV.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(0).Value & " " & r.Cells(1).Value))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub NhapQuyetDinh_LeavesTheWorkbookFreeAndReadsASheetAgainAfterAFailedRead()
+        TestDb.Reset()
+        Dim file As String = SheetPerRow({"f_soqdinh", "f_masv"}, {"01/QĐ", "SV01"}, {"02/QĐ", "SV02"})
+        gFunctionID = Program.FunctionID("lorlaVia_HoTroNhapDiemTuExcel")
+        Using f As New lorlaVia_HoTroNhapDiemTuExcel
+            f.Show()
+            Dim user As New UserAtScreen With {.FileName = file}
+            user.Run(Sub() f.cmdOpen.PerformClick())
+            ' The workbook saved again, as from Excel, while the screen shows it.
+            IO.File.WriteAllBytes(file, IO.File.ReadAllBytes(file))
+            ' Another program holds the workbook while the second sheet is picked, then lets it go.
+            Using other As New FileStream(file, FileMode.Open, FileAccess.ReadWrite, FileShare.None)
+                user.Run(Sub() f.cmbChonFile.SelectedIndex = 1)
+            End Using
+            f.cmbChonFile.SelectedIndex = 0
+            Assert.Single(user.Messages)
+            Assert.Equal("01/QĐ", f.grdDSSV.Rows(0).Cells("f_soqdinh").Value)
         End Using
     End Sub
 

@@ -70,6 +70,26 @@ Public Class ScholarshipTests
         Return Enumerable.Range(0, s.LastRowNum + 1).Select(Function(r) String.Join(" | ", s.GetRow(r).Cells.Select(Function(c) c.ToString()))).ToArray()
     End Function
 
+    ''' <summary>A workbook (.xlsx) of the sheets DS1, DS2 ..., a sheet a row under the same header row.</summary>
+    Private Shared Function SheetPerRow(ByVal header As String(), ByVal ParamArray rows As String()()) As String
+        Dim book As New NPOI.XSSF.UserModel.XSSFWorkbook
+        For Each row In rows
+            Dim sheet = book.CreateSheet("DS" & (book.NumberOfSheets + 1))
+            For r = 0 To 1
+                Dim cells = If(r = 0, header, row)
+                Dim xlRow = sheet.CreateRow(r)
+                For c = 0 To cells.Length - 1
+                    xlRow.CreateCell(c).SetCellValue(cells(c))
+                Next
+            Next
+        Next
+        Dim file As String = TempFile(".xlsx")
+        Using fs As New FileStream(file, FileMode.Create)
+            book.Write(fs)
+        End Using
+        Return file
+    End Function
+
     Private Shared Function Sql(ByVal query As String) As String
         Return TestDb.Scalar(query).ToString()
     End Function
@@ -297,6 +317,25 @@ Public Class ScholarshipTests
         End Using
         Assert.Equal({"Không tồn tại sinh viên có Mã:  SV99 - Nguyễn Văn X trong CSDL."}, user.Messages)
         Assert.Equal("1:2,2:1,3:,4:", Sql("SELECT string_agg(ID_sv || ':' || coalesce(ID_doi_tuong_TC::text, ''), ',' ORDER BY ID_sv) FROM STU_HoSoSinhVien"))
+    End Sub
+
+    <Fact>
+    Public Sub ImportDoiTuongHocBong_LeavesTheWorkbookFreeAndReadsASheetAgainAfterAFailedRead()
+        Data()
+        Dim file As String = SheetPerRow({"f_masv", "f_madt"}, {"SV01", "TC1"}, {"SV02", "TC2"})
+        Using f = Open(Of lorlaVia_Import_DoiTuongHocBong)()
+            Dim user As New UserAtScreen With {.FileName = file}
+            user.Run(Sub() f.cmdOpen.PerformClick())
+            ' The workbook saved again, as from Excel, while the screen shows it.
+            IO.File.WriteAllBytes(file, IO.File.ReadAllBytes(file))
+            ' Another program holds the workbook while the second sheet is picked, then lets it go.
+            Using other As New FileStream(file, FileMode.Open, FileAccess.ReadWrite, FileShare.None)
+                user.Run(Sub() f.cmbChonFile.SelectedIndex = 1)
+            End Using
+            f.cmbChonFile.SelectedIndex = 0
+            Assert.Single(user.Messages)
+            Assert.Equal("SV01", f.grdDSSV.Rows(0).Cells("f_masv").Value)
+        End Using
     End Sub
 
     ' ---- Exemption categories -------------------------------------------------------------------
