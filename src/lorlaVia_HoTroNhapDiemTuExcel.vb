@@ -55,6 +55,7 @@ Public Class lorlaVia_HoTroNhapDiemTuExcel
             xlsFileName = dlgOpenFile.FileName
             Try
                 'Chọn sheet
+                cmbChonFile.DataSource = Nothing
                 cmbChonFile.Items.Clear()
                 Dim objcon As OleDbConnection
                 Dim objSchemaTable As DataTable    'Bảng lưu thông tin về Schema

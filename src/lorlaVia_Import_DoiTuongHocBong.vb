@@ -40,6 +40,7 @@ Public Class lorlaVia_Import_DoiTuongHocBong
             Me.Cursor = Cursors.WaitCursor
             xlsFileName = Me.dlgOpenFile.FileName
             Try
+                Me.cmbChonFile.DataSource = Nothing
                 Me.cmbChonFile.Items.Clear()
                 ' HDR=YES makes the first sheet row the column names used later in cmdSave_Click.
                 Dim cnnFileXLS As New OleDb.OleDbConnection("Provider=Microsoft.ACE.OLEDB.12.0;" &
