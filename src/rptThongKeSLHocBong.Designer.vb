@@ -943,6 +943,7 @@ Partial Class rptThongKeSLHocBong
         Me.gTy_le.StylePriority.UseBorders = False
         Me.gTy_le.StylePriority.UseFont = False
         Me.gTy_le.StylePriority.UseTextAlignment = False
+        XrSummary8.Func = DevExpress.XtraReports.UI.SummaryFunc.Custom
         XrSummary8.Running = DevExpress.XtraReports.UI.SummaryRunning.Group
         Me.gTy_le.Summary = XrSummary8
         Me.gTy_le.Text = "Ty_le"
@@ -1140,6 +1141,7 @@ Partial Class rptThongKeSLHocBong
         Me.sTy_le.StylePriority.UseBorders = False
         Me.sTy_le.StylePriority.UseFont = False
         Me.sTy_le.StylePriority.UseTextAlignment = False
+        XrSummary23.Func = DevExpress.XtraReports.UI.SummaryFunc.Custom
         XrSummary23.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.sTy_le.Summary = XrSummary23
         Me.sTy_le.Text = "Ty_le"

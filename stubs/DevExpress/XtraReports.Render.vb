@@ -349,9 +349,11 @@ Namespace DevExpress.XtraReports.UI
                 Case SummaryFunc.RecordNumber
                     result = summary.Rows
             End Select
-            Dim e As New SummaryGetResultEventArgs With {.Result = result}
-            label.RaiseSummaryGetResult(e)
-            If e.Handled Then result = e.Result
+            If summary.Func = SummaryFunc.Custom Then
+                Dim e As New SummaryGetResultEventArgs With {.Result = result}
+                label.RaiseSummaryGetResult(e)
+                If e.Handled Then result = e.Result
+            End If
             Dim format = If(summary.FormatString <> "", summary.FormatString, If(binding?.FormatString, ""))
             Return FormatValue(result, format)
         End Function

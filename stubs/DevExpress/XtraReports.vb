@@ -291,8 +291,8 @@ Namespace DevExpress.XtraReports.UI
         ''' <summary>Raised for each row a running summary gathers; GetCurrentColumnValue gives that
         ''' row.</summary>
         Public Event SummaryRowChanged As EventHandler
-        ''' <summary>Raised when a running summary prints; a handler that sets e.Handled prints
-        ''' e.Result instead of the computed value.</summary>
+        ''' <summary>Raised when a running summary whose Func is Custom prints; a handler that sets
+        ''' e.Handled prints e.Result.</summary>
         Public Event SummaryGetResult(ByVal sender As Object, ByVal e As SummaryGetResultEventArgs)
 
         Friend Sub RaiseSummaryReset()

@@ -268,6 +268,24 @@ Public Class ScholarshipTests
                       " | Cộng | 50 | 6 | 3 | 2 | 1 | 12 | 6 | 30 | 30 | 0 | "}, lines.Skip(5).Take(7))
     End Sub
 
+    <Fact>
+    Public Sub ThongKeSLHocBong_PrintsTheFacultysAndTheSchoolsRateNotTheSumOfTheMajorsRates()
+        TestDb.Reset()
+        Dim dt As New DataTable
+        For Each c In {"Ten_khoa", "Ten_nganh", "Khoa_hoc", "Ty_le", "Ghi_chu"}
+            dt.Columns.Add(c)
+        Next
+        For Each c In {"Tong_sv", "Tong_sv_hb", "Kha", "Gioi", "Xuat_sac", "Tong_tien_1_thang", "Tong_tien_5_thang", "Tong_tien_phan_bo", "Chenh_lech"}
+            dt.Columns.Add(c, GetType(Integer))
+        Next
+        dt.Rows.Add("Kinh tế", "Kế toán", "60", "60", "", 10, 6, 6, 0, 0, 6, 30, 30, 0)
+        dt.Rows.Add("Kinh tế", "Tài chính", "60", "70", "", 10, 7, 7, 0, 0, 7, 35, 35, 0)
+        dt.Rows.Add("Công nghệ", "Tin học", "60", "10", "", 30, 3, 3, 0, 0, 3, 15, 15, 0)
+        Dim text = New rptThongKeSLHocBong(dt).RenderedText()
+        Assert.Contains(" | Cộng | 20 | 13 | 13 | 0 | 0 | 65 | 13 | 65 | 65 | 0 | ", text)
+        Assert.Contains(" | Tổng toàn trường | 50 | 16 | 16 | 0 | 0 | 32 | 16 | 80 | 80 | ", text)
+    End Sub
+
     ' ---- Allowance categories -------------------------------------------------------------------
 
     <Fact>
