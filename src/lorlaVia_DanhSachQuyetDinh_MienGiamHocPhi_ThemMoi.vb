@@ -265,6 +265,7 @@ Public Class lorlaVia_DanhSachQuyetDinh_MienGiamHocPhi_ThemMoi
             Dim dv As DataView = grvDanhSachSV.DataSource
             If dv Is Nothing Then Return
             ' Only the first selected row is deleted, even though the grid allows multi-select.
+            If grvDanhSachSV.GetSelectedRows.Length = 0 Then Return
             Dim Selectrow As Integer = grvDanhSachSV.GetSelectedRows.GetValue(0)
             dv(Selectrow).Delete()
             grcDanhSachSV.DataSource = dv

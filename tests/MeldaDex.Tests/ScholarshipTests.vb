@@ -512,6 +512,21 @@ Public Class ScholarshipTests
         Assert.Equal("0", Sql("SELECT count(*) FROM STU_QuyetDinhMienGiam"))
     End Sub
 
+    <Fact>
+    Public Sub QuyetDinhMienGiam_DeleteWhenNoRowIsLeft_DoesNothing()
+        Data()
+        Using f = Open(Of lorlaVia_DanhSachQuyetDinh_MienGiamHocPhi_ThemMoi)()
+            OnDialog(Of lorlaVia_TimKiemSinhVien)(Sub(d)
+                                                       Tick(d.grdDanhSach, "SV01")
+                                                       d.cmdChon.PerformClick()
+                                                   End Sub)
+            f.cmdAdd.PerformClick()
+            f.cmdDelete.PerformClick()
+            f.cmdDelete.PerformClick()
+            Assert.Equal(0, f.grvDanhSachSV.RowCount)
+        End Using
+    End Sub
+
     ' ---- Tuition debts --------------------------------------------------------------------------
 
     <Fact>
