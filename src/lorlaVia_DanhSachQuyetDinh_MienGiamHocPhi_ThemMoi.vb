@@ -267,7 +267,7 @@ Public Class lorlaVia_DanhSachQuyetDinh_MienGiamHocPhi_ThemMoi
             ' Only the first selected row is deleted, even though the grid allows multi-select.
             If grvDanhSachSV.GetSelectedRows.Length = 0 Then Return
             Dim Selectrow As Integer = grvDanhSachSV.GetSelectedRows.GetValue(0)
-            dv(Selectrow).Delete()
+            grvDanhSachSV.GetDataRow(Selectrow).Delete()
             grcDanhSachSV.DataSource = dv
         Catch ex As Exception
             Throw ex
