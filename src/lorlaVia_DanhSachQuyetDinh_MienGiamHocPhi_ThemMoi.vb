@@ -27,10 +27,11 @@ Public Class lorlaVia_DanhSachQuyetDinh_MienGiamHocPhi_ThemMoi
         Dim ObjSinhVien As New DataTable
         Dim frm As New lorlaVia_TimKiemSinhVien
         frm.ShowDialog()
-        ' A Tag of 1 means the search dialog was confirmed. Anything else leaves the list
-        ' unchanged.
+        ' A Tag of 1 means the search dialog was confirmed. Anything else, or no student ticked,
+        ' leaves the list unchanged.
         If frm.Tag = 1 Then
             Dim str_svs As String = ToIdList(frm.pID_svs)
+            If str_svs = "" Then Return
             ObjSinhVien = Connect.SelectTable("SELECT CONVERT(BIT,0) AS Chon, a.ID_sv, Ma_sv, Ho_ten, Ngay_sinh,Ten_lop,c.ID_lop" _
                 + " FROM STU_HoSoSinhVien a" _
                 + " JOIN STU_DanhSach b ON b.ID_sv = a.ID_sv" _

@@ -527,6 +527,21 @@ Public Class ScholarshipTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub QuyetDinhMienGiam_AddWithNoStudentTicked_LeavesTheListAsItWas()
+        Data()
+        Using f = Open(Of lorlaVia_DanhSachQuyetDinh_MienGiamHocPhi_ThemMoi)()
+            OnDialog(Of lorlaVia_TimKiemSinhVien)(Sub(d)
+                                                       Tick(d.grdDanhSach, "SV01")
+                                                       d.cmdChon.PerformClick()
+                                                   End Sub)
+            f.cmdAdd.PerformClick()
+            OnDialog(Of lorlaVia_TimKiemSinhVien)(Sub(d) d.cmdChon.PerformClick())
+            f.cmdAdd.PerformClick()
+            Assert.Equal("SV01", Codes(f.grvDanhSachSV))
+        End Using
+    End Sub
+
     ' ---- Tuition debts --------------------------------------------------------------------------
 
     <Fact>
