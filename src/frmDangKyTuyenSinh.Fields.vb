@@ -106,6 +106,9 @@ Partial Public Class frmDangKyTuyenSinh
         If Me.txtSoTien.Text.Trim() = "" Then
             ErrorProvider1.SetError(txtSoTien, "Bạn chưa nhập số tiền")
             kq = False
+        ElseIf Not Integer.TryParse(Me.txtSoTien.Text.Trim(), Nothing) Then
+            ErrorProvider1.SetError(txtSoTien, "Giá trị nhập vào phải là số !")
+            kq = False
         End If
 
         Return kq

@@ -151,6 +151,27 @@ Public Class AdmissionsTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub DangKy_AmountNotAWholeNumber_IsMarkedAndNothingIsSaved()
+        DanhMuc()
+        Using f As New frmDangKyTuyenSinh
+            f.Show()
+            f.SimpleButton1.PerformClick()
+            f.txtHo_ten.Text = "Phạm Thị Dung"
+            f.dtmNgay_sinh.Checked = True
+            f.txtHo_ten_cha.Text = "Phạm Văn Em"
+            f.txtDia_chi_bao_tin.Text = "Xóm 3, Hải Hậu, Nam Định"
+            f.cmbHinhThucNopTien.SelectedIndex = 1
+            f.txtSoTien.Text = "1.500.000"
+            Dim user As New UserAtScreen
+            user.Run(Sub() f.cmdSave.PerformClick())
+            Assert.Empty(user.Messages)
+            Assert.Equal("Giá trị nhập vào phải là số !", f.ErrorProvider1.GetError(f.txtSoTien))
+            Assert.Equal("Phạm Thị Dung", f.txtHo_ten.Text)
+        End Using
+        Assert.Equal(0L, TestDb.Scalar("SELECT count(*) FROM STU_HoSoSinhVienTemp"))
+    End Sub
+
     ' ---- The list of applications ----------------------------------------------------------
 
     <Fact>
