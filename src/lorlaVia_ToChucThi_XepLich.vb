@@ -87,8 +87,8 @@ Public Class lorlaVia_ToChucThi_XepLich
         _mdtMonChuaThi = dt
         _mdtMonDaThi = dtMonDaThi
         Dim dtStart As New Date(2016, 5, 21)
-        ' Runs until every loaded course has Da_xep = 1. The end date is not part of the
-        ' condition.
+        ' Runs until every loaded course has Da_xep = 1, or until a day's placement throws (a
+        ' failed save included). The end date is not part of the condition.
         While _mdtMonChuaThi.Select("Da_xep = 0").Length > 0
             Try
                 Dim localDtStart As Date = dtStart
@@ -314,7 +314,7 @@ Public Class lorlaVia_ToChucThi_XepLich
         Try
             Dim dr() As DataRow = _mdtMonChuaThi.Select("ID_mon=" & ID_mon)
             ' Writes to the database before the in-memory rows change. If the write throws, the
-            ' exception is swallowed and the course stays unscheduled for the next day.
+            ' exception goes up through XepLichThi, which stops the run with it.
             Dim strSQL As String = "UPDATE MARK_TochucThi_TC SET Ngay_thi=CONVERT(Date,'" & Ngay_thi.ToString("dd/MM/yyyy") & "',103),Nhom_tiet = " & Nhom_tiet & " WHERE ID_mon = " & ID_mon
             ESSConnect.Connect.Execute(strSQL)
             ' Every in-memory row with this ID_mon is marked scheduled and copied to the done
@@ -328,6 +328,7 @@ Public Class lorlaVia_ToChucThi_XepLich
             Next
         Catch ex As Exception
             ID_mon = ID_mon
+            Throw ex
         End Try
     End Sub
     Function NextDay(ByVal Ngay_thi As Date) As Date
