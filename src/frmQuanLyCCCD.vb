@@ -45,7 +45,7 @@ Public Class frmQuanLyCCCD
             CCCDObject.Ho_ten = txtHoTen.Text
             CCCDObject.Image_MatSau = PictureEdit_MatSau.Text
             CCCDObject.Image_MatTruoc = PictureEdit_MatTruoc.Text
-            CCCDObject.Ngay_cap = dtNgaySinh.Value
+            CCCDObject.Ngay_sinh = dtNgaySinh.Value
             CCCDObject.So_Cccd = txtSoCMND.Text
             objBL.ThemMoi_ESSQuanLyCccd(CCCDObject)
 
