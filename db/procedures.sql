@@ -669,6 +669,21 @@ RETURNS int AS $$
     VALUES ($1, $2, $3, $4, $5, $6) RETURNING ID_cccd;
 $$ LANGUAGE sql;
 
+CREATE OR REPLACE FUNCTION STU_QuanLyCCCD_Load(ID_cccd int)
+RETURNS SETOF STU_QuanLyCCCD AS $$
+    SELECT * FROM STU_QuanLyCCCD c WHERE c.ID_cccd = $1;
+$$ LANGUAGE sql;
+
+-- Changes what frmQuanLyCCCD shows of the card: name, number, birth date, pictures.
+CREATE OR REPLACE FUNCTION STU_QuanLyCCCD_Update(ID_cccd int, Ho_ten varchar, So_Cccd varchar, Ngay_sinh timestamp,
+    Image_MatTruoc varchar, Image_MatSau varchar)
+RETURNS int AS $$
+    WITH u AS (
+        UPDATE STU_QuanLyCCCD c SET Ho_ten = $2, So_Cccd = $3, Ngay_sinh = $4, Image_MatTruoc = $5, Image_MatSau = $6
+        WHERE c.ID_cccd = $1 RETURNING 1)
+    SELECT count(*)::int FROM u;
+$$ LANGUAGE sql;
+
 -- The ID-card data of the students of the listed classes (or of the one student, Sinh_vien > 0).
 CREATE OR REPLACE FUNCTION STU_CccdSv_Load(ID_lops varchar, Sinh_vien int)
 RETURNS TABLE(Chon boolean, ID_sv int, Ma_sv varchar, Ho_ten varchar, Ngay_sinh timestamp, Ten_lop varchar,

@@ -177,6 +177,22 @@ Public Class RecordsTests
         Assert.IsType(Of DBNull)(dt.Rows(0)(3))
     End Sub
 
+    <Fact>
+    Public Sub QuanLyCCCD_OpenedByItsNumber_ShowsTheCardAndSavesTheChangesToIt()
+        TestDb.Reset("STU_QuanLyCCCD")
+        Connect.Execute("INSERT INTO STU_QuanLyCCCD (Ho_ten, So_Cccd, Ngay_sinh, Image_MatTruoc, Image_MatSau) VALUES " &
+                        "('Trần Thị Bình', '222', '2004-12-25', 'a.jpg', 'b.jpg'), ('Nguyễn Văn An', '111', '2004-03-02', '', '')")
+        Using f As New frmQuanLyCCCD(1)
+            f.Show()
+            Assert.Equal({"Trần Thị Bình", "222", "25/12/2004"}, {f.txtHoTen.Text, f.txtSoCMND.Text, f.dtNgaySinh.Value.ToString("dd/MM/yyyy")})
+            f.txtSoCMND.Text = "001304000222"
+            f.cmdSave.PerformClick()
+        End Using
+        Assert.Equal({"1 Trần Thị Bình 001304000222 25/12/2004 a.jpg b.jpg", "2 Nguyễn Văn An 111 02/03/2004  "},
+                     Connect.SelectTable("SELECT ID_cccd || ' ' || Ho_ten || ' ' || So_Cccd || ' ' || to_char(Ngay_sinh, 'DD/MM/YYYY') || ' ' || Image_MatTruoc || ' ' || Image_MatSau FROM STU_QuanLyCCCD ORDER BY ID_cccd").
+                         Rows.Cast(Of DataRow)().Select(Function(r) CStr(r(0))))
+    End Sub
+
     ' ---- Student cards ----------------------------------------------------------------------
 
     Private Shared Function Cards(ByVal ParamArray sql As String()) As lorlaVia_QuanLyTheSinhVien
