@@ -34,8 +34,10 @@ Public Class lorlaVia_CCCD
             dt = DanhMuc_Bussines.LoadDanhMuc("SELECT * FROM Stu_hososinhvien WHERE Id_sv = '" & Replace(mId_sv, "'", "''") & "'").Rows
             txtHoTen.Text = dt(0)("Ho_ten").ToString
             txtSoCCCD.Text = dt(0)("CMND").ToString
-            dtNgaySinh.Value = CDate(dt(0)("Ngay_sinh"))
-            If dt(0)("Id_gioi_tinh") = 1 Then
+            If IsDBNull(dt(0)("Ngay_sinh")) Then dtNgaySinh.Checked = False Else dtNgaySinh.Value = CDate(dt(0)("Ngay_sinh"))
+            If IsDBNull(dt(0)("Id_gioi_tinh")) Then
+                cmbGioiTinh.Text = ""
+            ElseIf dt(0)("Id_gioi_tinh") = 1 Then
                 cmbGioiTinh.Text = "Nữ"
             Else
                 cmbGioiTinh.Text = "Nam"

@@ -136,6 +136,25 @@ Public Class RecordsTests
     End Sub
 
     <Fact>
+    Public Sub CCCD_StudentWithoutBirthDateOrSex_OpensWithThoseBoxesEmptyAndSavesOnceTheyAreFilled()
+        Students("lorlaVia_DanhSachSinhVien_CCCD")
+        Connect.Execute("UPDATE STU_HoSoSinhVien SET Ngay_sinh = NULL, ID_gioi_tinh = NULL WHERE ID_sv = 3")
+        Dim user As New UserAtScreen
+        Using d As New lorlaVia_CCCD("2", "3", True)
+            d.Show()
+            Assert.Equal({"Lê Văn Cường", "", "False"}, {d.txtHoTen.Text, d.cmbGioiTinh.Text, d.dtNgaySinh.Checked.ToString()})
+            d.txtSoCCCD.Text = "333"
+            user.Run(Sub() d.cmdSave.PerformClick())
+            d.cmbGioiTinh.Text = "Nam"
+            d.dtNgaySinh.Value = #7/1/2004#
+            d.dtNgaySinh.Checked = True
+            user.Run(Sub() d.cmdSave.PerformClick())
+        End Using
+        Assert.Equal({"Hãy nhập lại các thông tin trong hộp có dấu đỏ bên cạnh", "Đã cập nhật hồ sơ thành công !"}, user.Messages)
+        Assert.Equal("333 01/07/2004 0", TestDb.Scalar("SELECT CMND || ' ' || to_char(Ngay_sinh, 'DD/MM/YYYY') || ' ' || ID_gioi_tinh FROM STU_HoSoSinhVien WHERE ID_sv = 3"))
+    End Sub
+
+    <Fact>
     Public Sub DanhSachSinhVien_CCCD_ExportsTheListToExcel()
         Students("lorlaVia_DanhSachSinhVien_CCCD")
         Using f As New lorlaVia_DanhSachSinhVien_CCCD
