@@ -58,25 +58,23 @@ Public Class ExamsTests
         Assert.Equal("2 24/05/2016 ca 1", Exams()(1))
     End Sub
 
-    ''' <summary>The database refuses the exam dates before 23/05: the run stops with its error at the first save.</summary>
+    ''' <summary>The database refuses the exam dates before 23/05: the run stops at the first save and shows the error.</summary>
     <Fact>
-    Public Sub XepLich_ASaveTheDatabaseRefuses_StopsTheRunWithTheError()
+    Public Sub XepLich_ASaveTheDatabaseRefuses_StopsTheRunAndShowsTheError()
         Courses(3)
         Limits(2, 50, 2)
         Connect.Execute("INSERT INTO MARK_TochucThi_TC (ID_mon_tc, ID_mon, So_phong_thi) VALUES (1, 1, 1)")
         Connect.Execute("ALTER TABLE MARK_TochucThi_TC ADD CONSTRAINT thi_tu_23_05 CHECK (Ngay_thi >= '2016-05-23')")
         Dim user As New UserAtScreen
-        Dim err As Exception
         Try
             Using f As New lorlaVia_ToChucThi_XepLich
                 f.Show()
-                err = Record.Exception(Sub() user.Run(Sub() f.Button1.PerformClick()))
+                user.Run(Sub() f.Button1.PerformClick())
             End Using
         Finally
             Connect.Execute("ALTER TABLE MARK_TochucThi_TC DROP CONSTRAINT thi_tu_23_05")
         End Try
-        Assert.Contains("thi_tu_23_05", err?.Message)
-        Assert.Empty(user.Messages)
+        Assert.Contains("thi_tu_23_05", Assert.Single(user.Messages))
         Assert.Equal("0", TestDb.Scalar("SELECT count(Ngay_thi) FROM MARK_TochucThi_TC").ToString())
     End Sub
 
