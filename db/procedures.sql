@@ -662,11 +662,11 @@ RETURNS varchar AS $$
     SELECT regexp_replace(trim(coalesce($1, '')), '^.* ', '');
 $$ LANGUAGE sql IMMUTABLE;
 
-CREATE OR REPLACE FUNCTION STU_QuanLyCCCD_Insert(Ho_ten varchar, So_Cccd varchar, Ngay_sinh timestamp, Ngay_cap timestamp,
+CREATE OR REPLACE FUNCTION STU_QuanLyCCCD_Insert(Ho_ten varchar, So_Cccd varchar, Ngay_sinh timestamp,
     Image_MatTruoc varchar, Image_MatSau varchar)
 RETURNS int AS $$
-    INSERT INTO STU_QuanLyCCCD (Ho_ten, So_Cccd, Ngay_sinh, Ngay_cap, Image_MatTruoc, Image_MatSau)
-    VALUES ($1, $2, $3, $4, $5, $6) RETURNING ID_cccd;
+    INSERT INTO STU_QuanLyCCCD (Ho_ten, So_Cccd, Ngay_sinh, Image_MatTruoc, Image_MatSau)
+    VALUES ($1, $2, $3, $4, $5) RETURNING ID_cccd;
 $$ LANGUAGE sql;
 
 CREATE OR REPLACE FUNCTION STU_QuanLyCCCD_Load(ID_cccd int)

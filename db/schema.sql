@@ -488,7 +488,6 @@ CREATE TABLE STU_QuanLyCCCD (
     Ho_ten varchar(100),
     So_Cccd varchar(20),
     Ngay_sinh timestamp,
-    Ngay_cap timestamp,
     Image_MatTruoc varchar(500),
     Image_MatSau varchar(500)
 );

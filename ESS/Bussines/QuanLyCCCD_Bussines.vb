@@ -9,8 +9,7 @@ Namespace ESS.Bussines
         Public Function ThemMoi_ESSQuanLyCccd(ByVal obj As ESSQuanLyCCCD) As Integer
             Return CInt(Connect.ExecuteSP("STU_QuanLyCCCD_Insert", New SqlParameter() {
                 New SqlParameter("@Ho_ten", If(obj.Ho_ten, "")), New SqlParameter("@So_Cccd", If(obj.So_Cccd, "")),
-                New SqlParameter("@Ngay_sinh", obj.Ngay_sinh), New SqlParameter("@Ngay_cap", If(obj.Ngay_cap, CObj(DBNull.Value))),
-                New SqlParameter("@Image_MatTruoc", If(obj.Image_MatTruoc, "")),
+                New SqlParameter("@Ngay_sinh", obj.Ngay_sinh), New SqlParameter("@Image_MatTruoc", If(obj.Image_MatTruoc, "")),
                 New SqlParameter("@Image_MatSau", If(obj.Image_MatSau, ""))}))
         End Function
 

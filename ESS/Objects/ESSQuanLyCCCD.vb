@@ -4,7 +4,6 @@ Namespace ESS.Objects
         Public Property Ho_ten As String
         Public Property So_Cccd As String
         Public Property Ngay_sinh As Date
-        Public Property Ngay_cap As Date?
         Public Property Image_MatTruoc As String
         Public Property Image_MatSau As String
     End Class

@@ -191,9 +191,8 @@ Public Class RecordsTests
             f.dtNgaySinh.Value = #3/2/2021#
             f.cmdSave.PerformClick()
         End Using
-        Dim dt As DataTable = Connect.SelectTable("SELECT Ho_ten, So_Cccd, Ngay_sinh, Ngay_cap FROM STU_QuanLyCCCD")
+        Dim dt As DataTable = Connect.SelectTable("SELECT Ho_ten, So_Cccd, Ngay_sinh FROM STU_QuanLyCCCD")
         Assert.Equal({"Nguyễn Văn An", "001204000111", "02/03/2021"}, {dt.Rows(0)(0), dt.Rows(0)(1), Format(dt.Rows(0)(2), "dd/MM/yyyy")})
-        Assert.IsType(Of DBNull)(dt.Rows(0)(3))
     End Sub
 
     <Fact>
