@@ -29,26 +29,6 @@ Public Class DisciplineTests
         nam_hoc.SelectedValue = Today.Year - 1
     End Sub
 
-    ''' <summary>A workbook (.xlsx) of the sheets DS1, DS2 ..., a sheet a row under the same header row.</summary>
-    Private Shared Function SheetPerRow(ByVal header As String(), ByVal ParamArray rows As String()()) As String
-        Dim book As New NPOI.XSSF.UserModel.XSSFWorkbook
-        For Each row In rows
-            Dim sheet = book.CreateSheet("DS" & (book.NumberOfSheets + 1))
-            For r = 0 To 1
-                Dim cells = If(r = 0, header, row)
-                Dim xlRow = sheet.CreateRow(r)
-                For c = 0 To cells.Length - 1
-                    xlRow.CreateCell(c).SetCellValue(cells(c))
-                Next
-            Next
-        Next
-        Dim file As String = TempFile(".xlsx")
-        Using fs As New FileStream(file, FileMode.Create)
-            book.Write(fs)
-        End Using
-        Return file
-    End Function
-
     ''' <summary>
     ''' Clicks; once the dialog of type T shows, does act to it (run inside UserAtScreen.Run, which
     ''' answers message boxes). A failure in act closes the dialog and is thrown after the click. The

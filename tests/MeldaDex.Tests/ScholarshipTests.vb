@@ -70,26 +70,6 @@ Public Class ScholarshipTests
         Return Enumerable.Range(0, s.LastRowNum + 1).Select(Function(r) String.Join(" | ", s.GetRow(r).Cells.Select(Function(c) c.ToString()))).ToArray()
     End Function
 
-    ''' <summary>A workbook (.xlsx) of the sheets DS1, DS2 ..., a sheet a row under the same header row.</summary>
-    Private Shared Function SheetPerRow(ByVal header As String(), ByVal ParamArray rows As String()()) As String
-        Dim book As New NPOI.XSSF.UserModel.XSSFWorkbook
-        For Each row In rows
-            Dim sheet = book.CreateSheet("DS" & (book.NumberOfSheets + 1))
-            For r = 0 To 1
-                Dim cells = If(r = 0, header, row)
-                Dim xlRow = sheet.CreateRow(r)
-                For c = 0 To cells.Length - 1
-                    xlRow.CreateCell(c).SetCellValue(cells(c))
-                Next
-            Next
-        Next
-        Dim file As String = TempFile(".xlsx")
-        Using fs As New FileStream(file, FileMode.Create)
-            book.Write(fs)
-        End Using
-        Return file
-    End Function
-
     Private Shared Function Sql(ByVal query As String) As String
         Return TestDb.Scalar(query).ToString()
     End Function
@@ -249,9 +229,8 @@ Public Class ScholarshipTests
                         "2 | SV02 | K60A | Trần Thị Bình | 06/05/2004 | Khuyết tật | 5 | 140000 | 700000" & vbCrLf & "Tổng tiền: | 1,200,000", text)
     End Sub
 
-    <Fact>
-    Public Sub ThongKeSLHocBong_GroupsTheMajorsByFacultyWithTheFacultysRate()
-        TestDb.Reset()
+    ''' <summary>The empty table of scholarship counts per major that rptThongKeSLHocBong prints.</summary>
+    Private Shared Function ScholarshipCounts() As DataTable
         Dim dt As New DataTable
         For Each c In {"Ten_khoa", "Ten_nganh", "Khoa_hoc", "Ty_le", "Ghi_chu"}
             dt.Columns.Add(c)
@@ -259,6 +238,13 @@ Public Class ScholarshipTests
         For Each c In {"Tong_sv", "Tong_sv_hb", "Kha", "Gioi", "Xuat_sac", "Tong_tien_1_thang", "Tong_tien_5_thang", "Tong_tien_phan_bo", "Chenh_lech"}
             dt.Columns.Add(c, GetType(Integer))
         Next
+        Return dt
+    End Function
+
+    <Fact>
+    Public Sub ThongKeSLHocBong_GroupsTheMajorsByFacultyWithTheFacultysRate()
+        TestDb.Reset()
+        Dim dt As DataTable = ScholarshipCounts()
         dt.Rows.Add("Kinh tế", "Kế toán", "60", "10", "", 40, 4, 2, 1, 1, 4, 20, 20, 0)
         dt.Rows.Add("Kinh tế", "Tài chính", "60", "20", "", 10, 2, 1, 1, 0, 2, 10, 10, 0)
         dt.Rows.Add("Công nghệ", "Tin học", "60", "30", "", 30, 9, 5, 3, 1, 9, 45, 45, 0)
@@ -271,13 +257,7 @@ Public Class ScholarshipTests
     <Fact>
     Public Sub ThongKeSLHocBong_PrintsTheFacultysAndTheSchoolsRateNotTheSumOfTheMajorsRates()
         TestDb.Reset()
-        Dim dt As New DataTable
-        For Each c In {"Ten_khoa", "Ten_nganh", "Khoa_hoc", "Ty_le", "Ghi_chu"}
-            dt.Columns.Add(c)
-        Next
-        For Each c In {"Tong_sv", "Tong_sv_hb", "Kha", "Gioi", "Xuat_sac", "Tong_tien_1_thang", "Tong_tien_5_thang", "Tong_tien_phan_bo", "Chenh_lech"}
-            dt.Columns.Add(c, GetType(Integer))
-        Next
+        Dim dt As DataTable = ScholarshipCounts()
         dt.Rows.Add("Kinh tế", "Kế toán", "60", "60", "", 10, 6, 6, 0, 0, 6, 30, 30, 0)
         dt.Rows.Add("Kinh tế", "Tài chính", "60", "70", "", 10, 7, 7, 0, 0, 7, 35, 35, 0)
         dt.Rows.Add("Công nghệ", "Tin học", "60", "10", "", 30, 3, 3, 0, 0, 3, 15, 15, 0)

@@ -102,6 +102,26 @@ Public Module TestFiles
         Return file
     End Function
 
+    ''' <summary>A workbook (.xlsx) of the sheets DS1, DS2 ..., a sheet a row under the same header row.</summary>
+    Public Function SheetPerRow(ByVal header As String(), ByVal ParamArray rows As String()()) As String
+        Dim book As New NPOI.XSSF.UserModel.XSSFWorkbook
+        For Each row In rows
+            Dim sheet = book.CreateSheet("DS" & (book.NumberOfSheets + 1))
+            For r = 0 To 1
+                Dim cells = If(r = 0, header, row)
+                Dim xlRow = sheet.CreateRow(r)
+                For c = 0 To cells.Length - 1
+                    xlRow.CreateCell(c).SetCellValue(cells(c))
+                Next
+            Next
+        Next
+        Dim file As String = TempFile(".xlsx")
+        Using fs As New IO.FileStream(file, IO.FileMode.Create)
+            book.Write(fs)
+        End Using
+        Return file
+    End Function
+
     ''' <summary>The text of a cell of the first sheet of the workbook (.xls or .xlsx).</summary>
     Public Function Cell(ByVal file As String, ByVal row As Integer, ByVal col As Integer) As String
         Using fs As New IO.FileStream(file, IO.FileMode.Open, IO.FileAccess.Read)
