@@ -259,9 +259,9 @@ Public Class frmImportNoiNgoaiTru
 
                     If dt.Columns.Contains("Ten_tinh") Then
                         If (dRow("Ten_tinh").ToString() <> "") Then
-                            ' Province, district and commune are each matched by substring on
-                            ' their own table, independently of one another. A district can
-                            ' therefore resolve to a same-named one in another province.
+                            ' Province, district and commune are each matched by substring, the
+                            ' district within the province found and the commune within the
+                            ' district found.
                             Dim dtTinh As DataTable = Connect.SelectTable("SELECT TOP 1 ID_tinh FROM STU_Tinh WHERE Ten_tinh LIKE N'%" & dRow("Ten_tinh").ToString.Replace("'", "''") & "%'")
                             If dtTinh.Rows.Count > 0 Then
                                 _ESSNgoaiTru.ID_tinh = dtTinh.Rows(0)("ID_tinh")
@@ -270,7 +270,7 @@ Public Class frmImportNoiNgoaiTru
                     End If
                     If dt.Columns.Contains("Ten_huyen") Then
                         If (dRow("Ten_huyen").ToString() <> "") Then
-                            Dim dtHuyen As DataTable = Connect.SelectTable("SELECT TOP 1 ID_huyen FROM STU_Huyen WHERE Ten_huyen LIKE N'%" & dRow("Ten_huyen").ToString.Replace("'", "''") & "%'")
+                            Dim dtHuyen As DataTable = Connect.SelectTable("SELECT TOP 1 ID_huyen FROM STU_Huyen WHERE Ten_huyen LIKE N'%" & dRow("Ten_huyen").ToString.Replace("'", "''") & "%' AND ID_tinh = @ID_tinh", New SqlClient.SqlParameter("@ID_tinh", _ESSNgoaiTru.ID_tinh))
                             If dtHuyen.Rows.Count > 0 Then
                                 _ESSNgoaiTru.ID_huyen = dtHuyen.Rows(0)("ID_huyen")
                             End If
@@ -278,7 +278,7 @@ Public Class frmImportNoiNgoaiTru
                     End If
                     If dt.Columns.Contains("Ten_xa") Then
                         If (dRow("Ten_xa").ToString() <> "") Then
-                            Dim dtXa As DataTable = Connect.SelectTable("SELECT TOP 1 ID_xa FROM STU_XA WHERE Xa_phuong_tt LIKE N'%" & dRow("Ten_xa").ToString.Replace("'", "''") & "%'")
+                            Dim dtXa As DataTable = Connect.SelectTable("SELECT TOP 1 ID_xa FROM STU_XA WHERE Xa_phuong_tt LIKE N'%" & dRow("Ten_xa").ToString.Replace("'", "''") & "%' AND ID_huyen = @ID_huyen", New SqlClient.SqlParameter("@ID_huyen", _ESSNgoaiTru.ID_huyen))
                             If dtXa.Rows.Count > 0 Then
                                 _ESSNgoaiTru.ID_xa = dtXa.Rows(0)("ID_xa")
                             End If

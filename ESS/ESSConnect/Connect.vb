@@ -25,8 +25,8 @@ Namespace ESSConnect
             Return dt
         End Function
 
-        Public Shared Function SelectTable(ByVal sql As String) As DataTable
-            Using conn = Open(), cmd = SqlServerAdapter.CreateCommand(conn, sql)
+        Public Shared Function SelectTable(ByVal sql As String, ByVal ParamArray params As SqlParameter()) As DataTable
+            Using conn = Open(), cmd = SqlServerAdapter.CreateCommand(conn, sql, params)
                 Return Fill(cmd)
             End Using
         End Function

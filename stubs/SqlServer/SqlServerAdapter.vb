@@ -65,9 +65,13 @@ Namespace SqlServerStandIn
             Return sb.ToString()
         End Function
 
-        ''' <summary>A command for the rewritten text of one T-SQL statement.</summary>
-        Public Shared Function CreateCommand(ByVal conn As NpgsqlConnection, ByVal sql As String) As NpgsqlCommand
-            Return New NpgsqlCommand(Rewrite(sql), conn)
+        ''' <summary>A command for the rewritten text of one T-SQL statement, its @name parameters given.</summary>
+        Public Shared Function CreateCommand(ByVal conn As NpgsqlConnection, ByVal sql As String, ByVal ParamArray params As SqlParameter()) As NpgsqlCommand
+            Dim cmd As New NpgsqlCommand(Rewrite(sql), conn)
+            For Each p As SqlParameter In params
+                cmd.Parameters.Add(ToNpgsqlParameter(p.ParameterName.TrimStart("@"c), p))
+            Next
+            Return cmd
         End Function
 
         ''' <summary>

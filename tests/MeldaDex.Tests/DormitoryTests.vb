@@ -476,12 +476,13 @@ Public Class DormitoryTests
         End Using
     End Sub
 
+    ''' <summary>Đống Đa and Láng Hạ stand in two provinces; the sheet names the ones in Hà Nội.</summary>
     <Fact>
     Public Sub ImportNoiNgoaiTru_ImportsTheOffCampusStaysAndGivesTheRowsThatClashInAFile()
         Students()
         TestDb.Reset("STU_Tinh", "STU_Huyen", "STU_Xa")
-        Connect.Execute("INSERT INTO STU_Tinh (Ten_tinh) VALUES ('Hà Nội'); INSERT INTO STU_Huyen (Ten_huyen, ID_tinh) VALUES ('Đống Đa', 1); " &
-                        "INSERT INTO STU_Xa (Xa_phuong_tt, ID_huyen) VALUES ('Láng Hạ', 1)")
+        Connect.Execute("INSERT INTO STU_Tinh (Ten_tinh) VALUES ('Nam Định'), ('Hà Nội'); INSERT INTO STU_Huyen (Ten_huyen, ID_tinh) VALUES ('Đống Đa', 1), ('Đống Đa', 2); " &
+                        "INSERT INTO STU_Xa (Xa_phuong_tt, ID_huyen) VALUES ('Láng Hạ', 1), ('Láng Hạ', 2)")
         Connect.Execute("INSERT INTO STU_NoiNgoaiTru (ID_sv, Tu_ngay, ID_phong_ktx, Trang_thai) VALUES (1, '2024-09-01', 1, 1)")
         Using f As New frmImportNoiNgoaiTru
             f.Show()
@@ -494,7 +495,7 @@ Public Class DormitoryTests
             Dim loi As String = TempFile(".xlsx")
             user.FileName = loi
             user.Run(Sub() f.btnDong_bo_ngoai_tru.PerformClick())
-            Assert.Equal({"2 2024-09-15 1 0 0 12 Láng Hạ Ngô Văn Hộ 0243456789 1 1 1"},
+            Assert.Equal({"2 2024-09-15 1 0 0 12 Láng Hạ Ngô Văn Hộ 0243456789 2 2 2"},
                          Rows("SELECT ID_sv, Tu_ngay::date::text, Lan_chuyen, Trang_thai, ID_phong_ktx, Dia_chi, Ten_chu_ho, Dien_thoai_chu_ho, ID_tinh, ID_huyen, ID_xa FROM STU_NoiNgoaiTru WHERE ID_sv = 2"))
             Assert.Equal("0912345678", TestDb.Scalar("SELECT Dienthoai_canhan FROM STU_HoSoSinhVien WHERE ID_sv = 2"))
             Assert.Equal("SV01", Cell(loi, 1, 0))
