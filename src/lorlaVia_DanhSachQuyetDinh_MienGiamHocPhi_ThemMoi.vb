@@ -184,7 +184,8 @@ Public Class lorlaVia_DanhSachQuyetDinh_MienGiamHocPhi_ThemMoi
                     SaveLog(mdlEnumNConst.LoaiSuKien.Sua, "Tài khoản " & gobjNguoiDung.UserName & "Sửa quyết định miễn giảm có ID_qd=" & _ID_QD & ",Số QĐ=" & txtSo_QD.Text)
                 Else
                     ID_qd = obj_ds.ThemMoi_QuyetDinhMienGiam(objMienGiam)
-                    ' List rows are inserted only when the header insert returns a positive id.
+                    ' List rows are inserted only when the header insert returns a positive id;
+                    ' otherwise the form stays open with nothing saved.
                     If ID_qd > 0 Then
                         For i As Integer = 0 To dv.Count - 1
                             If Not dv(i).Item("ID_dt").ToString = "" Then
@@ -206,6 +207,9 @@ Public Class lorlaVia_DanhSachQuyetDinh_MienGiamHocPhi_ThemMoi
                                 If obj_ds.Check_DanhSachMienGiamHocPhi(objMienGiamDs) = 0 Then obj_ds.ThemMoi_ESSDanhSachMienGiamHocPhi_QD(objMienGiamDs) Else TenSinhVien = TenSinhVien & dv(i).Item("Ho_ten") & ", "
                             End If
                         Next
+                    Else
+                        Thongbao("Không thêm được quyết định miễn giảm !", vbInformation, "Thông báo", ContentAlignment.MiddleCenter)
+                        Exit Sub
                     End If
                     Thongbao("Đã thêm mới quyết định miễn giảm thành công !", vbInformation, "Thông báo", ContentAlignment.MiddleCenter)
                     If TenSinhVien <> "" Then
