@@ -94,7 +94,7 @@ Public Class lorlaVia_CCCD
     End Sub
     Dim dt As DataRowCollection
     Private Sub cmdAdd_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmdAdd.Click
-        Dim dv As New DataView
+        Dim dv As DataView = Nothing
         Dim dt As New DataTable
         Dim frm As New lorlaVia_TimKiemSinhVien()
         frm.ShowDialog()
