@@ -72,8 +72,8 @@ Partial Public Class lorlaVia_XetHocBongBanMoi
                         "INNER JOIN HB_DanhSachQuyetDinh C On C.ID_qd_hb=A.ID_qd_hb " &
                         "LEFT JOIN STU_QuyHocBongPhanBo D on D.ID_phan_bo = A.ID_phan_bo " &
                         "Left Join dmQuyHocBong E on E.ID_hb=D.ID_hb Left JOIN HB_PhanLoaiHocBong G On G.ID_xep_loai_hb=A.ID_xep_loai_hb " &
-                        "where E.ID_quy=" & tblQuy.Rows(idxQuy)("ID_quy") & " And c.Hoc_ky =" & Hoc_ky & " And c.Nam_hoc ='" & Replace(Nam_hoc, "'", "''") & "'"
-                    Dim tblDanhSach = Connect.SelectTable(sqlDanhSach)
+                        "where E.ID_quy=" & tblQuy.Rows(idxQuy)("ID_quy") & " And c.Hoc_ky =" & Hoc_ky & " And c.Nam_hoc ='" & Replace(Nam_hoc, "'", "''") & "' AND F.ID_he = @ID_he"
+                    Dim tblDanhSach = Connect.SelectTable(sqlDanhSach, New SqlClient.SqlParameter("@ID_he", cmbID_he.SelectedValue))
                     Dim rpt As New ESSReports.rptThongKeHocBong_DanhSach_MauKhoa(tblDanhSach, Title1, Title2)
                     tmp = ExportToStream(rpt)
 
@@ -96,7 +96,7 @@ Partial Public Class lorlaVia_XetHocBongBanMoi
                         dtLop.Rows(idx)("So_suat_dat") = count
                     Next
                     ' The summary report receives DefaultView, so classes with no awarded students
-                    ' are left out of it.
+                    ' of the chosen level are left out of it.
                     dtLop.DefaultView.RowFilter = "So_suat_dat > 0"
 
                     Dim rptTHTruong As New ESSReports.rptThongKeHocBong_TongHop_MauKhoa(dtLop.DefaultView, dtPhanLoai, "TỔNG HỢP KẾT QUẢ XÉT HỌC BỔNG " & tblQuy.Rows(idxQuy)("Loai_quy").ToString.ToUpper, "HỌC KỲ " & Hoc_ky & " NĂM HỌC " & Nam_hoc)
@@ -190,9 +190,8 @@ Partial Public Class lorlaVia_XetHocBongBanMoi
                         "Left Join dmQuyHocBong E on E.ID_hb=D.ID_hb Left JOIN HB_PhanLoaiHocBong G On G.ID_xep_loai_hb=A.ID_xep_loai_hb " &
                         "where E.ID_quy=" & tblQuy.Rows(idxQuy)("ID_quy") & " And c.Hoc_ky =" & Hoc_ky & " And c.Nam_hoc ='" & Replace(Nam_hoc, "'", "''") & "'"
                     Dim tblDanhSach = Connect.SelectTable(sqlDanhSach)
-                    ' Blank HB_HT values count as 0. The total is an Integer, so a sum above
-                    ' 2,147,483,647 throws OverflowException.
-                    Dim tongtien As Integer = 0
+                    ' Blank HB_HT values count as 0.
+                    Dim tongtien As Long = 0
                     For idx = 0 To tblDanhSach.Rows.Count - 1
                         tongtien += IIf(tblDanhSach.Rows(idx)("HB_HT").ToString = "", 0, tblDanhSach.Rows(idx)("HB_HT"))
                     Next
@@ -203,7 +202,7 @@ Partial Public Class lorlaVia_XetHocBongBanMoi
                     End With
                     Dim dtcoloTong2 = New DataColumn
                     With dtcoloTong2
-                        .DataType = GetType(Integer)
+                        .DataType = GetType(Long)
                         .ColumnName = "Tong_tien"
                         .DefaultValue = tongtien
                     End With

@@ -193,6 +193,26 @@ Public Class ScholarshipTests
         Assert.Equal({"STT | Lớp | Sĩ số | Số suất | Mức 1 | Mức 2 | Mức 3 | Số suất đạt", "1 | K60A | 2 | 1 | 1 | 0 | 0 | 1"}, SheetRows(file, "Tổng hợp (Tài năng)").Skip(2))
     End Sub
 
+    ''' <summary>K60B is of a second level, so the first level's export leaves out its student and its class.</summary>
+    <Fact>
+    Public Sub XetHocBong_MauKhoa_ListsAndCountsTheChosenLevelsStudentsOnly()
+        Data()
+        Decisions()
+        Connect.Execute("INSERT INTO STU_He (Ten_he) VALUES ('Liên thông'); UPDATE STU_Lop SET ID_he = 2 WHERE Ten_lop = 'K60B'")
+        Dim file = Export(Sub(f) Pick(f.btnThongKeHocBong_MauKhoa))
+        Assert.DoesNotContain(SheetRows(file, "DANH SÁCH (KKHT)"), Function(r) r.Contains("SV03"))
+        Assert.Equal({"STT | Lớp | Sĩ số | Số suất | Xuất sắc | Giỏi | Số suất đạt", "1 | K60A | 2 | 2 | 1 | 1 | 2"}, SheetRows(file, "Tổng hợp (KKHT)").Skip(2))
+    End Sub
+
+    <Fact>
+    Public Sub XetHocBong_MauTruong_TotalsAListAboveTheIntegerRange()
+        Data()
+        Decisions()
+        Connect.Execute("UPDATE HB_DanhSachQuyetDinhChiTiet SET HB_HT = HB_HT * 200")
+        Dim file = Export(Sub(f) Pick(f.btnThongKeHocBong_MauTruong))
+        Assert.Equal({"Tổng cộng: 2,600,000,000", "Số tiền bằng chữ: Hai tỷ sáu trăm triệu"}, SheetRows(file, "DANH SÁCH (KKHT)").Skip(6).Take(2))
+    End Sub
+
     <Fact>
     Public Sub XetHocBong_MauKhoa_WithoutProgramme_AsksForIt()
         Data()
