@@ -118,9 +118,9 @@ Public Class lorlaVia_ToChucThi_XepLich
                     Count_so_phong += dr("So_phong_thi")
                 End If
             Next
-            ' Fails only when the rooms already booked exceed the cap, e.g. 51 against 50. The
-            ' rooms of the course being placed are not added.
-            If Count_so_phong > _mSo_phong_thi_max_1cathi Then
+            ' Fails when the rooms already booked plus those of the course being placed (all its
+            ' rows) exceed the cap. A session with nothing booked yet still takes the course.
+            If Count_so_phong > 0 And Count_so_phong + _mdtMonChuaThi.Compute("SUM(So_phong_thi)", "ID_mon=" & _ID_mon) > _mSo_phong_thi_max_1cathi Then
                 Return False
             Else
                 Return True
@@ -140,7 +140,8 @@ Public Class lorlaVia_ToChucThi_XepLich
                     Count_so_mon_thi_1cathi += 1
                 End If
             Next
-            If Count_so_mon_thi_1cathi > _mSo_mon_thi_max_1cathi Then
+            ' The rows of the course being placed count too; an empty session still takes it.
+            If Count_so_mon_thi_1cathi > 0 And Count_so_mon_thi_1cathi + _mdtMonChuaThi.Select("ID_mon=" & _ID_mon).Length > _mSo_mon_thi_max_1cathi Then
                 Return False
             Else
                 Return True

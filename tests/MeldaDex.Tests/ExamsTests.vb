@@ -28,6 +28,7 @@ Public Class ExamsTests
             Rows.Cast(Of DataRow)().Select(Function(r) CStr(r(0))).ToArray()
     End Function
 
+    ''' <summary>5 rooms a session: 4 and 4 do not share one, 4 and 1 do.</summary>
     <Fact>
     Public Sub XepLich_SchedulesEachCourseIntoTheFirstSessionWithRoomsLeft()
         Courses(3, 3, 3, 2)
@@ -38,8 +39,22 @@ Public Class ExamsTests
             f.Show()
             user.Run(Sub() f.Button1.PerformClick())
         End Using
-        Assert.Equal({"1 21/05/2016 ca 1", "2 21/05/2016 ca 1", "3 21/05/2016 ca 2", "4 21/05/2016 ca 2"}, Exams())
+        Assert.Equal({"1 21/05/2016 ca 1", "2 21/05/2016 ca 2", "3 22/05/2016 ca 1", "4 21/05/2016 ca 2"}, Exams())
         Assert.Equal({"11"}, user.Messages)
+    End Sub
+
+    ''' <summary>One course a session: the second course goes to session 2.</summary>
+    <Fact>
+    Public Sub XepLich_PutsNoMoreCoursesInASessionThanTheLimit()
+        Courses(3, 3)
+        Limits(2, 50, 2)
+        Connect.Execute("INSERT INTO SYS_ThamSoHeThong_ToChucThi (Ma_tham_so, Nam_hoc, Gia_tri) VALUES ('SMTM', '2015-2016', 1)")
+        Connect.Execute("INSERT INTO MARK_TochucThi_TC (ID_mon_tc, ID_mon, So_phong_thi) VALUES (1, 1, 1), (2, 2, 1)")
+        Using f As New lorlaVia_ToChucThi_XepLich
+            f.Show()
+            Call New UserAtScreen().Run(Sub() f.Button1.PerformClick())
+        End Using
+        Assert.Equal({"1 21/05/2016 ca 1", "2 21/05/2016 ca 2"}, Exams())
     End Sub
 
     ''' <summary>Course 1 of the subject, with students, sat on 20/05; 4 days for 3 credits put course 2 on 24/05.</summary>
