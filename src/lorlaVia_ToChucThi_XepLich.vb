@@ -251,12 +251,14 @@ Public Class lorlaVia_ToChucThi_XepLich
                 Next
                 If Not bDa_xep_trong_ca Then
                     Dim So_ca_buoi_sang As Integer = ChiaLayNguyenCong(_mSo_ca_thi_trong_1ngay, 2)
-                    ' Fallback into the morning half. Exit For means only session 1 is saved,
-                    ' without calling KiemTra.
+                    ' Fallback into the morning half: the first session that passes KiemTra. If none
+                    ' passes, Da_xep stays 0 and the course is retried on the next day.
                     For Nhom_tiet As Integer = 1 To So_ca_buoi_sang
-                        Save(ID_mon, Ngay_thi, Nhom_tiet)
-                        bDa_xep_trong_ca = True
-                        Exit For
+                        If KiemTra(ID_mon, Ngay_thi, Nhom_tiet) Then
+                            Save(ID_mon, Ngay_thi, Nhom_tiet)
+                            bDa_xep_trong_ca = True
+                            Exit For
+                        End If
                     Next
                 End If
             End If

@@ -28,18 +28,18 @@ Public Class ExamsTests
             Rows.Cast(Of DataRow)().Select(Function(r) CStr(r(0))).ToArray()
     End Function
 
-    ''' <summary>5 rooms a session: 4 and 4 do not share one, 4 and 1 do.</summary>
+    ''' <summary>5 rooms a session: 4 and 4 do not share one; course 5 (2 credits, 2 rooms) fits no session on 21/05 and waits for 22/05.</summary>
     <Fact>
     Public Sub XepLich_SchedulesEachCourseIntoTheFirstSessionWithRoomsLeft()
-        Courses(3, 3, 3, 2)
+        Courses(3, 3, 3, 2, 2)
         Limits(2, 5, 2)
-        Connect.Execute("INSERT INTO MARK_TochucThi_TC (ID_mon_tc, ID_mon, So_phong_thi) VALUES (1, 1, 4), (2, 2, 4), (3, 3, 4), (4, 4, 1)")
+        Connect.Execute("INSERT INTO MARK_TochucThi_TC (ID_mon_tc, ID_mon, So_phong_thi) VALUES (1, 1, 4), (2, 2, 4), (3, 3, 4), (4, 4, 1), (5, 5, 2)")
         Dim user As New UserAtScreen
         Using f As New lorlaVia_ToChucThi_XepLich
             f.Show()
             user.Run(Sub() f.Button1.PerformClick())
         End Using
-        Assert.Equal({"1 21/05/2016 ca 1", "2 21/05/2016 ca 2", "3 22/05/2016 ca 1", "4 21/05/2016 ca 2"}, Exams())
+        Assert.Equal({"1 21/05/2016 ca 1", "2 21/05/2016 ca 2", "3 22/05/2016 ca 1", "4 21/05/2016 ca 2", "5 22/05/2016 ca 2"}, Exams())
         Assert.Equal({"11"}, user.Messages)
     End Sub
 
