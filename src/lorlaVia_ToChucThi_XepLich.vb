@@ -224,6 +224,7 @@ Public Class lorlaVia_ToChucThi_XepLich
         Dim drMonChuaXep() As DataRow = _mdtMonChuaThi.Select("Da_xep = 0")
         For i As Integer = 0 To drMonChuaXep.Length - 1
             Dim dr As DataRow = drMonChuaXep(i)
+            If dr("Da_xep") = 1 Then Continue For
             Dim ID_mon As Integer = dr("ID_mon")
             _ID_mon = ID_mon
             Dim So_tc As Integer = GetSo_tin_chi(ID_mon)

@@ -57,6 +57,19 @@ Public Class ExamsTests
         Assert.Equal({"1 21/05/2016 ca 1", "2 21/05/2016 ca 2"}, Exams())
     End Sub
 
+    ''' <summary>Two credit courses of one subject, 2 rooms each, are placed together once and stay in session 1.</summary>
+    <Fact>
+    Public Sub XepLich_PlacesTheCoursesOfOneSubjectOnce()
+        Courses(3, 3)
+        Limits(2, 5, 2)
+        Connect.Execute("INSERT INTO MARK_TochucThi_TC (ID_mon_tc, ID_mon, So_phong_thi) VALUES (1, 1, 2), (2, 1, 2)")
+        Using f As New lorlaVia_ToChucThi_XepLich
+            f.Show()
+            Call New UserAtScreen().Run(Sub() f.Button1.PerformClick())
+        End Using
+        Assert.Equal({"1 21/05/2016 ca 1", "2 21/05/2016 ca 1"}, Exams())
+    End Sub
+
     ''' <summary>Course 1 of the subject, with students, sat on 20/05; 4 days for 3 credits put course 2 on 24/05.</summary>
     <Fact>
     Public Sub XepLich_KeepsTheDaysBetweenExamsThatTheLimitsGiveForTheCredits()
