@@ -73,6 +73,7 @@ Public Class lorlaVia_HoTroNhapDiemTuExcel
                 If cmbChonFile.Items.Count > 0 Then cmbChonFile.SelectedIndex = 0
 
             Catch ex As Exception
+                Thongbao(ex.Message, MsgBoxStyle.Information, "Thông báo", ContentAlignment.MiddleCenter)
             End Try
             Me.Cursor = Cursors.Default
         End If

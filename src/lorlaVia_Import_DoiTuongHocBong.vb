@@ -58,6 +58,7 @@ Public Class lorlaVia_Import_DoiTuongHocBong
                 End If
 
             Catch ex As Exception
+                Thongbao(ex.Message, MsgBoxStyle.Information, "Thông báo", ContentAlignment.MiddleCenter)
             End Try
             Me.Cursor = Cursors.Default
         End If

@@ -286,6 +286,10 @@ Public Class DisciplineTests
             f.cmbChonFile.SelectedIndex = 0
             Assert.Single(user.Messages)
             Assert.Equal("01/QĐ", f.grdDSSV.Rows(0).Cells("f_soqdinh").Value)
+            ' A file that is not a workbook does not open, and the user is told why.
+            IO.File.WriteAllText(file, "not a workbook")
+            user.Run(Sub() f.cmdOpen.PerformClick())
+            Assert.Equal(2, user.Messages.Count)
         End Using
     End Sub
 
