@@ -250,6 +250,7 @@ Public Class lorlaVia_HoTroNhapDiemTuExcel
                                     End If
                                     frm.Show(j, k, "TIẾN TRÌNH ĐANG THỰC HIỆN. HÃY VUI LÒNG ĐỢI...")
                                 Catch ex As Exception
+                                    Thongbao(ex.Message, MsgBoxStyle.Information, "Thông báo", ContentAlignment.MiddleCenter)
                                     frm.Show(j, k, "TIẾN TRÌNH ĐANG THỰC HIỆN. HÃY VUI LÒNG ĐỢI...")
                                 End Try
                             Next
@@ -294,6 +295,7 @@ Public Class lorlaVia_HoTroNhapDiemTuExcel
                                     End If
                                     frm.Show(j, k, "TIẾN TRÌNH ĐANG THỰC HIỆN. HÃY VUI LÒNG ĐỢI...")
                                 Catch ex As Exception
+                                    Thongbao(ex.Message, MsgBoxStyle.Information, "Thông báo", ContentAlignment.MiddleCenter)
                                     frm.Show(j, k, "TIẾN TRÌNH ĐANG THỰC HIỆN. HÃY VUI LÒNG ĐỢI...")
                                 End Try
 

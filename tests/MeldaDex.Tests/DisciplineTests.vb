@@ -294,6 +294,30 @@ Public Class DisciplineTests
     End Sub
 
     <Fact>
+    Public Sub NhapQuyetDinh_ShowsWhyTheDatabaseRefusesAStudentsDetailAndSavesTheOthers()
+        Seed()
+        Connect.Execute("INSERT INTO dmLyDoRa (Ten_ly_do_ra) VALUES ('Hoàn cảnh gia đình')")
+        Dim user As New UserAtScreen With {.FileName = ExcelFile(".xlsx", "QD", {"f_soqdinh", "f_ngayqd", "f_masv"}, {"01/QĐ", "2025-10-01", "SV01"}, {"01/QĐ", "2025-10-01", "SV02"})}
+        gFunctionID = Program.FunctionID("lorlaVia_HoTroNhapDiemTuExcel")
+        Connect.Execute("ALTER TABLE STU_QuyetDinhThoiHocChiTiet ADD CONSTRAINT khong_sv02 CHECK (ID_sv <> 2)")
+        Try
+            Using f As New lorlaVia_HoTroNhapDiemTuExcel
+                f.Show()
+                user.Run(Sub() f.cmdOpen.PerformClick())
+                ChonKy(f.cmbHoc_ky, f.cmbNam_hoc)
+                f.cmbLoai_qd.SelectedValue = 1
+                ' Saved twice: first as a new decision, then into the decision saved the first time.
+                user.Run(Sub() f.cmdSave.PerformClick())
+                user.Run(Sub() f.cmdSave.PerformClick())
+            End Using
+        Finally
+            Connect.Execute("ALTER TABLE STU_QuyetDinhThoiHocChiTiet DROP CONSTRAINT khong_sv02")
+        End Try
+        Assert.Equal(2, user.Messages.Where(Function(m) m.Contains("khong_sv02")).Count())
+        Assert.Equal("1", TestDb.Scalar("SELECT string_agg(ID_sv::text, ',') FROM STU_QuyetDinhThoiHocChiTiet").ToString())
+    End Sub
+
+    <Fact>
     Public Sub DanhHieuTapThe_GivesTickedClassesTheTermsTitleAndTakesItBack()
         Seed()
         Connect.Execute("INSERT INTO dmCapKhenThuongKyLuat (Ten_cap) VALUES ('Cấp trường')")
