@@ -23,6 +23,16 @@ Public Class ExamsTests
         Next
     End Sub
 
+    ''' <summary>Runs the scheduler (Button1) as the user does; gives the user, with the messages shown.</summary>
+    Private Shared Function Schedule() As UserAtScreen
+        Dim user As New UserAtScreen
+        Using f As New lorlaVia_ToChucThi_XepLich
+            f.Show()
+            user.Run(Sub() f.Button1.PerformClick())
+        End Using
+        Return user
+    End Function
+
     Private Shared Function Exams() As String()
         Return Connect.SelectTable("SELECT ID_mon_tc || ' ' || to_char(Ngay_thi, 'DD/MM/YYYY') || ' ca ' || Nhom_tiet FROM MARK_TochucThi_TC ORDER BY ID_mon_tc").
             Rows.Cast(Of DataRow)().Select(Function(r) CStr(r(0))).ToArray()
@@ -34,11 +44,7 @@ Public Class ExamsTests
         Courses(3, 3, 3, 2, 2)
         Limits(2, 5, 2)
         Connect.Execute("INSERT INTO MARK_TochucThi_TC (ID_mon_tc, ID_mon, So_phong_thi) VALUES (1, 1, 4), (2, 2, 4), (3, 3, 4), (4, 4, 1), (5, 5, 2)")
-        Dim user As New UserAtScreen
-        Using f As New lorlaVia_ToChucThi_XepLich
-            f.Show()
-            user.Run(Sub() f.Button1.PerformClick())
-        End Using
+        Dim user As UserAtScreen = Schedule()
         Assert.Equal({"1 21/05/2016 ca 1", "2 21/05/2016 ca 2", "3 22/05/2016 ca 1", "4 21/05/2016 ca 2", "5 22/05/2016 ca 2"}, Exams())
         Assert.Equal({"11"}, user.Messages)
     End Sub
@@ -50,10 +56,7 @@ Public Class ExamsTests
         Limits(2, 50, 2)
         Connect.Execute("INSERT INTO SYS_ThamSoHeThong_ToChucThi (Ma_tham_so, Nam_hoc, Gia_tri) VALUES ('SMTM', '2015-2016', 1)")
         Connect.Execute("INSERT INTO MARK_TochucThi_TC (ID_mon_tc, ID_mon, So_phong_thi) VALUES (1, 1, 1), (2, 2, 1)")
-        Using f As New lorlaVia_ToChucThi_XepLich
-            f.Show()
-            Call New UserAtScreen().Run(Sub() f.Button1.PerformClick())
-        End Using
+        Schedule()
         Assert.Equal({"1 21/05/2016 ca 1", "2 21/05/2016 ca 2"}, Exams())
     End Sub
 
@@ -63,10 +66,7 @@ Public Class ExamsTests
         Courses(3, 3)
         Limits(2, 5, 2)
         Connect.Execute("INSERT INTO MARK_TochucThi_TC (ID_mon_tc, ID_mon, So_phong_thi) VALUES (1, 1, 2), (2, 1, 2)")
-        Using f As New lorlaVia_ToChucThi_XepLich
-            f.Show()
-            Call New UserAtScreen().Run(Sub() f.Button1.PerformClick())
-        End Using
+        Schedule()
         Assert.Equal({"1 21/05/2016 ca 1", "2 21/05/2016 ca 1"}, Exams())
     End Sub
 
@@ -79,10 +79,7 @@ Public Class ExamsTests
         Connect.Execute("INSERT INTO PLAN_LopTinChi_TC (ID_mon_tc, Ten_lop_tc) VALUES (1, 'L1')")
         Connect.Execute("INSERT INTO STU_DanhSachLopTinChi (ID_lop_tc, ID_sv) VALUES (1, 1)")
         Connect.Execute("INSERT INTO MARK_TochucThi_TC (ID_mon_tc, ID_mon, Ngay_thi, Nhom_tiet, So_phong_thi) VALUES (1, 1, '2016-05-20', 1, 1), (2, 1, NULL, 0, 1)")
-        Using f As New lorlaVia_ToChucThi_XepLich
-            f.Show()
-            Call New UserAtScreen().Run(Sub() f.Button1.PerformClick())
-        End Using
+        Schedule()
         Assert.Equal("2 24/05/2016 ca 1", Exams()(1))
     End Sub
 
@@ -93,12 +90,9 @@ Public Class ExamsTests
         Limits(2, 50, 2)
         Connect.Execute("INSERT INTO MARK_TochucThi_TC (ID_mon_tc, ID_mon, So_phong_thi) VALUES (1, 1, 1)")
         Connect.Execute("ALTER TABLE MARK_TochucThi_TC ADD CONSTRAINT thi_tu_23_05 CHECK (Ngay_thi >= '2016-05-23')")
-        Dim user As New UserAtScreen
+        Dim user As UserAtScreen = Nothing
         Try
-            Using f As New lorlaVia_ToChucThi_XepLich
-                f.Show()
-                user.Run(Sub() f.Button1.PerformClick())
-            End Using
+            user = Schedule()
         Finally
             Connect.Execute("ALTER TABLE MARK_TochucThi_TC DROP CONSTRAINT thi_tu_23_05")
         End Try

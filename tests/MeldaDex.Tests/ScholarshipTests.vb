@@ -86,6 +86,15 @@ Public Class ScholarshipTests
         Next
     End Sub
 
+    ''' <summary>Adds the students of these codes to the exemption decision through its search dialog.</summary>
+    Private Shared Sub AddStudents(ByVal f As lorlaVia_DanhSachQuyetDinh_MienGiamHocPhi_ThemMoi, ByVal ParamArray codes As String())
+        OnDialog(Of lorlaVia_TimKiemSinhVien)(Sub(d)
+                                                   Tick(d.grdDanhSach, codes)
+                                                   d.cmdChon.PerformClick()
+                                               End Sub)
+        f.cmdAdd.PerformClick()
+    End Sub
+
     Private Shared Function Codes(ByVal view As DevExpress.XtraGrid.Views.Grid.GridView) As String
         Return String.Join(",", Enumerable.Range(0, view.RowCount).Select(Function(i) view.GetDataRow(i)("Ma_sv")))
     End Function
@@ -445,11 +454,7 @@ Public Class ScholarshipTests
         IO.File.WriteAllText(file, "QĐ miễn giảm")
         Dim user As New UserAtScreen With {.FileName = file}
         Using f = Open(Of lorlaVia_DanhSachQuyetDinh_MienGiamHocPhi_ThemMoi)()
-            OnDialog(Of lorlaVia_TimKiemSinhVien)(Sub(d)
-                                                       Tick(d.grdDanhSach, "SV01", "SV02")
-                                                       d.cmdChon.PerformClick()
-                                                   End Sub)
-            f.cmdAdd.PerformClick()
+            AddStudents(f, "SV01", "SV02")
             ChooseCategory(f, 0, "Con liệt sĩ")
             ChooseCategory(f, 1, "Dân tộc thiểu số")
             Assert.Equal(70D, CDec(f.grvDanhSachSV.GetDataRow(1)("Phan_tram")))
@@ -505,11 +510,7 @@ Public Class ScholarshipTests
         Using f = Open(Of lorlaVia_DanhSachQuyetDinh_MienGiamHocPhi_ThemMoi)()
             Dim user As New UserAtScreen
             user.Run(Sub() f.cmdSave.PerformClick())
-            OnDialog(Of lorlaVia_TimKiemSinhVien)(Sub(d)
-                                                       Tick(d.grdDanhSach, "SV01")
-                                                       d.cmdChon.PerformClick()
-                                                   End Sub)
-            f.cmdAdd.PerformClick()
+            AddStudents(f, "SV01")
             user.Run(Sub() f.cmdSave.PerformClick())
             Assert.Equal({"Không có dữ liệu sinh viên", "Vui lòng gán đủ đối tượng cho sinh viên"}, user.Messages)
         End Using
@@ -520,11 +521,7 @@ Public Class ScholarshipTests
     Public Sub QuyetDinhMienGiam_DeleteWhenNoRowIsLeft_DoesNothing()
         Data()
         Using f = Open(Of lorlaVia_DanhSachQuyetDinh_MienGiamHocPhi_ThemMoi)()
-            OnDialog(Of lorlaVia_TimKiemSinhVien)(Sub(d)
-                                                       Tick(d.grdDanhSach, "SV01")
-                                                       d.cmdChon.PerformClick()
-                                                   End Sub)
-            f.cmdAdd.PerformClick()
+            AddStudents(f, "SV01")
             f.cmdDelete.PerformClick()
             f.cmdDelete.PerformClick()
             Assert.Equal(0, f.grvDanhSachSV.RowCount)
@@ -535,13 +532,8 @@ Public Class ScholarshipTests
     Public Sub QuyetDinhMienGiam_AddWithNoStudentTicked_LeavesTheListAsItWas()
         Data()
         Using f = Open(Of lorlaVia_DanhSachQuyetDinh_MienGiamHocPhi_ThemMoi)()
-            OnDialog(Of lorlaVia_TimKiemSinhVien)(Sub(d)
-                                                       Tick(d.grdDanhSach, "SV01")
-                                                       d.cmdChon.PerformClick()
-                                                   End Sub)
-            f.cmdAdd.PerformClick()
-            OnDialog(Of lorlaVia_TimKiemSinhVien)(Sub(d) d.cmdChon.PerformClick())
-            f.cmdAdd.PerformClick()
+            AddStudents(f, "SV01")
+            AddStudents(f)
             Assert.Equal("SV01", Codes(f.grvDanhSachSV))
         End Using
     End Sub
